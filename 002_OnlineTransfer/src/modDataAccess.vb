@@ -1,0 +1,34 @@
+Imports System.Data.SqlServerCe
+Module modDataAccess
+    'Subroutine to execute SQL statements
+    Public Sub RunSQL(ByVal SQL As String, ByVal ProcedureName As String)
+        Try
+            Dim cn As New SqlCeConnection
+            Dim cm As New SqlCeCommand
+            cn = New SqlCeConnection(strPublicConnectionString)
+            cn.Open()
+            cm = New SqlCeCommand(SQL, cn)
+            cm.ExecuteNonQuery()
+            cn.Close()
+        Catch ex As Exception
+            LogError(ProcedureName & ": " & ex.Message & " ")
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Same as RunSQL, but against the online SQL Server database through
+    ''' strPublicOnlineConnectionString.
+    ''' </summary>
+    Public Sub RunOnlineSQL(ByVal SQL As String, ByVal ProcedureName As String)
+        Try
+            Dim cn As New SqlClient.SqlConnection
+            Dim cm As New SqlClient.SqlCommand
+            cn = New SqlClient.SqlConnection(strPublicOnlineConnectionString)
+            cn.Open()
+            cm = New SqlClient.SqlCommand(SQL, cn)
+            cm.ExecuteNonQuery()
+            cn.Close()
+        Catch ex As Exception
+            LogError(ProcedureName & ": " & ex.Message & " ")
+        End Try
+    End Sub
+End Module

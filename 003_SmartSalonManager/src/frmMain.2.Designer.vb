@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoyaltyPointSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents timBusinessName As System.Windows.Forms.Timer
+    Friend WithEvents tim5Minute As System.Windows.Forms.Timer
+    Friend WithEvents timSoftwareExpired As System.Windows.Forms.Timer
+    Friend WithEvents ClientReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServicesReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServicesListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LastVisitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoftwareActivationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents timLicenseCompliance As System.Windows.Forms.Timer
+    Friend WithEvents ManualToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ProductReorderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmployeeReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenAppointmentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientLabelsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupplierListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarCodeLabelsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonHome As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonAppts As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonClients As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonServices As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonServicePackages As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonEmployees As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonProducts As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSuppliers As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSalesTickets As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonGiftCerts As System.Windows.Forms.ToolStripButton
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripButtonMarketing As System.Windows.Forms.ToolStripButton
+End Class

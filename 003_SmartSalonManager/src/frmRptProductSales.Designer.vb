@@ -1,0 +1,188 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmRptProductSales
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmRptProductSales))
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.lblEndDate = New System.Windows.Forms.Label
+        Me.dtEndDate = New System.Windows.Forms.DateTimePicker
+        Me.lblStartDate = New System.Windows.Forms.Label
+        Me.dtStartDate = New System.Windows.Forms.DateTimePicker
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox
+        Me.btnGenerate = New System.Windows.Forms.Button
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer
+        Me.ReportViewerSqlCE = New Smart_Salon_Manager.ReportViewerSqlCE
+        Me.rptProductSalesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.rptProductSalesTableAdapter = New Smart_Salon_Manager.ReportViewerSqlCETableAdapters.rptProductSalesTableAdapter
+        CType(Me.ReportViewerSqlCE, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.rptProductSalesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'btnClose
+        '
+        Me.btnClose.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnClose.Image = My.Resources.Resources._1001_cancel
+        Me.btnClose.Location = New System.Drawing.Point(503, 6)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(112, 43)
+        Me.btnClose.TabIndex = 29
+        Me.btnClose.Text = "Close"
+        Me.btnClose.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.btnClose.UseVisualStyleBackColor = True
+        '
+        'lblEndDate
+        '
+        Me.lblEndDate.AutoSize = True
+        Me.lblEndDate.BackColor = System.Drawing.Color.Transparent
+        Me.lblEndDate.Location = New System.Drawing.Point(259, 6)
+        Me.lblEndDate.Name = "lblEndDate"
+        Me.lblEndDate.Size = New System.Drawing.Size(52, 13)
+        Me.lblEndDate.TabIndex = 45
+        Me.lblEndDate.Text = "End Date"
+        '
+        'dtEndDate
+        '
+        Me.dtEndDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtEndDate.Location = New System.Drawing.Point(262, 22)
+        Me.dtEndDate.Name = "dtEndDate"
+        Me.dtEndDate.Size = New System.Drawing.Size(117, 20)
+        Me.dtEndDate.TabIndex = 44
+        '
+        'lblStartDate
+        '
+        Me.lblStartDate.AutoSize = True
+        Me.lblStartDate.BackColor = System.Drawing.Color.Transparent
+        Me.lblStartDate.Location = New System.Drawing.Point(136, 6)
+        Me.lblStartDate.Name = "lblStartDate"
+        Me.lblStartDate.Size = New System.Drawing.Size(55, 13)
+        Me.lblStartDate.TabIndex = 43
+        Me.lblStartDate.Text = "Start Date"
+        '
+        'dtStartDate
+        '
+        Me.dtStartDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtStartDate.Location = New System.Drawing.Point(139, 22)
+        Me.dtStartDate.Name = "dtStartDate"
+        Me.dtStartDate.Size = New System.Drawing.Size(117, 20)
+        Me.dtStartDate.TabIndex = 42
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Location = New System.Drawing.Point(12, 6)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(53, 13)
+        Me.Label1.TabIndex = 48
+        Me.Label1.Text = "Employee"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Location = New System.Drawing.Point(12, 22)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(121, 21)
+        Me.ComboBox1.TabIndex = 47
+        '
+        'btnGenerate
+        '
+        Me.btnGenerate.Image = My.Resources.Resources.process
+        Me.btnGenerate.Location = New System.Drawing.Point(385, 6)
+        Me.btnGenerate.Name = "btnGenerate"
+        Me.btnGenerate.Size = New System.Drawing.Size(112, 43)
+        Me.btnGenerate.TabIndex = 49
+        Me.btnGenerate.Text = "Generate Report"
+        Me.btnGenerate.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.btnGenerate.UseVisualStyleBackColor = True
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        ReportDataSource1.Name = "ReportViewerSqlCE_rptProductSales"
+        ReportDataSource1.Value = Me.rptProductSalesBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "Smart_Salon_Manager.frmRptProductSales1.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(-5, 55)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(782, 356)
+        Me.ReportViewer1.TabIndex = 50
+        '
+        'ReportViewerSqlCE
+        '
+        Me.ReportViewerSqlCE.DataSetName = "ReportViewerSqlCE"
+        Me.ReportViewerSqlCE.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'rptProductSalesBindingSource
+        '
+        Me.rptProductSalesBindingSource.DataMember = "rptProductSales"
+        Me.rptProductSalesBindingSource.DataSource = Me.ReportViewerSqlCE
+        '
+        'rptProductSalesTableAdapter
+        '
+        Me.rptProductSalesTableAdapter.ClearBeforeFill = True
+        '
+        'frmRptProductSales
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImage = My.Resources.Resources.background13
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ClientSize = New System.Drawing.Size(770, 408)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Controls.Add(Me.btnGenerate)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.lblEndDate)
+        Me.Controls.Add(Me.dtEndDate)
+        Me.Controls.Add(Me.lblStartDate)
+        Me.Controls.Add(Me.dtStartDate)
+        Me.Controls.Add(Me.btnClose)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frmRptProductSales"
+        Me.Text = "Product Sales"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.ReportViewerSqlCE, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.rptProductSalesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents lblEndDate As System.Windows.Forms.Label
+    Friend WithEvents dtEndDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblStartDate As System.Windows.Forms.Label
+    Friend WithEvents dtStartDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents btnGenerate As System.Windows.Forms.Button
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents rptProductSalesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ReportViewerSqlCE As Smart_Salon_Manager.ReportViewerSqlCE
+    Friend WithEvents rptProductSalesTableAdapter As Smart_Salon_Manager.ReportViewerSqlCETableAdapters.rptProductSalesTableAdapter
+
+End Class
