@@ -38,7 +38,9 @@ Namespace System.Data.SqlServerCe
                     Next
                     rows.Add(values)
                 End While
+                Dim names(reader.FieldCount - 1) As String
                 For i As Integer = 0 To reader.FieldCount - 1
+                    names(i) = reader.Name(i)
                     If Not dataTable.Columns.Contains(reader.Name(i)) Then
                         dataTable.Columns.Add(reader.Name(i), SqlCeSql.ColumnType(reader.DeclaredType(i), rows, i))
                     End If
@@ -48,7 +50,7 @@ Namespace System.Data.SqlServerCe
                 For Each values As Object() In rows
                     Dim row As DataRow = dataTable.NewRow()
                     For i As Integer = 0 To values.Length - 1
-                        row(i) = values(i)
+                        row(names(i)) = values(i)
                     Next
                     dataTable.Rows.Add(row)
                 Next
