@@ -55,7 +55,8 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Fixed paths for the encrypted local database, the hosted server and the log folder.
+    ''' Fixed paths for the encrypted local database and the log folder; the hosted server comes from
+    ''' the OnlineConnectionString setting.
     ''' </summary>
     Private Sub LoadPublicVars()
         'All Fixed for creating hosted env 
@@ -64,10 +65,7 @@ Public Class frmMain
                                     "Password=<local-db-password>;" & _
                                     "File Mode=read write;" & _
                                     "Persist Security Info=false;"
-        strPublicOnlineConnectionString = "Data Source=sqlserver.example,1089;" & _
-                                         "Initial Catalog=OnlineApps;" & _
-                                         "User Id=onlineappsuser;" & _
-                                         "Password=<online-db-password>;"
+        strPublicOnlineConnectionString = My.Settings.OnlineConnectionString
         strPublicAppName = "sysafenSoft.com Online Transfer"
         strPublicLogFileLocation = "c:\calvator\logs"
     End Sub

@@ -317,7 +317,7 @@ Module modAppts
                 If Not IsDBNull(reader.Item("DisableMultiBooking")) AndAlso reader.Item("DisableMultiBooking") = True Then intDisableMultiBooking = 1
                 If Not IsDBNull(reader.Item("DisplayUnavailable")) AndAlso reader.Item("DisplayUnavailable") = True Then intDisplayUnavailable = 1
                 WriteBusinessSettings(strBusinessName, strWorkdayStartTime, strWorkdayEndTime, strEmail, "" & reader.Item("CustomerBookingSummaryMessageSubject"), "" & reader.Item("CustomerBookingSummaryMessageBody"), "" & reader.Item("CustomerConfirmationMessageSubject"), "" & reader.Item("CustomerConfirmationMessageBody"), "" & reader.Item("CustomerAppointmentsReminderMessageSubject"), "" & reader.Item("CustomerAppointmentsReminderMessageBody"), _
-                "" & reader.Item("CustomerBookingSummaryMessageSubject"), "" & reader.Item("CustomerBookingSummaryMessageBody"), "" & reader.Item("SalonApptWebMsg"), CBool(intDisableMultiBooking), CBool(intDisplayUnavailable), reader.Item("OnlineFontColor"))
+                "" & reader.Item("SalonBookingSummaryMessageSubject"), "" & reader.Item("SalonBookingSummaryMessageBody"), "" & reader.Item("SalonApptWebMsg"), CBool(intDisableMultiBooking), CBool(intDisplayUnavailable), reader.Item("OnlineFontColor"))
             End If
             reader.Close()
             cnn.Close()

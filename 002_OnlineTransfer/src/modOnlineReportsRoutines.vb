@@ -13,7 +13,7 @@ Module modOnlineReportsRoutines
     End Sub
     Private Sub ProcessAppts()
         Dim strSQL As String = "DELETE FROM SalonRptsAppts where SYSAFENCustomerID=" & intPublicSYSAFENCustomerID
-        LogError("modOnlineReportsRoutines: " & strPublicProcedureName)
+        RunOnlineSQL(strSQL, "modOnlineReportsRoutines: " & strPublicProcedureName)
         Try
             ' The table name is strPublicAppInitialstoXFR followed by AppointmentsMain. BETWEEN
             ' includes both ends, so today plus 30 days covers 31 calendar days: from 1 March it
@@ -25,12 +25,12 @@ Module modOnlineReportsRoutines
             Dim cm As New SqlCeCommand(strSQL, cn)
             Dim dr As SqlCeDataReader
             dr = cm.ExecuteReader()
-            ' Each row triggers a separate insert through RunSQL, which opens its own connection
-            ' while this reader's connection stays open.
+            ' Each row triggers a separate insert through RunOnlineSQL, which opens its own
+            ' connection while this reader's connection stays open.
             While (dr.Read() = True)
                 ' The columns convert implicitly to the typed parameters. A null column throws,
                 ' which ends the loop in the catch below. Rows inserted before that point stay.
-                Call WriteToSalonRptsAppts(intPublicSYSAFENCustomerID, dr("StartDate"), dr("StartTime"), dr("CustomerID"), dr("CustomerName"), dr("ContactPhone"), dr("CellPhone"), dr("Length"), dr("Service1ID"), dr("Service1Name"), dr("Service2ID"), dr("Service2Name"), dr("Service3ID"), dr("Service3Name"), dr("Service4ID"), dr("Service4Name"), dr("Service5ID"), dr("Service5Name"), dr("ServiceDescription"), dr("Notes"))
+                Call WriteToSalonRptsAppts(intPublicSYSAFENCustomerID, dr("StartDate"), dr("StartTime"), dr("CustomerID"), dr("CustomerName"), dr("ContactPhone"), dr("CellColor"), dr("Length"), dr("Service1ID"), dr("Service1Name"), dr("Service2ID"), dr("Service2Name"), dr("Service3ID"), dr("Service3Name"), dr("Service4ID"), dr("Service4Name"), dr("Service5ID"), dr("Service5Name"), dr("ServiceDescription"), dr("Notes"))
             End While
             dr.Close()
             cn.Close()
@@ -94,9 +94,9 @@ Module modOnlineReportsRoutines
         strSQL += "'" & Replace(ServiceDescription, "'", "''") & "',"
         strSQL += "'" & Replace(Notes, "'", "''") & "'"
         strSQL += ")"
-        ' A failed insert is logged by RunSQL and skipped, and the caller's loop moves on to the
-        ' next row.
-        Call RunSQL(strSQL, "modOnlineReportsRoutines:" & strPublicProcedureName)
+        ' A failed insert is logged by RunOnlineSQL and skipped, and the caller's loop moves on to
+        ' the next row.
+        Call RunOnlineSQL(strSQL, "modOnlineReportsRoutines:" & strPublicProcedureName)
     End Sub
     Private Sub ProcessSalesMain()       'Copy all sales records where UPLOAD=0 into the SALES_MAIN table
         Try
@@ -175,6 +175,6 @@ Module modOnlineReportsRoutines
         strSQL += "" & Employee1Commission & ","
         strSQL += "" & Employee2Commission & ""
         strSQL += ")"
-        Call RunSQL(strSQL, "modUtils:" & strPublicProcedureName)
+        Call RunOnlineSQL(strSQL, "modUtils:" & strPublicProcedureName)
     End Sub
 End Module
