@@ -5,7 +5,7 @@ Partial Public Class ReportViewerDataSet
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tablerptCustomerLastVisit = CType(MyBase.Tables("rptCustomerLastVisit"),rptCustomerLastVisitDataTable)
         If (initTable = true) Then
             If (Not (Me.tablerptCustomerLastVisit) Is Nothing) Then

@@ -518,4 +518,107 @@ Partial Public Class frmApptsMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' Sets dtPublicApptStartDate and dtPublicApptEndDate to the week (from the schedule's first day
+    ''' of the week) or the calendar month that holds StartDate.
+    ''' </summary>
+    Private Sub GetWeekMonthViewDates(ByVal StartDate As Date, ByVal ViewType As String)
+        If ViewType = "MonthView" Then
+            dtPublicApptStartDate = New Date(StartDate.Year, StartDate.Month, 1)
+            dtPublicApptEndDate = dtPublicApptStartDate.AddMonths(1).AddDays(-1)
+        Else
+            dtPublicApptStartDate = StartDate.Date.AddDays(-((7 + StartDate.DayOfWeek - Schedule1.FirstDayOfWeek) Mod 7))
+            dtPublicApptEndDate = dtPublicApptStartDate.AddDays(6)
+        End If
+    End Sub
+
+    Private Sub MarkAsInService(ByVal ApptID As Integer, ByVal TableName As String)
+        RunSQL("Update " & TableName & " SET CustomerInService=1 where ID=" & ApptID, _
+               Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
+    End Sub
+
+    Private Sub CustomerArrivedRoutine(ByVal ApptID As Integer, ByVal TableName As String)
+        RunSQL("Update " & TableName & " SET CustomerArrived=1 where ID=" & ApptID, _
+               Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
+        booSalesTicketCreated = True
+    End Sub
+
+    ''' <summary>
+    ''' Opens a sales ticket for the appointment's client and employee with one line per booked
+    ''' service, and links the ticket to the appointment (SalesTicketsMainID, Ticketed), which is
+    ''' what Check Out and its CheckedOut marking read.
+    ''' </summary>
+    Private Sub CreateSalesTicket(ByVal ApptID As Integer, ByVal TableName As String)
+        Dim intServiceIDs As New List(Of Integer)
+        Dim intApptCustomerID As Integer
+        Dim strApptCustomerName As String = ""
+        Dim strApptEmployeeName As String = ""
+        Dim conn As SqlCeConnection
+        Dim cmd As SqlCeCommand
+        Dim dr As SqlCeDataReader
+        Try
+            conn = New SqlCeConnection(strPublicConnectionString)
+            conn.Open()
+            cmd = New SqlCeCommand("select * from " & TableName & " where ID=@ID", conn)
+            cmd.Parameters.AddWithValue("@ID", ApptID)
+            dr = cmd.ExecuteReader()
+            If dr.Read Then
+                intApptCustomerID = Val("" & dr("CustomerID"))
+                strApptCustomerName = "" & dr("CustomerName")
+                strApptEmployeeName = "" & dr("EmployeeName")
+                For i As Integer = 1 To 5
+                    If Val("" & dr("Service" & i & "ID")) > 0 Then intServiceIDs.Add(CInt(Val("" & dr("Service" & i & "ID"))))
+                Next
+            End If
+            dr.Close()
+            conn.Close()
+
+            intSalesTicketsMainID = GetMainID("SalesTicketsMainSalon", "CustomerName")
+            Dim lngOrderNumber As Long = GetNumberSetting("Settings" & strPublicAppInitials, "CurrentSalesTicketNumber")
+            IncrementOrderNumber("CurrentSalesTicketNumber", (lngOrderNumber + 1))
+
+            conn = New SqlCeConnection(strPublicConnectionString)
+            conn.Open()
+            cmd = New SqlCeCommand("Update SalesTicketsMainSalon SET CreationDateTime=@CreationDateTime, CustomerID=@CustomerID, " & _
+                "CustomerName=@CustomerName, Employee1ID=@Employee1ID, Employee2ID=0, OrderNumber=@OrderNumber, Closed=0 where ID=@ID", conn)
+            cmd.Parameters.AddWithValue("@CreationDateTime", TranslateDates.MakeUSDateLongDate(DateTime.Now))
+            cmd.Parameters.AddWithValue("@CustomerID", intApptCustomerID)
+            cmd.Parameters.AddWithValue("@CustomerName", strApptCustomerName)
+            cmd.Parameters.AddWithValue("@Employee1ID", Val("" & GetEmployeeID(strApptEmployeeName)))
+            cmd.Parameters.AddWithValue("@OrderNumber", lngOrderNumber)
+            cmd.Parameters.AddWithValue("@ID", intSalesTicketsMainID)
+            cmd.ExecuteNonQuery()
+
+            Dim dblTotalServices As Double = 0
+            For Each intServiceID As Integer In intServiceIDs
+                cmd = New SqlCeCommand("select ItemCode, ItemName, Price, Cost, Tax1, Tax2 from ItemsMainSalon where ID=@ID", conn)
+                cmd.Parameters.AddWithValue("@ID", intServiceID)
+                dr = cmd.ExecuteReader()
+                If dr.Read Then
+                    dblSinglePrice = Val("" & dr("Price"))
+                    dblCost = Val("" & dr("Cost"))
+                    dblTax1 = If(Val("" & dr("Tax1")) <> 0, GetTax1(dblSinglePrice), 0)
+                    dblTax2 = If(Val("" & dr("Tax2")) <> 0, GetTax2(dblSinglePrice), 0)
+                    InsertSalesTicketItem(intSalesTicketsMainID, "" & dr("ItemCode"), "" & dr("ItemName"), "Services", _
+                                          dblSinglePrice, dblSinglePrice, dblTax1, dblTax2, 1, dblCost, "")
+                    dblTotalServices += dblSinglePrice
+                End If
+                dr.Close()
+            Next
+
+            cmd = New SqlCeCommand("Update SalesTicketsMainSalon SET TotalServices=@Total, TotalTotal=@Total where ID=@ID", conn)
+            cmd.Parameters.AddWithValue("@Total", dblTotalServices)
+            cmd.Parameters.AddWithValue("@ID", intSalesTicketsMainID)
+            cmd.ExecuteNonQuery()
+            cmd = New SqlCeCommand("Update " & TableName & " SET SalesTicketsMainID=@TicketID, Ticketed=1 where ID=@ID", conn)
+            cmd.Parameters.AddWithValue("@TicketID", intSalesTicketsMainID)
+            cmd.Parameters.AddWithValue("@ID", ApptID)
+            cmd.ExecuteNonQuery()
+            conn.Close()
+        Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
+            LogError(Me.Name.ToString & ":" & strPublicProcedureName & ": " & ex.Message & " ")
+        End Try
+    End Sub
+
 End Class

@@ -121,7 +121,7 @@ Public Class frmRptReturn
     Private Sub StoreImageToDB(ByVal FileName As String)
         Dim cnImage As New System.Data.SqlServerCe.SqlCeConnection(strPublicConnectionString)
         Dim cmd As New System.Data.SqlServerCe.SqlCeCommand("UPDATE rptReturn" & strPublicLoginID & " SET Logo1=@ImageData", cn)
-        Dim ImageDataParam As System.Data.SqlServerCe.SqlCeDataAdapter = New System.Data.SqlServerCe.SqlCeDataAdapter("@ImageData", SqlDbType.Image)
+        Dim ImageDataParam As System.Data.SqlServerCe.SqlCeParameter = New System.Data.SqlServerCe.SqlCeParameter("@ImageData", SqlDbType.Image)
         Dim ImageByteArray() As Byte = System.IO.File.ReadAllBytes(FileName)
         cmd.Parameters.Add(ImageDataParam)
         Try

@@ -166,7 +166,7 @@ Public Class frmRptTotalSalesByCategory
 
         strSQL += ")"
 
-        bRetVal = RunSQL(strSQL, Me.Name.ToString & System.Reflection.MethodBase.GetCurrentMethod().Name)
+        RunSQL(strSQL, Me.Name.ToString & System.Reflection.MethodBase.GetCurrentMethod().Name)
 
     End Sub
 
@@ -190,7 +190,7 @@ Public Class frmRptTotalSalesByCategory
         strSQL += "Logo1 ntext"
         strSQL += ")"
 
-        bRetVal = RunSQL(strSQL, Me.Name.ToString & System.Reflection.MethodBase.GetCurrentMethod().Name)
+        RunSQL(strSQL, Me.Name.ToString & System.Reflection.MethodBase.GetCurrentMethod().Name)
 
     End Sub
 

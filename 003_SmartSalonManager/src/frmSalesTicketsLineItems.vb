@@ -67,7 +67,7 @@ Partial Public Class frmSalesTicketsLineItems
         booInitialLoad = True   'We are just getting this form loaded.  This variable just keeps a procedure from getting called at the wrong time.
         strTechComments = ""
         strPublicItemType = ""
-        GetDiscounts() 'This determines whether to show the discount stuff based on if there is any stuff in the DiscountsMain table.
+        GetDiscounts() 'This reads the customer's product and service discounts, the defaults of the discount box.
         ClearFields()
         DataGridView1.Visible = False
         Me.Text = "Items"
@@ -168,6 +168,70 @@ Partial Public Class frmSalesTicketsLineItems
         sdr.Close()
         conn.Close()
 
+    End Sub
+
+    ''' <summary>
+    ''' Reads the ticket customer's product and service discounts (CustomersMain), which SetupForm
+    ''' puts in the discount box for each item type.
+    ''' </summary>
+    Private Sub GetDiscounts()
+        dblProductDiscount = 0
+        dblServiceDiscount = 0
+        Try
+            Dim conn As New SqlCeConnection(strPublicConnectionString)
+            conn.Open()
+            Dim cmd As New SqlCeCommand("select ProductDiscount, ServiceDiscount from CustomersMain where ID=@ID", conn)
+            cmd.Parameters.AddWithValue("@ID", frmSalesTicketsMain.intCustomerID)
+            Dim sdr As SqlCeDataReader = cmd.ExecuteReader
+            If sdr.Read Then
+                dblProductDiscount = Val("" & sdr("ProductDiscount"))
+                dblServiceDiscount = Val("" & sdr("ServiceDiscount"))
+            End If
+            sdr.Close()
+            conn.Close()
+        Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the ticket's customer in the caption.
+    ''' </summary>
+    Private Sub GetCustomerInfo()
+        Me.Text = "Items - " & GetCustomerName(frmSalesTicketsMain.intCustomerID)
+    End Sub
+
+    ''' <summary>
+    ''' Fills the description list with the items of the chosen type: tan packages and gift
+    ''' certificates from their own tables, the other types from ItemsMainSalon.
+    ''' </summary>
+    Private Sub PopulateDescription()
+        Dim strSQL As String
+        If strPublicItemType = "Tan Packages" Then
+            strSQL = "select ID, PackageName as ItemName from TanningPackages" & strPublicAppInitials & " order by PackageName"
+        ElseIf strPublicItemType = "Gift Certificates" Then
+            strSQL = "select ID, GiftCertName as ItemName from GiftCertsMain order by GiftCertName"
+        Else
+            strSQL = "select ID, ItemName from ItemsMainSalon where ItemType=@ItemType and AppID LIKE @AppID order by ItemName"
+        End If
+        cmbDescription.Items.Clear()
+        Try
+            Dim conn As New SqlCeConnection(strPublicConnectionString)
+            conn.Open()
+            Dim cmd As New SqlCeCommand(strSQL, conn)
+            cmd.Parameters.AddWithValue("@ItemType", "" & strPublicItemType)
+            cmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
+            Dim sdr As SqlCeDataReader = cmd.ExecuteReader
+            Do While sdr.Read
+                cmbDescription.Items.Add(New VDPair(sdr("ID"), "" & sdr("ItemName")))
+            Loop
+            sdr.Close()
+            conn.Close()
+        Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        End Try
     End Sub
 
 End Class
