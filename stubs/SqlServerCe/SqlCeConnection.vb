@@ -55,7 +55,7 @@ Namespace System.Data.SqlServerCe
             If file = "" OrElse Not IO.File.Exists(file) Then
                 Throw New InvalidOperationException("The database file cannot be found. [ Data Source = " & file & " ]")
             End If
-            Sqlite = New SqliteConnection("Data Source=" & file & ";FailIfMissing=True;Synchronous=Off;Pooling=True;Journal Mode=WAL")
+            Sqlite = New SqliteConnection("Data Source=" & file & ";FailIfMissing=True;Synchronous=Off;Pooling=False;Journal Mode=WAL")
             Sqlite.Open()
         End Sub
 
