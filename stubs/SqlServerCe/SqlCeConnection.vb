@@ -6,7 +6,11 @@ Namespace System.Data.SqlServerCe
     Public Class SqlCeConnection
 
         Private _connectionString As String = ""
+        Private _file As String
         Friend Sqlite As SqliteConnection
+
+        ' Open SQLite connections that Close handed back, per file, for the next Open.
+        Private Shared ReadOnly Idle As New Dictionary(Of String, Stack(Of SqliteConnection))
 
         Public Sub New()
         End Sub
@@ -55,13 +59,23 @@ Namespace System.Data.SqlServerCe
             If file = "" OrElse Not IO.File.Exists(file) Then
                 Throw New InvalidOperationException("The database file cannot be found. [ Data Source = " & file & " ]")
             End If
-            Sqlite = New SqliteConnection("Data Source=" & file & ";FailIfMissing=True;Synchronous=Off;Pooling=False;Journal Mode=WAL")
+            _file = file
+            SyncLock Idle
+                If Idle.ContainsKey(file) AndAlso Idle(file).Count > 0 Then
+                    Sqlite = Idle(file).Pop()
+                    Return
+                End If
+            End SyncLock
+            Sqlite = New SqliteConnection("Data Source=" & file & ";FailIfMissing=True;Synchronous=Off;Pooling=False")
             Sqlite.Open()
         End Sub
 
         Public Sub Close()
             If Sqlite IsNot Nothing Then
-                Sqlite.Close()
+                SyncLock Idle
+                    If Not Idle.ContainsKey(_file) Then Idle(_file) = New Stack(Of SqliteConnection)
+                    Idle(_file).Push(Sqlite)
+                End SyncLock
                 Sqlite = Nothing
             End If
         End Sub
