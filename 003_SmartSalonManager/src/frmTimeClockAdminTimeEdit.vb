@@ -255,8 +255,8 @@ Public Class frmTimeClockAdminTimeEdit
     End Sub
     Private Sub InitializeFields()
 
-        dtFrom.Text = DateTime.Now
-        dtTo.Text = DateTime.Now
+        dtFrom.Value = DateTime.Now
+        dtTo.Value = DateTime.Now
         txtNotes.Text = ""
 
     End Sub
