@@ -524,7 +524,7 @@ Partial Public Class frmMain
         frmRptMultipleEmployeePayroll.ShowDialog()
     End Sub
 
-    Private Sub NoShowsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoShowsToolStripMenuItem.Click
+    Private Sub NoShowsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoShowsToolStripMenuItem.Click, ToolStripMenuItem1.Click
         frmRptCustomerNoShows.ShowDialog()
     End Sub
 
