@@ -371,7 +371,7 @@ Partial Public Class frmMain
         frmRptTotalsDayClose.CreateTables()
     End Sub
 
-    Private Sub DayCloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DayCloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DayCloseToolStripMenuItem.Click
         frmDayCloseReport.ShowDialog()
     End Sub
 

@@ -70,7 +70,7 @@ Public Class frmRptEmployeeCommissions
             Dim rdsSales As SqlCeDataReader = cmdSales.ExecuteReader
 
             Do While rdsSales.Read = True
-                WriteReportInfo(CDate(rdsSales("DateOfSale")), CStr(GetCustomerName(rdsSales("CustomerID"))), "", "", CStr(0), 0, 0, 0, Val("" & rdsSales("Employee1Commission")), "", BusinessName, "")
+                WriteReportInfo(CDate(rdsSales("DateOfSale")), CStr(GetCustomerName(rdsSales("CustomerID"))), "", "", CStr(0), 0, 0, 0, Val("" & rdsSales("Employee2Commission")), "", BusinessName, "")
             Loop
             rdsSales.Close()
             cn1.Close()

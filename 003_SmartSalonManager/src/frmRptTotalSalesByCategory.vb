@@ -94,15 +94,15 @@ Public Class frmRptTotalSalesByCategory
                             Dim SubCommand2 As SqlCeCommand
                             Dim SubReader2 As SqlCeDataReader
 
-                            strSubSql2 = "select * from ItemsMainSalon" & " where Category=@Category"
+                            strSubSql2 = "select * from ItemsMainSalon" & " where Category=@Category and ItemCode=@ItemCode"
                             SubConnection2 = New SqlCeConnection(strPublicConnectionString)
                             SubConnection2.Open()
                             SubCommand2 = New SqlCeCommand(strSubSql2, SubConnection2)
                             SubCommand2.Parameters.AddWithValue("@Category", cmbCategory.Text)
+                            SubCommand2.Parameters.AddWithValue("@ItemCode", "" & SubReader.Item("ItemCode"))
                             SubReader2 = SubCommand2.ExecuteReader()
-                            ' Only the first matching ItemsMainSalon row is read. Each SalesItems
-                            ' row adds at most one report row, and none are added when the
-                            ' category has no items.
+                            ' Each SalesItems row adds one report row when its item is in the chosen
+                            ' category, and none otherwise.
                             If SubReader2.Read Then
                                 ' Amount paid is the whole sale's TotalAmountWithTax, not the
                                 ' item's price. Prefixing "" turns a null column into an empty

@@ -285,22 +285,18 @@ Public Class frmRptTotalsEndOfDay
         Try
 
             If EmployeeID = 0 Then
-                strSQL = "select SUM(Amount) as Amt from TipsMain where DatePurchased = '" _
+                strSQL = "select SUM(Amount) as Amt from TipsMain" & strPublicAppInitials & " where DatePurchased = '" _
                     & TranslateDates.MakeUSDate(Date.Now.ToShortDateString) _
-                    & "' and AppID LIKE @AppID"
+                    & "'"
             Else
-                strSQL = "select SUM(Amount) as Amt from TipsMain where DatePurchased = '" _
+                strSQL = "select SUM(Amount) as Amt from TipsMain" & strPublicAppInitials & " where DatePurchased = '" _
                     & TranslateDates.MakeUSDate(Date.Now.ToShortDateString) _
-                    & "' and AppID LIKE @AppID" _
-                    & " and EmployeeID=" & EmployeeID
+                    & "' and EmployeeID=" & EmployeeID
             End If
 
             Dim gConnection As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             gConnection.Open()
             Dim gCommand As New SqlServerCe.SqlCeCommand(strSQL, gConnection)
-            ' The % on both sides makes LIKE match any AppID that contains the current one, not
-            ' just an exact match.
-            gCommand.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             Dim gReader As SqlServerCe.SqlCeDataReader = gCommand.ExecuteReader()
             If gReader.Read Then
                 ' Prefixing "" turns a DBNull SUM (no tips today) into "", and Val("") gives 0. So

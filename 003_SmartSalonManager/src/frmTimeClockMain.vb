@@ -29,6 +29,7 @@ Public Class frmTimeClockMain
 
         ' Pressing Esc triggers the Close button.
         Me.CancelButton = btnClose
+        LoadPublicVars()
         intEmployeeIDClicked = 0
         GetLanguageLabels()
         PictureBox1.Visible = False
