@@ -40,6 +40,17 @@ Public Class FinancialReportsTests
                                                                                                f.btnGenerate.PerformClick()
                                                                                            End Sub)
         Assert.Equal({1.0, 2.0}, Numbers(tax, "TotalTax1"))
+        Dim tax2 = ReportsTests.ReportRows(Of frmRptTotalTax)(main.Tax2ToolStripMenuItem, Sub(f)
+                                                                                              Range(f)
+                                                                                              f.btnGenerate.PerformClick()
+                                                                                          End Sub)
+        Assert.Equal({0.0, 0.0}, Numbers(tax2, "TotalTax1"))
+        Assert.Equal({0.5, 0.5}, Numbers(tax2, "TotalTax2"))
+        ' Last calendar month runs from its first to its last day.
+        Dim first As Date = New Date(Date.Today.Year, Date.Today.Month, 1).AddMonths(-1)
+        Dim shown As String = ""
+        ReportsTests.ReportRows(Of frmRptTotalSales)(main.LastCalendarMonthToolStripMenuItem, Sub(f) shown = f.dtStartDate.Value.Date & "-" & f.dtEndDate.Value.Date)
+        Assert.Equal(first & "-" & first.AddMonths(1).AddDays(-1), shown)
         Dim tips = ReportsTests.ReportRows(Of frmRptTotalTips)(main.TotalTipsToolStripMenuItem, Sub(f)
                                                                                                     Range(f)
                                                                                                     f.btnGenerate.PerformClick()

@@ -131,4 +131,26 @@ Public Class ReportsTests
         Assert.Empty(Messages)
     End Sub
 
+    <Fact>
+    Public Sub BarCodeLabelsFillPagesOfThirty()
+        Dim main As frmMain = StartWithData()
+        Dim labels As DataTable = Nothing
+        Answer(Of frmRptBarCodeLabelsShow)(Sub(f)
+                                               labels = CType(f.CrystalReportViewer1.Controls.OfType(Of DataGridView)().First().DataSource, DataTable)
+                                               f.Close()
+                                           End Sub)
+        Answer(Of frmReportPrintBarcodeLabels)(Sub(f)
+                                                   f.cmbItem.SelectedIndex = 1
+                                                   f.btnPrint.PerformClick()
+                                                   f.cmbNumberOfPages.SelectedIndex = 1
+                                                   f.btnPrint.PerformClick()
+                                                   f.Close()
+                                               End Sub)
+        main.BarCodeLabelsToolStripMenuItem.PerformClick()
+        Assert.Equal({"Invalid Number of Pages."}, Messages)
+        Assert.Equal(60, labels.Rows.Count)
+        Assert.Equal({"P1"}, Column(labels, "ItemCode").Distinct())
+        Assert.Equal({"Product Baker"}, Column(labels, "ItemName").Distinct())
+    End Sub
+
 End Class
