@@ -153,4 +153,31 @@ Public Class ReportsTests
         Assert.Equal({"Product Baker"}, Column(labels, "ItemName").Distinct())
     End Sub
 
+    <Fact>
+    Public Sub ClientFormulasReport()
+        Dim main As frmMain = StartWithData()
+        ' Ann has two formulas and a plain note; Bob has a formula of his own.
+        RunSQL("insert into CustomersNotes (CustomerID, Subject, Details, NoteType, AppID) values (1, 'Base color', '6N 30 vol', 'Formulas', '5'), (1, 'Toner', '9V', 'Formulas', '5'), (1, 'Allergy', 'none', 'Notes', '5'), (2, 'Perm', 'acid', 'Formulas', '5')", "test")
+        RunSQL("update CustomersMain set PreferredEmployeeID = 1, Birthday = '05/01/1990', Anniversary = '06/01/2015' where ID = 1", "test")
+        main.ToolStripButtonClients.PerformClick()
+        Dim clients As frmCustomersMain = OpenForm(Of frmCustomersMain)()
+        clients.ListBox1.SelectedIndex = clients.ListBox1.Items.Cast(Of Object)().ToList().FindIndex(Function(i) i.ToString() = "Ann Able")
+        Dim rows As DataTable = Nothing
+        Answer(Of frmRptCustomersNotes)(Sub(f)
+                                            rows = ViewerRows(f)
+                                            f.Close()
+                                        End Sub)
+        Answer(Of frmCustomersNotes)(Sub(f)
+                                         f.btnPrint.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Answer(Of frmCustomersMod)(Sub(f)
+                                       f.TabControl1.SelectedTab = f.TabPage4
+                                       f.btnFormulas.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        clients.btnEdit.PerformClick()
+        Assert.Equal({"Base color", "Toner"}, Column(rows, "Subject"))
+    End Sub
+
 End Class
