@@ -49,7 +49,7 @@ Module SalonTestKit
             open.Dispose()
         Next
         Dim folder As String = NewFolder()
-        File.Copy(Template.Value, DataFile(folder))
+        File.Copy(Template.Value, DataFile(folder), True)
         Environment.SetEnvironmentVariable("SQLCE_DRIVE_C", folder)
         Smart_Salon_Manager.My.MySettings.Default.PathToData = ""
         Messages.Clear()
