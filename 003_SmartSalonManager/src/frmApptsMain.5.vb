@@ -569,6 +569,8 @@ Partial Public Class frmApptsMain
         ' Deleted=1.
         strSQL = "UPDATE " & strPublicAppInitials & "AppointmentsMain SET Deleted=1 where RefID='" & Replace(strOldApptRef, "'", "''") & "'"
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
+        ' The grid is reloaded so the moved appointment carries its new RefID.
+        RefreshGrid()
 
     End Sub
 

@@ -1,0 +1,111 @@
+Imports System.Reflection
+
+''' <summary>The appointment book: opening it, booking, editing, moving, resizing and deleting appointments, and the rules they rest on.</summary>
+Public Class ApptsTests
+
+    ''' <summary>Mouse and keyboard input on the schedule control, as the user gives it.</summary>
+    Friend Shared Sub Input(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {args})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The point of a schedule slot: column (0-based) and minutes after the schedule's start time.</summary>
+    Friend Shared Function Slot(ByVal sched As Gravitybox.Controls.Schedule, ByVal column As Integer, ByVal minutes As Integer) As Drawing.Point
+        Dim width As Integer = If(sched.ColumnHeader.AutoFit, Math.Max(20, (sched.ClientSize.Width - 64) \ 1), Math.Max(20, sched.ColumnHeader.Size))
+        Return New Drawing.Point(64 + column * width + width \ 2 + sched.AutoScrollPosition.X, 24 + CInt(minutes / CInt(sched.TimeIncrement) * Math.Max(10, sched.RowHeader.Size)) + 3 + sched.AutoScrollPosition.Y)
+    End Function
+
+    Friend Shared Sub DoubleClick(ByVal sched As Gravitybox.Controls.Schedule, ByVal pt As Drawing.Point)
+        Input(sched, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, pt.X, pt.Y, 0))
+    End Sub
+
+    Friend Shared Sub Click(ByVal sched As Gravitybox.Controls.Schedule, ByVal pt As Drawing.Point)
+        Input(sched, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, pt.X, pt.Y, 0))
+        Input(sched, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, pt.X, pt.Y, 0))
+    End Sub
+
+    Friend Shared Sub Drag(ByVal sched As Gravitybox.Controls.Schedule, ByVal fromPt As Drawing.Point, ByVal toPt As Drawing.Point)
+        Input(sched, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, fromPt.X, fromPt.Y, 0))
+        Input(sched, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, toPt.X, toPt.Y, 0))
+    End Sub
+
+    ''' <summary>A started program with one client, one 30-minute service and the appointment book open with one employee.</summary>
+    Friend Shared Function OpenBook() As frmApptsMain
+        FreshDatabase()
+        Answer(Of frmToolsUnregisteredSoftware)(Sub(f) f.btnContinue.PerformClick())
+        Answer(Of frmSettingsMain)(Sub(f) f.Close())
+        Dim main As frmMain = StartProgram()
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, ContactPhone, AppID) values ('Ann', 'Lee', 'Ann Lee', '555-0101', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ItemsMainSalon (ItemCode, ItemName, ItemType, Price, Cost, OnlineDuration, AppID) values ('CUT', 'Haircut', 'Services', 25, 0, 30, '" & strPublicAppID & "')", "test")
+        MessageAnswer = DialogResult.Yes
+        Answer(Of frmApptsEmployeeQuickAdd)(Sub(f)
+                                                f.txtFirstName.Text = "Kim"
+                                                f.txtLastName.Text = "Ray"
+                                                f.btnSaveAndClose.PerformClick()
+                                            End Sub)
+        main.ToolStripButtonAppts.PerformClick()
+        Application.DoEvents()
+        MessageAnswer = DialogResult.OK
+        Return OpenForm(Of frmApptsMain)()
+    End Function
+
+    ''' <summary>The first column of the first row a query gives, or Nothing.</summary>
+    Friend Shared Function Value(ByVal sql As String, ByVal column As String) As Object
+        Dim cn As New System.Data.SqlServerCe.SqlCeConnection(strPublicConnectionString)
+        cn.Open()
+        Dim dr As System.Data.SqlServerCe.SqlCeDataReader = New System.Data.SqlServerCe.SqlCeCommand(sql, cn).ExecuteReader()
+        Value = If(dr.Read(), dr(column), Nothing)
+        dr.Close()
+        cn.Close()
+    End Function
+
+    Friend Shared Function Count(ByVal sql As String) As Integer
+        Return CInt(New DBGetSet().GetRecordCount(sql))
+    End Function
+
+    ''' <summary>Books an appointment by double-clicking 9:00 (after a save without a client is refused), edits it, lengthens it, moves it to 10:00 and deletes it.</summary>
+    <Fact>
+    Public Sub BookEditMoveResizeDelete()
+        Dim book As frmApptsMain = OpenBook()
+        Dim sched As Gravitybox.Controls.Schedule = book.Schedule1
+        Answer(Of frmApptsEdit)(Sub(f)
+                                    f.cmbService1.Text = "Haircut"
+                                    f.btnSaveAndClose.PerformClick()
+                                    f.cmbCustomerName.SelectedIndex = 0
+                                    f.btnSaveAndClose.PerformClick()
+                                End Sub)
+        DoubleClick(sched, Slot(sched, 0, 60))
+        Assert.Contains("Invalid Client.", Messages)
+        Const Booked As String = "select ID from SsAppointmentsMain where CustomerName='Ann Lee' and EmployeeName='Kim Ray' and Deleted=0"
+        Assert.Equal(1, Count(Booked & " and Length=30 and Service1Name='Haircut'"))
+        Assert.Equal(#9:00:00 AM#.TimeOfDay, CDate(Value("select StartTime from SsAppointmentsMain", "StartTime")).TimeOfDay)
+
+        Click(sched, Slot(sched, 0, 60))
+        Assert.Contains("Ann Lee", book.txtServiceDescription.Text)
+        Answer(Of frmApptsEdit)(Sub(f)
+                                    Assert.Equal("Ann Lee", f.cmbCustomerName.Text)
+                                    f.cmbDuration.Text = "45"
+                                    f.btnSaveAndClose.PerformClick()
+                                End Sub)
+        book.EditToolStripMenuItem.PerformClick()
+        Assert.Equal(1, Count(Booked & " and Length=45"))
+
+        Dim edge As Drawing.Point = Slot(sched, 0, 60 + 45)
+        edge.Y -= 5
+        Drag(sched, edge, New Drawing.Point(edge.X, edge.Y + Slot(sched, 0, 15).Y - Slot(sched, 0, 0).Y))
+        Assert.Equal(1, Count(Booked & " and Length=60"))
+
+        Click(sched, Slot(sched, 0, 65))
+        Drag(sched, Slot(sched, 0, 65), Slot(sched, 0, 125))
+        Assert.Equal(#10:00:00 AM#.TimeOfDay, CDate(Value(Replace(Booked, "ID", "StartTime") & " and Length=60", "StartTime")).TimeOfDay)
+
+        Click(sched, Slot(sched, 0, 125))
+        Input(sched, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.Equal(0, Count(Booked))
+        Dim report As New frmRptCustomerDeletedAppointments
+        report.Show()
+        report.btnGenerate.PerformClick()
+        Assert.Equal(2, Count("select * from rptDeletedAppointments where CustomerName='Ann Lee'"))
+    End Sub
+
+End Class
