@@ -108,4 +108,102 @@ Public Class ApptsTests
         Assert.Equal(2, Count("select * from rptDeletedAppointments where CustomerName='Ann Lee'"))
     End Sub
 
+    ''' <summary>Books a weekly series of four (the first and three more a week apart) and blocks time off.</summary>
+    <Fact>
+    Public Sub RecurringSeriesAndTimeOff()
+        Dim book As frmApptsMain = OpenBook()
+        Dim sched As Gravitybox.Controls.Schedule = book.Schedule1
+        Answer(Of frmApptsEdit)(Sub(f)
+                                    f.cmbCustomerName.SelectedIndex = 0
+                                    f.cmbService1.Text = "Haircut"
+                                    f.chkRecurringAppointment.Checked = True
+                                    f.btnSaveAndClose.PerformClick()
+                                End Sub)
+        Answer(Of frmApptsRecurring)(Sub(f)
+                                         f.cmbDuration.Text = "30"
+                                         f.radEndAfter.Checked = True
+                                         f.txtNumOfOccurances.Text = "3"
+                                         f.btnSaveAndClose.PerformClick()
+                                     End Sub)
+        DoubleClick(sched, Slot(sched, 0, 60))
+        Dim series As Integer = CInt(Value("select ID from SsRecurringAppointments", "ID"))
+        Assert.True(series > 0)
+        Assert.Equal(4, Count("select ID from SsAppointmentsMain where Deleted=0 and CustomerName='Ann Lee' and RecurringID=" & series))
+        Dim last As Date = CDate(Value("select StartDate from SsAppointmentsMain order by StartDate desc", "StartDate"))
+        Assert.Equal(Date.Today.AddDays(21), last.Date)
+
+        Answer(Of frmApptsEdit)(Sub(f)
+                                    f.cmbDuration.Text = "60"
+                                    f.btnSetTimeOff.PerformClick()
+                                End Sub)
+        DoubleClick(sched, Slot(sched, 0, 180))
+        Assert.Equal(1, Count("select ID from SsAppointmentsMain where CustomerName='Time Off' and Length=60 and EmployeeName='Kim Ray'"))
+    End Sub
+
+    ''' <summary>Marks the client arrived (which makes the sales ticket), in service, and hands the appointment to check-out.</summary>
+    <Fact>
+    Public Sub ArrivedInServiceTicketCheckOut()
+        Dim book As frmApptsMain = OpenBook()
+        Dim sched As Gravitybox.Controls.Schedule = book.Schedule1
+        Answer(Of frmApptsEdit)(Sub(f)
+                                    f.cmbCustomerName.SelectedIndex = 0
+                                    f.cmbService1.Text = "Haircut"
+                                    f.btnSaveAndClose.PerformClick()
+                                End Sub)
+        DoubleClick(sched, Slot(sched, 0, 0))
+        Click(sched, Slot(sched, 0, 0))
+        book.btnCheckOut.PerformClick()
+        Assert.Contains("Sales Ticket has not been created", Messages.Last())
+        MessageAnswer = DialogResult.Yes
+        book.btnCreateSalesTicket.PerformClick()
+        book.btnCustomerInService.PerformClick()
+        Assert.Equal(1, Count("select ID from SsAppointmentsMain where CustomerArrived=1 and CustomerInService=1 and Ticketed=1"))
+        Dim ticket As Integer = CInt(Value("select SalesTicketsMainID from SsAppointmentsMain", "SalesTicketsMainID"))
+        Assert.Equal(1, Count("select ID from SalesTicketsMainSalon where CustomerName='Ann Lee' and TotalServices=25 and ID=" & ticket))
+        Dim shown As Boolean = False
+        Answer(Of frmSalesTicketsCheckOut)(Sub(f)
+                                               shown = True
+                                               f.Close()
+                                           End Sub)
+        book.btnCheckOut.PerformClick()
+        Assert.True(shown)
+    End Sub
+
+    ''' <summary>Adds a client to the waiting list, starts their service (an appointment now), takes them off the service list and deletes them.</summary>
+    <Fact>
+    Public Sub WaitingList()
+        Dim book As frmApptsMain = OpenBook()
+        book.btnWaitingList.PerformClick()
+        Dim list As frmApptsWaitingListMain = OpenForm(Of frmApptsWaitingListMain)()
+        Answer(Of frmApptsWaitingListAdd)(Sub(f)
+                                              f.btnSaveAndClose.PerformClick()
+                                              f.cmbCustomerName.SelectedIndex = 0
+                                              f.cmbService.SelectedIndex = 0
+                                              f.cmbRequestedEmployee.SelectedIndex = 0
+                                              f.btnSaveAndClose.PerformClick()
+                                          End Sub)
+        list.btnAdd.PerformClick()
+        Assert.Contains("Invalid Client name.", Messages)
+        Assert.Equal(1, Count("select ID from WaitingListMain where Serviced=0"))
+        list.dgvWaitingForService.CurrentCell = list.dgvWaitingForService.Item(0, 0)
+        Input(list.dgvWaitingForService, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        Answer(Of frmApptsWaitingListStartService)(Sub(f)
+                                                       f.cmbTime.SelectedIndex = 0
+                                                       f.btnStartService.PerformClick()
+                                                   End Sub)
+        list.btnStartService.PerformClick()
+        Assert.Equal(1, Count("select ID from SsAppointmentsMain where ApptType='Waiting List' and CustomerName='Ann Lee' and Deleted=0"))
+        Assert.Equal(1, Count("select ID from WaitingListMain where Serviced=1"))
+        list.dgvInService.CurrentCell = list.dgvInService.Item(0, 0)
+        Input(list.dgvInService, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        list.btnRemoveFromServiceList.PerformClick()
+        Assert.Equal(0, Count("select ID from SsAppointmentsMain where Deleted=0"))
+        Assert.Equal(1, Count("select ID from WaitingListMain where Serviced=0"))
+        MessageAnswer = DialogResult.Yes
+        list.dgvWaitingForService.CurrentCell = list.dgvWaitingForService.Item(0, 0)
+        Input(list.dgvWaitingForService, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        list.btnDelete.PerformClick()
+        Assert.Equal(0, Count("select ID from WaitingListMain"))
+    End Sub
+
 End Class

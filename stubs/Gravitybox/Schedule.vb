@@ -482,10 +482,11 @@ Namespace Gravitybox.Controls
             Redraw()
         End Sub
 
-        ''' <summary>A double-click on an empty time slot adds an appointment there (one increment long) before the MouseDoubleClick event.</summary>
+        ''' <summary>A double-click on an empty time slot adds an appointment there (one increment long) before the MouseDoubleClick event, and raises AfterAppointmentAdd after it.</summary>
         Protected Overrides Sub OnMouseDoubleClick(ByVal e As MouseEventArgs)
             Dim cols As List(Of Column) = Columns()
             Dim col, row As Integer
+            Dim objAdded As Appointment = Nothing
             If e.Button = MouseButtons.Left AndAlso AllowAdd AndAlso AppointmentAt(e.Location) Is Nothing AndAlso CellAt(e.Location, cols, col, row) Then
                 Dim intLength As Integer = If(AppointmentTimeIncrement > 0, CInt(AppointmentTimeIncrement), Increment())
                 Dim objAppointment As New Appointment(Guid.NewGuid.ToString, cols(col).Day, cols(col).Room, TimeOfRow(row), intLength)
@@ -493,10 +494,11 @@ Namespace Gravitybox.Controls
                 RaiseEvent BeforeAppointmentAdd(Me, eAdd)
                 If Not eAdd.Cancel Then
                     AppointmentCollection.Insert(-1, objAppointment)
-                    RaiseEvent AfterAppointmentAdd(Me, New AfterBaseObjectEventArgs(objAppointment))
+                    objAdded = objAppointment
                 End If
             End If
             MyBase.OnMouseDoubleClick(e)
+            If objAdded IsNot Nothing Then RaiseEvent AfterAppointmentAdd(Me, New AfterBaseObjectEventArgs(objAdded))
         End Sub
 
         ''' <summary>The Delete key removes the selected appointment.</summary>
