@@ -583,7 +583,7 @@ Public Class frmApptsEdit
         Dim sSQL As String
         ' If the new-client form did not set a customer ID, the ID is still 0 and the message
         ' lookup normally finds no row.
-        sSQL = "select ID, EnableApptMessage, ApptMessage from CustomersMain where ID=" & frmApptsMain.intCustomerIDAdd
+        sSQL = "select ID, EnableCustomerApptMsg, CustomerApptMessage from CustomersMain where ID=" & frmApptsMain.intCustomerIDAdd
 
         Try
 
@@ -594,11 +594,11 @@ Public Class frmApptsEdit
             Dim dr As SqlCeDataReader = cmd.ExecuteReader
 
             If dr.Read Then
-                If Val("" & dr.Item("EnableApptMessage")) = True Then
-                    If Not IsDBNull(dr.Item("ApptMessage")) Then
-                        If Trim("" & dr.Item("ApptMessage")) <> "" Then
+                If Val("" & dr.Item("EnableCustomerApptMsg")) = True Then
+                    If Not IsDBNull(dr.Item("CustomerApptMessage")) Then
+                        If Trim("" & dr.Item("CustomerApptMessage")) <> "" Then
                             'its ok to show the message
-                            MsgBox(dr.Item("ApptMessage"), MsgBoxStyle.Exclamation)
+                            MsgBox(dr.Item("CustomerApptMessage"), MsgBoxStyle.Exclamation)
                         End If
                     End If
                 End If
@@ -794,15 +794,14 @@ Public Class frmApptsEdit
 
 
     ''' <summary>
-    ''' The customer ID here is read from frmCustomersMain.intCustomerID, not from the combo
-    ''' selection.
+    ''' Shows the appointment message of the client chosen in the combo.
     ''' </summary>
     Private Sub GetApptMsg()
 
         Try
             Dim sSQL As String
             sSQL = "select ID, EnableCustomerApptMsg, CustomerApptMessage" & _
-            " from CustomersMain where ID=" & frmCustomersMain.intCustomerID
+            " from CustomersMain where ID=" & frmApptsMain.intCustomerIDAdd
 
             Dim conn As New SqlCeConnection(strPublicConnectionString)
             conn.Open()

@@ -112,11 +112,12 @@ Public Class frmResourceApptsEdit
             txtCustomerName.Visible = True
 
             Try
-                Dim strCommand = ""
+                Dim strCommand = "select CustomerName as Name from " & strPublicAppInitials & "ResourceAppointmentsMain where ID=@ID"
                 Dim conn As SqlCeConnection
                 conn = New SqlCeConnection(strPublicConnectionString)
                 conn.Open()
                 Dim cmd As New SqlCeCommand(strCommand, conn)
+                cmd.Parameters.AddWithValue("@ID", frmResourceApptsMain.intApptIDClicked)
                 Dim dr As SqlCeDataReader = cmd.ExecuteReader
                 If dr.Read Then
                     txtCustomerName.Text = dr("Name")
@@ -335,8 +336,8 @@ Public Class frmResourceApptsEdit
     End Sub
 
     ''' <summary>
-    ''' Rows are inserted only in Add mode; in Edit mode this only sets the client name, a new RefID
-    ''' and booLoadAddForm. strOtherNotes is the short start time, the client text and service 1,
+    ''' Add mode inserts a row; Edit mode updates the booking's services, length, employee and notes.
+    ''' strOtherNotes is the short start time, the client text and service 1,
     ''' e.g. "9:30 AM" followed by the client and the service name.
     ''' </summary>
     Private Sub WriteAppt()
@@ -352,6 +353,33 @@ Public Class frmResourceApptsEdit
             ' intDurationAdd, the last value set by a service box or by cmbDuration.
             InsertResourceApptRecord(False, frmResourceApptsMain.dtStartDate.ToString("s"), frmResourceApptsMain.dtStartTime, frmResourceApptsMain.intCustomerIDAdd, cmbCustomerName.Text, frmResourceApptsMain.strRoom, frmResourceApptsMain.intResourceID, GetCustomerContactPhone(frmResourceApptsMain.intCustomerIDAdd), GetCategoryColor(frmResourceApptsMain.intServiceCategory1ID), frmResourceApptsMain.intDurationAdd, 0, "Normal", 0, 0, frmResourceApptsMain.strRefID, frmResourceApptsMain.intServiceCategory1ID, Date.Now, frmResourceApptsMain.intService1IDAdd, frmResourceApptsMain.strService1NameAdd, frmResourceApptsMain.intService2IDAdd, frmResourceApptsMain.strService2NameAdd, frmResourceApptsMain.intService3IDAdd, frmResourceApptsMain.strService3NameAdd, frmResourceApptsMain.intService4IDAdd, frmResourceApptsMain.strService4NameAdd, frmResourceApptsMain.intService5IDAdd, frmResourceApptsMain.strService5NameAdd, 0, 0, 0, 0, 0, strOtherNotes, txtNotes.Text, intEmployeeID, cmbEmployeeName.Text)
             PauseTime(1)
+        Else
+            Try
+                Dim conn As New SqlCeConnection(strPublicConnectionString)
+                conn.Open()
+                Dim cmd As New SqlCeCommand("Update " & strPublicAppInitials & "ResourceAppointmentsMain SET Length=@Length, " & _
+                    "EmployeeID=@EmployeeID, EmployeeName=@EmployeeName, ServiceCategoryID=@ServiceCategoryID, CellColor=@CellColor, " & _
+                    "Service1ID=@Service1ID, Service1Name=@Service1Name, Service2ID=@Service2ID, Service2Name=@Service2Name, " & _
+                    "Service3ID=@Service3ID, Service3Name=@Service3Name, Service4ID=@Service4ID, Service4Name=@Service4Name, " & _
+                    "Service5ID=@Service5ID, Service5Name=@Service5Name, Notes=@Notes, Uploaded=0 where ID=@ID", conn)
+                cmd.Parameters.AddWithValue("@Length", frmResourceApptsMain.intDurationAdd)
+                cmd.Parameters.AddWithValue("@EmployeeID", intEmployeeID)
+                cmd.Parameters.AddWithValue("@EmployeeName", cmbEmployeeName.Text)
+                cmd.Parameters.AddWithValue("@ServiceCategoryID", frmResourceApptsMain.intServiceCategory1ID)
+                cmd.Parameters.AddWithValue("@CellColor", GetCategoryColor(frmResourceApptsMain.intServiceCategory1ID))
+                For i As Integer = 1 To 5
+                    cmd.Parameters.AddWithValue("@Service" & i & "ID", Choose(i, frmResourceApptsMain.intService1IDAdd, frmResourceApptsMain.intService2IDAdd, _
+                        frmResourceApptsMain.intService3IDAdd, frmResourceApptsMain.intService4IDAdd, frmResourceApptsMain.intService5IDAdd))
+                    cmd.Parameters.AddWithValue("@Service" & i & "Name", "" & Choose(i, frmResourceApptsMain.strService1NameAdd, frmResourceApptsMain.strService2NameAdd, _
+                        frmResourceApptsMain.strService3NameAdd, frmResourceApptsMain.strService4NameAdd, frmResourceApptsMain.strService5NameAdd))
+                Next
+                cmd.Parameters.AddWithValue("@Notes", txtNotes.Text)
+                cmd.Parameters.AddWithValue("@ID", frmResourceApptsMain.intApptIDClicked)
+                cmd.ExecuteNonQuery()
+                conn.Close()
+            Catch ex As Exception
+                LogError(Me.Name.ToString & ": WriteAppt: " & ex.Message & " ")
+            End Try
         End If
     End Sub
 
@@ -377,8 +405,34 @@ Public Class frmResourceApptsEdit
 
     End Sub
 
+    ''' <summary>
+    ''' Edit mode: fills the form from the booking frmResourceApptsMain.intApptIDClicked.
+    ''' </summary>
     Private Sub ReadData()
-
+        Try
+            Dim conn As New SqlCeConnection(strPublicConnectionString)
+            conn.Open()
+            Dim cmd As New SqlCeCommand("select * from " & strPublicAppInitials & "ResourceAppointmentsMain where ID=@ID", conn)
+            cmd.Parameters.AddWithValue("@ID", frmResourceApptsMain.intApptIDClicked)
+            Dim dr As SqlCeDataReader = cmd.ExecuteReader
+            If dr.Read Then
+                frmResourceApptsMain.intCustomerIDAdd = CInt(Val("" & dr("CustomerID")))
+                cmbEmployeeName.Text = "" & dr("EmployeeName")
+                intEmployeeID = CInt(Val("" & dr("EmployeeID")))
+                cmbService1.Text = "" & dr("Service1Name")
+                cmbService2.Text = "" & dr("Service2Name")
+                cmbService3.Text = "" & dr("Service3Name")
+                cmbService4.Text = "" & dr("Service4Name")
+                cmbService5.Text = "" & dr("Service5Name")
+                cmbDuration.Text = Val("" & dr("Length"))
+                frmResourceApptsMain.intDurationAdd = Val("" & dr("Length"))
+                txtNotes.Text = "" & dr("Notes")
+            End If
+            dr.Close()
+            conn.Close()
+        Catch ex As Exception
+            LogError(Me.Name.ToString & ": ReadData: " & ex.Message & " ")
+        End Try
     End Sub
 
     ''' <summary>
@@ -444,7 +498,7 @@ Public Class frmResourceApptsEdit
         End If
 
         Try
-            Dim strCommand = "select ID, EnableApptMessage, ApptMessage from CustomersMain where " & _
+            Dim strCommand = "select ID, EnableCustomerApptMsg, CustomerApptMessage from CustomersMain where " & _
             "ID=" & frmResourceApptsMain.intCustomerIDAdd
             Dim conn As SqlCeConnection
             conn = New SqlCeConnection(strPublicConnectionString)
@@ -452,12 +506,12 @@ Public Class frmResourceApptsEdit
             Dim cmd As New SqlCeCommand(strCommand, conn)
             Dim dr As SqlCeDataReader = cmd.ExecuteReader
             If dr.Read Then
-                ' EnableApptMessage is compared with -1 because Visual Basic stores True as -1.
+                ' EnableCustomerApptMsg is compared with -1 because Visual Basic stores True as -1.
                 ' The message shows only when it is enabled and not blank.
-                If Val("" & dr("EnableApptMessage")) = -1 Then
-                    If IsDBNull(dr("ApptMessage")) = False And Trim("" & dr("ApptMessage")) _
+                If Val("" & dr("EnableCustomerApptMsg")) = -1 Then
+                    If IsDBNull(dr("CustomerApptMessage")) = False And Trim("" & dr("CustomerApptMessage")) _
                     <> "" Then
-                        MsgBox(dr("ApptMessage"), MsgBoxStyle.Exclamation)
+                        MsgBox(dr("CustomerApptMessage"), MsgBoxStyle.Exclamation)
                     End If
                 End If
             End If
@@ -739,7 +793,7 @@ Public Class frmResourceApptsEdit
     Private Sub GetApptMsg()
         Try
             Dim strCommand = "select ID, EnableCustomerApptMsg, CustomerApptMessage from CustomersMain where " & _
-            "ID=" & frmCustomersMain.intCustomerID
+            "ID=" & frmResourceApptsMain.intCustomerIDAdd
             Dim conn As SqlCeConnection
             conn = New SqlCeConnection(strPublicConnectionString)
             conn.Open()

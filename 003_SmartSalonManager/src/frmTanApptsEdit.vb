@@ -405,9 +405,7 @@ Public Class frmTanApptsEdit
 
         Try
             Dim strSQL As String
-            ' These alert columns differ from the ones GetApptMsg reads, so a client can trigger
-            ' two separate messages.
-            strSQL = "select ID, EnableApptMessage, ApptMessage from CustomersMain where ID=" & frmTanApptsMain.intCustomerIDAdd
+            strSQL = "select ID, EnableCustomerApptMsg, CustomerApptMessage from CustomersMain where ID=" & frmTanApptsMain.intCustomerIDAdd
 
             Dim objconnect As New SqlCeConnection(strPublicConnectionString)
             objconnect.Open()
@@ -416,12 +414,12 @@ Public Class frmTanApptsEdit
             Dim dr As SqlCeDataReader = objcommand.ExecuteReader
 
             If dr.Read Then
-                If Val("" & dr("EnableApptMessage")) = True Then
+                If Val("" & dr("EnableCustomerApptMsg")) = True Then
 
                     ' And evaluates both sides, but concatenating "" with DBNull yields an empty
                     ' string, so the Trim side does not fail on null.
-                    If Not IsDBNull(dr("ApptMessage")) And Trim("" & dr("ApptMessage")) <> "" Then
-                        MsgBox(dr("ApptMessage"), vbExclamation)
+                    If Not IsDBNull(dr("CustomerApptMessage")) And Trim("" & dr("CustomerApptMessage")) <> "" Then
+                        MsgBox(dr("CustomerApptMessage"), vbExclamation)
                     End If
 
                 End If

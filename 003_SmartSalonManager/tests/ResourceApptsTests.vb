@@ -1,0 +1,65 @@
+''' <summary>The resource schedule and its waiting list, the tanning book and the online requests.</summary>
+Public Class ResourceApptsTests
+
+    ''' <summary>A started program with one client, one employee in the book and one service.</summary>
+    Private Shared Function Start() As frmMain
+        FreshDatabase()
+        Answer(Of frmToolsUnregisteredSoftware)(Sub(f) f.btnContinue.PerformClick())
+        Answer(Of frmSettingsMain)(Sub(f) f.Close())
+        Dim main As frmMain = StartProgram()
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, ContactPhone, AppID) values ('Ann', 'Lee', 'Ann Lee', '555-0101', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ItemsMainSalon (ItemCode, ItemName, ItemType, Price, Cost, OnlineDuration, AppID) values ('CUT', 'Haircut', 'Services', 25, 0, 30, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into EmployeesMain (FirstName, LastName, FullName, IncludeInApptNotebookSs, NotebookSortOrderSs, AppID) values ('Kim', 'Ray', 'Kim Ray', 1, 1, '" & strPublicAppID & "')", "test")
+        Return main
+    End Function
+
+    ''' <summary>Creates the first resource when asked, books it at 9:00 (after a booking without a client is refused), edits and deletes the booking.</summary>
+    <Fact>
+    Public Sub BookEditDeleteResource()
+        Dim main As frmMain = Start()
+        MessageAnswer = DialogResult.Yes
+        Answer(Of frmResourceApptsQuickAdd)(Sub(f)
+                                                f.txtResourceName.Text = "Sauna"
+                                                f.btnSaveAndClose.PerformClick()
+                                            End Sub)
+        main.ToolStripButton2.PerformClick()
+        Application.DoEvents()
+        MessageAnswer = DialogResult.OK
+        Dim book As frmResourceApptsMain = OpenForm(Of frmResourceApptsMain)()
+        Assert.Equal("Sauna", book.cmbRoom.Text)
+        book.cmbTime.Text = "9:00 AM"
+        Answer(Of frmResourceApptsEdit)(Sub(f)
+                                            f.btnSaveAndClose.PerformClick()
+                                            f.cmbCustomerName.SelectedIndex = 0
+                                            f.cmbService1.Text = "Haircut"
+                                            f.cmbEmployeeName.SelectedIndex = 0
+                                            f.btnSaveAndClose.PerformClick()
+                                        End Sub)
+        book.btnBook.PerformClick()
+        Assert.Contains("Invalid Client.", Messages)
+        Const Booked As String = "select ID from SsResourceAppointmentsMain where Deleted=0 and CustomerName='Ann Lee' and ResourceName='Sauna' and EmployeeName='Kim Ray'"
+        Assert.Equal(1, ApptsTests.Count(Booked & " and Length=30 and Service1Name='Haircut'"))
+
+        Dim sched As Gravitybox.Controls.Schedule = book.Schedule1
+        Dim rowHeight As Integer = ApptsTests.Slot(sched, 0, 15).Y - ApptsTests.Slot(sched, 0, 0).Y
+        Dim at As Drawing.Point = ApptsTests.Slot(sched, 0, 0)
+        at.Y += CInt((#9:00:00 AM#.TimeOfDay.TotalMinutes - sched.StartTime.TimeOfDay.TotalMinutes) / 15 * rowHeight)
+        ApptsTests.Click(sched, at)
+        Assert.Contains("Ann Lee", book.txtServiceDescription.Text)
+        Answer(Of frmResourceApptsEdit)(Sub(f)
+                                            Assert.Equal("Ann Lee", f.txtCustomerName.Text)
+                                            Assert.Equal("Haircut", f.cmbService1.Text)
+                                            f.cmbDuration.Text = "45"
+                                            f.txtNotes.Text = "bring towel"
+                                            f.btnSaveAndClose.PerformClick()
+                                        End Sub)
+        book.btnEdit.PerformClick()
+        Assert.Equal(1, ApptsTests.Count(Booked & " and Length=45 and Notes='bring towel'"))
+
+        ApptsTests.Click(sched, at)
+        MessageAnswer = DialogResult.Yes
+        book.btnDelete.PerformClick()
+        Assert.Equal(0, ApptsTests.Count(Booked))
+    End Sub
+
+End Class
