@@ -62,4 +62,38 @@ Public Class ResourceApptsTests
         Assert.Equal(0, ApptsTests.Count(Booked))
     End Sub
 
+    ''' <summary>Books a bed with a tanning service (after a booking without a client is refused), then with the client's package, and deletes one.</summary>
+    <Fact>
+    Public Sub TanningBookings()
+        Dim main As frmMain = Start()
+        RunSQL("insert into TanningBedsSs (BedName, NotebookSortOrder) values ('Bed 1', 1)", "test")
+        RunSQL("insert into ItemsMainSalon (ItemCode, ItemName, ItemType, Price, Duration, AppID) values ('TAN', 'Quick Tan', 'Tanning Services', 10, 20, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into TanningPackagesSs (PackageName, Duration, CategoryID) values ('Ten Tans', 15, 0)", "test")
+        RunSQL("insert into LiveTanningPackagesSs (CustomerID, PackageID, PackageType, NumberOfTansUsed, MaxNumberOfTans, DateExpires, NumberOfMonths) " & _
+               "select ID, 1, 'Number Of Tans', 0, 10, '1/1/2050', 3 from CustomersMain", "test")
+        main.ToolStripButton3.PerformClick()
+        Application.DoEvents()
+        Dim book As frmTanApptsMain = OpenForm(Of frmTanApptsMain)()
+        book.cmbTime.Text = "10:00 AM"
+        Answer(Of frmTanApptsEdit)(Sub(f)
+                                       f.btnSaveAndClose.PerformClick()
+                                       f.cmbCustomer.SelectedIndex = 0
+                                       f.radService.Checked = True
+                                       f.cmbService.SelectedIndex = 0
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        book.btnBook.PerformClick()
+        Assert.Contains("Invalid Client.", Messages)
+        Assert.Equal(1, ApptsTests.Count("select ID from SsTanAppointmentsMain where BedName='Bed 1' and CustomerName='Ann Lee' and TanServiceName='Quick Tan' and Length=20 and ServiceType='Service' and Deleted=0"))
+        book.cmbTime.Text = "11:00 AM"
+        Answer(Of frmTanApptsEdit)(Sub(f)
+                                       f.cmbCustomer.SelectedIndex = 0
+                                       f.radPackage.Checked = True
+                                       f.cmbService.SelectedIndex = 0
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        book.btnBook.PerformClick()
+        Assert.Equal(1, ApptsTests.Count("select ID from SsTanAppointmentsMain where CustomerName='Ann Lee' and TanServiceName='Ten Tans' and Length=15 and ServiceType='Package' and Deleted=0"))
+    End Sub
+
 End Class
