@@ -96,4 +96,22 @@ Public Class ResourceApptsTests
         Assert.Equal(1, ApptsTests.Count("select ID from SsTanAppointmentsMain where CustomerName='Ann Lee' and TanServiceName='Ten Tans' and Length=15 and ServiceType='Package' and Deleted=0"))
     End Sub
 
+    ''' <summary>Lists the downloaded online requests and books one: an appointment for its client, employee, time and service.</summary>
+    <Fact>
+    Public Sub BookOnlineRequest()
+        Dim main As frmMain = Start()
+        Dim day As String = Date.Today.AddDays(1).ToString("MM/dd/yyyy")
+        RunSQL("insert into SsAppointmentsDownloaded (CustomerName, StartDate, StartTime, EmployeeID, Service1ID, ContactPhone, Booked) " & _
+               "select 'Ann Lee', '" & day & "', '" & day & " 2:00:00 PM', e.ID, i.ID, '555-0101', 0 from EmployeesMain e, ItemsMainSalon i", "test")
+        main.ToolStripButtonOnline.PerformClick()
+        Application.DoEvents()
+        Dim online As frmOnlineApptsMain = OpenForm(Of frmOnlineApptsMain)()
+        Assert.Equal(1, online.lvAppts.Items.Count)
+        online.lvAppts.Items(0).Selected = True
+        online.btnBook.PerformClick()
+        Assert.Equal(1, ApptsTests.Count("select ID from SsAppointmentsMain where CustomerName='Ann Lee' and EmployeeName='Kim Ray' and Service1Name='Haircut' and Length=30 and Deleted=0"))
+        Assert.Equal(#2:00:00 PM#.TimeOfDay, CDate(ApptsTests.Value("select StartTime from SsAppointmentsMain", "StartTime")).TimeOfDay)
+        Assert.Equal(0, online.lvAppts.Items.Count)
+    End Sub
+
 End Class
