@@ -206,4 +206,58 @@ Public Class ApptsTests
         Assert.Equal(0, Count("select ID from WaitingListMain"))
     End Sub
 
+    ''' <summary>From the book: the reminder e-mail reaches the mail server, the schedule is exported to a vCalendar file and previewed for printing, the client's formulas open, and the appointments are reindexed.</summary>
+    <Fact>
+    Public Sub ReminderExportPrintFormulasReindex()
+        StartMailServer()
+        Dim book As frmApptsMain = OpenBook()
+        Dim sched As Gravitybox.Controls.Schedule = book.Schedule1
+        RunSQL("Update SettingsMain SET EmailAddress='salon@example.com', SMTPHost='127.0.0.1'", "test")
+        RunSQL("Update CustomersMain SET Email='ann@example.com'", "test")
+        Answer(Of frmApptsEdit)(Sub(f)
+                                    f.cmbCustomerName.SelectedIndex = 0
+                                    f.cmbService1.Text = "Haircut"
+                                    f.btnSaveAndClose.PerformClick()
+                                End Sub)
+        DoubleClick(sched, Slot(sched, 0, 90))
+        Click(sched, Slot(sched, 0, 90))
+        Answer(Of frmToolsSendEmail)(Sub(f)
+                                         f.txtSubject.Text = "Your visit"
+                                         f.btnSendEmail.PerformClick()
+                                     End Sub)
+        book.SendReminderEmailToolStripMenuItem1.PerformClick()
+        Assert.Contains("Message sent.", Messages)
+        Dim mail As String = ReceivedMail().Single()
+        Assert.Contains("ann@example.com", mail)
+        Assert.Contains("Your visit", mail)
+
+        book.ExportToVirtualCalendarToolStripMenuItem.PerformClick()
+        Dim vcs As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Ss.vcs"))
+        Assert.Contains("DTSTART:" & Date.Today.ToString("yyyyMMdd") & "T093000", vcs)
+        Assert.Contains("LOCATION:Kim Ray", vcs)
+
+        Dim opened As New List(Of String)
+        Answer(Of frmApptsPrintSchedule)(Sub(f)
+                                             Answer(Of frmRptApptSingleEmployeeSchedule)(Sub(r)
+                                                                                             opened.Add(r.Name)
+                                                                                             r.Close()
+                                                                                         End Sub)
+                                             f.btnPrintSingleEmployee.PerformClick()
+                                             f.Close()
+                                         End Sub)
+        book.btnPrint.PerformClick()
+        Answer(Of frmCustomersNotes)(Sub(f)
+                                                         opened.Add(f.Name)
+                                                         f.Close()
+                                                     End Sub)
+        book.btnFormulas.PerformClick()
+        Assert.Equal(2, opened.Count)
+
+        Dim oldRef As String = CStr(Value("select RefID from SsAppointmentsMain", "RefID"))
+        MessageAnswer = DialogResult.Yes
+        OpenForm(Of frmMain)().ReindexAppointmentsToolStripMenuItem.PerformClick()
+        Assert.Contains("Reindexing is Complete.", Messages)
+        Assert.Equal(oldRef & "0", CStr(Value("select RefID from SsAppointmentsMain", "RefID")))
+    End Sub
+
 End Class
