@@ -260,4 +260,45 @@ Public Class ApptsTests
         Assert.Equal(oldRef & "0", CStr(Value("select RefID from SsAppointmentsMain", "RefID")))
     End Sub
 
+    ''' <summary>Day, week and month views load the appointments of their range; the interval setting picks the grid's step; an employee's hours show white on their grey column.</summary>
+    <Fact>
+    Public Sub ViewRangesIntervalsAndWorkHours()
+        Dim main As frmMain = ResourceApptsTests.Start()
+        Dim day As String = Date.Today.DayOfWeek.ToString()
+        RunSQL("Update EmployeesMain SET " & day & "Work=1, " & day & "StartTime='9:00 AM', " & day & "EndTime='12:00 PM'", "test")
+        RunSQL("Update SettingsSs SET UseEmployeeSchedule=1, DefaultApptInterval='30 minutes'", "test")
+        Dim dates As Date() = {Date.Today, Date.Today.AddDays(-1), Date.Today.AddDays(7), Date.Today.AddDays(40)}
+        For Each d As Date In dates
+            InsertApptRecord(False, d, #9:00:00 AM#, 1, "Ann Lee", "Kim Ray", 1, "", 0, 30, 0, "Normal", 0, 0, CreateUniqueID(), 0, Date.Now, _
+                             0, "Haircut", 0, "", 0, "", 0, "", 0, "", 0, 0, 0, 0, 0, d.ToShortDateString, "", 0)
+        Next
+        main.ToolStripButtonAppts.PerformClick()
+        Application.DoEvents()
+        Dim book As frmApptsMain = OpenForm(Of frmApptsMain)()
+        Dim sched As Gravitybox.Controls.Schedule = book.Schedule1
+        Assert.Equal(30, CInt(sched.TimeIncrement))
+        book.rad5MinuteInterval.Checked = True
+        Assert.Equal(5, CInt(sched.AppointmentTimeIncrement))
+        book.rad15MinuteInterval.Checked = True
+
+        Dim picture As New Drawing.Bitmap(sched.Width, sched.Height)
+        sched.DrawToBitmap(picture, New Drawing.Rectangle(0, 0, sched.Width, sched.Height))
+        Dim early As Drawing.Point = Slot(sched, 0, 15)
+        Dim working As Drawing.Point = Slot(sched, 0, 150)
+        Assert.Equal(Drawing.Color.LightGray.ToArgb(), picture.GetPixel(early.X, early.Y).ToArgb())
+        Assert.Equal(Drawing.Color.White.ToArgb(), picture.GetPixel(working.X, working.Y).ToArgb())
+
+        Dim weekStart As Date = Date.Today.AddDays(-CInt(Date.Today.DayOfWeek))
+        Dim expected As New Dictionary(Of Button, Integer) From {
+            {book.btnDayView, 1},
+            {book.btnWeekView, dates.Count(Function(d) d >= weekStart AndAlso d < weekStart.AddDays(7))},
+            {book.btnMonthView, dates.Count(Function(d) d.Month = Date.Today.Month AndAlso d.Year = Date.Today.Year)}}
+        For Each view As KeyValuePair(Of Button, Integer) In expected
+            view.Key.PerformClick()
+            book.ExportToVirtualCalendarToolStripMenuItem.PerformClick()
+            Dim vcs As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Ss.vcs"))
+            Assert.Equal(view.Value, (vcs.Length - vcs.Replace("BEGIN:VEVENT", "").Length) \ "BEGIN:VEVENT".Length)
+        Next
+    End Sub
+
 End Class

@@ -2,7 +2,7 @@
 Public Class ResourceApptsTests
 
     ''' <summary>A started program with one client, one employee in the book and one service.</summary>
-    Private Shared Function Start() As frmMain
+    Friend Shared Function Start() As frmMain
         FreshDatabase()
         Answer(Of frmToolsUnregisteredSoftware)(Sub(f) f.btnContinue.PerformClick())
         Answer(Of frmSettingsMain)(Sub(f) f.Close())
