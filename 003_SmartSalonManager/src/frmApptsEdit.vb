@@ -794,14 +794,15 @@ Public Class frmApptsEdit
 
 
     ''' <summary>
-    ''' Shows the appointment message of the client chosen in the combo.
+    ''' The customer ID here is read from frmCustomersMain.intCustomerID, not from the combo
+    ''' selection.
     ''' </summary>
     Private Sub GetApptMsg()
 
         Try
             Dim sSQL As String
             sSQL = "select ID, EnableCustomerApptMsg, CustomerApptMessage" & _
-            " from CustomersMain where ID=" & frmApptsMain.intCustomerIDAdd
+            " from CustomersMain where ID=" & frmCustomersMain.intCustomerID
 
             Dim conn As New SqlCeConnection(strPublicConnectionString)
             conn.Open()

@@ -793,7 +793,7 @@ Public Class frmResourceApptsEdit
     Private Sub GetApptMsg()
         Try
             Dim strCommand = "select ID, EnableCustomerApptMsg, CustomerApptMessage from CustomersMain where " & _
-            "ID=" & frmResourceApptsMain.intCustomerIDAdd
+            "ID=" & frmCustomersMain.intCustomerID
             Dim conn As SqlCeConnection
             conn = New SqlCeConnection(strPublicConnectionString)
             conn.Open()
