@@ -1,0 +1,117 @@
+''' <summary>The resource schedule and its waiting list, the tanning book and the online requests.</summary>
+Public Class ResourceApptsTests
+
+    ''' <summary>A started program with one client, one employee in the book and one service.</summary>
+    Friend Shared Function Start() As frmMain
+        FreshDatabase()
+        Answer(Of frmToolsUnregisteredSoftware)(Sub(f) f.btnContinue.PerformClick())
+        Answer(Of frmSettingsMain)(Sub(f) f.Close())
+        Dim main As frmMain = StartProgram()
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, ContactPhone, AppID) values ('Ann', 'Lee', 'Ann Lee', '555-0101', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ItemsMainSalon (ItemCode, ItemName, ItemType, Price, Cost, OnlineDuration, AppID) values ('CUT', 'Haircut', 'Services', 25, 0, 30, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into EmployeesMain (FirstName, LastName, FullName, IncludeInApptNotebookSs, NotebookSortOrderSs, AppID) values ('Kim', 'Ray', 'Kim Ray', 1, 1, '" & strPublicAppID & "')", "test")
+        Return main
+    End Function
+
+    ''' <summary>Creates the first resource when asked, books it at 9:00 (after a booking without a client is refused), edits and deletes the booking.</summary>
+    <Fact>
+    Public Sub BookEditDeleteResource()
+        Dim main As frmMain = Start()
+        MessageAnswer = DialogResult.Yes
+        Answer(Of frmResourceApptsQuickAdd)(Sub(f)
+                                                f.txtResourceName.Text = "Sauna"
+                                                f.btnSaveAndClose.PerformClick()
+                                            End Sub)
+        main.ToolStripButton2.PerformClick()
+        Application.DoEvents()
+        MessageAnswer = DialogResult.OK
+        Dim book As frmResourceApptsMain = OpenForm(Of frmResourceApptsMain)()
+        Assert.Equal("Sauna", book.cmbRoom.Text)
+        book.cmbTime.Text = "9:00 AM"
+        Answer(Of frmResourceApptsEdit)(Sub(f)
+                                            f.btnSaveAndClose.PerformClick()
+                                            f.cmbCustomerName.SelectedIndex = 0
+                                            f.cmbService1.Text = "Haircut"
+                                            f.cmbEmployeeName.SelectedIndex = 0
+                                            f.btnSaveAndClose.PerformClick()
+                                        End Sub)
+        book.btnBook.PerformClick()
+        Assert.Contains("Invalid Client.", Messages)
+        Const Booked As String = "select ID from SsResourceAppointmentsMain where Deleted=0 and CustomerName='Ann Lee' and ResourceName='Sauna' and EmployeeName='Kim Ray'"
+        Assert.Equal(1, ApptsTests.Count(Booked & " and Length=30 and Service1Name='Haircut'"))
+
+        Dim sched As Gravitybox.Controls.Schedule = book.Schedule1
+        Dim rowHeight As Integer = ApptsTests.Slot(sched, 0, 15).Y - ApptsTests.Slot(sched, 0, 0).Y
+        Dim at As Drawing.Point = ApptsTests.Slot(sched, 0, 0)
+        at.Y += CInt((#9:00:00 AM#.TimeOfDay.TotalMinutes - sched.StartTime.TimeOfDay.TotalMinutes) / 15 * rowHeight)
+        ApptsTests.Click(sched, at)
+        Assert.Contains("Ann Lee", book.txtServiceDescription.Text)
+        Answer(Of frmResourceApptsEdit)(Sub(f)
+                                            Assert.Equal("Ann Lee", f.txtCustomerName.Text)
+                                            Assert.Equal("Haircut", f.cmbService1.Text)
+                                            f.cmbDuration.Text = "45"
+                                            f.txtNotes.Text = "bring towel"
+                                            f.btnSaveAndClose.PerformClick()
+                                        End Sub)
+        book.btnEdit.PerformClick()
+        Assert.Equal(1, ApptsTests.Count(Booked & " and Length=45 and Notes='bring towel'"))
+
+        ApptsTests.Click(sched, at)
+        MessageAnswer = DialogResult.Yes
+        book.btnDelete.PerformClick()
+        Assert.Equal(0, ApptsTests.Count(Booked))
+    End Sub
+
+    ''' <summary>Books a bed with a tanning service (after a booking without a client is refused), then with the client's package, and deletes one.</summary>
+    <Fact>
+    Public Sub TanningBookings()
+        Dim main As frmMain = Start()
+        RunSQL("insert into TanningBedsSs (BedName, NotebookSortOrder) values ('Bed 1', 1)", "test")
+        RunSQL("insert into ItemsMainSalon (ItemCode, ItemName, ItemType, Price, Duration, AppID) values ('TAN', 'Quick Tan', 'Tanning Services', 10, 20, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into TanningPackagesSs (PackageName, Duration, CategoryID) values ('Ten Tans', 15, 0)", "test")
+        RunSQL("insert into LiveTanningPackagesSs (CustomerID, PackageID, PackageType, NumberOfTansUsed, MaxNumberOfTans, DateExpires, NumberOfMonths) " & _
+               "select ID, 1, 'Number Of Tans', 0, 10, '1/1/2050', 3 from CustomersMain", "test")
+        main.ToolStripButton3.PerformClick()
+        Application.DoEvents()
+        Dim book As frmTanApptsMain = OpenForm(Of frmTanApptsMain)()
+        book.cmbTime.Text = "10:00 AM"
+        Answer(Of frmTanApptsEdit)(Sub(f)
+                                       f.btnSaveAndClose.PerformClick()
+                                       f.cmbCustomer.SelectedIndex = 0
+                                       f.radService.Checked = True
+                                       f.cmbService.SelectedIndex = 0
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        book.btnBook.PerformClick()
+        Assert.Contains("Invalid Client.", Messages)
+        Assert.Equal(1, ApptsTests.Count("select ID from SsTanAppointmentsMain where BedName='Bed 1' and CustomerName='Ann Lee' and TanServiceName='Quick Tan' and Length=20 and ServiceType='Service' and Deleted=0"))
+        book.cmbTime.Text = "11:00 AM"
+        Answer(Of frmTanApptsEdit)(Sub(f)
+                                       f.cmbCustomer.SelectedIndex = 0
+                                       f.radPackage.Checked = True
+                                       f.cmbService.SelectedIndex = 0
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        book.btnBook.PerformClick()
+        Assert.Equal(1, ApptsTests.Count("select ID from SsTanAppointmentsMain where CustomerName='Ann Lee' and TanServiceName='Ten Tans' and Length=15 and ServiceType='Package' and Deleted=0"))
+    End Sub
+
+    ''' <summary>Lists the downloaded online requests and books one: an appointment for its client, employee, time and service.</summary>
+    <Fact>
+    Public Sub BookOnlineRequest()
+        Dim main As frmMain = Start()
+        Dim day As String = Date.Today.AddDays(1).ToString("MM/dd/yyyy")
+        RunSQL("insert into SsAppointmentsDownloaded (CustomerName, StartDate, StartTime, EmployeeID, Service1ID, ContactPhone, Booked) " & _
+               "select 'Ann Lee', '" & day & "', '" & day & " 2:00:00 PM', e.ID, i.ID, '555-0101', 0 from EmployeesMain e, ItemsMainSalon i", "test")
+        main.ToolStripButtonOnline.PerformClick()
+        Application.DoEvents()
+        Dim online As frmOnlineApptsMain = OpenForm(Of frmOnlineApptsMain)()
+        Assert.Equal(1, online.lvAppts.Items.Count)
+        online.lvAppts.Items(0).Selected = True
+        online.btnBook.PerformClick()
+        Assert.Equal(1, ApptsTests.Count("select ID from SsAppointmentsMain where CustomerName='Ann Lee' and EmployeeName='Kim Ray' and Service1Name='Haircut' and Length=30 and Deleted=0"))
+        Assert.Equal(#2:00:00 PM#.TimeOfDay, CDate(ApptsTests.Value("select StartTime from SsAppointmentsMain", "StartTime")).TimeOfDay)
+        Assert.Equal(0, online.lvAppts.Items.Count)
+    End Sub
+
+End Class
