@@ -345,7 +345,7 @@ Partial Class frmApptsMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
+        Me.AutoSize = False
         Me.BackColor = System.Drawing.Color.White
         Me.BackgroundImage = My.Resources.Resources.background4
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
