@@ -1,0 +1,105 @@
+''' <summary>Settings, security and the Help/Tools database items, driven from the main window.</summary>
+Public Class SettingsTests
+
+    Friend Shared Function FirstStart() As frmMain
+        FreshDatabase()
+        Answer(Of frmToolsUnregisteredSoftware)(Sub(f) f.btnContinue.PerformClick())
+        Answer(Of frmSettingsMain)(Sub(f) f.Close())
+        Return StartProgram()
+    End Function
+
+    Friend Shared Function Restart() As frmMain
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            open.Dispose()
+        Next
+        Answer(Of frmToolsUnregisteredSoftware)(Sub(f) f.btnContinue.PerformClick())
+        Return StartProgram()
+    End Function
+
+    <Fact>
+    Public Sub SettingsAreSavedAndUsedAfterRestart()
+        Dim main As frmMain = FirstStart()
+        Answer(Of frmSettingsTaxation)(Sub(f)
+                                           f.txtTax1Name.Text = "GST"
+                                           f.txtTax1Rate.Text = "7.5"
+                                           f.btnSaveAndClose.PerformClick()
+                                       End Sub)
+        Answer(Of frmSettingsMain)(Sub(f)
+                                       f.txtBusinessName.Text = "Shear Bliss"
+                                       f.txtCity.Text = "Tromsø"
+                                       f.TabControl1.SelectedTab = f.TabPage2
+                                       f.btnSetupTaxation.PerformClick()
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        main.SettingsToolStripMenuItem.PerformClick()
+        main = Restart()
+        Assert.StartsWith("Shear Bliss - ", main.Text)
+        Assert.Equal(0.075, dblPublicTax1Rate, 6)
+        Assert.Equal("Tromsø", GetStringSetting("SettingsMain", "City"))
+    End Sub
+
+    <Fact>
+    Public Sub LoginValidationLetsKnownLoginInAndRefusesWrongPassword()
+        Dim main As frmMain = FirstStart()
+        RunSQL("Insert into EmployeesMain (FirstName, LastName, LoginID, TechPassword, AppID) Values ('Ada', 'Berg', 'ada', 'secret', '" & strPublicAppID & "')", "test")
+        Answer(Of frmSettingsSecurity)(Sub(f)
+                                           f.chkUseSecurity.Checked = True
+                                           f.txtAdminPassword.Text = "boss"
+                                           f.txtAdminPassword2.Text = "boss"
+                                           f.btnSaveAndClose.PerformClick()
+                                       End Sub)
+        main.SecuritySettingsToolStripMenuItem.PerformClick()
+        Answer(Of frmToolsSecuritySettings)(Sub(f)
+                                                f.cmbLoginID.SelectedItem = "ada"
+                                                f.grdSecurity.Rows(1).Cells("View").Value = True
+                                                f.btnSave.PerformClick()
+                                                f.Close()
+                                            End Sub)
+        main.ModuleAccessToolStripMenuItem.PerformClick()
+        Answer(Of frmToolsLogin)(Sub(f)
+                                     f.txtLoginID.Text = "ada"
+                                     f.txtPassword.Text = "wrong"
+                                     f.btnLogin.PerformClick()
+                                     f.txtLoginID.Text = "ada"
+                                     f.txtPassword.Text = "secret"
+                                     f.btnLogin.PerformClick()
+                                 End Sub)
+        main = Restart()
+        Assert.Contains("Invalid Password.", Messages)
+        Assert.Equal("ada", strPublicLoginID)
+        Assert.EndsWith("User: ada", main.Text)
+        Assert.False(main.ToolsToolStripMenuItem.Enabled)
+        Assert.False(main.FinancialReportToolStripMenuItem.Enabled)
+        Messages.Clear()
+        main.ToolStripButtonMarketing.PerformClick()
+        Assert.Contains("Access to Marketing is Denied." & vbCrLf & "Please contact your Administrator to obtain access permissions.", Messages)
+    End Sub
+
+    <Fact>
+    Public Sub AboutAndSelectDatabase()
+        Dim main As frmMain = FirstStart()
+        Dim about As String = Nothing
+        Answer(Of frmToolsAbout)(Sub(f)
+                                     about = f.lblAppName.Text & "|" & f.lblRegistration.Text
+                                     f.btnOK.PerformClick()
+                                 End Sub)
+        main.AboutToolStripMenuItem.PerformClick()
+        Assert.Contains(strPublicAppName, about)
+        Dim other As String = IO.Path.Combine(IO.Path.GetTempPath(), "salon-" & Guid.NewGuid().ToString("N") & ".sdf")
+        IO.File.Copy(IO.Path.Combine(Environment.GetEnvironmentVariable("SQLCE_DRIVE_C"), "CalvaTor", "db", "CalvaTor.sdf"), other)
+        Answer(Of frmToolsSelectAccessDatabase)(Sub(f)
+                                                    f.txtPathToData.Text = other & ".missing"
+                                                    f.btnConnectToDB.PerformClick()
+                                                    f.txtPathToData.Text = other
+                                                    f.btnConnectToDB.PerformClick()
+                                                End Sub)
+        main.SelectDatabaseToolStripMenuItem.PerformClick()
+        Assert.Contains("Unable to connect to this application's database at the above location.", Messages)
+        Assert.StartsWith("Data Source=" & other & ";", Smart_Salon_Manager.My.MySettings.Default.PathToData)
+        Messages.Clear()
+        main.DisplayDatabasePathToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.Contains(other, Messages.Single())
+    End Sub
+
+End Class
