@@ -30,6 +30,7 @@ Public Class frmTimeClockMain
         ' Pressing Esc triggers the Close button.
         Me.CancelButton = btnClose
         intEmployeeIDClicked = 0
+        LoadPublicVars()
         GetLanguageLabels()
         PictureBox1.Visible = False
         Timer1.Enabled = True
