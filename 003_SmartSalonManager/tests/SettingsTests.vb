@@ -102,4 +102,16 @@ Public Class SettingsTests
         Assert.Contains(other, Messages.Single())
     End Sub
 
+    <Fact>
+    Public Sub SecondLoginOfTheSameUserIsRefusedItsLiveLogin()
+        FirstStart()
+        Dim db As New DBGetSet()
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from LiveLogins where LoginID='melraVio' and MachineName='" & Environment.MachineName & "'")))
+        RunSQL("Delete from LiveLogins", "test")
+        RunSQL("Insert into LiveLogins (LastPing, LoginID, MachineName, AppID) Values ('" & Date.Now & "', 'melraVio', 'FRONTDESK2', '" & strPublicAppID & "')", "test")
+        Restart()
+        Assert.Equal(0, CInt(db.GetRecordCount("select ID from LiveLogins where MachineName='" & Environment.MachineName & "'")))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from LiveLogins where MachineName='FRONTDESK2'")))
+    End Sub
+
 End Class
