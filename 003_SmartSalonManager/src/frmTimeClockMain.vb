@@ -31,6 +31,7 @@ Public Class frmTimeClockMain
         Me.CancelButton = btnClose
         LoadPublicVars()
         intEmployeeIDClicked = 0
+        LoadPublicVars()
         GetLanguageLabels()
         PictureBox1.Visible = False
         Timer1.Enabled = True
