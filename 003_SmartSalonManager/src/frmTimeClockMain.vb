@@ -31,7 +31,6 @@ Public Class frmTimeClockMain
         Me.CancelButton = btnClose
         LoadPublicVars()
         intEmployeeIDClicked = 0
-        LoadPublicVars()
         GetLanguageLabels()
         PictureBox1.Visible = False
         Timer1.Enabled = True

@@ -14,7 +14,7 @@ Module MailTestKit
     Public Sub StartMailServer()
         If Server Is Nothing OrElse Server.HasExited Then
             Maildir = Path.Combine(Path.GetTempPath(), "salon-mail-" & Guid.NewGuid().ToString("N"))
-            Server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox """ & Maildir & """") With {.UseShellExecute = False})
+            Server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox """ & Maildir & """") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
             AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not Server.HasExited Then Server.Kill()
             Dim until As Date = Date.Now.AddSeconds(20)
             Do Until Date.Now > until
