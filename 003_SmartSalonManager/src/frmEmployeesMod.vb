@@ -5,7 +5,7 @@ Imports System.Data.SqlServerCe
 ''' </summary>
 Public Class frmEmployeesMod
     Public intEmployeeID As Integer
-    Public booAllowModify As Boolean
+    Public booAllowModify As Boolean = True
     Public strNoteType As String
     Public strDepartment As String
     Public strSocialSecurityNumber As String

@@ -1,0 +1,52 @@
+''' <summary>Client records: the clients list and its client form, as the main window's Clients button opens them.</summary>
+Public Class ClientsTests
+
+    ''' <summary>A fresh database and the program started past its first-run screens.</summary>
+    Friend Shared Function Started() As frmMain
+        FreshDatabase()
+        Answer(Of frmToolsUnregisteredSoftware)(Sub(f) f.btnContinue.PerformClick())
+        Answer(Of frmSettingsMain)(Sub(f) f.Close())
+        Return StartProgram()
+    End Function
+
+    Private Shared Sub AddClient(ByVal list As frmCustomersMain, ByVal first As String, ByVal last As String)
+        Answer(Of frmCustomersMod)(Sub(f)
+                                       f.txtFirstName.Text = first
+                                       f.txtLastName.Text = last
+                                       f.txtEmail.Text = first & "@Example.org"
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        list.btnAdd.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub AddFindEditDeleteClients()
+        Dim main As frmMain = Started()
+        main.ToolStripButtonClients.PerformClick()
+        Dim list As frmCustomersMain = OpenForm(Of frmCustomersMain)()
+        AddClient(list, "Zoe", "Adams")
+        AddClient(list, "Ann", "Brown")
+        Assert.Equal({"Ann Brown", "Zoe Adams"}, list.ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray())
+        Dim db As New DBGetSet()
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from CustomersMain where Email='zoe@example.org'")))
+
+        list.cmbFind.Text = "zoe"
+        list.btnFind.PerformClick()
+        Assert.Equal(1, list.ListBox1.Items.Count)
+        list.ListBox1.SelectedIndex = 0
+        Answer(Of frmCustomersMod)(Sub(f)
+                                       Assert.Equal("Adams", f.txtLastName.Text)
+                                       f.txtCity.Text = "Oslo"
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        list.btnEdit.PerformClick()
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from CustomersMain where City='Oslo' and FullName='Zoe Adams'")))
+
+        MessageAnswer = DialogResult.Yes
+        list.ListBox1.SelectedIndex = 1
+        list.btnDelete.PerformClick()
+        Assert.Equal({"Ann Brown"}, list.ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray())
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from CustomersMain")))
+    End Sub
+
+End Class
