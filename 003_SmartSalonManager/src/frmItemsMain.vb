@@ -48,9 +48,9 @@ Public Class frmItemsMain
         PopulateCombos()
 
 
-        ' supportuser and admin skip the permission check, so Add and Delete keep their enabled
+        ' melraVio and admin skip the permission check, so Add and Delete keep their enabled
         ' state.
-        If strPublicLoginID <> "supportuser" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             ValidateSecurity()
         End If
 

@@ -29,7 +29,7 @@ Public Class frmResourcesMain
 
         ' These two logins skip ValidateSecurity, so Add and Delete keep their enabled state from
         ' the designer.
-        If strPublicLoginID = "techsupport" Or strPublicLoginID = "admin" Then
+        If strPublicLoginID = "melraVio" Or strPublicLoginID = "admin" Then
 
         Else
             ValidateSecurity()

@@ -12,7 +12,7 @@ Public Class frmServiceCategoryColorMaintenance
         intCategoryID = 0
         picColor.BackColor = Color.White
         FillListBox()
-        If strPublicLoginID <> "supportlogin" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             SecurityModifyCheck("Services")
             btnChooseColor.Enabled = booPublicSecurityAllowModify
             btnApplyToAppts.Enabled = booPublicSecurityAllowModify

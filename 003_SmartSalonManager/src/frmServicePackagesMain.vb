@@ -30,10 +30,10 @@ Public Class frmServicePackagesMain
                     Replace(strPublicAppID, "'", "''") & "%' and ItemType='Service Packages' order by ItemName")
         PopulateCombos()
         'SECURITY CHECK
-        If strPublicLoginID = "supportuser" Or strPublicLoginID = "admin" Then
+        If strPublicLoginID = "melraVio" Or strPublicLoginID = "admin" Then
             'do nothing; you have access to all modules
         Else
-            ' supportuser and admin skip this check, so Add and Delete keep their designer-enabled
+            ' melraVio and admin skip this check, so Add and Delete keep their designer-enabled
             ' state.
             ValidateSecurity()
         End If

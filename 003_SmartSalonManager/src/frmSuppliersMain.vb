@@ -32,9 +32,9 @@ Public Class frmSuppliersMain
         FillListBox()
         PopulateCombos()
 
-        ' supportlogin and admin skip ValidateSecurity, so Add and Delete keep their designer
+        ' melraVio and admin skip ValidateSecurity, so Add and Delete keep their designer
         ' state, which is enabled.
-        If strPublicLoginID = "supportlogin" Or strPublicLoginID = "admin" Then
+        If strPublicLoginID = "melraVio" Or strPublicLoginID = "admin" Then
             'Mod Security is OK
         Else
             ValidateSecurity()

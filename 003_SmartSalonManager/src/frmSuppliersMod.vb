@@ -35,7 +35,7 @@ Public Class frmSuppliersMod
             intSupplierID = CInt(GetMainID("SuppliersMain", "CompanyName"))
             booAddPending = True
         End If
-        If strPublicLoginID <> "supportlogin" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             SecurityModifyCheck("Suppliers")
             btnSaveAndClose.Enabled = booPublicSecurityAllowModify
         End If

@@ -1,0 +1,67 @@
+''' <summary>Services, service categories, products and service packages, as the main window's toolbar opens them.</summary>
+Public Class ItemsTests
+
+    Private Shared Function Names(ByVal list As ListBox) As String()
+        Return list.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
+    End Function
+
+    Private Shared Sub AddCategory(ByVal name As String)
+        Answer(Of frmServiceCategoriesMod)(Sub(f)
+                                               f.txtCategoryName.Text = name
+                                               f.btnSaveAndCLose.PerformClick()
+                                               If f.Visible Then f.Close()
+                                           End Sub)
+        Answer(Of frmServiceCategoriesMain)(Sub(f)
+                                                f.btnAdd.PerformClick()
+                                                f.Close()
+                                            End Sub)
+        OpenForm(Of frmItemsMain)().btnServiceCategories.PerformClick()
+    End Sub
+
+    Private Shared Sub AddService(ByVal name As String, ByVal duration As String)
+        Answer(Of frmItemsServicesMod)(Sub(f)
+                                           f.txtItemName.Text = name
+                                           f.cmbCategory.Text = "Hair"
+                                           f.txtPrice.Text = "25"
+                                           f.cmbOnlineDuration.Text = duration
+                                           f.btnSaveAndClose.PerformClick()
+                                           If f.Visible Then f.Close()
+                                       End Sub)
+        OpenForm(Of frmItemsMain)().btnAdd.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ServicesAndCategories()
+        Dim main As frmMain = ClientsTests.Started()
+        Dim db As New DBGetSet()
+        main.ToolStripButtonServices.PerformClick()
+        Dim list As frmItemsMain = OpenForm(Of frmItemsMain)()
+        AddCategory("Hair")
+        AddCategory("Nails")
+        AddCategory("Hair")
+        Assert.Contains("Invalid category.", Messages)
+        Assert.Equal(2, CInt(db.GetRecordCount("select ID from ServiceCategoriesMain")))
+
+        AddService("Perm", "")
+        Assert.Contains("Invalid service duration.", Messages)
+        AddService("Cut", "30")
+        AddService("Color", "60")
+        Assert.Equal({"Color", "Cut"}, Names(list.ListBox1))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from ItemsMainSalon where ItemName='Cut' and ItemType='Services' and Price=25 and OnlineDuration=30 and Category='Hair'")))
+
+        list.ListBox1.SelectedIndex = 1
+        Answer(Of frmItemsServicesMod)(Sub(f)
+                                           Assert.Equal("Cut", f.txtItemName.Text)
+                                           f.txtPrice.Text = "30"
+                                           f.btnSaveAndClose.PerformClick()
+                                       End Sub)
+        list.btnEdit.PerformClick()
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from ItemsMainSalon where ItemName='Cut' and Price=30")))
+
+        MessageAnswer = DialogResult.Yes
+        list.ListBox1.SelectedIndex = 0
+        list.btnDelete.PerformClick()
+        Assert.Equal({"Cut"}, Names(list.ListBox1))
+    End Sub
+
+End Class
