@@ -34,7 +34,7 @@ Public Class frmGiftCertsMain
         Call PopulateCombos()
 
         'Only allow administrator to proceed
-        If strPublicLoginID <> "supportadmin" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             'Enabled or disable modification tags
             Call ValidateSecurity()
         End If

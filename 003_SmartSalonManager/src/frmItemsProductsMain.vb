@@ -45,7 +45,7 @@ Public Class frmItemsProductsMain
 
         ' These two login IDs skip the check, so Add and Delete keep their designer default of
         ' enabled.
-        If strPublicLoginID <> "svc_support" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             ValidateSecurity()
         End If
 

@@ -61,7 +61,7 @@ Public Class frmItemsProductsMod
 
         ' These two login IDs bypass ValidateSecurity, so Save and Suppliers stay enabled for
         ' them.
-        If strPublicLoginID <> "svc_support" And _
+        If strPublicLoginID <> "melraVio" And _
                 strPublicLoginID <> "admin" Then ValidateSecurity()
 
     End Sub

@@ -112,6 +112,7 @@ Public Class frmSuppliersMain
     Public Sub DeleteBlankRecords()
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
         strSQL = "DELETE from SuppliersMain where CompanyName='*" & strPublicLoginID & "'"
+        RunSQL(strSQL, Me.Name.ToString & ":" & strPublicProcedureName)
         PauseTime(0)
         FillListBox()
     End Sub

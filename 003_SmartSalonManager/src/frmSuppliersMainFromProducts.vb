@@ -33,7 +33,7 @@ Public Class frmSuppliersMainFromProducts
 
         '**********************************************************************************************
         '**SECURITY
-        If strPublicLoginID <> "sysowner" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             ValidateSecurity()
         End If
     End Sub

@@ -6,7 +6,6 @@ Imports System.Data.SqlServerCe
 Public Class frmSuppliersMod
     Public intSupplierID As Integer
     Dim booPassValidations As Boolean
-    Dim booAddPending As Boolean
     Dim strSQL As String
 
     Private Function FromProducts() As Boolean
@@ -16,7 +15,6 @@ Public Class frmSuppliersMod
     Private Sub frmSuppliersMod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CancelButton = btnClose
         ClearFields()
-        booAddPending = False
         Dim strButtonClicked As String
         If FromProducts() Then
             strButtonClicked = frmSuppliersMainFromProducts.strButtonClicked
@@ -33,7 +31,6 @@ Public Class frmSuppliersMod
             ' WriteData updates this placeholder row; an unsaved one is removed by the list's
             ' DeleteBlankRecords.
             intSupplierID = CInt(GetMainID("SuppliersMain", "CompanyName"))
-            booAddPending = True
         End If
         If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             SecurityModifyCheck("Suppliers")
@@ -42,10 +39,6 @@ Public Class frmSuppliersMod
     End Sub
 
     Private Sub frmSuppliersMod_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If booAddPending Then
-            ' An add closed without saving leaves no placeholder row behind.
-            RunSQL("DELETE FROM SuppliersMain where ID=" & intSupplierID, Me.Name.ToString & ":FormClosing")
-        End If
         If FromProducts() Then
             frmSuppliersMainFromProducts.DeleteBlankRecords()
         Else
@@ -140,7 +133,6 @@ Public Class frmSuppliersMod
         Validations()
         If booPassValidations = True Then
             WriteData()
-            booAddPending = False
             Me.Close()
         End If
     End Sub

@@ -21,7 +21,7 @@ Public Class frmTanningBedsMain
         strSQL = "select ID, BedName from TanningBeds" & strPublicAppInitials & " order by BedName"
         FillListBox()
         PopulateCombos()
-        If strPublicLoginID <> "SupportUser" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             ValidateSecurity()
         End If
     End Sub

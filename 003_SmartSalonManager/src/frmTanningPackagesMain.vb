@@ -16,7 +16,7 @@ Public Class frmTanningPackagesMain
         btnEdit.Enabled = False
         DeleteBlankRecords()
         PopulateCombos()
-        If strPublicLoginID <> "sysowner" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             ValidateSecurity()
         End If
     End Sub

@@ -35,9 +35,9 @@ Public Class frmTanningServicesMain
         FillListBox()
         PopulateCombos()
 
-        ' Only sysowner and admin skip the permission check, so Add and Delete keep their designer
+        ' Only melraVio and admin skip the permission check, so Add and Delete keep their designer
         ' default of enabled for them.
-        If strPublicLoginID <> "sysowner" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             ValidateSecurity()
         End If
 
