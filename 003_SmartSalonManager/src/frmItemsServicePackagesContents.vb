@@ -43,7 +43,7 @@ Public Class frmItemsServicePackagesContents
         PopulateGrid()
     End Sub
 
-    Private Sub btnClose_Click()
+    Private Sub btnClose_Click() Handles btnClose.Click
         Me.Close()
     End Sub
     ''' <summary>

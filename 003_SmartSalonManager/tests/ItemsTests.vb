@@ -64,4 +64,33 @@ Public Class ItemsTests
         Assert.Equal({"Cut"}, Names(list.ListBox1))
     End Sub
 
+    <Fact>
+    Public Sub ServicePackageWithContents()
+        Dim main As frmMain = ClientsTests.Started()
+        Dim db As New DBGetSet()
+        RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Cut', 'Services', '" & strPublicAppID & "')", "test")
+        main.ToolStripButtonServicePackages.PerformClick()
+        Dim list As frmServicePackagesMain = OpenForm(Of frmServicePackagesMain)()
+        Answer(Of frmItemsServicePackagesContents)(Sub(f)
+                                                       f.cmbService.Text = "Cut"
+                                                       f.btnAdd.PerformClick()
+                                                       Assert.Equal({"Cut"}, Names(f.ListBox1))
+                                                       f.btnClose.PerformClick()
+                                                   End Sub)
+        Answer(Of frmItemsServicePackagesMod)(Sub(f)
+                                                  f.txtItemName.Text = "Bridal"
+                                                  f.txtItemCode.Text = "BR1"
+                                                  f.txtPrice.Text = "abc"
+                                                  f.btnSave.PerformClick()
+                                                  f.txtPrice.Text = "120"
+                                                  f.btnSave.PerformClick()
+                                                  f.btnAddEditItems.PerformClick()
+                                                  f.btnClose.PerformClick()
+                                              End Sub)
+        list.btnAdd.PerformClick()
+        Assert.Contains("Invalid Price.", Messages)
+        Assert.Equal({"Bridal"}, Names(list.ListBox1))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from ServicePackagesContents where ServicePackageID=(select ID from ItemsMainSalon where ItemName='Bridal' and Price=120)")))
+    End Sub
+
 End Class
