@@ -49,4 +49,48 @@ Public Class ClientsTests
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from CustomersMain")))
     End Sub
 
+    <Fact>
+    Public Sub ClientNotesAndClientIDLookup()
+        Dim main As frmMain = Started()
+        main.ToolStripButtonClients.PerformClick()
+        Dim list As frmCustomersMain = OpenForm(Of frmCustomersMain)()
+        AddClient(list, "Zoe", "Adams")
+        list.ListBox1.SelectedIndex = 0
+        Answer(Of frmCustomersNotes)(Sub(f)
+                                         f.txtSubject.Text = "Allergy"
+                                         f.btnAdd.PerformClick()
+                                         f.txtDetails.Text = "Latex"
+                                         f.btnAdd.PerformClick()
+                                         f.txtSubject.Text = "Colour"
+                                         f.txtDetails.Text = "Ash"
+                                         f.btnAdd.PerformClick()
+                                         Assert.Equal({"Allergy", "Colour"}, f.ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray())
+                                         f.ListBox1.SelectedIndex = 0
+                                         f.txtDetails.Text = "Latex gloves"
+                                         f.btnUpdate.PerformClick()
+                                         f.ListBox1.SelectedIndex = 1
+                                         f.btnDelete.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Answer(Of frmCustomersMod)(Sub(f)
+                                       f.TabControl1.SelectedTab = f.TabPage4
+                                       f.btnNotes.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        list.btnEdit.PerformClick()
+        Assert.Contains("Invalid details.", Messages)
+        Dim db As New DBGetSet()
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from CustomersNotes where Subject='Allergy' and Details='Latex gloves'")))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from CustomersNotes where NoteType='Notes'")))
+
+        main.ToolStripButtonCustomerID.PerformClick()
+        Dim lookup As frmToolsCustomerID = OpenForm(Of frmToolsCustomerID)()
+        lookup.cmbCustomerName.Text = "Ann Nobody"
+        lookup.btnLookupCustomer.PerformClick()
+        Assert.Contains("Client Name 'Ann Nobody' not found.", Messages)
+        lookup.cmbCustomerName.SelectedIndex = 0
+        lookup.btnLookupCustomer.PerformClick()
+        Assert.Contains("Zoe Adams has no Live Tanning Packages.", Messages)
+    End Sub
+
 End Class
