@@ -48,6 +48,9 @@ Module SalonTestKit
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             open.Dispose()
         Next
+        ' Forms an earlier test closed are finalized now, while their fonts still exist, not when the run unloads.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Dim folder As String = NewFolder()
         File.Copy(Template.Value, DataFile(folder), True)
         Environment.SetEnvironmentVariable("SQLCE_DRIVE_C", folder)
