@@ -102,7 +102,7 @@ Public Class frmRptPaymentReceipt
     Private Sub GetBusinessInfo()
         ReceiptInfo = New Dictionary(Of String, Object)
         ReceiptInfo("DatePrinted") = Date.Now
-        ReceiptInfo("DatePrintedText") = Date.Now.ToString("g")
+        ReceiptInfo("DatePrintedText") = Date.Now.ToShortDateString
         Try
             Dim cn As New SqlCeConnection(strPublicConnectionString)
             cn.Open()

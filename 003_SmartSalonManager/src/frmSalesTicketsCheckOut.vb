@@ -128,7 +128,7 @@ Public Class frmSalesTicketsCheckOut
     End Sub
     Private Function GetPaymentType() As String
         GetPaymentType = "Cash"
-        If Val(txtCheck2.Text) > 0 Then GetPaymentType = "Check" Else If Val(txtCreditCard2.Text) > 0 Then GetPaymentType = "Check"
+        If Val(txtCheck2.Text) > 0 Then GetPaymentType = "Check" Else If Val(txtCreditCard2.Text) > 0 Then GetPaymentType = "CreditCard"
     End Function
     Private Sub GetRedemptionAmount()
         txtDispRedemption.Text = 0
@@ -151,6 +151,13 @@ Public Class frmSalesTicketsCheckOut
     End Sub
     Private Sub Validations()
         booPassValidations = True
+        If intSalesTicketsMainID = 0 Then
+            booPassValidations = False
+            MsgBox("Invalid Sales Ticket.")
+        ElseIf Val(txtTipAmt2.Text) > 0 And intEmployee1ID = 0 Then
+            booPassValidations = False
+            MsgBox("A tip needs an employee on the sales ticket.")
+        End If
     End Sub
     Private Sub GetTanPackageInfo(ByVal ItemCode As String)
         Try
@@ -520,7 +527,7 @@ Public Class frmSalesTicketsCheckOut
         strSQL = strSQL & "Employee1Commission=" & Employee1Commission & ","
         strSQL = strSQL & "Employee2Commission=" & Employee2Commission & ","
         strSQL = strSQL & "Comments='',"
-        strSQL = strSQL & "QuickbooksSynchronized=0"
+        strSQL = strSQL & "QuickbooksSynchronized=0 "
         strSQL = strSQL & "where ID=" & intSalesID
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name())
     End Sub

@@ -73,9 +73,9 @@ Partial Public Class frmSalesTicketsLineItems
                     ' For example, 12.50 at quantity 3 gives a TotalPrice of 37.50.
                     drow(5) = dblDiscountedPrice
                     drow(6) = dblDiscountedPrice * Val(txtQty.Text)
-                    ' Tax is computed on the single discounted price, not on the quantity total.
-                    drow(7) = dblTax1
-                    drow(8) = dblTax2
+                    ' Tax is computed on the line total, the discounted price times the quantity.
+                    drow(7) = If(chkTax1.Checked, GetTax1(drow(6)), 0)
+                    drow(8) = If(chkTax2.Checked, GetTax2(drow(6)), 0)
                     drow(9) = dblCost
                     drow(10) = Val(txtQty.Text)
                     ds.Tables(0).Rows.Add(drow)
@@ -163,8 +163,7 @@ Partial Public Class frmSalesTicketsLineItems
         End Try
     End Sub
     ''' <summary>
-    ''' Runs strSQLStatement, the caller's text, not the select built here. The select built here
-    ''' stays in strSQL for the caller.
+    ''' Counts with the select built here, which also stays in strSQL for the caller.
     ''' </summary>
     Private Sub GetLineItemRecordCount(ByVal strSQLStatement As String)
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
@@ -193,7 +192,7 @@ Partial Public Class frmSalesTicketsLineItems
             intLineItemRecordCount = 0
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
-            cmd = New SqlCeCommand(strSQLStatement, cn)
+            cmd = New SqlCeCommand(strSQL, cn)
             dtr = cmd.ExecuteReader
             If dtr.Read = True Then
                 intLineItemRecordCount = intLineItemRecordCount + 1
@@ -285,9 +284,9 @@ Partial Public Class frmSalesTicketsLineItems
 
         Dim strSQL As String
         strSQL = "Update ItemsMainSalon SET "
-        ' Sets stock to the form quantity plus intProductQty. For example, 2 returned with 10 on
+        ' Adds the form quantity plus intProductQty to the stock. For example, 2 returned with 10 on
         ' hand writes 12. CDbl throws on empty or non-numeric txtQty, and nothing here catches it.
-        strSQL = strSQL & "Quantity=" & (CDbl(txtQty.Text) + intProductQty) & " "
+        strSQL = strSQL & "Quantity=Quantity+" & (CDbl(txtQty.Text) + intProductQty) & " "
         ' Quotes in the selected item code are doubled so the value stays inside the SQL literal.
         strSQL = strSQL & "where ItemType='Products' and ItemCode='" & Replace(strSelectedItemID, "'", "''") & "'"
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod().Name)

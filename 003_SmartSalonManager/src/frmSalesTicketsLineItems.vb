@@ -50,7 +50,11 @@ Partial Public Class frmSalesTicketsLineItems
     Public strTechComments As String
     Private intLineItemRecordCount As Integer
 
-    Private Sub frmOrdersLineItems_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub frmOrdersLineItems_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' The ticket totals are recalculated on every close, however the window was closed.
         frmSalesTicketsMod.SumEverything()
@@ -61,7 +65,7 @@ Partial Public Class frmSalesTicketsLineItems
 
     End Sub
 
-    Private Sub frmOrdersLineItems_Load(sender As Object, e As System.EventArgs)
+    Private Sub frmOrdersLineItems_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         CancelButton = btnClose 'Pressing the ESC key executes this button.
         booInitialLoad = True   'We are just getting this form loaded.  This variable just keeps a procedure from getting called at the wrong time.
@@ -156,10 +160,9 @@ Partial Public Class frmSalesTicketsLineItems
         If sdr.Read = True Then
             intLineItemRecordCount = intLineItemRecordCount + 1
             strSQLUpdate = "Update ItemsMainSalon SET "
-            ' The stored Qty becomes the typed quantity minus intProductQty; the current stock is
-            ' never read. For example, txtQty "5" with intProductQty 2 writes Qty=3. Val gives 0
-            ' for non-numeric text.
-            strSQLUpdate = strSQLUpdate & "Qty=" & Val(txtQty.Text) - intProductQty & " " 'ThIS REMOVES THE ITEM FROM THE INVENTORY
+            ' The stock (Quantity) goes down by the typed quantity less intProductQty. For example,
+            ' 10 on hand, txtQty "5" and intProductQty 2 leave 7. Val gives 0 for non-numeric text.
+            strSQLUpdate = strSQLUpdate & "Quantity=Quantity-" & Val(txtQty.Text) - intProductQty & " " 'ThIS REMOVES THE ITEM FROM THE INVENTORY
             ' The update is keyed on ItemType and ItemCode only, so every product row with this
             ' code receives the same Qty.
             strSQLUpdate = strSQLUpdate & "where ItemType='Products' and ItemCode='" & Replace(txtItemCode.Text, "'", "''") & "'"
@@ -232,6 +235,209 @@ Partial Public Class frmSalesTicketsLineItems
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
+    End Sub
+
+    Private intCurrentRowDBID As Integer 'ID of the line chosen in the grid.
+
+    ''' <summary>
+    ''' Picking an item type shows its entry controls, fills its description list and shows its lines.
+    ''' </summary>
+    Private Sub ChangeItemType(ByVal ItemType As String)
+        strPublicItemType = ItemType
+        intCurrentRowDBID = 0
+        MakeControlsInvisible()
+        SetupForm()
+        ClearFieldsForNewPart()
+        FillDataGrid()
+    End Sub
+
+    Private Sub radProducts_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles radProducts.CheckedChanged
+        If radProducts.Checked Then ChangeItemType("Products")
+    End Sub
+
+    Private Sub radServices_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles radServices.CheckedChanged
+        If radServices.Checked Then ChangeItemType("Services")
+    End Sub
+
+    Private Sub radServicePackages_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles radServicePackages.CheckedChanged
+        If radServicePackages.Checked Then ChangeItemType("Service Packages")
+    End Sub
+
+    Private Sub radGiftCertificates_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles radGiftCertificates.CheckedChanged
+        If radGiftCertificates.Checked Then ChangeItemType("Gift Certificates")
+    End Sub
+
+    Private Sub radTanServices_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles radTanServices.CheckedChanged
+        If radTanServices.Checked Then ChangeItemType("Tanning Services")
+    End Sub
+
+    Private Sub radTanPkgs_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles radTanPkgs.CheckedChanged
+        If radTanPkgs.Checked Then ChangeItemType("Tan Packages")
+    End Sub
+
+    ''' <summary>
+    ''' Fills code, description, price, cost and the tax boxes from the item of the current type
+    ''' whose Field matches Value. With no match nothing changes.
+    ''' </summary>
+    Private Sub PullItemInfo(ByVal Field As String, ByVal Value As Object)
+        Dim strSQL As String
+        If strPublicItemType = "Tan Packages" Then
+            strSQL = "select ItemCode, PackageName as ItemName, Price, Tax1, Tax2, Cost from TanningPackages" & strPublicAppInitials & " where " & Field & "=@Value"
+        ElseIf strPublicItemType = "Gift Certificates" Then
+            strSQL = "select ItemCode, GiftCertName as ItemName, Price, 0 as Tax1, 0 as Tax2, 0 as Cost from GiftCertsMain where " & Field & "=@Value"
+        Else
+            strSQL = "select ItemCode, ItemName, Price, Tax1, Tax2, Cost from ItemsMainSalon where ItemType=@ItemType and AppID LIKE @AppID and " & Field & "=@Value"
+        End If
+        Try
+            Dim conn As New SqlCeConnection(strPublicConnectionString)
+            conn.Open()
+            Dim cmd As New SqlCeCommand(strSQL, conn)
+            cmd.Parameters.AddWithValue("@ItemType", "" & strPublicItemType)
+            cmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
+            cmd.Parameters.AddWithValue("@Value", Value)
+            Dim sdr As SqlCeDataReader = cmd.ExecuteReader
+            If sdr.Read Then
+                txtItemCode.Text = "" & sdr("ItemCode")
+                cmbDescription.Text = "" & sdr("ItemName")
+                txtPrice.Text = FormatNumber2(Val("" & sdr("Price")))
+                dblCost = Val("" & sdr("Cost"))
+                chkTax1.Checked = Val("" & sdr("Tax1")) <> 0 Or "" & sdr("Tax1") = "True"
+                chkTax2.Checked = chkTax2.Visible And (Val("" & sdr("Tax2")) <> 0 Or "" & sdr("Tax2") = "True")
+            End If
+            sdr.Close()
+            conn.Close()
+        Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        End Try
+        CalculateDiscountedPrice()
+    End Sub
+
+    ''' <summary>
+    ''' The discount box is a percentage off the price: 20.00 at 10 gives 18.00.
+    ''' </summary>
+    Private Sub CalculateDiscountedPrice()
+        txtDiscountedPrice.Text = FormatNumber2(Math.Round(Val(txtPrice.Text) - Val(txtPrice.Text) * Val(txtDiscount.Text) / 100, 2))
+    End Sub
+
+    Private Sub txtItemCode_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtItemCode.LostFocus
+        txtItemCode.Text = Trim(txtItemCode.Text)
+        If txtItemCode.Text = "" Then Exit Sub
+        PullItemInfo("ItemCode", txtItemCode.Text)
+    End Sub
+
+    Private Sub cmbDescription_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbDescription.SelectedIndexChanged
+        If cmbDescription.SelectedItem Is Nothing Then Exit Sub
+        PullItemInfo("ID", CType(cmbDescription.SelectedItem, VDPair).Value)
+        txtQty.Text = "1"
+    End Sub
+
+    Private Sub cmbDescription_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles cmbDescription.LostFocus
+        cmbDescription.Text = Trim(cmbDescription.Text)
+        If cmbDescription.Text = "" Or txtItemCode.Text <> "" Then Exit Sub
+        PullItemInfo(If(strPublicItemType = "Tan Packages", "PackageName", If(strPublicItemType = "Gift Certificates", "GiftCertName", "ItemName")), cmbDescription.Text)
+    End Sub
+
+    Private Sub txtPrice_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtPrice.TextChanged, txtDiscount.TextChanged
+        CalculateDiscountedPrice()
+    End Sub
+
+    Private Sub txtPrice_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtPrice.LostFocus
+        txtPrice.Text = FormatNumber2(Val(txtPrice.Text))
+    End Sub
+
+    Private Sub txtDiscount_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtDiscount.LostFocus
+        txtDiscount.Text = CStr(Val(txtDiscount.Text))
+    End Sub
+
+    Private Sub txtQty_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtQty.LostFocus
+        txtQty.Text = CStr(Val(txtQty.Text))
+    End Sub
+
+    Private Sub btnQtyAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnQtyAdd.Click
+        txtQty.Text = CStr(Val(txtQty.Text) + 1)
+    End Sub
+
+    Private Sub btnQtyDel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnQtyDel.Click
+        If Val(txtQty.Text) < 1 Then Exit Sub
+        txtQty.Text = CStr(Val(txtQty.Text) - 1)
+    End Sub
+
+    Private Sub btnDiscountAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDiscountAdd.Click
+        If Val(txtDiscount.Text) >= 100 Then Exit Sub
+        txtDiscount.Text = CStr(Val(txtDiscount.Text) + 1)
+    End Sub
+
+    Private Sub btnDiscountSubtract_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDiscountSubtract.Click
+        If Val(txtDiscount.Text) < 1 Then Exit Sub
+        txtDiscount.Text = CStr(Val(txtDiscount.Text) - 1)
+    End Sub
+
+    ''' <summary>
+    ''' Saves the line, takes a product out of stock when the settings keep inventory, and
+    ''' reloads the grid, the totals and the ticket's totals.
+    ''' </summary>
+    Private Sub btnAddItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddItem.Click
+        Validations()
+        If booPassValidations = False Then Exit Sub
+        AddItemToGrid()
+        If strPublicItemType = "Products" And GetBooleanSetting("Settings" & strPublicAppInitials, "UpdateInventory") = True Then
+            RemoveLineItemFromInventory()
+        End If
+        ClearFieldsForNewPart()
+        txtQty.Text = "1"
+        FillDataGrid()
+        frmSalesTicketsMod.SumEverything()
+    End Sub
+
+    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim row As DataGridViewRow = DataGridView1.Rows(e.RowIndex)
+        intCurrentRowDBID = Val("" & row.Cells(0).Value)
+        strSelectedItemID = "" & row.Cells(3).Value
+        txtQty.Text = CStr(Val("" & row.Cells(10).Value))
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the line chosen in the grid; a product goes back into stock when the settings keep
+    ''' inventory.
+    ''' </summary>
+    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete.Click
+        If intCurrentRowDBID = 0 Then
+            MsgBox("Select a line item first.")
+            Exit Sub
+        End If
+        If strPublicItemType = "Products" And GetBooleanSetting("Settings" & strPublicAppInitials, "UpdateInventory") = True Then
+            AddPartBackToInventory()
+        End If
+        RunSQL("DELETE FROM SalesTicketsItemsSalon where ID=" & intCurrentRowDBID, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
+        intCurrentRowDBID = 0
+        ClearFieldsForNewPart()
+        txtQty.Text = "1"
+        FillDataGrid()
+        frmSalesTicketsMod.SumEverything()
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClear.Click
+        ClearFieldsForNewPart()
+        txtQty.Text = "1"
+    End Sub
+
+    Private Sub btnCalculator_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCalculator.Click
+        Try
+            Shell("calc.exe", 2)
+        Catch ex As Exception
+            MsgBox("Windows Calculator not found.")
+        End Try
+    End Sub
+
+    Private Sub btnHelp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHelp.Click
+        Dim path As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        RunExternalProgram(path & "\SSSalesTickets.pdf")
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClose.Click
+        Me.Close()
     End Sub
 
 End Class
