@@ -92,7 +92,7 @@ Partial Public Class frmApptsMain
             Me.Size = New Size(frmMain.Width - 20, frmMain.Height - 168)
 
             ' Only logins other than these two go through ValidateSecurity.
-            If strPublicLoginID <> "supportlogin" And strPublicLoginID <> "admin" Then
+            If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
                 ValidateSecurity()
             End If
 

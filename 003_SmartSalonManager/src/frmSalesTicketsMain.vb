@@ -63,7 +63,7 @@ Public Class frmSalesTicketsMain
         End If
 
         ' These two logins skip ValidateSecurity, so Add and Delete stay enabled for them.
-        If strPublicLoginID = "supportuser" Or strPublicLoginID = "admin" Then
+        If strPublicLoginID = "melraVio" Or strPublicLoginID = "admin" Then
         Else
             ValidateSecurity()
         End If

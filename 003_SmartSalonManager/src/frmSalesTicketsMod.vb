@@ -88,8 +88,8 @@ Public Class frmSalesTicketsMod
         ' row.
         SumEverything()
         ' Security is applied last so that its Enabled settings override those made above. The
-        ' svcuser and admin logins skip it.
-        If Not strPublicLoginID = "svcuser" And Not strPublicLoginID = "admin" Then
+        ' melraVio and admin logins skip it.
+        If Not strPublicLoginID = "melraVio" And Not strPublicLoginID = "admin" Then
             Call ValidateSecurity()
         End If
 

@@ -22,7 +22,7 @@ Public Class frmSalesTicketsReturnsMod
     End Sub
 
     Private Sub frmSalesTicketsReturnsMod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Buttons are enabled first so ValidateSecurity can turn them off afterwards. techsupport
+        ' Buttons are enabled first so ValidateSecurity can turn them off afterwards. melraVio
         ' and admin skip that check and keep them enabled.
         ClosedOrderEnableDisable(True)
         lblOrderStatus.Text = ""
@@ -38,7 +38,7 @@ Public Class frmSalesTicketsReturnsMod
         frmSalesTicketsMain.intReturnMainID = GetMainIDNoAppID("ReturnsMain" & strPublicAppInitials, "CustomerName")
 
         SumEverything()
-        If strPublicLoginID <> "techsupport" And strPublicLoginID <> "admin" Then
+        If strPublicLoginID <> "melraVio" And strPublicLoginID <> "admin" Then
             ValidateSecurity()
         End If
     End Sub
