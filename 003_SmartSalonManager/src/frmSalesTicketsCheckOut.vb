@@ -736,7 +736,7 @@ Public Class frmSalesTicketsCheckOut
 
     End Sub
     Private Sub XChargeRoutine()
-
+        btnProcessPayment.PerformClick()
     End Sub
     Private Sub OpenTheDrawer()
     End Sub
@@ -1188,7 +1188,7 @@ Public Class frmSalesTicketsCheckOut
         strPublicChargeType = "SALE"
         strPublicCreditCardTransactionType = "Purchase"
         dblPublicChargeAmount = Val(txtCreditCard2.Text)
-        frmSalesTicketsCreditCard.ShowDialog()
+        If frmSalesTicketsCreditCard.ShowDialog() = Windows.Forms.DialogResult.OK Then XChargeRoutine()
         strPublicChargeType = ""
         dblPublicChargeAmount = 0
 
