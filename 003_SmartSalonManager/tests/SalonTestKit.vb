@@ -10,7 +10,7 @@ Imports System.Reflection
 ''' </summary>
 Module SalonTestKit
 
-    Private ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(IO.Path.GetDirectoryName(GetType(SalonTestKit).Assembly.Location), "..", "..", "..", "..", ".."))
+    Private ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(SalonTestKit).Assembly.CodeBase).LocalPath), "..", "..", "..", "..", ".."))
     Private ReadOnly Template As New Lazy(Of String)(AddressOf Install)
     Private ReadOnly Pending As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private Watcher As Timer

@@ -2,7 +2,7 @@
 Public Class ToolsTests
 
     Private Shared Function DataFile(ByVal name As String) As String
-        Return IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(SalonTestKit).Assembly.Location), "..", "..", "..", "ImportData", name))
+        Return IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(SalonTestKit).Assembly.CodeBase).LocalPath), "..", "..", "..", "ImportData", name))
     End Function
 
     Private Shared Sub Import(ByVal main As frmMain, ByVal kind As String, ByVal file As String)
