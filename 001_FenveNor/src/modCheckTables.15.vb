@@ -295,7 +295,7 @@ Partial Module modCheckTables
             ' Text of size 20, matching StartTime in SsRemindersMain, so values can be copied
             ' between the two tables without conversion.
             TextField(strTableName, "StartTime", 20)
-            BooleanField(strTableName, "Dismiss")
+            BooleanField(strTableName, "Dismissed")
         Catch ex As Exception
             LogError("modCheckTables: " & System.Reflection.MethodBase.GetCurrentMethod().Name & ": " & ex.Message & " ")
         End Try

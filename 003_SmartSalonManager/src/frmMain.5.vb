@@ -218,8 +218,9 @@ Partial Public Class frmMain
 #Region "Reminders"
 
     Private Sub tim1Minute_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tim1Minute.Tick
-        ' Each tick tries the day-close text. CheckForReminders is not called from this handler.
+        ' Each tick tries the day-close text and checks for due reminders.
         CheckForAndSendDayCloseSMS()
+        CheckForReminders()
     End Sub
 
 #Region "Day Close SMS"
@@ -298,18 +299,19 @@ Partial Public Class frmMain
         Dim translate As New TranslateDates
         If Not booPublicEnableReminders Then Exit Sub
         Try
-            ' Only reminders not yet dismissed and with a start date on or before today are read.
-            ' US-format dates are used through TranslateDates.
-            strSQL = "select * from " & strPublicAppInitials & "RemindersItems where StartDate<='" & translate.MakeUSDate(Date.Now.ToShortDateString) & "'"
-            strSQL &= " and StartTime<='" & translate.MakeUSDate(Date.Now.ToShortDateString) & "'"
+            ' Only reminders not yet dismissed and with a start date on or before today are read;
+            ' today's are due once their start time (text such as "9:00 AM") has come.
+            strSQL = "select * from " & strPublicAppInitials & "RemindersItems where StartDate<@Tomorrow"
             strSQL &= " and Dismissed=0"
 
             Dim sqlconn As New SqlCeConnection(strPublicConnectionString)
             sqlconn.Open()
             Dim SQLcmd As New SqlCeCommand(strSQL, sqlconn)
+            SQLcmd.Parameters.AddWithValue("@Tomorrow", Date.Today.AddDays(1))
             Dim SQLdr As SqlCeDataReader
             SQLdr = SQLcmd.ExecuteReader
             While SQLdr.Read
+                If CDate(SQLdr.Item("StartDate")).Date = Date.Today AndAlso CDate(SQLdr.Item("StartTime")).TimeOfDay > Now.TimeOfDay Then Continue While
                 strType = GetReminderType(SQLdr.Item("RemindersMainID"))
                 ' This public field is overwritten for each due row. After the loop it holds the
                 ' last row's ID.

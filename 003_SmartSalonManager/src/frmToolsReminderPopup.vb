@@ -65,6 +65,7 @@ Public Class frmToolsReminderPopup
     Private Sub btnDismiss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDismiss.Click
         strSQL = "Update " & strPublicAppInitials & "RemindersItems SET "
         strSQL = strSQL & "Dismissed=1 where ID=" & frmMain.intRemindersItemID
+        RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod.Name)
 
     End Sub
 End Class
