@@ -320,10 +320,13 @@ Partial Public Class frmMain
                     ' The popup form is shown once for each due popup reminder row, with the ID
                     ' set just above.
                     frmToolsReminderPopup.Show()
-                ElseIf strType = "Email" Then
-                    If SQLdr.Item("CustomerReminder") = True Then
-                    Else 'Employee reminder
-                    End If
+                ElseIf strType = "Text Message" Then 'stored by frmRemindersMod for its Email choice
+                    Dim intMainID As Integer = SQLdr.Item("RemindersMainID")
+                    SendEmail(GetReminderEmailAddress(CBool(GetNumberValue(strPublicAppInitials & "RemindersMain", "CustomerReminder", intMainID)), intMainID), "" & GetStringValue(strPublicAppInitials & "RemindersMain", "ReminderName", intMainID), "" & GetStringValue(strPublicAppInitials & "RemindersMain", "ReminderNotes", intMainID), False)
+                    ' Sent once: the item is dismissed so later ticks do not send it again.
+                    Dim cmdSent As New SqlCeCommand("Update " & strPublicAppInitials & "RemindersItems SET Dismissed=1 where ID=@ID", sqlconn)
+                    cmdSent.Parameters.AddWithValue("@ID", intRemindersItemID)
+                    cmdSent.ExecuteNonQuery()
                 End If
             End While
             SQLdr.Close()
@@ -337,8 +340,11 @@ Partial Public Class frmMain
     Private Function GetReminderEmailAddress(ByVal CustomerReminder As Boolean, ByVal RemindersMainID As Integer) As String
         Dim strEmails As String = ""
 
+        Dim intID As Integer = GetNumberValue(strPublicAppInitials & "RemindersMain", "CustomerEmployeeID", RemindersMainID)
         If CustomerReminder = True Then 'Customer reminder
+            strEmails = "" & GetStringValue("CustomersMain", "Email", intID)
         Else 'Employee Reminder
+            strEmails = "" & GetStringValue("EmployeesMain", "Email", intID)
         End If
 
 

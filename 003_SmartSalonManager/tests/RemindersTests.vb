@@ -9,16 +9,14 @@ Public Class RemindersTests
                                        f.btnSaveAndClose.PerformClick()
                                    End Sub)
         main.SettingsToolStripMenuItem.PerformClick()
+        StartMailServer()
+        RunSQL("Update SettingsMain SET SMTPHost='127.0.0.1', EmailFromAddress='desk@salon.example', EmailUserName='desk', EmailPassword='pw'", "test")
+        RunSQL("Insert into EmployeesMain (FullName, Email, AppID) Values ('Siri Berg', 'siri@example.com', '" & strPublicAppID & "')", "test")
         main = SettingsTests.Restart()
-        Answer(Of frmRemindersMod)(Sub(f)
-                                       f.radReminderForEmployee.Checked = True
-                                       f.radReminderTypePopup.Checked = True
-                                       f.txtReminderName.Text = "Order foils"
-                                       f.txtNotes.Text = "Call the supplier."
-                                       f.cmbStartTime.Text = "12:00 AM"
-                                       f.btnSaveAndClose.PerformClick()
-                                   End Sub)
         Answer(Of frmRemindersMain)(Sub(f)
+                                        Answer(Of frmRemindersMod)(Sub(m) AddReminder(m, True, "Order foils", "Call the supplier."))
+                                        f.btnAdd.PerformClick()
+                                        Answer(Of frmRemindersMod)(Sub(m) AddReminder(m, False, "Staff meeting", "Bring the rota."))
                                         f.btnAdd.PerformClick()
                                         f.Close()
                                     End Sub)
@@ -28,6 +26,20 @@ Public Class RemindersTests
         Dim popup As frmToolsReminderPopup = Application.OpenForms.OfType(Of frmToolsReminderPopup)().Single()
         Assert.Equal("Order foils", popup.txtName.Text)
         Assert.Equal("Call the supplier.", popup.txtNotes.Text)
+        Dim mail As List(Of String) = ReceivedMail()
+        Assert.Equal(1, mail.Count)
+        Assert.True(mail(0).Contains("To: siri@example.com") AndAlso mail(0).Contains("Subject: Staff meeting") AndAlso mail(0).Contains("Bring the rota."))
+    End Sub
+
+    Private Shared Sub AddReminder(ByVal f As frmRemindersMod, ByVal popup As Boolean, ByVal name As String, ByVal notes As String)
+        f.radReminderForEmployee.Checked = True
+        f.cmbClientEmployee.SelectedIndex = f.cmbClientEmployee.FindStringExact("Siri Berg")
+        f.radReminderTypePopup.Checked = popup
+        f.radReminderTypeEmail.Checked = Not popup
+        f.txtReminderName.Text = name
+        f.txtNotes.Text = notes
+        f.cmbStartTime.Text = "12:00 AM"
+        f.btnSaveAndClose.PerformClick()
     End Sub
 
 End Class
