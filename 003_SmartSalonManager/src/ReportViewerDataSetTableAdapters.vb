@@ -4,6 +4,23 @@ Option Explicit On
 Namespace ReportViewerDataSetTableAdapters
     
     '''<summary>
+    '''Reads the rptDayClose table into its typed table.
+    '''</summary>
+    Public Class rptDayCloseTableAdapter
+        Inherits Global.Smart_Salon_Manager.ReportViewerSqlCETableAdapters.ReportTableAdapter
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New("rptDayClose")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function Fill(ByVal dataTable As ReportViewerDataSet.rptDayCloseDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+    End Class
+    
+    '''<summary>
     '''Reads the rptMultipleEmployeePayroll table into its typed table.
     '''</summary>
     Public Class rptMultipleEmployeePayrollTableAdapter

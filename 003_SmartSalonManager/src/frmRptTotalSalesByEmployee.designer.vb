@@ -146,7 +146,6 @@ Partial Class frmRptTotalSalesByEmployee
         ReportDataSource1.Value = Me.rptTotalTaxBindingSource
         ReportDataSource2.Name = "ReportViewerDataSet_rptTotalSales"
         ReportDataSource2.Value = Me.rptTotalSalesBindingSource
-        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
         Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "Smart_Salon_Manager.frmRptTotalSales.rdlc"
         Me.ReportViewer1.Location = New System.Drawing.Point(0, 61)

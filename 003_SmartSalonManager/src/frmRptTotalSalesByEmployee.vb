@@ -27,24 +27,27 @@ Public Class frmRptTotalSalesByEmployee
     End Sub
     Private Sub ClearFields()
 
-        ' Start with no category chosen. An empty category matches only items whose Category is
-        ' empty.
+        ' Start with no employee chosen. With none chosen, the report lists the sales that have
+        ' no first employee.
         cmbEmployee.Text = ""
+        cmbEmployee.Items.Clear()
 
     End Sub
     Private Sub PopulateCombos()
-        ' The employee combo is filled with distinct item categories, sorted by name.
-        strSQL = "select DISTINCT Category from ItemsMainSalon order by Category"
+        ' The employee combo is filled with the employees, sorted by name; each item keeps the
+        ' employee's ID.
+        strSQL = "select ID, FullName from EmployeesMain where AppID LIKE @AppID order by FullName"
         Try
             Dim tmpConn As New SqlCeConnection(modPublicVars.strPublicConnectionString)
             tmpConn.Open()
             Dim tmpCmd As New SqlCeCommand(strSQL, tmpConn)
+            tmpCmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             Dim tmpdr As SqlCeDataReader
             tmpdr = tmpCmd.ExecuteReader
 
 
             While tmpdr.Read
-                cmbEmployee.Items.Add(tmpdr.Item("Category"))
+                cmbEmployee.Items.Add(New VDPair(tmpdr.Item("ID"), "" & tmpdr.Item("FullName")))
             End While
 
             tmpdr.Close()
@@ -75,25 +78,13 @@ Public Class frmRptTotalSalesByEmployee
         booCreatedBlankImage1 = True
     End Sub
     Private Sub UpdateData()
-        Dim strBusinessName As String
         Dim strLogo1 As String
         Dim strSQLSM As String
-
-        Dim strSQLIMSC As String
-
-        Dim tmpSQLSI As String
+        Dim intEmployeeID As Integer
 
         Dim tmpConnSM As SqlCeConnection
-        Dim tmpConnSI As SqlCeConnection
-        Dim tmpConnIMSC As SqlCeConnection
-
         Dim tmpCmdSM As SqlCeCommand
-        Dim tmpCmdSi As SqlCeCommand
-        Dim tmpCmdIMSC As SqlCeCommand
-
         Dim tmpdrSM As SqlCeDataReader
-        Dim tmpdrSi As SqlCeDataReader
-        Dim tmprdIMSC As SqlCeDataReader
 
         ' This flag is only ever set to True, so once the blank logo exists, later runs from this
         ' form keep using it.
@@ -103,16 +94,17 @@ Public Class frmRptTotalSalesByEmployee
             strLogo1 = strPublicLogo1
         End If
 
-
-        strBusinessName = CStr(GetStringSetting("SettingsMain", "BusinessName"))
-
+        ' The chosen employee's ID; 0 when none is chosen.
+        If TypeOf cmbEmployee.SelectedItem Is VDPair Then
+            intEmployeeID = CInt(DirectCast(cmbEmployee.SelectedItem, VDPair).Value)
+        End If
 
         ' The end date is moved one day later so that sales with a time on the last chosen day
         ' fall inside BETWEEN. For example, picking the 1st to the 3rd queries the 1st through the
         ' 4th. Because BETWEEN includes both ends, a sale stamped exactly at midnight on the 4th
         ' is included too. A Nothing AppID becomes an empty string, and LIKE '%%' then matches
-        ' every sale.
-        strSQLSM = "select * from SalesMain where APPID LIKE '%' + @AppID + '%' and DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.AddDays(1).ToShortDateString) & "'"
+        ' every sale. Only the sales whose first employee is the chosen one are listed.
+        strSQLSM = "select * from SalesMain where APPID LIKE '%' + @AppID + '%' and EmployeeID1=@EmployeeID and DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.AddDays(1).ToShortDateString) & "'"
 
         Try
             tmpConnSM = New SqlCeConnection(strPublicConnectionString)
@@ -120,58 +112,12 @@ Public Class frmRptTotalSalesByEmployee
             tmpConnSM.Open()
             tmpCmdSM = New SqlCeCommand(strSQLSM, tmpConnSM)
             tmpCmdSM.Parameters.AddWithValue("@AppID", If(strPublicAppID, ""))
+            tmpCmdSM.Parameters.AddWithValue("@EmployeeID", intEmployeeID)
 
             tmpdrSM = tmpCmdSM.ExecuteReader
+            ' Each sale becomes one report row. Val turns an empty or DBNull amount into 0.
             While tmpdrSM.Read
-                Try
-                    ' Opens one connection and runs one SalesItems query for each sale read.
-                    tmpSQLSI = "select * from SalesItems where SalesID=" & tmpdrSM.Item("ID")
-
-
-                    tmpConnSI = New SqlCeConnection(strPublicConnectionString)
-
-                    tmpConnSI.Open()
-                    tmpCmdSi = New SqlCeCommand(tmpSQLSI, tmpConnSI)
-
-                    tmpdrSi = tmpCmdSi.ExecuteReader
-                    While tmpdrSi.Read
-                        Try
-                            ' This lookup depends only on the chosen category, not on the current
-                            ' sales line, so it returns the same first item every time.
-                            strSQLIMSC = "select * from ItemsMainSalon where Category=@Category"
-
-                            tmpConnIMSC = New SqlCeConnection(strPublicConnectionString)
-
-                            tmpConnIMSC.Open()
-
-                            tmpCmdIMSC = New SqlCeCommand(strSQLIMSC, tmpConnIMSC)
-                            tmpCmdIMSC.Parameters.AddWithValue("@Category", cmbEmployee.Text)
-
-                            tmprdIMSC = tmpCmdIMSC.ExecuteReader
-
-                            ' Only the first matching item is used. Each sales line of a matching
-                            ' sale adds a row carrying the whole sale's total with tax. Val turns
-                            ' an empty or DBNull total into 0.
-                            If tmprdIMSC.Read Then
-                                WriteReportInfo("" & tmpdrSM.Item("DateOfSale"), "" & tmprdIMSC.Item("ItemName"), "" & tmprdIMSC.Item("ItemCode"), Val("" & tmpdrSM.Item("TotalAmountWithTax")), CStr(GetStringSetting("SettingsMain", "BusinessName")), strLogo1)
-                            End If
-
-                            tmprdIMSC.Close()
-                            tmpConnIMSC.Close()
-                        Catch ex As Exception
-                            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
-                            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
-                        End Try
-
-                    End While
-
-                    tmpdrSi.Close()
-                    tmpConnSI.Close()
-                Catch ex As Exception
-                    strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
-                    LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
-                End Try
-
+                WriteReportInfo("" & tmpdrSM.Item("DateOfSale"), "" & tmpdrSM.Item("PaymentType"), Val("" & tmpdrSM.Item("TotalAmount")), Val("" & tmpdrSM.Item("TotalAmountWithTax")), Val("" & tmpdrSM.Item("GrossProfit")), Val("" & tmpdrSM.Item("NetProfit")), CStr(GetStringSetting("SettingsMain", "BusinessName")), strLogo1)
             End While
 
             tmpdrSM.Close()
@@ -186,9 +132,11 @@ Public Class frmRptTotalSalesByEmployee
     End Sub
     Private Sub WriteReportInfo( _
                                 ByVal DateOfSale As Date, _
-                                ByVal ItemName As String, _
-                                ByVal ItemCode As String, _
-                                ByVal AmtPaid As Double, _
+                                ByVal PaymentType As String, _
+                                ByVal SubTotal As Double, _
+                                ByVal TotalWithTax As Double, _
+                                ByVal GrossProfit As Double, _
+                                ByVal NetProfit As Double, _
                                 ByVal BusinessName As String, _
                                 ByVal Logo1 As String _
                                     )
@@ -200,11 +148,13 @@ Public Class frmRptTotalSalesByEmployee
             cn.Open()
 
             strSQL = "Insert into " & _
-                    "rptSalesByCategory (" & _
+                    "rptTotalSales (" & _
                     "DateOfSale, " & _
-                    "ItemName, " & _
-                    "ItemCode, " & _
-                    "AmtPaid, " & _
+                    "PaymentType, " & _
+                    "SubTotal, " & _
+                    "TotalWithTax, " & _
+                    "GrossProfit, " & _
+                    "NetProfit, " & _
                     "BusinessName," & _
                     "Logo1" & _
                     ") Values ( "
@@ -212,17 +162,21 @@ Public Class frmRptTotalSalesByEmployee
             ' The date is placed in the SQL as a US-format literal. The other values are passed as
             ' parameters.
             strSQL += "'" & TranslateDates.MakeUSDate(DateOfSale.ToShortDateString) & "',"
-            strSQL += "@ItemName,"
-            strSQL += "@ItemCode,"
-            strSQL += "@AmtPaid,"
+            strSQL += "@PaymentType,"
+            strSQL += "@SubTotal,"
+            strSQL += "@TotalWithTax,"
+            strSQL += "@GrossProfit,"
+            strSQL += "@NetProfit,"
             strSQL += "@BusinessName,"
             strSQL += "@Logo1"
 
             strSQL += ")"
             cmd = New SqlCeCommand(strSQL, cn)
-            cmd.Parameters.AddWithValue("@ItemName", ItemName)
-            cmd.Parameters.AddWithValue("@ItemCode", ItemCode)
-            cmd.Parameters.AddWithValue("@AmtPaid", AmtPaid)
+            cmd.Parameters.AddWithValue("@PaymentType", "" & PaymentType)
+            cmd.Parameters.AddWithValue("@SubTotal", SubTotal)
+            cmd.Parameters.AddWithValue("@TotalWithTax", TotalWithTax)
+            cmd.Parameters.AddWithValue("@GrossProfit", GrossProfit)
+            cmd.Parameters.AddWithValue("@NetProfit", NetProfit)
             cmd.Parameters.AddWithValue("@BusinessName", If(BusinessName, ""))
             cmd.Parameters.AddWithValue("@Logo1", If(Logo1, ""))
 
@@ -242,12 +196,14 @@ Public Class frmRptTotalSalesByEmployee
         Try
             Dim strSQL As String
 
-            strSQL = "CREATE TABLE rptSalesByCategory ("
+            strSQL = "CREATE TABLE rptTotalSales ("
             strSQL += "ID INTEGER IDENTITY(1,1) NOT NULL, "
-            strSQL += "DateOfSale date,"
-            strSQL += "ItemName nvarchar(50),"
-            strSQL += "ItemCode nvarchar(50),"
-            strSQL += "AmtPaid money,"
+            strSQL += "DateOfSale datetime,"
+            strSQL += "PaymentType nvarchar(30),"
+            strSQL += "SubTotal money,"
+            strSQL += "TotalWithTax money,"
+            strSQL += "GrossProfit money,"
+            strSQL += "NetProfit money,"
             strSQL += "BusinessName nvarchar(50),"
             strSQL += "Logo1 memo"
             strSQL += ")"
@@ -278,7 +234,7 @@ Public Class frmRptTotalSalesByEmployee
 
         ' Dropping the table first means the report table starts empty on each run, because CREATE
         ' fails if it already exists.
-        PublicDropTable("rptSalesByCategory")
+        PublicDropTable("rptTotalSales")
 
         CreateTables()
         PauseTime(1)

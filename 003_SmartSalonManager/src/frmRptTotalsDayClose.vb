@@ -30,12 +30,20 @@ Public Class frmRptTotalsDayClose
             ' Each row is inserted through its own connection in WriteReportInfo; with no matching
             ' rows nothing is written.
             Do While rs.Read()
-                ' CStr and CDate throw on a DBNull column, which ends the loop in the catch below;
-                ' rows already inserted stay in the report table.
+                ' CDate throws on a DBNull closing time (a day not yet closed), which ends the loop
+                ' in the catch below; rows already inserted stay in the report table.
                 WriteReportInfo( _
-                    CStr(rs("FullName")), _
-                    CStr(rs("ContactPhone")), _
-                    CDate(rs("LastVisit")), _
+                    Val("" & rs("OpeningCash")), _
+                    "" & rs("OpeningCashUser"), _
+                    Val("" & rs("ClosingCash")), _
+                    CDate(rs("ClosingCashDateTime")), _
+                    Val("" & rs("CashSales")), _
+                    Val("" & rs("CreditCardSales")), _
+                    Val("" & rs("CheckSales")), _
+                    Val("" & rs("ServiceSales")), _
+                    Val("" & rs("ProductSales")), _
+                    Val("" & rs("ServicePackageSales")), _
+                    Val("" & rs("Variance")), _
                     strBusinessName)
             Loop
 
@@ -52,9 +60,21 @@ Public Class frmRptTotalsDayClose
 
     End Sub
 
-    Private Sub WriteReportInfo(ByVal FullName As String, _
-                                                 ByVal ContactPhone As String, _
-                                                 ByVal LastVisit As DateTime, _
+    ''' <summary>
+    ''' Writes the day's row with the day's sales totals from SalesMain (the same sales that
+    ''' WriteClosingCash of frmDayCloseReport counts) and the payments taken in TotalSales2.
+    ''' </summary>
+    Private Sub WriteReportInfo(ByVal OpeningCash As Double, _
+                                                 ByVal OpeningCashUser As String, _
+                                                 ByVal ClosingCash As Double, _
+                                                 ByVal ClosingCashDateTime As DateTime, _
+                                                 ByVal CashSales As Double, _
+                                                 ByVal CreditCardSales As Double, _
+                                                 ByVal CheckSales As Double, _
+                                                 ByVal ServiceSales As Double, _
+                                                 ByVal ProductSales As Double, _
+                                                 ByVal ServicePackageSales As Double, _
+                                                 ByVal Variance As Double, _
                                                  ByVal CompanyName As String)
 
         Try
@@ -71,33 +91,67 @@ Public Class frmRptTotalsDayClose
             sqlString += "ClosingCash, "
             sqlString += "ClosingCashDate, "
             sqlString += "ClosingCashTime, "
+            sqlString += "CashSales, "
             sqlString += "CreditCardSales, "
             sqlString += "CheckSales, "
+            sqlString += "ServiceSales, "
             sqlString += "ProductSales, "
             sqlString += "ServicePackageSales, "
             sqlString += "Variance, "
             sqlString += "TotalSales, "
             sqlString += "TotalTax1, "
+            sqlString += "TotalTax2, "
             sqlString += "TotalSalesPlusTax, "
             sqlString += "TotalSales2, "
+            sqlString += "CompanyName,"
             sqlString += "BusinessName,"
             sqlString += "Logo1"
 
             sqlString += ") Values ( "
 
-            sqlString += "@FullName,"
-            sqlString += "@ContactPhone,"
-            sqlString += "@LastVisit,"
-            sqlString += "@CompanyName"
+            sqlString += "@OpeningCash,"
+            sqlString += "@OpeningCashUser,"
+            sqlString += "@ClosingCash,"
+            sqlString += "@ClosingCashDate,"
+            sqlString += "@ClosingCashTime,"
+            sqlString += "@CashSales,"
+            sqlString += "@CreditCardSales,"
+            sqlString += "@CheckSales,"
+            sqlString += "@ServiceSales,"
+            sqlString += "@ProductSales,"
+            sqlString += "@ServicePackageSales,"
+            sqlString += "@Variance,"
+            sqlString += "@TotalSales,"
+            sqlString += "@TotalTax1,"
+            sqlString += "@TotalTax2,"
+            sqlString += "@TotalSalesPlusTax,"
+            sqlString += "@TotalSales2,"
+            sqlString += "@CompanyName,"
+            sqlString += "@CompanyName,"
+            sqlString += "@Logo1"
 
             sqlString += ")"
 
             cmd2 = New SqlCeCommand(sqlString, cn)
-            cmd2.Parameters.AddWithValue("@FullName", FullName)
-            cmd2.Parameters.AddWithValue("@ContactPhone", ContactPhone)
-            ' The date is sent as text formatted in the current culture, not as a date value.
-            cmd2.Parameters.AddWithValue("@LastVisit", CStr(LastVisit))
+            cmd2.Parameters.AddWithValue("@OpeningCash", OpeningCash)
+            cmd2.Parameters.AddWithValue("@OpeningCashUser", OpeningCashUser)
+            cmd2.Parameters.AddWithValue("@ClosingCash", ClosingCash)
+            cmd2.Parameters.AddWithValue("@ClosingCashDate", ClosingCashDateTime.Date)
+            cmd2.Parameters.AddWithValue("@ClosingCashTime", ClosingCashDateTime.ToShortTimeString)
+            cmd2.Parameters.AddWithValue("@CashSales", CashSales)
+            cmd2.Parameters.AddWithValue("@CreditCardSales", CreditCardSales)
+            cmd2.Parameters.AddWithValue("@CheckSales", CheckSales)
+            cmd2.Parameters.AddWithValue("@ServiceSales", ServiceSales)
+            cmd2.Parameters.AddWithValue("@ProductSales", ProductSales)
+            cmd2.Parameters.AddWithValue("@ServicePackageSales", ServicePackageSales)
+            cmd2.Parameters.AddWithValue("@Variance", Variance)
+            cmd2.Parameters.AddWithValue("@TotalSales", GetDayTotal("TotalAmount"))
+            cmd2.Parameters.AddWithValue("@TotalTax1", GetDayTotal("TotalTax1"))
+            cmd2.Parameters.AddWithValue("@TotalTax2", GetDayTotal("TotalTax2"))
+            cmd2.Parameters.AddWithValue("@TotalSalesPlusTax", GetDayTotal("TotalAmountWithTax"))
+            cmd2.Parameters.AddWithValue("@TotalSales2", CashSales + CreditCardSales + CheckSales)
             cmd2.Parameters.AddWithValue("@CompanyName", CompanyName)
+            cmd2.Parameters.AddWithValue("@Logo1", "" & strPublicLogo1)
 
             cmd2.ExecuteNonQuery()
             cn.Close()
@@ -110,6 +164,20 @@ Public Class frmRptTotalsDayClose
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' The sum of one SalesMain column over today's sales; 0 when there are none.
+    ''' </summary>
+    Private Function GetDayTotal(ByVal ColumnName As String) As Double
+        Dim cn As New SqlCeConnection(strPublicConnectionString)
+        cn.Open()
+        Dim cm As New SqlCeCommand("SELECT SUM(" & ColumnName & ") as DayTotal from SalesMain where DateOfSale = '" & Date.Today & "' and APPID LIKE @AppID", cn)
+        cm.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
+        Dim rs As SqlCeDataReader = cm.ExecuteReader()
+        If rs.Read() Then GetDayTotal = Val("" & rs("DayTotal"))
+        rs.Close()
+        cn.Close()
+    End Function
 
     ''' <summary>
     ''' Any error, including the table already existing, is dropped without logging, so repeated
@@ -140,6 +208,7 @@ Public Class frmRptTotalsDayClose
             sqlString += "TotalTax2 money,"
             sqlString += "TotalSalesPlusTax money,"
             sqlString += "TotalSales2 money,"
+            sqlString += "CompanyName nvarchar(50),"
             sqlString += "BusinessName nvarchar(50),"
             sqlString += "Logo1 memo"
 
@@ -166,8 +235,20 @@ Public Class frmRptTotalsDayClose
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Builds the report table afresh from today's day close row and shows it.
+    ''' </summary>
     Private Sub frmRptTotalsDayClose_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.CancelButton = btnClose
+        ReportViewer1.Clear()
+        PublicDropTable("rptDayClose")
+        CreateTables()
+        UpdateData()
 
+        ReportViewer1.LocalReport.EnableExternalImages = True
+        rptDayCloseTableAdapter.Connection.ConnectionString = strPublicConnectionString
+        rptDayCloseTableAdapter.Fill(Me.ReportViewerDataSet.rptDayClose)
+        ReportViewer1.RefreshReport()
     End Sub
 
 End Class

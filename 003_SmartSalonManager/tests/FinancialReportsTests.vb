@@ -100,6 +100,33 @@ Public Class FinancialReportsTests
     End Sub
 
     <Fact>
+    Public Sub SalesByEmployee()
+        Dim main As frmMain = StartWithSales()
+        ' Emp Able made all three sales; two fall in the range.
+        Dim able = ReportsTests.ReportRows(Of frmRptTotalSalesByEmployee)(main.SalesToolStripMenuItem1, Sub(f)
+                                                                                                            f.cmbEmployee.SelectedIndex = 0
+                                                                                                            Range(f)
+                                                                                                            f.btnGenerate.PerformClick()
+                                                                                                        End Sub)
+        Assert.Equal({100.0, 200.0}, Numbers(able, "SubTotal"))
+        Assert.Equal({101.5, 202.5}, Numbers(able, "TotalWithTax"))
+        Assert.Equal({"Cash", "Cash"}, ReportsTests.Column(able, "PaymentType"))
+        ' Emp Baker made none of them, and with no employee chosen no sale is listed.
+        Dim baker = ReportsTests.ReportRows(Of frmRptTotalSalesByEmployee)(main.SalesToolStripMenuItem1, Sub(f)
+                                                                                                             f.cmbEmployee.SelectedIndex = 1
+                                                                                                             Range(f)
+                                                                                                             f.btnGenerate.PerformClick()
+                                                                                                         End Sub)
+        Assert.Equal(0, baker.Rows.Count)
+        Dim nobody = ReportsTests.ReportRows(Of frmRptTotalSalesByEmployee)(main.SalesToolStripMenuItem1, Sub(f)
+                                                                                                              Range(f)
+                                                                                                              f.btnGenerate.PerformClick()
+                                                                                                          End Sub)
+        Assert.Equal(0, nobody.Rows.Count)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
     Public Sub CommissionsOfFirstAndSecondEmployee()
         Dim main As frmMain = StartWithSales()
         Dim first = ReportsTests.ReportRows(Of frmRptEmployeeCommissions)(main.CommissionsToolStripMenuItem, Sub(f)
@@ -147,15 +174,28 @@ Public Class FinancialReportsTests
                                          f.btnSaveAndClose.PerformClick()
                                      End Sub)
         main.DayCloseToolStripMenuItem.PerformClick()
+        ' An earlier day's close stays out of today's printout.
+        RunSQL("insert into DayCloseSs (OpeningCashDateTime, ClosingCashDateTime, OpeningCash, ClosingCash, CashSales) values ('" & Date.Today.AddDays(-3).ToString("MM/dd/yyyy") & "', '" & Date.Today.AddDays(-3).ToString("MM/dd/yyyy") & " 6:00:00 PM', 50, 550, 500)", "test")
+        Dim printout As DataTable = Nothing
+        Answer(Of frmRptTotalsDayClose)(Sub(f)
+                                            printout = ReportsTests.ViewerRows(f)
+                                            f.Close()
+                                        End Sub)
         Answer(Of frmDayCloseReport)(Sub(f)
                                          f.txtClosingCash.Text = "240"
                                          f.btnSaveAndClose.PerformClick()
+                                         f.btnRunReport.PerformClick()
                                          f.Close()
                                      End Sub)
         main.DayCloseToolStripMenuItem.PerformClick()
         ' Cash sales today are 150; the drawer grew by 140, so 10 is missing.
         Assert.Equal(150.0, CDbl(GetNumberValue("DayCloseSs", "CashSales", 1)))
         Assert.Equal(10.0, CDbl(GetNumberValue("DayCloseSs", "Variance", 1)))
+        Assert.Equal({100.0}, Numbers(printout, "OpeningCash"))
+        Assert.Equal({240.0}, Numbers(printout, "ClosingCash"))
+        Assert.Equal({150.0}, Numbers(printout, "CashSales"))
+        Assert.Equal({10.0}, Numbers(printout, "Variance"))
+        Assert.Equal({150.0}, Numbers(printout, "TotalSales"))
     End Sub
 
     <Fact>
