@@ -116,9 +116,10 @@ Public Class frmRptGiftCertificate
             Dim cmd As New SqlCeCommand(strSQL, cn)
             Dim dr As SqlCeDataReader = cmd.ExecuteReader
             If dr.Read Then
-                strCustomerName = dr("FullName")
-                strCustomerStreet = dr("Street")
-                strCustomerCityStateZip = dr("City") & ", " & dr("State") & " " & dr("PostalCode")
+                ' As for the business, "" turns an empty column into an empty string.
+                strCustomerName = "" & dr("FullName")
+                strCustomerStreet = "" & dr("Street")
+                strCustomerCityStateZip = "" & dr("City") & ", " & dr("State") & " " & dr("PostalCode")
             End If
             dr.Close()
             cn.Close()

@@ -135,6 +135,8 @@ Public Class frmRptSalesTicketsContaining
     Private Sub frmRptSalesTicketsContaining_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ReportViewer1.Clear()
         ComboBox1.Text = ""
+        ' The form is shown again for the other item type, so the last list is dropped first.
+        ComboBox1.Items.Clear()
         Me.CancelButton = btnClose
 
         ' This exact report name selects services, and any other name falls back to products. The

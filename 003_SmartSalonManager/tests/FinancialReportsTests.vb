@@ -88,6 +88,14 @@ Public Class FinancialReportsTests
                                                                                                                                                f.btnGenerate.PerformClick()
                                                                                                                                            End Sub)
         Assert.Equal({"Bob Baker"}, ReportsTests.Column(tickets, "Customer"))
+        ' Every sale holds Product Able; the one of 20 Nov is outside the range.
+        Dim withProduct = ReportsTests.ReportRows(Of frmRptSalesTicketsContaining)(main.SalesTicketsContainingASpecificProductToolStripMenuItem, Sub(f)
+                                                                                                                                                  f.ComboBox1.SelectedIndex = 0
+                                                                                                                                                  Range(f)
+                                                                                                                                                  f.btnGenerate.PerformClick()
+                                                                                                                                              End Sub)
+        Assert.Equal({"Ann Able", "Bob Baker"}, ReportsTests.Column(withProduct, "Customer"))
+        Assert.Equal({"Product Able", "Product Able"}, ReportsTests.Column(withProduct, "ItemName"))
         Dim byCategory = ReportsTests.ReportRows(Of frmRptTotalSalesByCategory)(main.SalesByCategoryToolStripMenuItem, Sub(f)
                                                                                                                            f.cmbCategory.Text = "Retail"
                                                                                                                            Range(f)

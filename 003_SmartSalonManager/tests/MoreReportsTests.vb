@@ -1,0 +1,37 @@
+''' <summary>
+''' Reports that other forms open: the gift certificates printed after a checkout sells them.
+''' </summary>
+Public Class MoreReportsTests
+
+    <Fact>
+    Public Sub CheckoutPrintsEachGiftCertificateSold()
+        SalesTests.SalonWithProduct()
+        RunSQL("insert into GiftCertsMain (ItemCode, GiftCertName, ExpirationAmount, ExpirationType, Price, AppID) values ('GC25', 'Gift 25', 1, 'Year', 25, '" & strPublicAppID & "')", "test")
+        RunSQL("update Settings" & strPublicAppInitials & " set CurrentGiftCertNumber=500", "test")
+        ' A certificate sold on an earlier ticket is not printed again.
+        RunSQL("insert into GiftCerting (DatePurchased, GiftCertItemCode, GiftCertNumber, Expires, CustomerID, TicketsMainID, AppID) values ('11/10/2026', 'GC25', 400, '11/10/2027', 1, 99, '" & strPublicAppID & "')", "test")
+        Dim printed As New List(Of DataRow)
+        For i As Integer = 1 To 2
+            Answer(Of frmRptGiftCertificate)(Sub(f)
+                                                 printed.AddRange(ReportsTests.ViewerRows(f).Rows.Cast(Of DataRow)())
+                                                 f.Close()
+                                             End Sub)
+        Next
+        SalesTests.NewTicket(1, Sub(li)
+                                    li.radGiftCertificates.Checked = True
+                                    li.cmbDescription.SelectedIndex = 0
+                                    li.txtQty.Text = "2"
+                                    li.btnAddItem.PerformClick()
+                                End Sub,
+                             Sub(c)
+                                 c.txtCash.Text = "5000"
+                                 c.btnProcessPayment.PerformClick()
+                             End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal(2, printed.Count)
+        Assert.Equal({"Ann Lee", "Ann Lee"}, printed.Select(Function(r) r("CustomerName").ToString()))
+        Assert.Equal({25.0, 25.0}, printed.Select(Function(r) CDbl(r("Amount"))))
+        Assert.DoesNotContain(400, printed.Select(Function(r) CInt(r("CurrentGiftCertNumber"))))
+    End Sub
+
+End Class
