@@ -171,7 +171,8 @@ Public Class frmRptTotalsDayClose
     Private Function GetDayTotal(ByVal ColumnName As String) As Double
         Dim cn As New SqlCeConnection(strPublicConnectionString)
         cn.Open()
-        Dim cm As New SqlCeCommand("SELECT SUM(" & ColumnName & ") as DayTotal from SalesMain where DateOfSale = '" & Date.Today & "' and APPID LIKE @AppID", cn)
+        Dim cm As New SqlCeCommand("SELECT SUM(" & ColumnName & ") as DayTotal from SalesMain where DateOfSale = @DateOfSale and APPID LIKE @AppID", cn)
+        cm.Parameters.AddWithValue("@DateOfSale", Date.Today)
         cm.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
         Dim rs As SqlCeDataReader = cm.ExecuteReader()
         If rs.Read() Then GetDayTotal = Val("" & rs("DayTotal"))
