@@ -94,9 +94,9 @@ Public Class frmMarketingMain
             cmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             Dim DR As SqlServerCe.SqlCeDataReader = cmd.ExecuteReader()
             While DR.Read
-                ' Prefixing "" turns a DBNull column into an empty string, so customers with no
-                ' city still add an item instead of throwing.
-                cmbCity.Items.Add("" & DR("City"))
+                ' Prefixing "" turns a DBNull column into an empty string. Customers with no city
+                ' add no item: blanking this box from another criterion would pick a blank item.
+                If "" & DR("City") <> "" Then cmbCity.Items.Add("" & DR("City"))
             End While
             DR.Close()
             SQLConn.Close()
@@ -114,7 +114,7 @@ Public Class frmMarketingMain
             cmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             Dim DR As SqlServerCe.SqlCeDataReader = cmd.ExecuteReader()
             While DR.Read
-                cmbPostalCode.Items.Add("" & DR("PostalCode"))
+                If "" & DR("PostalCode") <> "" Then cmbPostalCode.Items.Add("" & DR("PostalCode"))
             End While
             DR.Close()
             SQLConn.Close()
@@ -132,7 +132,7 @@ Public Class frmMarketingMain
             cmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             Dim DR As SqlServerCe.SqlCeDataReader = cmd.ExecuteReader()
             While DR.Read
-                cmbState.Items.Add("" & DR("State"))
+                If "" & DR("State") <> "" Then cmbState.Items.Add("" & DR("State"))
             End While
             DR.Close()
             SQLConn.Close()
@@ -319,7 +319,6 @@ Public Class frmMarketingMain
             SQL = "select ID, FullName, LastName from CustomersMain and AppID LIKE @AppID order by LastName"
         End If
         Try
-            cmbState.Items.Clear()
             Dim SQLConn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             SQLConn.Open()
             Dim cmd As New SqlServerCe.SqlCeCommand(SQL, SQLConn)

@@ -19,7 +19,8 @@ Public Class MarketingTests
         main.SettingsToolStripMenuItem.PerformClick()
     End Sub
 
-    <Fact(Skip:="Under Mono the city combo raises SelectedIndexChanged before its Text changes, so the selection query reads an empty city (see report)")>
+    ''' <summary>Clients with a city only: picking the city from its list must not pick the blank state or postal code.</summary>
+    <Fact>
     Public Sub GroupEmailReachesEachClientOfTheCity()
         Dim main As frmMain = SettingsTests.FirstStart()
         SetEmailSettings(main)
@@ -35,7 +36,7 @@ Public Class MarketingTests
                                      End Sub)
         Answer(Of frmMarketingMain)(Sub(f)
                                         f.radGroupEmail.Checked = True
-                                        f.cmbCity.Text = "Bergen"
+                                        f.cmbCity.SelectedItem = "Bergen"
                                         selected = f.lblCustomersSelected.Text
                                         f.btnPrint.PerformClick()
                                         f.Close()
@@ -48,6 +49,47 @@ Public Class MarketingTests
         Assert.Equal(2, mail.Count)
         Assert.True(mail.Any(Function(m) m.Contains("To: ingrid@example.com") AndAlso m.Contains("Subject: Spring offer") AndAlso m.Contains("20% off colour in April.")))
         Assert.True(mail.Any(Function(m) m.Contains("To: ola@example.com")))
+    End Sub
+
+    <Fact>
+    Public Sub MailingLabelsByStateAndByBirthdayMonths()
+        Dim main As frmMain = SettingsTests.FirstStart()
+        For Each client As String() In {New String() {"Ingrid Dahl", "Vestland", "5003", "03/15/1990"}, New String() {"Ola Nilsen", "Vestland", "5004", "11/02/1985"}, New String() {"Kari Holm", "Møre", "6413", "04/30/1979"}}
+            RunSQL("Insert into CustomersMain (FullName, Street, City, State, PostalCode, Birthday, AppID) Values ('" & client(0) & "', 'Strandgaten 1', 'Town', '" & client(1) & "', '" & client(2) & "', '" & client(3) & "', '" & strPublicAppID & "')", "test")
+        Next
+        Dim byState, byPostalCode, byBirthday As DataTable
+        Answer(Of frmRptMarketingLabels)(Sub(f)
+                                             byState = ReportsTests.ViewerRows(f)
+                                             f.Close()
+                                         End Sub)
+        Answer(Of frmMarketingMain)(Sub(f)
+                                        f.cmbState.SelectedItem = "Vestland"
+                                        f.btnPrint.PerformClick()
+                                        Answer(Of frmRptMarketingLabels)(Sub(r)
+                                                                             byPostalCode = ReportsTests.ViewerRows(r)
+                                                                             r.Close()
+                                                                         End Sub)
+                                        f.cmbPostalCode.SelectedItem = "6413"
+                                        f.btnPrint.PerformClick()
+                                        f.chkBirthdays.Checked = True
+                                        f.cmbStartMonth.SelectedIndex = 4
+                                        f.cmbEndMonth.SelectedIndex = 1
+                                        f.btnPrint.PerformClick()
+                                        Answer(Of frmRptMarketingLabels)(Sub(r)
+                                                                             byBirthday = ReportsTests.ViewerRows(r)
+                                                                             r.Close()
+                                                                         End Sub)
+                                        f.cmbStartMonth.SelectedIndex = 2
+                                        f.cmbEndMonth.SelectedIndex = 3
+                                        f.btnPrint.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        main.ToolStripButtonMarketing.PerformClick()
+        Assert.Equal({"Ingrid Dahl", "Ola Nilsen"}, ReportsTests.Column(byState, "FullName"))
+        Assert.Equal({"Strandgaten 1|Town|Vestland|5003"}, byState.Rows.Cast(Of DataRow)().Take(1).Select(Function(r) r("Street") & "|" & r("City") & "|" & r("State") & "|" & r("PostalCode")))
+        Assert.Equal({"Kari Holm"}, ReportsTests.Column(byPostalCode, "FullName"))
+        Assert.Equal({"Invalid Months."}, Messages)
+        Assert.Equal({"Ingrid Dahl", "Kari Holm"}, ReportsTests.Column(byBirthday, "FullName").OrderBy(Function(n) n))
     End Sub
 
 End Class
