@@ -114,4 +114,54 @@ Public Class SettingsTests
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from LiveLogins where MachineName='FRONTDESK2'")))
     End Sub
 
+    <Fact>
+    Public Sub OnlineAndPaymentProcessingSettingsRefuseBlanksAndAreSaved()
+        Dim main As frmMain = FirstStart()
+        Answer(Of frmSettingsOnline)(Sub(f)
+                                         f.chkEnableOnlineBooking.Checked = True
+                                         f.btnSaveAndClose.PerformClick()
+                                         f.txtCustomerID.Text = "4711"
+                                         f.txtCustomerPassword.Text = "fjord"
+                                         f.numNumberOfDaysSchedInAdvance.Value = 14
+                                         f.txtCustomerConfirmationMessageSubject.Text = "See you soon"
+                                         f.btnSaveAndClose.PerformClick()
+                                     End Sub)
+        Answer(Of frmSettingsPaymentProcessing)(Sub(f)
+                                                    f.btnSaveAndClose.PerformClick()
+                                                    f.txtXChargeServerIPAddress.Text = "127.0.0.1:8011"
+                                                    f.txtXChargePath.Text = "C:\XCharge"
+                                                    f.btnSaveAndClose.PerformClick()
+                                                End Sub)
+        Answer(Of frmSettingsMain)(Sub(f)
+                                       f.TabControl1.SelectedTab = f.TabPage2
+                                       f.btnOnlineSettings.PerformClick()
+                                       f.TabControl1.SelectedTab = f.TabPage3
+                                       f.chkProcessCreditCards.Checked = True
+                                       f.btnPaymentProcessSettings.PerformClick()
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        main.SettingsToolStripMenuItem.PerformClick()
+        Assert.Equal({"Invalid Online Customer ID.", "Invalid X-Charge Server IP Address or Transaction Folder."}, Messages)
+        Assert.Equal("C:\XCharge\XCharge.exe", strPublicXChargePath)
+        Assert.Equal("127.0.0.1:8011", GetStringSetting("SettingsMain", "XChargeServerIPAddress"))
+
+        main = Restart()
+        Dim shown As String = Nothing
+        Answer(Of frmSettingsOnline)(Sub(f)
+                                         shown = f.txtCustomerID.Text & "|" & f.chkEnableOnlineBooking.Checked & "|" & f.numNumberOfDaysSchedInAdvance.Value & "|" & f.txtCustomerConfirmationMessageSubject.Text
+                                         f.btnClose.PerformClick()
+                                     End Sub)
+        Dim processing As Boolean
+        Answer(Of frmSettingsMain)(Sub(f)
+                                       processing = f.chkProcessCreditCards.Checked And f.btnPaymentProcessSettings.Enabled
+                                       f.TabControl1.SelectedTab = f.TabPage2
+                                       f.btnOnlineSettings.PerformClick()
+                                       f.btnClose.PerformClick()
+                                   End Sub)
+        main.SettingsToolStripMenuItem.PerformClick()
+        Assert.Equal("4711|True|14|See you soon", shown)
+        Assert.True(processing)
+        Assert.Equal("fjord", GetStringSetting("SettingsOnline" & strPublicAppInitials, "CustomerPassword"))
+    End Sub
+
 End Class
