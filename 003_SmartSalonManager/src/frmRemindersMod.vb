@@ -155,8 +155,16 @@ Public Class frmRemindersMod
             strSQL = strSQL & ")"
             RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod.Name)
         Else
-            strSQL = "Update " & strPublicAppInitials & "RemindersItems SET"
+            ' An edited reminder's items fall due at its new date and time.
+            strSQL = "Update " & strPublicAppInitials & "RemindersItems SET "
             strSQL = strSQL & "StartDate='" & dtStartDate.Value & "'"
+            Dim cn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
+            cn.Open()
+            Dim cmd As New SqlServerCe.SqlCeCommand(strSQL & ", StartTime=@StartTime where RemindersMainID=@ID", cn)
+            cmd.Parameters.AddWithValue("@StartTime", cmbStartTime.Text)
+            cmd.Parameters.AddWithValue("@ID", intReminderID)
+            cmd.ExecuteNonQuery()
+            cn.Close()
         End If
 
     End Sub
