@@ -215,7 +215,9 @@ Module modUtils2
             ' The stamp has one-second resolution. File.Copy does not overwrite, so a second
             ' backup in the same second throws and is skipped by the Catch.
             strDateTimeStamp = strDateTimeStamp.Replace(":", "")
-            strSourceFile = "C:\CalvaTor\db\CalvaTor.sdf"
+            ' The database the program has open: C:\CalvaTor\db\CalvaTor.sdf, or the one Select
+            ' Database has put in the path setting.
+            strSourceFile = Split(Split(strPublicConnectionString, "Data Source=")(1), ";")(0)
             ' The default location already ends in a backslash, so the path gets a doubled
             ' separator, which Windows accepts.
             strTargetFile = strAutoBackupLocation & "\CalvaTorBackup" & strDateTimeStamp & ".sdf"
