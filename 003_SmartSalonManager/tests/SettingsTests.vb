@@ -164,4 +164,41 @@ Public Class SettingsTests
         Assert.Equal("fjord", GetStringSetting("SettingsOnline" & strPublicAppInitials, "CustomerPassword"))
     End Sub
 
+    <Fact>
+    Public Sub PaymentReceiptFooterAndAppointmentIntervalSettings()
+        SalesTests.SalonWithProduct()
+        Dim main As frmMain = Smart_Salon_Manager.My.MyProject.Forms.frmMain
+        Answer(Of frmSettingsFooters)(Sub(f)
+                                          f.txtFooter.Text = "Thank you - see you soon"
+                                          f.btnSaveAndClose.PerformClick()
+                                      End Sub)
+        Answer(Of frmSettingsApptOptions)(Sub(f)
+                                              f.cmbDefaultApptInterval.Text = ""
+                                              f.btnSaveAndClose.PerformClick()
+                                              f.cmbDefaultApptInterval.SelectedItem = "15 minutes"
+                                              f.btnSaveAndClose.PerformClick()
+                                          End Sub)
+        Answer(Of frmSettingsMain)(Sub(f)
+                                       f.TabControl1.SelectedTab = f.TabPage3
+                                       f.btnFooterPayReceipt.PerformClick()
+                                       f.TabControl1.SelectedTab = f.TabPage2
+                                       f.btnApptOptions.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        main.SettingsToolStripMenuItem.PerformClick()
+        Dim footers As String() = Nothing
+        Answer(Of frmRptPaymentReceipt)(Sub(r)
+                                            footers = ReportsTests.Column(ReportsTests.ViewerRows(r), "Footer")
+                                            r.Close()
+                                        End Sub)
+        SalesTests.NewTicket(1, Sub(li) SalesTests.AddShampoo(li, "1"),
+                             Sub(c)
+                                 c.txtCash.Text = "2100"
+                                 c.btnProcessPayment.PerformClick()
+                             End Sub)
+        Assert.Equal({"Thank you - see you soon"}, footers.Distinct())
+        Assert.Equal({"Invalid Appt Interval."}, Messages)
+        Assert.Equal("15 minutes", GetStringSetting("Settings" & strPublicAppInitials, "DefaultApptInterval"))
+    End Sub
+
 End Class
