@@ -165,13 +165,17 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub PaymentReceiptFooterAndAppointmentIntervalSettings()
+    Public Sub PaymentReceiptFooterFieldsAndAppointmentIntervalSettings()
         SalesTests.SalonWithProduct()
         Dim main As frmMain = Smart_Salon_Manager.My.MyProject.Forms.frmMain
         Answer(Of frmSettingsFooters)(Sub(f)
                                           f.txtFooter.Text = "Thank you - see you soon"
                                           f.btnSaveAndClose.PerformClick()
                                       End Sub)
+        Answer(Of frmSettingsAdditionalPayReceiptFields)(Sub(f)
+                                                             f.txtAdditionalPaymentReceiptField1.Text = "Ask for Bea's offer"
+                                                             f.btnSaveAndClose.PerformClick()
+                                                         End Sub)
         Answer(Of frmSettingsApptOptions)(Sub(f)
                                               f.cmbDefaultApptInterval.Text = ""
                                               f.btnSaveAndClose.PerformClick()
@@ -181,14 +185,16 @@ Public Class SettingsTests
         Answer(Of frmSettingsMain)(Sub(f)
                                        f.TabControl1.SelectedTab = f.TabPage3
                                        f.btnFooterPayReceipt.PerformClick()
+                                       f.btnAdditionalPayReceiptFields.PerformClick()
                                        f.TabControl1.SelectedTab = f.TabPage2
                                        f.btnApptOptions.PerformClick()
                                        f.Close()
                                    End Sub)
         main.SettingsToolStripMenuItem.PerformClick()
-        Dim footers As String() = Nothing
+        Dim footers, fields As String()
         Answer(Of frmRptPaymentReceipt)(Sub(r)
                                             footers = ReportsTests.Column(ReportsTests.ViewerRows(r), "Footer")
+                                            fields = ReportsTests.Column(ReportsTests.ViewerRows(r), "AdditionalPaymentReceiptField1")
                                             r.Close()
                                         End Sub)
         SalesTests.NewTicket(1, Sub(li) SalesTests.AddShampoo(li, "1"),
@@ -197,6 +203,7 @@ Public Class SettingsTests
                                  c.btnProcessPayment.PerformClick()
                              End Sub)
         Assert.Equal({"Thank you - see you soon"}, footers.Distinct())
+        Assert.Equal({"Ask for Beas offer"}, fields.Distinct())
         Assert.Equal({"Invalid Appt Interval."}, Messages)
         Assert.Equal("15 minutes", GetStringSetting("Settings" & strPublicAppInitials, "DefaultApptInterval"))
     End Sub
