@@ -19,15 +19,16 @@ Public Class MarketingTests
         main.SettingsToolStripMenuItem.PerformClick()
     End Sub
 
-    ''' <summary>Clients with a city only: picking the city from its list must not pick the blank state or postal code.</summary>
+    ''' <summary>Clients with no postal code: picking the city from its list must not pick the blank postal code; Group Email keeps the state list.</summary>
     <Fact>
     Public Sub GroupEmailReachesEachClientOfTheCity()
         Dim main As frmMain = SettingsTests.FirstStart()
         SetEmailSettings(main)
-        For Each client As String() In {New String() {"Ingrid Dahl", "Bergen", "ingrid@example.com"}, New String() {"Ola Nilsen", "Bergen", "ola@example.com"}, New String() {"Kari Holm", "Molde", "kari@example.com"}}
-            RunSQL("Insert into CustomersMain (FullName, City, Email, AppID) Values ('" & client(0) & "', '" & client(1) & "', '" & client(2) & "', '" & strPublicAppID & "')", "test")
+        For Each client As String() In {New String() {"Ingrid Dahl", "Bergen", "ingrid@example.com", "Vestland"}, New String() {"Ola Nilsen", "Bergen", "ola@example.com", "Vestland"}, New String() {"Kari Holm", "Molde", "kari@example.com", "Møre"}}
+            RunSQL("Insert into CustomersMain (FullName, City, Email, State, AppID) Values ('" & client(0) & "', '" & client(1) & "', '" & client(2) & "', '" & client(3) & "', '" & strPublicAppID & "')", "test")
         Next
         Dim selected As String = Nothing
+        Dim states As Integer
         Answer(Of frmMarketingEmail)(Sub(f)
                                          f.txtSubject.Text = "Spring offer"
                                          f.btnSendEMail.PerformClick()
@@ -36,6 +37,7 @@ Public Class MarketingTests
                                      End Sub)
         Answer(Of frmMarketingMain)(Sub(f)
                                         f.radGroupEmail.Checked = True
+                                        states = f.cmbState.Items.Count
                                         f.cmbCity.SelectedItem = "Bergen"
                                         selected = f.lblCustomersSelected.Text
                                         f.btnPrint.PerformClick()
@@ -43,6 +45,7 @@ Public Class MarketingTests
                                     End Sub)
         main.ToolStripButtonMarketing.PerformClick()
         Assert.Equal("2 Customer(s) selected.", selected)
+        Assert.Equal(2, states)
         Assert.Contains("Email Message must not be blank.", Messages)
         Assert.Contains("2 Message(s) sent.", Messages)
         Dim mail As List(Of String) = ReceivedMail()
