@@ -19,14 +19,16 @@ Public Class MarketingTests
         main.SettingsToolStripMenuItem.PerformClick()
     End Sub
 
-    <Fact(Skip:="Under Mono the city combo raises SelectedIndexChanged before its Text changes, so the selection query reads an empty city (see report)")>
+    ''' <summary>Clients with no postal code: picking the city from its list must not pick the blank postal code; Group Email keeps the state list.</summary>
+    <Fact>
     Public Sub GroupEmailReachesEachClientOfTheCity()
         Dim main As frmMain = SettingsTests.FirstStart()
         SetEmailSettings(main)
-        For Each client As String() In {New String() {"Ingrid Dahl", "Bergen", "ingrid@example.com"}, New String() {"Ola Nilsen", "Bergen", "ola@example.com"}, New String() {"Kari Holm", "Molde", "kari@example.com"}}
-            RunSQL("Insert into CustomersMain (FullName, City, Email, AppID) Values ('" & client(0) & "', '" & client(1) & "', '" & client(2) & "', '" & strPublicAppID & "')", "test")
+        For Each client As String() In {New String() {"Ingrid Dahl", "Bergen", "ingrid@example.com", "Vestland"}, New String() {"Ola Nilsen", "Bergen", "ola@example.com", "Vestland"}, New String() {"Kari Holm", "Molde", "kari@example.com", "Møre"}}
+            RunSQL("Insert into CustomersMain (FullName, City, Email, State, AppID) Values ('" & client(0) & "', '" & client(1) & "', '" & client(2) & "', '" & client(3) & "', '" & strPublicAppID & "')", "test")
         Next
         Dim selected As String = Nothing
+        Dim states As Integer
         Answer(Of frmMarketingEmail)(Sub(f)
                                          f.txtSubject.Text = "Spring offer"
                                          f.btnSendEMail.PerformClick()
@@ -35,19 +37,62 @@ Public Class MarketingTests
                                      End Sub)
         Answer(Of frmMarketingMain)(Sub(f)
                                         f.radGroupEmail.Checked = True
-                                        f.cmbCity.Text = "Bergen"
+                                        states = f.cmbState.Items.Count
+                                        f.cmbCity.SelectedItem = "Bergen"
                                         selected = f.lblCustomersSelected.Text
                                         f.btnPrint.PerformClick()
                                         f.Close()
                                     End Sub)
         main.ToolStripButtonMarketing.PerformClick()
         Assert.Equal("2 Customer(s) selected.", selected)
+        Assert.Equal(2, states)
         Assert.Contains("Email Message must not be blank.", Messages)
         Assert.Contains("2 Message(s) sent.", Messages)
         Dim mail As List(Of String) = ReceivedMail()
         Assert.Equal(2, mail.Count)
         Assert.True(mail.Any(Function(m) m.Contains("To: ingrid@example.com") AndAlso m.Contains("Subject: Spring offer") AndAlso m.Contains("20% off colour in April.")))
         Assert.True(mail.Any(Function(m) m.Contains("To: ola@example.com")))
+    End Sub
+
+    <Fact>
+    Public Sub MailingLabelsByStateAndByBirthdayMonths()
+        Dim main As frmMain = SettingsTests.FirstStart()
+        For Each client As String() In {New String() {"Ingrid Dahl", "Vestland", "5003", "03/15/1990"}, New String() {"Ola Nilsen", "Vestland", "5004", "11/02/1985"}, New String() {"Kari Holm", "Møre", "6413", "04/30/1979"}}
+            RunSQL("Insert into CustomersMain (FullName, Street, City, State, PostalCode, Birthday, AppID) Values ('" & client(0) & "', 'Strandgaten 1', 'Town', '" & client(1) & "', '" & client(2) & "', '" & client(3) & "', '" & strPublicAppID & "')", "test")
+        Next
+        Dim byState, byPostalCode, byBirthday As DataTable
+        Answer(Of frmRptMarketingLabels)(Sub(f)
+                                             byState = ReportsTests.ViewerRows(f)
+                                             f.Close()
+                                         End Sub)
+        Answer(Of frmMarketingMain)(Sub(f)
+                                        f.cmbState.SelectedItem = "Vestland"
+                                        f.btnPrint.PerformClick()
+                                        Answer(Of frmRptMarketingLabels)(Sub(r)
+                                                                             byPostalCode = ReportsTests.ViewerRows(r)
+                                                                             r.Close()
+                                                                         End Sub)
+                                        f.cmbPostalCode.SelectedItem = "6413"
+                                        f.btnPrint.PerformClick()
+                                        f.chkBirthdays.Checked = True
+                                        f.cmbStartMonth.SelectedIndex = 4
+                                        f.cmbEndMonth.SelectedIndex = 1
+                                        f.btnPrint.PerformClick()
+                                        Answer(Of frmRptMarketingLabels)(Sub(r)
+                                                                             byBirthday = ReportsTests.ViewerRows(r)
+                                                                             r.Close()
+                                                                         End Sub)
+                                        f.cmbStartMonth.SelectedIndex = 2
+                                        f.cmbEndMonth.SelectedIndex = 3
+                                        f.btnPrint.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        main.ToolStripButtonMarketing.PerformClick()
+        Assert.Equal({"Ingrid Dahl", "Ola Nilsen"}, ReportsTests.Column(byState, "FullName"))
+        Assert.Equal({"Strandgaten 1|Town|Vestland|5003"}, byState.Rows.Cast(Of DataRow)().Take(1).Select(Function(r) r("Street") & "|" & r("City") & "|" & r("State") & "|" & r("PostalCode")))
+        Assert.Equal({"Kari Holm"}, ReportsTests.Column(byPostalCode, "FullName"))
+        Assert.Equal({"Invalid Months."}, Messages)
+        Assert.Equal({"Ingrid Dahl", "Kari Holm"}, ReportsTests.Column(byBirthday, "FullName").OrderBy(Function(n) n))
     End Sub
 
 End Class
