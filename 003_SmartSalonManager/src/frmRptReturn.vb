@@ -276,7 +276,7 @@ Public Class frmRptReturn
             dr = cmd.ExecuteReader
             ' If no customer matches the ID, the address and email fields stay empty.
             If dr.Read Then
-                strCustomerStreet = modUtils.FormatForOrderReport(dr.Item("Street"))
+                strCustomerStreet = modUtils.FormatForOrderReport("" & dr.Item("Street"))
                 strCustomerCityStateZip = modUtils.FormatForOrderReport(dr.Item("City") & ", " & dr.Item("State") & " " & dr.Item("PostalCode"))
                 strCustomerEmail = modUtils.FormatForOrderReport("" & dr.Item("Email"))
             End If

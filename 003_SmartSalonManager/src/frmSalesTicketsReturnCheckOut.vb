@@ -325,6 +325,13 @@ Public Class frmSalesTicketsReturnCheckOut
         GetCompanyInfo()
         '...get the orders customer address info
         GetCustomerInfo()
+        '...the amount tendered goes to the payment type chosen
+        dblCashAmount = 0 : dblCheckAmount = 0 : dblCreditCardAmount = 0
+        Select Case GetPaymentType()
+            Case "Cash" : dblCashAmount = Val(txtTenderAmount.Text)
+            Case "Check" : dblCheckAmount = Val(txtTenderAmount.Text)
+            Case "CreditCard" : dblCreditCardAmount = Val(txtTenderAmount.Text)
+        End Select
 
         Try
             '...write the sales main information
@@ -743,6 +750,7 @@ Public Class frmSalesTicketsReturnCheckOut
 
     Private Sub XChargeRoutine()
         '...This subroutine is fired when the user presses the credit card button
+        btnProcessPayment.PerformClick()
     End Sub
 
     Private Sub OpenTheDrawer()
@@ -861,8 +869,8 @@ Public Class frmSalesTicketsReturnCheckOut
         '...here we write all receipt codes to a variable and send it to the printer that the 
         '...receipt printer that the user picks in the primary users settings as the receipt printer
         '...Total information
-        dblSalesSubTotal = Val(txtTenderAmount.Text)
-        dblSalesTax1Total = Val(txtTenderAmount.Text) + dblTotalTax1 + dblTotalTax2
+        dblSalesSubTotal = Val(txtTenderAmount.Text) - dblTotalTax1 - dblTotalTax2
+        dblSalesTax1Total = Val(txtTenderAmount.Text)
         Dim dblSalesTax1TotalTax1 As Double = Val(dblTotalTax1)
         Dim dblSalesTax1TotalTax2 As Double = Val(dblTotalTax2)
         '...the following sub routine lets us print to the receipt printer
@@ -894,7 +902,7 @@ Public Class frmSalesTicketsReturnCheckOut
         strTextToPrint = strTextToPrint & strReceiptItemInfo
         strTextToPrint = strTextToPrint & vbCrLf
         '...here we add the subtotal and the tax
-        strTextToPrint = strTextToPrint + "Subtotal " & vbTab & vbTab & FormatReceiptNumbers(dblSalesTax1Total) & vbCrLf
+        strTextToPrint = strTextToPrint + "Subtotal " & vbTab & vbTab & FormatReceiptNumbers(dblSalesSubTotal) & vbCrLf
         '...now lets check to see if the user is using a second tax, if so
         '...then we want to add both taxes on the receipt, otherwise just
         '...use a different label for the same tax.  If the user moves from
@@ -989,7 +997,7 @@ Public Class frmSalesTicketsReturnCheckOut
         dblPublicChargeAmount = Val(txtTenderAmount.Text)
         strPublicChargeType = "CREDIT"
         '...fire the charging form
-        frmSalesTicketsCreditCard.ShowDialog()
+        If frmSalesTicketsCreditCard.ShowDialog() = Windows.Forms.DialogResult.OK Then XChargeRoutine()
         '...clear the field
         strPublicChargeType = ""
         dblPublicChargeAmount = 0

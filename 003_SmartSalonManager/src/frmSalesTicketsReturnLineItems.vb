@@ -89,8 +89,8 @@ Public Class frmSalesTicketsReturnLineItems
     End Function
 
     ''' <summary>
-    ''' Tax is charged on the line total. A returned product put back on the shelf raises its
-    ''' stock by the quantity.
+    ''' Tax is charged on the line total. The stock is raised when the return is processed
+    ''' (frmSalesTicketsReturnCheckOut.AddToInventory), not here.
     ''' </summary>
     Private Sub btnAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddItem.Click
         If Validations() = False Then Exit Sub
@@ -120,12 +120,6 @@ Public Class frmSalesTicketsReturnLineItems
             cmd.Parameters.AddWithValue("@TotalPriceWithTax", dblTotalPrice + dblTax1 + dblTax2)
             cmd.Parameters.AddWithValue("@ReturnToInventory", If(chkReturnToInventory.Checked, 1, 0))
             cmd.ExecuteNonQuery()
-            If chkReturnToInventory.Checked Then
-                Dim cmdStock As New SqlCeCommand("Update ItemsMainSalon SET Quantity=Quantity+@Qty where ItemType='Products' and ItemCode=@ItemCode", cn)
-                cmdStock.Parameters.AddWithValue("@Qty", dblQty)
-                cmdStock.Parameters.AddWithValue("@ItemCode", txtItemCode.Text)
-                cmdStock.ExecuteNonQuery()
-            End If
             cn.Close()
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
@@ -136,7 +130,7 @@ Public Class frmSalesTicketsReturnLineItems
     End Sub
 
     ''' <summary>
-    ''' Removes the selected line and takes back any stock it had returned.
+    ''' Removes the selected line.
     ''' </summary>
     Private Sub btnDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteItem.Click
         If DataGridView1.CurrentRow Is Nothing Then
@@ -147,12 +141,6 @@ Public Class frmSalesTicketsReturnLineItems
         Try
             Dim cn As New SqlCeConnection(strPublicConnectionString)
             cn.Open()
-            If Not IsDBNull(Row.Cells("ReturnToInventory").Value) AndAlso CBool(Row.Cells("ReturnToInventory").Value) Then
-                Dim cmdStock As New SqlCeCommand("Update ItemsMainSalon SET Quantity=Quantity-@Qty where ItemType='Products' and ItemCode=@ItemCode", cn)
-                cmdStock.Parameters.AddWithValue("@Qty", Val("" & Row.Cells("Qty").Value))
-                cmdStock.Parameters.AddWithValue("@ItemCode", "" & Row.Cells("ItemCode").Value)
-                cmdStock.ExecuteNonQuery()
-            End If
             Dim cmd As New SqlCeCommand("DELETE from ReturnsItems" & strPublicAppInitials & " where ID=@ID", cn)
             cmd.Parameters.AddWithValue("@ID", CInt(Row.Cells("ID").Value))
             cmd.ExecuteNonQuery()
