@@ -256,11 +256,11 @@ Public Class frmResourceWaitingListMain
         If intWaitingListMainID <= 0 Then
             Exit Sub
         End If
-        frmApptsWaitingListStartService.ShowDialog()
+        frmResourceWaitingListStartService.ShowDialog()
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        frmApptsWaitingListAdd.ShowDialog()
+        frmResourceWaitingListAdd.ShowDialog()
         ' PopulateGrids drops and rebuilds tmpInService rather than just refilling, so the
         ' in-service list starts from an empty table.
         PopulateGrids()

@@ -62,6 +62,69 @@ Public Class ResourceApptsTests
         Assert.Equal(0, ApptsTests.Count(Booked))
     End Sub
 
+    ''' <summary>From the resource book's waiting list: adds two clients (after one without a client is refused), starts one's service (an appointment now), takes them off the service list and deletes the other.</summary>
+    <Fact>
+    Public Sub ResourceWaitingList()
+        Dim main As frmMain = Start()
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, AppID) values ('Bob', 'Fox', 'Bob Fox', '" & strPublicAppID & "')", "test")
+        MessageAnswer = DialogResult.Yes
+        Answer(Of frmResourceApptsQuickAdd)(Sub(f)
+                                                f.txtResourceName.Text = "Sauna"
+                                                f.btnSaveAndClose.PerformClick()
+                                            End Sub)
+        main.ToolStripButton2.PerformClick()
+        Application.DoEvents()
+        Dim book As frmResourceApptsMain = OpenForm(Of frmResourceApptsMain)()
+        Const Waiting As String = "select ID from SsResourceWaitingListMain where ServiceID=1 and EmployeeRequestedID=1 and "
+        Const Appt As String = "select ID from SsAppointmentsMain where ApptType='Waiting List' and CustomerName='Ann Lee' and EmployeeName='Kim Ray' and Deleted=0"
+        Dim counts As New List(Of Integer)
+        Dim failure As Exception = Nothing
+        Answer(Of frmResourceWaitingListMain)(Sub(list)
+                                                  Try
+                                                      For Each client As Integer In {0, 1}
+                                                          Dim i As Integer = client
+                                                          Answer(Of frmResourceWaitingListAdd)(Sub(f)
+                                                                                                   If i = 0 Then f.btnSaveAndClose.PerformClick()
+                                                                                                   f.cmbCustomerName.SelectedIndex = i
+                                                                                                   f.cmbService.SelectedIndex = 0
+                                                                                                   f.cmbRequestedEmployee.SelectedIndex = 0
+                                                                                                   f.btnSaveAndClose.PerformClick()
+                                                                                               End Sub)
+                                                          list.btnAdd.PerformClick()
+                                                      Next
+                                                      counts.Add(list.dgvWaitingForService.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+                                                      list.dgvWaitingForService.CurrentCell = list.dgvWaitingForService.Item(0, 1)
+                                                      ApptsTests.Input(list.dgvWaitingForService, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
+                                                      Answer(Of frmResourceWaitingListStartService)(Sub(f)
+                                                                                                        f.cmbTime.SelectedIndex = 0
+                                                                                                        f.btnStartService.PerformClick()
+                                                                                                    End Sub)
+                                                      list.btnStartService.PerformClick()
+                                                      counts.Add(ApptsTests.Count(Appt))
+                                                      counts.Add(ApptsTests.Count(Waiting & "CustomerName='Ann Lee' and Serviced=1"))
+                                                      counts.Add(list.dgvInService.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+                                                      list.dgvInService.CurrentCell = list.dgvInService.Item(0, 0)
+                                                      ApptsTests.Input(list.dgvInService, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                                                      list.btnRemoveFromServiceList.PerformClick()
+                                                      counts.Add(ApptsTests.Count(Appt))
+                                                      counts.Add(ApptsTests.Count(Waiting & "CustomerName='Ann Lee' and Serviced=0"))
+                                                      list.dgvWaitingForService.CurrentCell = list.dgvWaitingForService.Item(0, 0)
+                                                      ApptsTests.Input(list.dgvWaitingForService, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                                                      list.btnDelete.PerformClick()
+                                                  Catch ex As Exception
+                                                      failure = ex
+                                                  Finally
+                                                      list.Close()
+                                                  End Try
+                                              End Sub)
+        book.btnWaitingList.PerformClick()
+        Assert.Null(failure)
+        Assert.Contains("Invalid Client name.", Messages)
+        Assert.Equal({2, 1, 1, 1, 0, 1}, counts.ToArray())
+        Assert.Equal(1, ApptsTests.Count("select ID from SsResourceWaitingListMain"))
+        Assert.Equal(1, ApptsTests.Count(Waiting & "CustomerName='Ann Lee'"))
+    End Sub
+
     ''' <summary>Books a bed with a tanning service (after a booking without a client is refused), then with the client's package, and deletes one.</summary>
     <Fact>
     Public Sub TanningBookings()
