@@ -589,7 +589,7 @@ Partial Public Class frmApptsMain
             cmd.Parameters.AddWithValue("@ID", intSalesTicketsMainID)
             cmd.ExecuteNonQuery()
 
-            Dim dblTotalServices As Double = 0
+            Dim dblTotalServices, dblTotalTax1, dblTotalTax2 As Double
             For Each intServiceID As Integer In intServiceIDs
                 cmd = New SqlCeCommand("select ItemCode, ItemName, Price, Cost, Tax1, Tax2 from ItemsMainSalon where ID=@ID", conn)
                 cmd.Parameters.AddWithValue("@ID", intServiceID)
@@ -602,12 +602,17 @@ Partial Public Class frmApptsMain
                     InsertSalesTicketItem(intSalesTicketsMainID, "" & dr("ItemCode"), "" & dr("ItemName"), "Services", _
                                           dblSinglePrice, dblSinglePrice, dblTax1, dblTax2, 1, dblCost, "")
                     dblTotalServices += dblSinglePrice
+                    dblTotalTax1 += dblTax1
+                    dblTotalTax2 += dblTax2
                 End If
                 dr.Close()
             Next
 
-            cmd = New SqlCeCommand("Update SalesTicketsMainSalon SET TotalServices=@Total, TotalTotal=@Total where ID=@ID", conn)
+            cmd = New SqlCeCommand("Update SalesTicketsMainSalon SET TotalProducts=0, TotalServices=@Total, TotalTax1=@Tax1, TotalTax2=@Tax2, TotalTotal=@GrandTotal where ID=@ID", conn)
             cmd.Parameters.AddWithValue("@Total", dblTotalServices)
+            cmd.Parameters.AddWithValue("@Tax1", dblTotalTax1)
+            cmd.Parameters.AddWithValue("@Tax2", dblTotalTax2)
+            cmd.Parameters.AddWithValue("@GrandTotal", dblTotalServices + dblTotalTax1 + dblTotalTax2)
             cmd.Parameters.AddWithValue("@ID", intSalesTicketsMainID)
             cmd.ExecuteNonQuery()
             cmd = New SqlCeCommand("Update " & TableName & " SET SalesTicketsMainID=@TicketID, Ticketed=1 where ID=@ID", conn)

@@ -140,7 +140,7 @@ Public Class ApptsTests
         Assert.Equal(1, Count("select ID from SsAppointmentsMain where CustomerName='Time Off' and Length=60 and EmployeeName='Kim Ray'"))
     End Sub
 
-    ''' <summary>Marks the client arrived (which makes the sales ticket), in service, and hands the appointment to check-out.</summary>
+    ''' <summary>Marks the client arrived (which makes the sales ticket), in service, and hands the appointment to check-out, which shows the ticket's total.</summary>
     <Fact>
     Public Sub ArrivedInServiceTicketCheckOut()
         Dim book As frmApptsMain = OpenBook()
@@ -160,13 +160,13 @@ Public Class ApptsTests
         Assert.Equal(1, Count("select ID from SsAppointmentsMain where CustomerArrived=1 and CustomerInService=1 and Ticketed=1"))
         Dim ticket As Integer = CInt(Value("select SalesTicketsMainID from SsAppointmentsMain", "SalesTicketsMainID"))
         Assert.Equal(1, Count("select ID from SalesTicketsMainSalon where CustomerName='Ann Lee' and TotalServices=25 and ID=" & ticket))
-        Dim shown As Boolean = False
+        Dim total As String = Nothing
         Answer(Of frmSalesTicketsCheckOut)(Sub(f)
-                                               shown = True
+                                               total = f.txtDispSalesTotal.Text
                                                f.Close()
                                            End Sub)
         book.btnCheckOut.PerformClick()
-        Assert.True(shown)
+        Assert.Equal(25, Val(total))
     End Sub
 
     ''' <summary>Adds a client to the waiting list, starts their service (an appointment now), takes them off the service list and deletes them.</summary>
