@@ -52,7 +52,7 @@ Public Class frmRptApptSingleEmployeeSchedule
             strSQL = "select * from " & strPublicAppInitials & "AppointmentsMain" & _
                     " where StartDate BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & _
                     "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & _
-                    "' And EmployeeName = @EmployeeName" & _
+                    "' And EmployeeName = @EmployeeName and Deleted=0" & _
                     " order by StartDate, StartTime"
             Dim cn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             cn.Open()

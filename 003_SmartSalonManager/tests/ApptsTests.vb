@@ -206,7 +206,7 @@ Public Class ApptsTests
         Assert.Equal(0, Count("select ID from WaitingListMain"))
     End Sub
 
-    ''' <summary>From the book: the reminder e-mail reaches the mail server, the schedule is exported to a vCalendar file and previewed for printing, the client's formulas open, and the appointments are reindexed.</summary>
+    ''' <summary>From the book: the reminder e-mail reaches the mail server, the schedule is exported to a vCalendar file and previewed for printing, the employee's printed schedule leaves out a deleted appointment, the client's formulas open, and the appointments are reindexed.</summary>
     <Fact>
     Public Sub ReminderExportPrintFormulasReindex()
         StartMailServer()
@@ -236,10 +236,14 @@ Public Class ApptsTests
         Assert.Contains("DTSTART:" & Date.Today.ToString("yyyyMMdd") & "T093000", vcs)
         Assert.Contains("LOCATION:Kim Ray", vcs)
 
+        InsertApptRecord(False, Date.Today, #11:00:00 AM#, 1, "Ann Lee", "Kim Ray", 1, "", 0, 30, 0, "Normal", 1, 0, CreateUniqueID(), 0, Date.Now, _
+                         0, "Haircut", 0, "", 0, "", 0, "", 0, "", 0, 0, 0, 0, 0, "cancelled", "", 0)
         Dim opened As New List(Of String)
         Answer(Of frmApptsPrintSchedule)(Sub(f)
                                              Answer(Of frmRptApptSingleEmployeeSchedule)(Sub(r)
                                                                                              opened.Add(r.Name)
+                                                                                             r.ComboBox1.SelectedIndex = 0
+                                                                                             r.btnGenerate.PerformClick()
                                                                                              r.Close()
                                                                                          End Sub)
                                              f.btnPrintSingleEmployee.PerformClick()
@@ -252,6 +256,7 @@ Public Class ApptsTests
                                                      End Sub)
         book.btnFormulas.PerformClick()
         Assert.Equal(2, opened.Count)
+        Assert.Equal(1, Count("select ID from rptApptSingleEmployeeSchedule where CustomerName='Ann Lee'"))
 
         Dim oldRef As String = CStr(Value("select RefID from SsAppointmentsMain", "RefID"))
         MessageAnswer = DialogResult.Yes
