@@ -16,14 +16,15 @@ Public Class frmResourceWaitingListMain
 
     Private Sub PopulateGrids()
         Me.CancelButton = btnClose
-        ' The temporary table name carries the login ID, so each login has its own copy. This drop
-        ' is the only place it is emptied; FillDataGrids on its own appends to whatever rows are
-        ' already there.
+        ' The temporary table name carries the login ID, so each login has its own copy.
         PublicDropTable("tmpInService" & strPublicLoginID)
 
         FillDataGrids()
     End Sub
     Sub FillDataGrids()
+        ' Dropped first so that each refresh rebuilds the in-service list instead of appending the
+        ' same appointments again.
+        PublicDropTable("tmpInService" & strPublicLoginID)
         FillDataGridWaitingForService()
         FillDataGridInService()
     End Sub
@@ -362,8 +363,7 @@ Public Class frmResourceWaitingListMain
     End Sub
 
     ''' <summary>
-    ''' The designer sets the interval to 65,000 ms, about 65 s. Each tick refills both grids
-    ''' without the drop done in PopulateGrids.
+    ''' The designer sets the interval to 65,000 ms, about 65 s. Each tick refills both grids.
     ''' </summary>
     Private Sub tim1Minute_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tim1Minute.Tick
         FillDataGrids()

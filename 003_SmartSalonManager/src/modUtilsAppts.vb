@@ -141,13 +141,14 @@ Module modUtilsAppts
     End Sub
 
     ''' <summary>
-    ''' Flags an appointment row as deleted (the books hide rows with Deleted=1).
+    ''' Flags an appointment row as deleted (the books hide rows with Deleted=1) and no longer in
+    ''' service (the waiting lists' in-service grids list rows with CustomerInService=1).
     ''' </summary>
     Public Sub RemoveAppointment(ByVal ApptID As Integer, ByVal TableName As String)
         Try
             Dim cn As New SqlCeConnection(strPublicConnectionString)
             cn.Open()
-            Dim cmd As New SqlCeCommand("Update " & TableName & " SET Deleted=1 where ID=@ID", cn)
+            Dim cmd As New SqlCeCommand("Update " & TableName & " SET Deleted=1, CustomerInService=0 where ID=@ID", cn)
             cmd.Parameters.AddWithValue("@ID", ApptID)
             cmd.ExecuteNonQuery()
             cn.Close()

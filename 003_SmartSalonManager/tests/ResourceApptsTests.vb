@@ -106,6 +106,7 @@ Public Class ResourceApptsTests
                                                       list.dgvInService.CurrentCell = list.dgvInService.Item(0, 0)
                                                       ApptsTests.Input(list.dgvInService, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
                                                       list.btnRemoveFromServiceList.PerformClick()
+                                                      counts.Add(list.dgvInService.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
                                                       counts.Add(ApptsTests.Count(Appt))
                                                       counts.Add(ApptsTests.Count(Waiting & "CustomerName='Ann Lee' and Serviced=0"))
                                                       list.dgvWaitingForService.CurrentCell = list.dgvWaitingForService.Item(0, 0)
@@ -120,7 +121,7 @@ Public Class ResourceApptsTests
         book.btnWaitingList.PerformClick()
         Assert.Null(failure)
         Assert.Contains("Invalid Client name.", Messages)
-        Assert.Equal({2, 1, 1, 1, 0, 1}, counts.ToArray())
+        Assert.Equal({2, 1, 1, 1, 0, 0, 1}, counts.ToArray())
         Assert.Equal(1, ApptsTests.Count("select ID from SsResourceWaitingListMain"))
         Assert.Equal(1, ApptsTests.Count(Waiting & "CustomerName='Ann Lee'"))
     End Sub
