@@ -274,6 +274,13 @@ Partial Module modCheckTables
             CurrencyField(strTableName, "Cost")
             CurrencyField(strTableName, "Tax1")
             CurrencyField(strTableName, "Tax2")
+            ' The line items form writes and reads these besides the columns above.
+            CurrencyField(strTableName, "SinglePrice")
+            CurrencyField(strTableName, "TotalPrice")
+            NumericField(strTableName, "PartCondition")
+            BooleanField(strTableName, "NoninventoriedPart")
+            BooleanField(strTableName, "OrderClosed")
+            DateField(strTableName, "DateClosed")
             ' AppID is a memo column here and in PurchaseOrdersMain, but it is text of length 20
             ' in the orders, gift certificate and provider tables.
             MemoField(strTableName, "AppID")

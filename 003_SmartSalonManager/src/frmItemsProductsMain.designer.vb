@@ -104,7 +104,6 @@ Partial Class frmItemsProductsMain
         Me.btnStockIn.Text = "Stock In"
         Me.btnStockIn.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.btnStockIn.UseVisualStyleBackColor = False
-        Me.btnStockIn.Visible = False
         '
         'btnFind
         '

@@ -385,8 +385,6 @@ Public Class frmPurchaseOrdersLineItems
             ' Unit cost comes from the cost box as typed. dblCost from the last lookup goes to
             ' column 18 separately.
             Dim dblLaborPrice As Double = Val(txtCost.Text)
-            Dim dblRepairHours As Double
-            Dim dblStandardRepairHours As Double
 
             ' Total up line items on this work order...
             GetLineItemRecordCount(strSQL)
@@ -413,31 +411,24 @@ Public Class frmPurchaseOrdersLineItems
             For i = 0 To intLineItemRecordCount
                 ' A blank, zero or negative quantity is stored as 1.
                 If Val(txtQty.Text) < 1 Then txtQty.Text = CStr(1)
-                ' Columns are filled by position and must line up with the column order of the
-                ' adapter's select. Column 0 is not set here.
+                ' Columns are filled by the names of the adapter's select. ID is not set here.
                 drow = dsa.Tables(0).NewRow
-                drow(1) = "Products"
-                drow(2) = frmPurchaseOrdersMain.intPurchaseOrderID
-                drow(3) = (txtItemCode.Text)
-                drow(4) = (cmbItemName.Text)      ' Description of part
-                drow(5) = (dblLaborPrice)
+                drow("PurchaseOrderID") = frmPurchaseOrdersMain.intPurchaseOrderID
+                drow("ItemCode") = (txtItemCode.Text)
+                drow("ItemName") = (cmbItemName.Text)      ' Description of part
+                drow("SinglePrice") = (dblLaborPrice)
                 ' Line total is unit cost times quantity: cost 12.50 and quantity 3 give 37.50.
-                drow(6) = (dblLaborPrice * Val(txtQty.Text))
-                drow(7) = (0)
-                drow(8) = dblRepairHours
-                drow(9) = dblStandardRepairHours
+                drow("TotalPrice") = (dblLaborPrice * Val(txtQty.Text))
+                drow("PartCondition") = (0)
                 ' Set by the last item lookup: True when no product matched.
-                drow(10) = booNonInventoriedPart    ' True the part is non-inventoried
-                drow(11) = Val(txtQty.Text)
-                drow(12) = (0)
-                drow(13) = (0)
-                drow(14) = (0)
-                drow(15) = (0)
-                drow(16) = False
+                drow("NoninventoriedPart") = booNonInventoriedPart    ' True the part is non-inventoried
+                drow("Tax1") = (0)
+                drow("Tax2") = (0)
+                drow("OrderClosed") = False
                 ' Today's date with the time dropped.
-                drow(17) = Now().Date
-                drow(18) = (dblCost)
-                drow(19) = Val(txtQty.Text)
+                drow("DateClosed") = Now().Date
+                drow("Cost") = (dblCost)
+                drow("Qty") = Val(txtQty.Text)
                 dsa.Tables(0).Rows.Add(drow)
 
                 ' Update runs after each Add, so the command builder's generated insert writes
@@ -615,8 +606,10 @@ Public Class frmPurchaseOrdersLineItems
         ' Get record count of items on invoice so far...
 
         strSQL = "select ID, PurchaseOrderID, ItemCode, " & _
-                  "ItemName, SubTotal, " & _
-                  "Total Tax1, Tax2, Cost, Qty " & _
+                  "ItemName, SinglePrice, " & _
+                  "TotalPrice, PartCondition, Tax1, Tax2, " & _
+                  "NoninventoriedPart, OrderClosed, DateClosed, " & _
+                  "Cost, Qty " & _
                   "from PurchaseOrdersItems " & _
                   "where ItemCode='" & Replace(txtItemCode.Text, "'", "''") & "'"
 
@@ -664,6 +657,16 @@ Public Class frmPurchaseOrdersLineItems
 
         ' Reload the data grid...
         FillDataGrid()
+    End Sub
+
+    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        ' The clicked line's ID (column 0) is the one Delete Item removes.
+        Try
+            intCurrentRowIndex = DataGridView1.CurrentRow.Index
+            intCurrentRowDBID = DataGridView1.Item(0, intCurrentRowIndex).Value
+        Catch ex As Exception
+            intCurrentRowDBID = 0
+        End Try
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClear.Click

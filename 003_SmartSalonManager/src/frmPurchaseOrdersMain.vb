@@ -143,9 +143,8 @@ Public Class frmPurchaseOrdersMain
         If results.Equals(Windows.Forms.DialogResult.Yes) Then
 
             ' intPurchaseOrderID is an Integer, so only a number can be concatenated into this
-            ' statement.
-            strSQL = "DELETE FROM PurchaseOrdersMain where ID=" & intPurchaseOrderID
-            RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
+            ' statement. strSQL keeps the list query that FillListBox runs.
+            RunSQL("DELETE FROM PurchaseOrdersMain where ID=" & intPurchaseOrderID, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
             PauseTime(0)
             FillListBox()
 

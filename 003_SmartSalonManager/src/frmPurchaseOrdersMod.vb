@@ -137,6 +137,8 @@ Public Class frmPurchaseOrdersMod
         Else
             intPurchaseOrderID = GetPurchaseOrderID()
         End If
+        ' The line items form reads the order from frmPurchaseOrdersMain.
+        frmPurchaseOrdersMain.intPurchaseOrderID = intPurchaseOrderID
         strSQL = "Update PurchaseOrdersMain SET "
         strSQL += "DateCreated='" & Now() & "', "
         strSQL += "SupplierID=" & intSupplierID & ", "
@@ -147,7 +149,7 @@ Public Class frmPurchaseOrdersMod
         strSQL += "SubTotal=0, "
         strSQL += "Tax1=0,"
         strSQL += "Tax2=0,"
-        strSQL += "Total=0"
+        strSQL += "Total=0 "
         strSQL += "where ID=" & intPurchaseOrderID
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod().Name)
     End Sub

@@ -1,0 +1,83 @@
+''' <summary>Purchase orders with their line items, as the products list's Stock In button opens them.</summary>
+Public Class PurchaseOrdersTests
+
+    Private Shared Function Names(ByVal list As ListBox) As String()
+        Return list.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
+    End Function
+
+    Private Shared Sub AddLine(ByVal f As frmPurchaseOrdersLineItems, ByVal item As String, ByVal cost As String, ByVal qty As String)
+        f.cmbItemName.SelectedIndex = f.cmbItemName.FindStringExact(item)
+        If cost IsNot Nothing Then f.txtCost.Text = cost
+        f.txtQty.Text = qty
+        f.btnAddItem.PerformClick()
+    End Sub
+
+    ''' <summary>Opens the purchase orders list from the products list and runs the action on it.</summary>
+    Private Shared Sub WithOrders(ByVal main As frmMain, ByVal action As Action(Of frmPurchaseOrdersMain))
+        main.ToolStripButtonProducts.PerformClick()
+        Answer(Of frmPurchaseOrdersMain)(Sub(f)
+                                             action(f)
+                                             f.btnClose.PerformClick()
+                                         End Sub)
+        OpenForm(Of frmItemsProductsMain)().btnStockIn.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub OrdersWithLineItems()
+        Dim main As frmMain = ClientsTests.Started()
+        Dim db As New DBGetSet()
+        RunSQL("insert into SuppliersMain (CompanyName, AppID) values ('Alpha Beauty', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ItemsMainSalon (ItemName, ItemCode, ItemType, Cost, Quantity, AppID) values ('Shampoo', 'SH1', 'Products', 12.5, 4, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ItemsMainSalon (ItemName, ItemCode, ItemType, Cost, Quantity, AppID) values ('Gel', 'GE1', 'Products', 3, 0, '" & strPublicAppID & "')", "test")
+        WithOrders(main, Sub(list)
+                             Answer(Of frmPurchaseOrdersMod)(Sub(m)
+                                                                 m.btnSave.PerformClick()
+                                                                 m.txtInvoiceNumber.Text = "INV-1"
+                                                                 m.cmbSupplier.SelectedIndex = 0
+                                                                 Answer(Of frmPurchaseOrdersLineItems)(Sub(f)
+                                                                                                           f.btnAddItem.PerformClick()
+                                                                                                           AddLine(f, "Shampoo", Nothing, "3")
+                                                                                                           AddLine(f, "Gel", "4.00", "2")
+                                                                                                           Assert.Equal(FormatNumber2(45.5), f.txtSubTotal.Text)
+                                                                                                           Assert.Equal(FormatNumber2(45.5), f.txtGrandTotal.Text)
+                                                                                                           Assert.Equal(2, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                                                                                                           f.btnClose.PerformClick()
+                                                                                                       End Sub)
+                                                                 m.btnLineItems.PerformClick()
+                                                                 m.btnClose.PerformClick()
+                                                             End Sub)
+                             list.btnAdd.PerformClick()
+                             Answer(Of frmPurchaseOrdersMod)(Sub(m)
+                                                                 m.txtInvoiceNumber.Text = "INV-2"
+                                                                 m.cmbSupplier.SelectedIndex = 0
+                                                                 m.btnSave.PerformClick()
+                                                                 m.btnClose.PerformClick()
+                                                             End Sub)
+                             list.btnAdd.PerformClick()
+                         End Sub)
+        Assert.Equal({"Invalid Invoice Number.", "Invalid Item Name."}, Messages.ToArray())
+        Assert.Equal(2, CInt(db.GetRecordCount("select ID from PurchaseOrdersItems where PurchaseOrderID=(select ID from PurchaseOrdersMain where InvoiceNumber='INV-1' and SupplierName='Alpha Beauty')")))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersItems where ItemCode='SH1' and Qty=3 and SinglePrice=12.5 and TotalPrice=37.5")))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersItems where ItemCode='GE1' and Qty=2 and SinglePrice=4 and TotalPrice=8")))
+
+        WithOrders(main, Sub(list)
+                             Assert.Equal({"INV-1", "INV-2"}, Names(list.ListBox1))
+                             list.ListBox1.SelectedIndex = 1
+                             Answer(Of frmPurchaseOrdersMod)(Sub(m)
+                                                                 Assert.Equal("INV-2", m.txtInvoiceNumber.Text)
+                                                                 Assert.Equal("Alpha Beauty", m.cmbSupplier.Text)
+                                                                 m.dtInvoiceDate.Value = New Date(2026, 3, 2)
+                                                                 m.btnSave.PerformClick()
+                                                                 m.btnClose.PerformClick()
+                                                             End Sub)
+                             list.btnEdit.PerformClick()
+                             MessageAnswer = DialogResult.Yes
+                             list.ListBox1.SelectedIndex = 0
+                             list.btnDelete.PerformClick()
+                             Assert.Equal({"INV-2"}, Names(list.ListBox1))
+                         End Sub)
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersMain")))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersMain where InvoiceNumber='INV-2' and InvoiceDate>'3/1/2026' and InvoiceDate<'3/3/2026'")))
+    End Sub
+
+End Class
