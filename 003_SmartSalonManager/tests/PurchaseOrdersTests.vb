@@ -26,6 +26,8 @@ Public Class PurchaseOrdersTests
     Public Sub OrdersWithLineItems()
         Dim main As frmMain = ClientsTests.Started()
         Dim db As New DBGetSet()
+        ' What the forms showed, checked once they are closed (a failed check inside a dialog would leave it open).
+        Dim seen As New List(Of String)
         RunSQL("insert into SuppliersMain (CompanyName, AppID) values ('Alpha Beauty', '" & strPublicAppID & "')", "test")
         RunSQL("insert into ItemsMainSalon (ItemName, ItemCode, ItemType, Cost, Quantity, AppID) values ('Shampoo', 'SH1', 'Products', 12.5, 4, '" & strPublicAppID & "')", "test")
         RunSQL("insert into ItemsMainSalon (ItemName, ItemCode, ItemType, Cost, Quantity, AppID) values ('Gel', 'GE1', 'Products', 3, 0, '" & strPublicAppID & "')", "test")
@@ -37,10 +39,8 @@ Public Class PurchaseOrdersTests
                                                                  Answer(Of frmPurchaseOrdersLineItems)(Sub(f)
                                                                                                            f.btnAddItem.PerformClick()
                                                                                                            AddLine(f, "Shampoo", Nothing, "3")
-                                                                                                           AddLine(f, "Gel", "4.00", "2")
-                                                                                                           Assert.Equal(FormatNumber2(45.5), f.txtSubTotal.Text)
-                                                                                                           Assert.Equal(FormatNumber2(45.5), f.txtGrandTotal.Text)
-                                                                                                           Assert.Equal(2, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                                                                                                           AddLine(f, "Gel", "4.00", "0")
+                                                                                                           seen.Add(f.txtSubTotal.Text & " " & f.txtGrandTotal.Text & " " & f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
                                                                                                            f.btnClose.PerformClick()
                                                                                                        End Sub)
                                                                  m.btnLineItems.PerformClick()
@@ -56,28 +56,33 @@ Public Class PurchaseOrdersTests
                              list.btnAdd.PerformClick()
                          End Sub)
         Assert.Equal({"Invalid Invoice Number.", "Invalid Item Name."}, Messages.ToArray())
+        Assert.Equal({FormatNumber2(41.5) & " " & FormatNumber2(41.5) & " 2"}, seen.ToArray())
+        seen.Clear()
         Assert.Equal(2, CInt(db.GetRecordCount("select ID from PurchaseOrdersItems where PurchaseOrderID=(select ID from PurchaseOrdersMain where InvoiceNumber='INV-1' and SupplierName='Alpha Beauty')")))
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersItems where ItemCode='SH1' and Qty=3 and SinglePrice=12.5 and TotalPrice=37.5")))
-        Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersItems where ItemCode='GE1' and Qty=2 and SinglePrice=4 and TotalPrice=8")))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersItems where ItemCode='GE1' and Qty=1 and SinglePrice=4 and TotalPrice=4")))
 
         WithOrders(main, Sub(list)
-                             Assert.Equal({"INV-1", "INV-2"}, Names(list.ListBox1))
-                             list.ListBox1.SelectedIndex = 1
+                             seen.Add(String.Join(",", Names(list.ListBox1)))
+                             list.cmbFind.Text = "2"
+                             list.btnFind.PerformClick()
+                             seen.Add(String.Join(",", Names(list.ListBox1)))
+                             list.ListBox1.SelectedIndex = 0
                              Answer(Of frmPurchaseOrdersMod)(Sub(m)
-                                                                 Assert.Equal("INV-2", m.txtInvoiceNumber.Text)
-                                                                 Assert.Equal("Alpha Beauty", m.cmbSupplier.Text)
+                                                                 seen.Add(m.txtInvoiceNumber.Text & " " & m.cmbSupplier.Text)
                                                                  m.dtInvoiceDate.Value = New Date(2026, 3, 2)
                                                                  m.btnSave.PerformClick()
                                                                  m.btnClose.PerformClick()
                                                              End Sub)
                              list.btnEdit.PerformClick()
+                             seen.Add(CStr(db.GetRecordCount("select ID from PurchaseOrdersMain where InvoiceNumber='INV-2' and InvoiceDate>'3/1/2026' and InvoiceDate<'3/3/2026'")))
                              MessageAnswer = DialogResult.Yes
-                             list.ListBox1.SelectedIndex = 0
                              list.btnDelete.PerformClick()
-                             Assert.Equal({"INV-2"}, Names(list.ListBox1))
+                             seen.Add(String.Join(",", Names(list.ListBox1)))
                          End Sub)
+        Assert.Equal({"INV-1,INV-2", "INV-2", "INV-2 Alpha Beauty", "1", ""}, seen.ToArray())
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersMain")))
-        Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersMain where InvoiceNumber='INV-2' and InvoiceDate>'3/1/2026' and InvoiceDate<'3/3/2026'")))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersMain where InvoiceNumber='INV-1'")))
     End Sub
 
 End Class
