@@ -99,7 +99,7 @@ Public Class frmServiceCategoriesMain
         Try
             ' With no selection the cast yields Nothing and the call throws; the empty Catch then
             ' leaves intCategoryID and strCategoryName holding their earlier values.
-            intCategoryID = CType(ListBox1.SelectedItem, VDPair).Value()
+            intCategoryID = CType(ListBox1.SelectedItem, VDPair).Value
             strCategoryName = ListBox1.Text
             ' Only a positive ID arms the delete button; btnDelete_Click exits early until this
             ' has happened.

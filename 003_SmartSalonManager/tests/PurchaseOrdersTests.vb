@@ -1,4 +1,4 @@
-''' <summary>Purchase orders with their line items, as the products list's Stock In button opens them.</summary>
+''' <summary>Purchase orders with their line items, as the products list's Stock In button opens them; service category colours.</summary>
 Public Class PurchaseOrdersTests
 
     Private Shared Function Names(ByVal list As ListBox) As String()
@@ -83,6 +83,52 @@ Public Class PurchaseOrdersTests
         Assert.Equal({"INV-1,INV-2", "INV-2", "INV-2 Alpha Beauty", "1", ""}, seen.ToArray())
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersMain")))
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from PurchaseOrdersMain where InvoiceNumber='INV-1'")))
+    End Sub
+
+    ''' <summary>Opens a category form from Services > Service Categories and picks the colour in the colour dialog the job shows.</summary>
+    Private Shared Sub SaveCategory(ByVal name As String, ByVal colour As Drawing.Color, ByVal index As Integer)
+        Answer(Of frmServiceCategoriesMod)(Sub(f)
+                                               f.txtCategoryName.Text = name
+                                               f.ColorDialog1.Color = colour
+                                               f.btnChooseNewColor.PerformClick()
+                                               f.btnSaveAndCLose.PerformClick()
+                                               If f.Visible Then f.Close()
+                                           End Sub)
+        Answer(Of frmServiceCategoriesMain)(Sub(f)
+                                                If index < 0 Then
+                                                    f.btnAdd.PerformClick()
+                                                Else
+                                                    f.ListBox1.SelectedIndex = index
+                                                    f.btnEdit.PerformClick()
+                                                End If
+                                                f.Close()
+                                            End Sub)
+        OpenForm(Of frmItemsMain)().btnServiceCategories.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ServiceCategoryColours()
+        Dim main As frmMain = ClientsTests.Started()
+        Dim db As New DBGetSet()
+        ' Accepts the colour dialog (Mono's CommonDialog form) as a user would.
+        Dim picker As New Timer With {.Interval = 50}
+        AddHandler picker.Tick, Sub()
+                                    For Each open As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Visible AndAlso o.GetType().Name = "DialogForm").ToList()
+                                        open.DialogResult = DialogResult.OK
+                                    Next
+                                End Sub
+        picker.Start()
+        main.ToolStripButtonServices.PerformClick()
+        SaveCategory("Hair", Drawing.Color.Teal, -1)
+        SaveCategory("Nails", Drawing.Color.Plum, -1)
+        SaveCategory("Hair", Drawing.Color.Red, -1)
+        Assert.Equal({"Invalid category."}, Messages.ToArray())
+        RunSQL("insert into ItemsMainSalon (ItemName, ItemType, CategoryID, AppID) select 'Cut', 'Services', ID, AppID from ServiceCategoriesMain where CategoryName='Hair'", "test")
+        SaveCategory("Hair", Drawing.Color.Gold, 0)
+        picker.Dispose()
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from ServiceCategoriesMain where CategoryName='Hair' and Color=" & Drawing.Color.Gold.ToArgb())))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from ServiceCategoriesMain where CategoryName='Nails' and Color=" & Drawing.Color.Plum.ToArgb())))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from ItemsMainSalon where ItemName='Cut' and AppointmentsSsColor=" & Drawing.Color.Gold.ToArgb())))
     End Sub
 
 End Class
