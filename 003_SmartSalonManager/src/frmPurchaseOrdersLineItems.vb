@@ -383,7 +383,7 @@ Public Class frmPurchaseOrdersLineItems
         Try
 
             ' Unit cost comes from the cost box as typed. dblCost from the last lookup goes to
-            ' column 18 separately.
+            ' the Cost column separately.
             Dim dblLaborPrice As Double = Val(txtCost.Text)
 
             ' Total up line items on this work order...
