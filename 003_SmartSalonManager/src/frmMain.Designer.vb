@@ -252,7 +252,6 @@ Partial Class frmMain
         Me.SalesToolStripMenuItem1.Name = "SalesToolStripMenuItem1"
         Me.SalesToolStripMenuItem1.Size = New System.Drawing.Size(182, 22)
         Me.SalesToolStripMenuItem1.Text = "&Sales By Employee"
-        Me.SalesToolStripMenuItem1.Visible = False
         '
         'ProductReportsToolStripMenuItem
         '
@@ -318,7 +317,6 @@ Partial Class frmMain
         Me.DayCloseToolStripMenuItem.Name = "DayCloseToolStripMenuItem"
         Me.DayCloseToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
         Me.DayCloseToolStripMenuItem.Text = "&Day Close"
-        Me.DayCloseToolStripMenuItem.Visible = False
         '
         'EndOfDayToolStripMenuItem
         '
@@ -884,7 +882,6 @@ Partial Class frmMain
         Me.ToolStripButtonReminders.Size = New System.Drawing.Size(67, 67)
         Me.ToolStripButtonReminders.Text = "Reminders"
         Me.ToolStripButtonReminders.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.ToolStripButtonReminders.Visible = False
         '
         'ToolStripButtonExit
         '
