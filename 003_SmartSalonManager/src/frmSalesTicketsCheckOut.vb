@@ -332,7 +332,7 @@ Public Class frmSalesTicketsCheckOut
         strSQL = strSQL & "" & intCustomerID & ","
         strSQL = strSQL & "'" & intSalesTicketsMainID & "',"
         strSQL = strSQL & "'" & TranslateDates.MakeUSDate(Date.Today) & "',"
-        strSQL = strSQL & "" & Val(txtDispRedemption.Text) & ""
+        strSQL = strSQL & "" & Val(txtDispRedemption.Text) * GetNumberSetting("Settings" & strPublicAppInitials, "RedemptionPoint") & ""
         strSQL = strSQL & ")"
 
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name())
@@ -1131,7 +1131,7 @@ Public Class frmSalesTicketsCheckOut
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
         strReceipt = strReceipt & vbCrLf
-        strReceipt = strReceipt & "Subtotal " & vbTab & vbTab & FormatReceiptNumbers(dblSalesTotal) & vbCrLf
+        strReceipt = strReceipt & "Subtotal " & vbTab & vbTab & FormatReceiptNumbers(dblSubTotal) & vbCrLf
         If Val(txtDispTax2.Text) > 0 Then
             strReceipt = strReceipt & "Tax1" & vbTab & vbTab & FormatReceiptNumbers(dblTax1) & vbCrLf
             strReceipt = strReceipt & "Tax2" & vbTab & vbTab & FormatReceiptNumbers(dblTax2) & vbCrLf

@@ -194,6 +194,7 @@ Public Class frmSalesTicketsMod
                     ' balance into 0.
                     CityStateZIPAppendCode = CityStateZIPAppendCode & "Loyalty Points " & Val("" & dr("LoyaltyPoints"))
                     frmSalesTicketsMain.intCustomerID = dr("ID")
+                    txtLoyaltyPoints.Text = GetNumberOfLoyaltyPointsForThisCustomer(frmSalesTicketsMain.intCustomerID)
                 End If
 
             End If
@@ -484,7 +485,7 @@ Public Class frmSalesTicketsMod
             strSQL = strSQL & "Employee2ID=" & frmSalesTicketsMain.intEmployee2ID & ", "
             ' Saving always marks the ticket open and sets TotalCost to 0, whatever they held
             ' before.
-            strSQL = strSQL & "Closed=0, "
+            strSQL = strSQL & "Closed=0, Removed=0, "
             ' In Edit mode this is the number read at load. In Add mode it is the number drawn by
             ' GetOrderNumber.
             strSQL = strSQL & "OrderNumber=" & lngOrderNumber & " "

@@ -14,6 +14,8 @@ Public Class frmToolsLoyaltyPoints
     Private Sub frmToolsLoyaltyPoints_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Escape closes the form without saving.
         Me.CancelButton = btnClose
+        ClearFields()
+        ReadData()
     End Sub
 
     Private Sub txtAward_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAward.LostFocus

@@ -1,0 +1,235 @@
+''' <summary>
+''' The sales tickets list from the main window (new, find, edit, delete, check out, print),
+''' checkout by check and gift certificate, tan packages and gift certificates sold, loyalty
+''' points earned and redeemed, receipts and the cash drawer through the device stand-ins, the
+''' checkout touch pad, and the rules they rest on.
+''' </summary>
+Public Class TicketsTests
+
+    ''' <summary>SalesTests' salon plus a second client, a tan package, a gift certificate; no receipt printing.</summary>
+    Private Shared Sub Salon()
+        SalesTests.SalonWithProduct()
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, AppID) values ('Bob', 'Ray', 'Bob Ray', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into TanningPackages" & strPublicAppInitials & " (ItemCode, PackageName, PackageType, NumberOfTans, NumberOfMonths, Price, Tax1, Tax2, Cost, Duration) values ('T10', '10 Tans', 'Tans', 10, 0, 50, 0, 0, 0, 20)", "test")
+        RunSQL("insert into GiftCertsMain (ItemCode, GiftCertName, ExpirationAmount, ExpirationType, Price, DollarAmount, AppID) values ('G25', 'Gift 25', 1, 'Years', 25, 25, '" & strPublicAppID & "')", "test")
+        RunSQL("update Settings" & strPublicAppInitials & " set CurrentGiftCertNumber=1000", "test")
+        Smart_Salon_Manager.My.MySettings.Default.USBCashDrawer = False
+        Smart_Salon_Manager.My.MySettings.Default.PrintReceipts = False
+        Smart_Salon_Manager.My.MySettings.Default.ReceiptPrinterName = ""
+    End Sub
+
+    Private Shared Function SalesList() As frmSalesTicketsMain
+        Smart_Salon_Manager.My.MyProject.Forms.frmMain.ToolStripButtonSalesTickets.PerformClick()
+        Return Smart_Salon_Manager.My.MyProject.Forms.frmSalesTicketsMain
+    End Function
+
+    ''' <summary>Sales, Add, the client, employee 1, then the work on the ticket window (closed after).</summary>
+    Private Shared Sub Ticket(ByVal client As String, ByVal work As Action(Of frmSalesTicketsMod))
+        Answer(Of frmSalesTicketsFindCustomer)(Sub(f)
+                                                   f.cmbFind.Text = client
+                                                   f.btnSelectCustomer.PerformClick()
+                                                   If f.Visible Then f.Close()
+                                               End Sub)
+        Answer(Of frmSalesTicketsMod)(Sub(m)
+                                          m.cmbEmployee1.SelectedIndex = 0
+                                          work(m)
+                                          If m.Visible Then m.Close()
+                                      End Sub)
+        SalesList().btnAdd.PerformClick()
+    End Sub
+
+    Private Shared Sub Items(ByVal m As frmSalesTicketsMod, ByVal work As Action(Of frmSalesTicketsLineItems))
+        Answer(Of frmSalesTicketsLineItems)(Sub(li)
+                                                work(li)
+                                                li.Close()
+                                            End Sub)
+        m.btnLineItems.PerformClick()
+    End Sub
+
+    Private Shared Sub Add(ByVal li As frmSalesTicketsLineItems, ByVal kind As RadioButton)
+        kind.Checked = True
+        li.cmbDescription.SelectedIndex = 0
+        li.btnAddItem.PerformClick()
+    End Sub
+
+    Private Shared Sub CheckOut(ByVal m As frmSalesTicketsMod, ByVal work As Action(Of frmSalesTicketsCheckOut))
+        Answer(Of frmSalesTicketsCheckOut)(Sub(c)
+                                               work(c)
+                                               If c.Visible Then c.Close()
+                                           End Sub)
+        m.btnTicketCheckOut.PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the grid row of the client as a user does.</summary>
+    Private Shared Sub ClickRow(ByVal grid As DataGridView, ByVal client As String)
+        Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) "" & r.Cells(3).Value = client)
+        grid.CurrentCell = row.Cells(1)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row.Index)})
+    End Sub
+
+    Private Shared Sub Raise(ByVal control As Control, ByVal method As String)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Names(ByVal grid As DataGridView) As String
+        Return String.Join(",", grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) "" & r.Cells(3).Value))
+    End Function
+
+    Private Shared Function DeviceFile(ByVal name As String) As String
+        Dim file As String = IO.Path.Combine(Environment.GetEnvironmentVariable("SQLCE_DRIVE_C"), "Devices", name)
+        Return If(IO.File.Exists(file), IO.File.ReadAllText(file), "")
+    End Function
+
+    Private Shared Function Closed(ByVal client As String) As String
+        Return SalesTests.Text("select Closed as V from SalesTicketsMainSalon where CustomerName='" & client & "'")
+    End Function
+
+    <Fact>
+    Public Sub TicketsListNewFindEditDeleteCheckOutAndPrint()
+        Salon()
+        Ticket("Zed Nobody", Sub(m) Throw New Exception("no ticket for an unknown client"))
+        For Each client As String In {"Ann Lee", "Bob Ray"}
+            Ticket(client, Sub(m)
+                               Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                               m.btnSave.PerformClick()
+                           End Sub)
+        Next
+        Assert.Contains("Invalid Customer.", Messages)
+        Dim list As frmSalesTicketsMain = SalesList()
+        Assert.Equal("Ann Lee,Bob Ray", Names(list.DataGridView1))
+
+        list.txtFindOrderID.Text = SalesTests.Text("select OrderNumber as V from SalesTicketsMainSalon where CustomerName='Bob Ray'")
+        list.btnFind.PerformClick()
+        Assert.Equal("Bob Ray", Names(list.DataGridView1))
+
+        list.radClosedInvoices.Checked = True
+        list.radOpenInvoices.Checked = True
+        ClickRow(list.DataGridView1, "Ann Lee")
+        Answer(Of frmSalesTicketsMod)(Sub(m)
+                                          m.cmbEmployee2.SelectedIndex = 1
+                                          m.btnSave.PerformClick()
+                                          m.Close()
+                                      End Sub)
+        list.btnEdit.PerformClick()
+        Assert.Contains("Order Saved.", Messages)
+        Assert.Equal(SalesTests.Text("select ID as V from EmployeesMain where FullName='Cy Tech'"), SalesTests.Text("select Employee2ID as V from SalesTicketsMainSalon where CustomerName='Ann Lee'"))
+
+        MessageAnswer = DialogResult.Yes
+        ClickRow(list.DataGridView1, "Bob Ray")
+        list.btnDelete.PerformClick()
+        Assert.Equal("Ann Lee", Names(list.DataGridView1))
+        Assert.Equal(1, SalesTests.Number("select count(*) as V from SalesTicketsItemsSalon"))
+
+        ClickRow(list.DataGridView1, "Ann Lee")
+        Answer(Of frmSalesTicketsCheckOut)(Sub(c)
+                                               c.chkPrintSalesTicket.Checked = False
+                                               c.txtCash.Text = "2100"
+                                               c.btnProcessPayment.PerformClick()
+                                           End Sub)
+        list.btnCheckOut.PerformClick()
+        Assert.Equal("True", Closed("Ann Lee"))
+
+        list.radClosedInvoices.Checked = True
+        Assert.Equal("Ann Lee", Names(list.DataGridView1))
+        ClickRow(list.DataGridView1, "Ann Lee")
+        Dim printed As Boolean = False
+        Answer(Of frmRptPaymentReceipt)(Sub(r)
+                                            printed = True
+                                            r.Close()
+                                        End Sub)
+        list.btnPrint.PerformClick()
+        Assert.True(printed)
+    End Sub
+    <Fact>
+    Public Sub CheckoutByCheckMakesTanPackageAndGiftCertificateLiveThenTheCertificatePays()
+        Salon()
+        Dim certificateShown As Boolean = False
+        Answer(Of frmRptGiftCertificate)(Sub(r)
+                                             certificateShown = True
+                                             r.Close()
+                                         End Sub)
+        Ticket("Ann Lee", Sub(m)
+                              Items(m, Sub(li)
+                                           Add(li, li.radTanPkgs)
+                                           Add(li, li.radGiftCertificates)
+                                       End Sub)
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              c.txtCheck.Text = "7500"
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Equal("True", Closed("Ann Lee"))
+        Assert.Equal("Check", SalesTests.Text("select PaymentType as V from SalesMain"))
+        Assert.Equal(75, SalesTests.Number("select CheckAmount as V from SalesMain"))
+        Assert.Equal(10, SalesTests.Number("select MaxNumberOfTans as V from LiveTanningPackages" & strPublicAppInitials & " where CustomerID=(select ID from CustomersMain where FullName='Ann Lee')"))
+        Assert.Equal("1000 25 Not Used", SalesTests.Text("select GiftCertNumber || ' ' || Amount || ' ' || Status as V from LiveGiftCerts"))
+        Assert.True(certificateShown)
+
+        Ticket("Ann Lee", Sub(m) Items(m, Sub(li) Add(li, li.radTanPkgs))) ' the same package again
+        Assert.Contains("This Tanning Package is already live for this customer.", Messages)
+
+        Ticket("Bob Ray", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              c.txtGiftCertNumber.Text = "1000"
+                                              Raise(c.txtGiftCertNumber, "OnLostFocus")
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Equal("True", Closed("Bob Ray"))
+        Assert.Equal("Yes Used", SalesTests.Text("select Status as V from LiveGiftCerts where GiftCertNumber=1000"))
+    End Sub
+
+    <Fact>
+    Public Sub LoyaltySettingsPointsEarnedAtCheckoutAndRedeemed()
+        Salon()
+        RunSQL("update Settings" & strPublicAppInitials & " set EnableLoyaltyPoints=1, AwardPoint=2, RedemptionPoint=5", "test")
+        booPublicEnableLoyaltyPoints = True ' as the main window reads it at start
+        Dim shown As String = ""
+        Answer(Of frmToolsLoyaltyPoints)(Sub(f)
+                                             shown = f.txtAward.Text & "/" & f.txtRedemption.Text
+                                             f.txtAward.Text = "1"
+                                             f.txtRedemption.Text = "10"
+                                             f.btnSaveAndClose.PerformClick()
+                                         End Sub)
+        Smart_Salon_Manager.My.MyProject.Forms.frmMain.LoyaltyPointSettingsToolStripMenuItem.PerformClick()
+        Assert.Equal("2/5", shown)
+
+        Ticket("Ann Lee", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "2"))
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              c.txtCash.Text = "4200"
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Equal(40, SalesTests.Number("select PointsAwarded as V from LoyaltyPointsMain" & strPublicAppInitials)) ' 40.00 before tax at 1 point a dollar
+
+        Dim pointsShown As String = ""
+        Dim due As String = ""
+        Ticket("Ann Lee", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              pointsShown = m.txtLoyaltyPoints.Text
+                              Answer(Of frmSalesTicketsRedeemLoyaltyPoints)(Sub(r)
+                                                                                r.txtPointsToBeRedeemed.Text = "50"
+                                                                                r.btnSave.PerformClick() ' more than the 40 she has
+                                                                                r.txtPointsToBeRedeemed.Text = "30"
+                                                                                r.btnSave.PerformClick()
+                                                                            End Sub)
+                              m.btnRedeemLoyaltyPoints.PerformClick()
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              due = c.txtDispSalesTotal.Text
+                                              c.txtCash.Text = "1800"
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Equal("40", pointsShown)
+        Assert.Contains("Points to be redeemed is greater than total points available.", Messages)
+        Assert.Equal("18.00", due) ' 21.00 less the 3.00 that 30 points are worth at 10 a dollar
+        Assert.Equal("True", SalesTests.Text("select Closed as V from SalesTicketsMainSalon where ID=(select max(ID) from SalesTicketsMainSalon)"))
+        Assert.Equal(30, GetNumberOfLoyaltyPointsForThisCustomer(CInt(SalesTests.Number("select ID as V from CustomersMain where FullName='Ann Lee'")))) ' 40 + 20 - 30
+    End Sub
+End Class
