@@ -340,7 +340,7 @@ Public Class frmSalesTicketsCheckOut
     Private Sub ValidateAmountTendered()
         booPassAmtTenderedValidation = True
         Dim dblAmountTendered As Double = Val(txtDispAmtPaid.Text)
-        If dblAmountTendered < Val(txtDispSalesTotal.Text) Then
+        If dblAmountTendered < Val(txtDispSalesTotal.Text) + Val(txtDispRedemption.Text) Then
             booPassAmtTenderedValidation = False
             MsgBox("Amount tendered must be greater than or equal to Amt Due.", MsgBoxStyle.Information)
         End If
@@ -952,7 +952,7 @@ Public Class frmSalesTicketsCheckOut
                         strSQL = strSQL & "'" & TranslateDates.MakeUSDate(Date.Today.ToShortDateString) & "',"
                         strSQL = strSQL & "'" & dtmGiftCertExpireDate & "',"
                         strSQL = strSQL & "'" & intCurrentGiftCertNumber & "',"
-                        strSQL = strSQL & "'" & dr("TotalPrice") & "',"
+                        strSQL = strSQL & "'" & Val("" & dr("TotalPrice")) / Val("" & dr("Qty")) & "',"
                         strSQL = strSQL & "'" & "Not Used" & "',"
                         strSQL = strSQL & "" & intSalesTicketsMainID & ","
                         strSQL = strSQL & "" & strPublicAppID & ")"

@@ -139,6 +139,8 @@ Public Class TicketsTests
                                         End Sub)
         list.btnPrint.PerformClick()
         Assert.True(printed)
+        list.btnDelete.PerformClick() ' a closed ticket takes its sale with it
+        Assert.Equal(0, SalesTests.Number("select count(*) as V from SalesMain where OrderID>0"))
     End Sub
     <Fact>
     Public Sub CheckoutByCheckMakesTanPackageAndGiftCertificateLiveThenTheCertificatePays()
@@ -231,5 +233,157 @@ Public Class TicketsTests
         Assert.Equal("18.00", due) ' 21.00 less the 3.00 that 30 points are worth at 10 a dollar
         Assert.Equal("True", SalesTests.Text("select Closed as V from SalesTicketsMainSalon where ID=(select max(ID) from SalesTicketsMainSalon)"))
         Assert.Equal(30, GetNumberOfLoyaltyPointsForThisCustomer(CInt(SalesTests.Number("select ID as V from CustomersMain where FullName='Ann Lee'")))) ' 40 + 20 - 30
+    End Sub
+    <Fact>
+    Public Sub CheckoutPrintsTheReceiptAndOpensTheDrawer()
+        Salon()
+        Smart_Salon_Manager.My.MySettings.Default.USBCashDrawer = True
+        Smart_Salon_Manager.My.MySettings.Default.PrintReceipts = True
+        Ticket("Ann Lee", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              m.btnTicketCheckOut.PerformClick() ' no receipt printer chosen yet
+                          End Sub)
+        Assert.Contains("No Receipt Printer Selected." & vbNewLine & "Select a receipt printer in Settings.", Messages)
+        Assert.Equal("False", Closed("Ann Lee"))
+
+        Smart_Salon_Manager.My.MySettings.Default.ReceiptPrinterName = "Receipts"
+        Ticket("Bob Ray", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = True
+                                              c.txtCash.Text = "2100"
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Equal("True", Closed("Bob Ray"))
+        Dim receipt As String = DeviceFile("receipt-printer.txt")
+        Assert.Contains("printer ""Receipts""", receipt)
+        Assert.Contains("P1" & vbTab & "Shampoo" & vbTab & "         20.00", receipt)
+        Assert.Contains("Subtotal " & vbTab & vbTab & "         20.00", receipt)
+        Assert.Equal(1, DeviceFile("cash-drawer.log").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length)
+        SalesList().btnOpenCashDrawer.PerformClick()
+        Assert.Equal(2, DeviceFile("cash-drawer.log").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length)
+    End Sub
+
+    Private Shared Sub TouchPad(ByVal c As frmSalesTicketsCheckOut, ByVal keys As String, ByVal tender As Func(Of frmSalesTicketsTouchPad, Button))
+        Answer(Of frmSalesTicketsTouchPad)(Sub(t)
+                                               For Each key As Char In keys
+                                                   CType(t.Controls.Find("btnKey" & key, True)(0), Button).PerformClick()
+                                               Next
+                                               tender(t).PerformClick()
+                                           End Sub)
+        c.btnTouchPad.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub TouchPadKeysCashAndTipIntoCheckout()
+        Salon()
+        Dim keyed As String = ""
+        Ticket("Ann Lee", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              TouchPad(c, "2100", Function(t) t.btnCash)
+                                              TouchPad(c, "50", Function(t) t.btnTip)
+                                              keyed = c.txtCash2.Text & " " & c.txtTipAmt2.Text
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Equal("21.00 0.50", keyed)
+        Assert.Equal("True", Closed("Ann Lee"))
+        Assert.Equal(0.5, SalesTests.Number("select Amount as V from TipsMain" & strPublicAppInitials), 2)
+
+        Ticket("Bob Ray", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              TouchPad(c, "1000", Function(t) t.btnCheck) ' 10.00 of 21.00
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Contains("Amount tendered must be greater than or equal to Amt Due.", Messages)
+        Assert.Equal("False", Closed("Bob Ray"))
+    End Sub
+
+    <Fact>
+    Public Sub LoyaltyRedemptionRules()
+        Salon()
+        RunSQL("update Settings" & strPublicAppInitials & " set EnableLoyaltyPoints=1, AwardPoint=10, RedemptionPoint=10", "test")
+        RunSQL("insert into LoyaltyPointsMain" & strPublicAppInitials & " (CustomerID, PointsAwarded, PointsRedeemed, ExpireDate) select ID, 300, 0, '" & Date.Today.AddYears(1).ToString("MM/dd/yyyy") & "' from CustomersMain where FullName='Ann Lee'", "test")
+        booPublicEnableLoyaltyPoints = True
+        Dim awarded As String = ""
+        Ticket("Ann Lee", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              Answer(Of frmSalesTicketsRedeemLoyaltyPoints)(Sub(r)
+                                                                                r.txtPointsToBeRedeemed.Text = "250" ' 25.00 on a 20.00 ticket
+                                                                                r.btnSave.PerformClick()
+                                                                                r.txtPointsToBeRedeemed.Text = "5" ' less than a dollar
+                                                                                r.btnSave.PerformClick()
+                                                                                r.txtPointsToBeRedeemed.Text = "30" ' 3.00
+                                                                                r.btnSave.PerformClick()
+                                                                            End Sub)
+                              m.btnRedeemLoyaltyPoints.PerformClick()
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              awarded = c.txtLoyaltyPointsAwarded.Text
+                                              c.txtCash.Text = "1500" ' with the 3.00 redeemed, 3.00 short of 21.00
+                                              c.btnProcessPayment.PerformClick()
+                                              c.txtCash.Text = "1800"
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Contains("Points to be redeemed is greater than Sales ticket amount." & vbCrLf & "Reduce points to be redeemed.", Messages)
+        Assert.Contains("Points to be redeemed must equal or be greater than $1.)", Messages)
+        Assert.Contains("Amount tendered must be greater than or equal to Amt Due.", Messages)
+        Assert.Equal("2", awarded) ' 20.00 at 10 dollars a point
+        Assert.Equal(18, SalesTests.Number("select CashAmount as V from SalesMain"))
+        Assert.Equal(272, GetNumberOfLoyaltyPointsForThisCustomer(CInt(SalesTests.Number("select ID as V from CustomersMain where FullName='Ann Lee'")))) ' 300 + 2 - 30
+    End Sub
+
+    <Fact>
+    Public Sub GiftCertificatesSoldByTheTwoAndPartPayment()
+        Salon()
+        Answer(Of frmRptGiftCertificate)(Sub(r) r.Close())
+        Answer(Of frmRptGiftCertificate)(Sub(r) r.Close())
+        Ticket("Ann Lee", Sub(m)
+                              Items(m, Sub(li)
+                                           li.radGiftCertificates.Checked = True
+                                           li.cmbDescription.SelectedIndex = 0
+                                           li.txtQty.Text = "2"
+                                           li.btnAddItem.PerformClick()
+                                       End Sub)
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              c.txtCash.Text = "5000"
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Equal("1000 25,1001 25", SalesTests.Text("select group_concat(GiftCertNumber || ' ' || Amount) as V from LiveGiftCerts"))
+        Assert.Equal(2, SalesTests.Number("select count(*) as V from GiftCerting"))
+
+        Dim applied As String = ""
+        Ticket("Bob Ray", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "2"))
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              c.txtGiftCertNumber.Text = "1001"
+                                              Raise(c.txtGiftCertNumber, "OnLostFocus")
+                                              applied = c.txtGiftCert2.Text
+                                              c.txtCash.Text = "1700" ' 25.00 + 17.00 = 42.00
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub)
+        Assert.Equal("25.00", applied)
+        Assert.Equal("True", Closed("Bob Ray"))
+        Assert.Equal("Yes Used", SalesTests.Text("select Status as V from LiveGiftCerts where GiftCertNumber=1001"))
+
+        Ticket("Bob Ray", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              CheckOut(m, Sub(c)
+                                              c.txtGiftCertNumber.Text = "1001" ' used up
+                                              Raise(c.txtGiftCertNumber, "OnLostFocus")
+                                          End Sub)
+                          End Sub)
+        Assert.Contains("Gift Certificate Number 1001 not found." & vbCrLf & "Please re-enter.", Messages)
     End Sub
 End Class
