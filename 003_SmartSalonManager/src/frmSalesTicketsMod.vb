@@ -714,6 +714,7 @@ Public Class frmSalesTicketsMod
 
     Private Sub btnRedeemLoyaltyPoints_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRedeemLoyaltyPoints.Click
         frmSalesTicketsRedeemLoyaltyPoints.ShowDialog()
+        SumEverything()
     End Sub
 
     Private Sub ValidateSecurity()

@@ -88,6 +88,21 @@ Public Class TicketsTests
     Public Sub TicketsListNewFindEditDeleteCheckOutAndPrint()
         Salon()
         Ticket("Zed Nobody", Sub(m) Throw New Exception("no ticket for an unknown client"))
+        MessageAnswer = DialogResult.Yes
+        Answer(Of frmSalesTicketsFindCustomer)(Sub(f)
+                                                   f.cmbFind.Text = "Cal New"
+                                                   Raise(f.cmbFind, "OnLostFocus") ' not a client yet: added
+                                                   f.btnSelectCustomer.PerformClick()
+                                               End Sub)
+        Dim newClient As String = ""
+        Answer(Of frmSalesTicketsMod)(Sub(m)
+                                          newClient = m.txtCustomerInfo.Text
+                                          m.Close()
+                                      End Sub)
+        SalesList().btnAdd.PerformClick()
+        MessageAnswer = DialogResult.OK
+        Assert.Contains("Cal New does not exist.  Add as a new customer?", Messages)
+        Assert.StartsWith("Cal New" & vbNewLine, newClient)
         For Each client As String In {"Ann Lee", "Bob Ray"}
             Ticket(client, Sub(m)
                                Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
@@ -221,6 +236,7 @@ Public Class TicketsTests
                                                                                 r.btnSave.PerformClick()
                                                                             End Sub)
                               m.btnRedeemLoyaltyPoints.PerformClick()
+                              pointsShown &= " " & m.txtLoyaltyPointsRedemption.Text
                               CheckOut(m, Sub(c)
                                               c.chkPrintSalesTicket.Checked = False
                                               due = c.txtDispSalesTotal.Text
@@ -228,7 +244,7 @@ Public Class TicketsTests
                                               c.btnProcessPayment.PerformClick()
                                           End Sub)
                           End Sub)
-        Assert.Equal("40", pointsShown)
+        Assert.Equal("40 3.00", pointsShown)
         Assert.Contains("Points to be redeemed is greater than total points available.", Messages)
         Assert.Equal("18.00", due) ' 21.00 less the 3.00 that 30 points are worth at 10 a dollar
         Assert.Equal("True", SalesTests.Text("select Closed as V from SalesTicketsMainSalon where ID=(select max(ID) from SalesTicketsMainSalon)"))
