@@ -23,18 +23,20 @@ Public Class TicketsTests
         Return Smart_Salon_Manager.My.MyProject.Forms.frmSalesTicketsMain
     End Function
 
-    ''' <summary>Sales, Add, the client, employee 1, then the work on the ticket window (closed after).</summary>
+    ''' <summary>Sales, Add, the client, employee 1, then the work on the ticket window (closed after); no work where no ticket window may open.</summary>
     Private Shared Sub Ticket(ByVal client As String, ByVal work As Action(Of frmSalesTicketsMod))
         Answer(Of frmSalesTicketsFindCustomer)(Sub(f)
                                                    f.cmbFind.Text = client
                                                    f.btnSelectCustomer.PerformClick()
                                                    If f.Visible Then f.Close()
                                                End Sub)
-        Answer(Of frmSalesTicketsMod)(Sub(m)
-                                          m.cmbEmployee1.SelectedIndex = 0
-                                          work(m)
-                                          If m.Visible Then m.Close()
-                                      End Sub)
+        If work IsNot Nothing Then
+            Answer(Of frmSalesTicketsMod)(Sub(m)
+                                              m.cmbEmployee1.SelectedIndex = 0
+                                              work(m)
+                                              If m.Visible Then m.Close()
+                                          End Sub)
+        End If
         SalesList().btnAdd.PerformClick()
     End Sub
 
@@ -87,7 +89,8 @@ Public Class TicketsTests
     <Fact>
     Public Sub TicketsListNewFindEditDeleteCheckOutAndPrint()
         Salon()
-        Ticket("Zed Nobody", Sub(m) Throw New Exception("no ticket for an unknown client"))
+        Ticket("Zed Nobody", Nothing)
+        Assert.Contains("Invalid Customer.", Messages)
         MessageAnswer = DialogResult.Yes
         Answer(Of frmSalesTicketsFindCustomer)(Sub(f)
                                                    f.cmbFind.Text = "Cal New"
@@ -109,7 +112,9 @@ Public Class TicketsTests
                                m.btnSave.PerformClick()
                            End Sub)
         Next
-        Assert.Contains("Invalid Customer.", Messages)
+        Ticket("Ann Lee", Nothing) ' a second ticket today only when confirmed
+        Assert.Contains("A Sales Ticket for this customer on this date already exists." & vbCrLf & "Continue?", Messages)
+        Assert.Equal(2, SalesTests.Number("select count(*) as V from SalesTicketsMainSalon"))
         Dim list As frmSalesTicketsMain = SalesList()
         Assert.Equal("Ann Lee,Bob Ray", Names(list.DataGridView1))
 
