@@ -332,7 +332,7 @@ Public Class frmSalesTicketsCheckOut
         strSQL = strSQL & "" & intCustomerID & ","
         strSQL = strSQL & "'" & intSalesTicketsMainID & "',"
         strSQL = strSQL & "'" & TranslateDates.MakeUSDate(Date.Today) & "',"
-        strSQL = strSQL & "" & Val(txtDispRedemption.Text) & ""
+        strSQL = strSQL & "" & Val(txtDispRedemption.Text) * GetNumberSetting("Settings" & strPublicAppInitials, "RedemptionPoint") & ""
         strSQL = strSQL & ")"
 
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name())
@@ -340,7 +340,7 @@ Public Class frmSalesTicketsCheckOut
     Private Sub ValidateAmountTendered()
         booPassAmtTenderedValidation = True
         Dim dblAmountTendered As Double = Val(txtDispAmtPaid.Text)
-        If dblAmountTendered < Val(txtDispSalesTotal.Text) Then
+        If dblAmountTendered < Val(txtDispSalesTotal.Text) + Val(txtDispRedemption.Text) Then
             booPassAmtTenderedValidation = False
             MsgBox("Amount tendered must be greater than or equal to Amt Due.", MsgBoxStyle.Information)
         End If
@@ -952,7 +952,7 @@ Public Class frmSalesTicketsCheckOut
                         strSQL = strSQL & "'" & TranslateDates.MakeUSDate(Date.Today.ToShortDateString) & "',"
                         strSQL = strSQL & "'" & dtmGiftCertExpireDate & "',"
                         strSQL = strSQL & "'" & intCurrentGiftCertNumber & "',"
-                        strSQL = strSQL & "'" & dr("TotalPrice") & "',"
+                        strSQL = strSQL & "'" & Val("" & dr("TotalPrice")) / Val("" & dr("Qty")) & "',"
                         strSQL = strSQL & "'" & "Not Used" & "',"
                         strSQL = strSQL & "" & intSalesTicketsMainID & ","
                         strSQL = strSQL & "" & strPublicAppID & ")"
@@ -1131,7 +1131,7 @@ Public Class frmSalesTicketsCheckOut
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
         strReceipt = strReceipt & vbCrLf
-        strReceipt = strReceipt & "Subtotal " & vbTab & vbTab & FormatReceiptNumbers(dblSalesTotal) & vbCrLf
+        strReceipt = strReceipt & "Subtotal " & vbTab & vbTab & FormatReceiptNumbers(dblSubTotal) & vbCrLf
         If Val(txtDispTax2.Text) > 0 Then
             strReceipt = strReceipt & "Tax1" & vbTab & vbTab & FormatReceiptNumbers(dblTax1) & vbCrLf
             strReceipt = strReceipt & "Tax2" & vbTab & vbTab & FormatReceiptNumbers(dblTax2) & vbCrLf
