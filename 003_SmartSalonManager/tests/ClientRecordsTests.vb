@@ -1,0 +1,168 @@
+''' <summary>
+''' What the client form shows of a client's records: visits, purchases and their detail by type,
+''' tan packages, printed formulas, a picture from a file and the webcam, each reached from the
+''' main window's Clients list.
+''' </summary>
+Public Class ClientRecordsTests
+
+    ''' <summary>From the main window: Clients, the client named, Edit; the action runs on the client form.</summary>
+    Private Shared Sub OpenClient(ByVal name As String, ByVal action As Action(Of frmCustomersMod))
+        Smart_Salon_Manager.My.MyProject.Forms.frmMain.ToolStripButtonClients.PerformClick()
+        Dim list As frmCustomersMain = OpenForm(Of frmCustomersMain)()
+        list.ListBox1.SelectedIndex = list.ListBox1.FindStringExact(name)
+        Answer(Of frmCustomersMod)(Sub(f)
+                                       action(f)
+                                       If f.Visible Then f.Close()
+                                   End Sub)
+        list.btnEdit.PerformClick()
+    End Sub
+
+    ''' <summary>The salon of SalesTests with Ann Lee's row as the client form saves it.</summary>
+    Private Shared Sub Salon()
+        SalesTests.SalonWithProduct()
+        RunSQL("update CustomersMain set PreferredEmployeeID=0, Birthday='1/1/1990', Anniversary='1/1/2010'", "test")
+    End Sub
+
+    Private Shared Function Rows(ByVal grid As DataGridView, ByVal column As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) "" & r.Cells(column).Value.ToString()).ToArray()
+    End Function
+
+    Private Shared Sub Visit(ByVal days As Integer, ByVal service As String, ByVal deleted As Integer, ByVal noShow As Integer)
+        Dim d As Date = Date.Today.AddDays(days)
+        RunSQL("insert into SsAppointmentsMain (StartDate, StartTime, CustomerID, CustomerName, Service1Name, Service2Name, Deleted, NoShow) values ('" &
+               d.ToString("M/d/yyyy", Globalization.CultureInfo.InvariantCulture) & "', '" & d.ToString("M/d/yyyy", Globalization.CultureInfo.InvariantCulture) & " 10:30:00 AM', (select ID from CustomersMain where FullName='Ann Lee'), 'Ann Lee', '" & service & "', 'Blow dry', " & deleted & ", " & noShow & ")", "test")
+    End Sub
+
+    <Fact>
+    Public Sub VisitsPastFutureAndNoShows()
+        Salon()
+        Visit(-10, "Cut", 0, 0)
+        Visit(-3, "Colour", 0, 1)
+        Visit(-2, "Perm", 1, 0)
+        Visit(5, "Trim", 0, 0)
+        Dim past(), future(), noShows() As String
+        Dim detail As String = ""
+        OpenClient("Ann Lee", Sub(f)
+                    Answer(Of frmCustomersVisits)(Sub(v)
+                                                      past = Rows(v.DataGridView1, 3)
+                                                      v.DataGridView1.CurrentCell = v.DataGridView1.Rows(0).Cells(1)
+                                                      v.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v, {v.DataGridView1, New DataGridViewCellEventArgs(1, 0)})
+                                                      detail = v.txtDetail.Text
+                                                      v.radFutureVisits.Checked = True
+                                                      future = Rows(v.DataGridView1, 3)
+                                                      v.radNoShows.Checked = True
+                                                      noShows = Rows(v.DataGridView1, 3)
+                                                      v.btnClose.PerformClick()
+                                                  End Sub)
+                    f.TabControl1.SelectedTab = f.TabPage4
+                    f.btnVisits.PerformClick()
+                End Sub)
+        Assert.Equal({"Colour", "Cut"}, past)
+        Assert.Equal({"Trim"}, future)
+        Assert.Equal({"Colour"}, noShows)
+        Assert.Contains("Colour", detail)
+        Assert.Contains("Blow dry", detail)
+    End Sub
+
+    Private Shared Sub Click(ByVal form As Form, ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(1)
+        form.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {grid, New DataGridViewCellEventArgs(1, row)})
+    End Sub
+
+    ''' <summary>Two tickets checked out for Ann Lee: a shampoo and a cut, then a ten-tan package.</summary>
+    Private Shared Sub TwoSales()
+        RunSQL("insert into ItemsMainSalon (ItemType, ItemCode, ItemName, Price, Tax1, Tax2, Cost, AppID) values ('Services', 'S1', 'Cut', 30, 0, 0, 0, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into TanningPackagesSs (ItemCode, PackageName, PackageType, NumberOfTans, Price, Tax1, Tax2, Cost) values ('T1', 'Ten Tans', 'Number Of Tans', 10, 50, 0, 0, 0)", "test")
+        SalesTests.NewTicket(1, Sub(li)
+                                    SalesTests.AddShampoo(li, "1")
+                                    li.radServices.Checked = True
+                                    li.cmbDescription.SelectedIndex = 0
+                                    li.txtQty.Text = "1"
+                                    li.btnAddItem.PerformClick()
+                                End Sub, Sub(c)
+                                             c.txtCash.Text = "6000"
+                                             c.btnProcessPayment.PerformClick()
+                                         End Sub)
+        SalesTests.NewTicket(1, Sub(li)
+                                    li.radTanPkgs.Checked = True
+                                    li.cmbDescription.SelectedIndex = 0
+                                    li.txtQty.Text = "1"
+                                    li.btnAddItem.PerformClick()
+                                End Sub, Sub(c)
+                                             c.txtCash.Text = "5000"
+                                             c.btnProcessPayment.PerformClick()
+                                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PurchasesAndTheirDetailByType()
+        Salon()
+        TwoSales()
+        Dim sales(), all(), products(), services(), tans() As String
+        Dim total, servicesTotal, giftTotal As String
+        Dim opened As Boolean
+        OpenClient("Ann Lee", Sub(f)
+                    Answer(Of frmCustomersPurchases)(Sub(p)
+                                                         sales = Rows(p.DataGridView1, 2)
+                                                         p.btnViewPurchaseDetail.PerformClick() ' no sale chosen yet
+                                                         opened = OpenForm(Of frmCustomersPurchasesDetail)() IsNot Nothing
+                                                         Click(p, p.DataGridView1, Array.IndexOf(sales, "51"))
+                                                         Answer(Of frmCustomersPurchasesDetail)(Sub(d)
+                                                                                                    all = Rows(d.DataGridView1, 2)
+                                                                                                    total = d.lblTotal.Text
+                                                                                                    d.radProducts.Checked = True
+                                                                                                    products = Rows(d.DataGridView1, 2)
+                                                                                                    d.radServices.Checked = True
+                                                                                                    services = Rows(d.DataGridView1, 2)
+                                                                                                    servicesTotal = d.lblTotal.Text
+                                                                                                    d.radTanPkgs.Checked = True
+                                                                                                    tans = Rows(d.DataGridView1, 2)
+                                                                                                    d.radGiftCertificates.Checked = True
+                                                                                                    giftTotal = d.lblTotal.Text
+                                                                                                    d.btnClose.PerformClick()
+                                                                                                End Sub)
+                                                         p.btnViewPurchaseDetail.PerformClick()
+                                                         p.btnClose.PerformClick()
+                                                     End Sub)
+                    f.TabControl1.SelectedTab = f.TabPage4
+                    f.btnPurchases.PerformClick()
+                End Sub)
+        Assert.Equal("", String.Join("|", Messages))
+        Assert.Equal(2, sales.Length)
+        Assert.False(opened)
+        Assert.Equal({"Shampoo", "Cut"}, all)
+        Assert.Equal({"Shampoo"}, products)
+        Assert.Equal({"Cut"}, services)
+        Assert.Empty(tans)
+        Assert.Equal("Total: 50.00", total)
+        Assert.Equal("Total: 30.00", servicesTotal)
+        Assert.Equal("Total: 0.00", giftTotal)
+    End Sub
+
+    <Fact>
+    Public Sub TanPackagesOfAClient()
+        Salon()
+        TwoSales()
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, PreferredEmployeeID, Birthday, Anniversary, AppID) values ('Zoe', 'Ray', 'Zoe Ray', 0, '1/1/1990', '1/1/2010', '" & strPublicAppID & "')", "test")
+        Dim info As String = ""
+        OpenClient("Ann Lee", Sub(f)
+                    Answer(Of frmCustomersTanPackagesInfo)(Sub(t)
+                                                               info = t.txtServiceDescription.Text
+                                                               t.btnClose.PerformClick()
+                                                           End Sub)
+                    f.TabControl1.SelectedTab = f.TabPage4
+                    f.btnTanPackages.PerformClick()
+                End Sub)
+        Assert.Equal("", String.Join("|", Messages))
+        Assert.Contains("Ten Tans", info)
+        Assert.Contains("Max # of Tans: 10", info)
+        Assert.Contains("Number Of Tans Used: 0", info)
+        OpenClient("Zoe Ray", Sub(f)
+                                  Answer(Of frmCustomersTanPackagesInfo)(Sub(t) t.Close())
+                                  f.TabControl1.SelectedTab = f.TabPage4
+                                  f.btnTanPackages.PerformClick()
+                              End Sub)
+        Assert.Equal({"Zoe Ray has no Live Tanning Packages."}, Messages)
+    End Sub
+
+End Class
