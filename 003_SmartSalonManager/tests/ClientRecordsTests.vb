@@ -27,6 +27,11 @@ Public Class ClientRecordsTests
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) "" & r.Cells(column).Value.ToString()).ToArray()
     End Function
 
+    Private Shared Sub Click(ByVal form As Form, ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(1)
+        form.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {grid, New DataGridViewCellEventArgs(1, row)})
+    End Sub
+
     Private Shared Sub Visit(ByVal days As Integer, ByVal service As String, ByVal deleted As Integer, ByVal noShow As Integer)
         Dim d As Date = Date.Today.AddDays(days)
         RunSQL("insert into SsAppointmentsMain (StartDate, StartTime, CustomerID, CustomerName, Service1Name, Service2Name, Deleted, NoShow) values ('" &
@@ -43,20 +48,19 @@ Public Class ClientRecordsTests
         Dim past(), future(), noShows() As String
         Dim detail As String = ""
         OpenClient("Ann Lee", Sub(f)
-                    Answer(Of frmCustomersVisits)(Sub(v)
-                                                      past = Rows(v.DataGridView1, 3)
-                                                      v.DataGridView1.CurrentCell = v.DataGridView1.Rows(0).Cells(1)
-                                                      v.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v, {v.DataGridView1, New DataGridViewCellEventArgs(1, 0)})
-                                                      detail = v.txtDetail.Text
-                                                      v.radFutureVisits.Checked = True
-                                                      future = Rows(v.DataGridView1, 3)
-                                                      v.radNoShows.Checked = True
-                                                      noShows = Rows(v.DataGridView1, 3)
-                                                      v.btnClose.PerformClick()
-                                                  End Sub)
-                    f.TabControl1.SelectedTab = f.TabPage4
-                    f.btnVisits.PerformClick()
-                End Sub)
+                                  Answer(Of frmCustomersVisits)(Sub(v)
+                                                                    past = Rows(v.DataGridView1, 3)
+                                                                    Click(v, v.DataGridView1, 0)
+                                                                    detail = v.txtDetail.Text
+                                                                    v.radFutureVisits.Checked = True
+                                                                    future = Rows(v.DataGridView1, 3)
+                                                                    v.radNoShows.Checked = True
+                                                                    noShows = Rows(v.DataGridView1, 3)
+                                                                    v.btnClose.PerformClick()
+                                                                End Sub)
+                                  f.TabControl1.SelectedTab = f.TabPage4
+                                  f.btnVisits.PerformClick()
+                              End Sub)
         Assert.Equal({"Colour", "Cut"}, past)
         Assert.Equal({"Trim"}, future)
         Assert.Equal({"Colour"}, noShows)
@@ -64,15 +68,11 @@ Public Class ClientRecordsTests
         Assert.Contains("Blow dry", detail)
     End Sub
 
-    Private Shared Sub Click(ByVal form As Form, ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(1)
-        form.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {grid, New DataGridViewCellEventArgs(1, row)})
-    End Sub
-
-    ''' <summary>Two tickets checked out for Ann Lee: a shampoo and a cut, then a ten-tan package.</summary>
+    ''' <summary>Two tickets checked out for Ann Lee: a shampoo and a cut, then two tan packages.</summary>
     Private Shared Sub TwoSales()
         RunSQL("insert into ItemsMainSalon (ItemType, ItemCode, ItemName, Price, Tax1, Tax2, Cost, AppID) values ('Services', 'S1', 'Cut', 30, 0, 0, 0, '" & strPublicAppID & "')", "test")
         RunSQL("insert into TanningPackagesSs (ItemCode, PackageName, PackageType, NumberOfTans, Price, Tax1, Tax2, Cost) values ('T1', 'Ten Tans', 'Number Of Tans', 10, 50, 0, 0, 0)", "test")
+        RunSQL("insert into TanningPackagesSs (ItemCode, PackageName, PackageType, NumberOfMonths, Price, Tax1, Tax2, Cost) values ('T2', 'Three Months', 'Number Of Months', 3, 90, 0, 0, 0)", "test")
         SalesTests.NewTicket(1, Sub(li)
                                     SalesTests.AddShampoo(li, "1")
                                     li.radServices.Checked = True
@@ -85,11 +85,13 @@ Public Class ClientRecordsTests
                                          End Sub)
         SalesTests.NewTicket(1, Sub(li)
                                     li.radTanPkgs.Checked = True
-                                    li.cmbDescription.SelectedIndex = 0
-                                    li.txtQty.Text = "1"
-                                    li.btnAddItem.PerformClick()
+                                    For i As Integer = 0 To 1
+                                        li.cmbDescription.SelectedIndex = i
+                                        li.txtQty.Text = "1"
+                                        li.btnAddItem.PerformClick()
+                                    Next
                                 End Sub, Sub(c)
-                                             c.txtCash.Text = "5000"
+                                             c.txtCash.Text = "14000"
                                              c.btnProcessPayment.PerformClick()
                                          End Sub)
     End Sub
@@ -102,33 +104,33 @@ Public Class ClientRecordsTests
         Dim total, servicesTotal, giftTotal As String
         Dim opened As Boolean
         OpenClient("Ann Lee", Sub(f)
-                    Answer(Of frmCustomersPurchases)(Sub(p)
-                                                         sales = Rows(p.DataGridView1, 2)
-                                                         p.btnViewPurchaseDetail.PerformClick() ' no sale chosen yet
-                                                         opened = OpenForm(Of frmCustomersPurchasesDetail)() IsNot Nothing
-                                                         Click(p, p.DataGridView1, Array.IndexOf(sales, "51"))
-                                                         Answer(Of frmCustomersPurchasesDetail)(Sub(d)
-                                                                                                    all = Rows(d.DataGridView1, 2)
-                                                                                                    total = d.lblTotal.Text
-                                                                                                    d.radProducts.Checked = True
-                                                                                                    products = Rows(d.DataGridView1, 2)
-                                                                                                    d.radServices.Checked = True
-                                                                                                    services = Rows(d.DataGridView1, 2)
-                                                                                                    servicesTotal = d.lblTotal.Text
-                                                                                                    d.radTanPkgs.Checked = True
-                                                                                                    tans = Rows(d.DataGridView1, 2)
-                                                                                                    d.radGiftCertificates.Checked = True
-                                                                                                    giftTotal = d.lblTotal.Text
-                                                                                                    d.btnClose.PerformClick()
-                                                                                                End Sub)
-                                                         p.btnViewPurchaseDetail.PerformClick()
-                                                         p.btnClose.PerformClick()
-                                                     End Sub)
-                    f.TabControl1.SelectedTab = f.TabPage4
-                    f.btnPurchases.PerformClick()
-                End Sub)
-        Assert.Equal("", String.Join("|", Messages))
-        Assert.Equal(2, sales.Length)
+                                  Answer(Of frmCustomersPurchases)(Sub(p)
+                                                                       sales = Rows(p.DataGridView1, 2)
+                                                                       p.btnViewPurchaseDetail.PerformClick() ' no sale chosen yet
+                                                                       opened = OpenForm(Of frmCustomersPurchasesDetail)() IsNot Nothing
+                                                                       Click(p, p.DataGridView1, Array.IndexOf(sales, "51"))
+                                                                       Answer(Of frmCustomersPurchasesDetail)(Sub(d)
+                                                                                                                  all = Rows(d.DataGridView1, 2)
+                                                                                                                  total = d.lblTotal.Text
+                                                                                                                  d.radProducts.Checked = True
+                                                                                                                  products = Rows(d.DataGridView1, 2)
+                                                                                                                  d.radServices.Checked = True
+                                                                                                                  services = Rows(d.DataGridView1, 2)
+                                                                                                                  servicesTotal = d.lblTotal.Text
+                                                                                                                  d.radTanPkgs.Checked = True
+                                                                                                                  tans = Rows(d.DataGridView1, 2)
+                                                                                                                  d.radGiftCertificates.Checked = True
+                                                                                                                  giftTotal = d.lblTotal.Text
+                                                                                                                  d.btnClose.PerformClick()
+                                                                                                              End Sub)
+                                                                       p.btnViewPurchaseDetail.PerformClick()
+                                                                       p.btnClose.PerformClick()
+                                                                   End Sub)
+                                  f.TabControl1.SelectedTab = f.TabPage4
+                                  f.btnPurchases.PerformClick()
+                              End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"140", "51"}, sales.OrderBy(Function(t) t).ToArray())
         Assert.False(opened)
         Assert.Equal({"Shampoo", "Cut"}, all)
         Assert.Equal({"Shampoo"}, products)
@@ -146,23 +148,134 @@ Public Class ClientRecordsTests
         RunSQL("insert into CustomersMain (FirstName, LastName, FullName, PreferredEmployeeID, Birthday, Anniversary, AppID) values ('Zoe', 'Ray', 'Zoe Ray', 0, '1/1/1990', '1/1/2010', '" & strPublicAppID & "')", "test")
         Dim info As String = ""
         OpenClient("Ann Lee", Sub(f)
-                    Answer(Of frmCustomersTanPackagesInfo)(Sub(t)
-                                                               info = t.txtServiceDescription.Text
-                                                               t.btnClose.PerformClick()
-                                                           End Sub)
-                    f.TabControl1.SelectedTab = f.TabPage4
-                    f.btnTanPackages.PerformClick()
-                End Sub)
-        Assert.Equal("", String.Join("|", Messages))
+                                  Answer(Of frmCustomersTanPackagesInfo)(Sub(t)
+                                                                             info = t.txtServiceDescription.Text
+                                                                             t.btnClose.PerformClick()
+                                                                         End Sub)
+                                  f.TabControl1.SelectedTab = f.TabPage4
+                                  f.btnTanPackages.PerformClick()
+                              End Sub)
+        Assert.Empty(Messages)
         Assert.Contains("Ten Tans", info)
         Assert.Contains("Max # of Tans: 10", info)
         Assert.Contains("Number Of Tans Used: 0", info)
+        Assert.Contains("Three Months", info)
+        Assert.Matches("Date Expires: 0?1/0?1/2050", info)
         OpenClient("Zoe Ray", Sub(f)
                                   Answer(Of frmCustomersTanPackagesInfo)(Sub(t) t.Close())
                                   f.TabControl1.SelectedTab = f.TabPage4
                                   f.btnTanPackages.PerformClick()
                               End Sub)
         Assert.Equal({"Zoe Ray has no Live Tanning Packages."}, Messages)
+    End Sub
+
+    <Fact>
+    Public Sub FormulasPrint()
+        Salon()
+        Dim printed() As String
+        OpenClient("Ann Lee", Sub(f)
+                                  Answer(Of frmCustomersNotes)(Sub(n)
+                                                                   n.txtDetails.Text = "6N + 20 vol"
+                                                                   n.btnAdd.PerformClick() ' no formula name
+                                                                   n.txtSubject.Text = "Base"
+                                                                   n.btnAdd.PerformClick()
+                                                                   n.txtSubject.Text = "Toner"
+                                                                   n.txtDetails.Text = "9V, 10 min"
+                                                                   n.btnAdd.PerformClick()
+                                                                   Answer(Of frmRptCustomersNotes)(Sub(r)
+                                                                                                       Dim t As DataTable = r.ReportViewerSqlCE.Tables("rptCustomersNotes")
+                                                                                                       printed = (From row As DataRow In t.Rows Select row("Subject").ToString() & ": " & row("Details").ToString()).ToArray()
+                                                                                                       r.btnClose.PerformClick()
+                                                                                                   End Sub)
+                                                                   n.btnPrint.PerformClick()
+                                                                   n.btnClose.PerformClick()
+                                                               End Sub)
+                                  f.TabControl1.SelectedTab = f.TabPage4
+                                  f.btnFormulas.PerformClick()
+                              End Sub)
+        Assert.Equal({"Invalid subject."}, Messages)
+        Assert.Equal({"Base: 6N + 20 vol", "Toner: 9V, 10 min"}, printed)
+    End Sub
+
+    ''' <summary>Answers the next file dialogs with these paths in turn, typed as a user types them.</summary>
+    Private Shared Sub ChooseFiles(ByVal ParamArray paths() As String)
+        Dim left As New Queue(Of String)(paths)
+        Dim poll As New Timer With {.Interval = 100}
+        AddHandler poll.Tick, Sub()
+                                  Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "DialogForm")
+                                  If dialog Is Nothing OrElse Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm") Then Exit Sub
+                                  Dim owner As Object = dialog.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
+                                  Dim field = Function(name As String) GetType(FileDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(owner)
+                                  CType(field("fileNameComboBox"), ComboBox).Text = left.Dequeue()
+                                  If left.Count = 0 Then poll.Dispose()
+                                  CType(field("openSaveButton"), Button).PerformClick()
+                              End Sub
+        poll.Start()
+    End Sub
+
+    <Fact>
+    Public Sub PicturesFromFilesShowAgainWhenTheClientIsReopened()
+        Salon()
+        Dim folder As String = Environment.GetEnvironmentVariable("SQLCE_DRIVE_C")
+        Dim main As String = IO.Path.Combine(folder, "ann.jpg")
+        Dim before As String = IO.Path.Combine(folder, "ann-before.bmp")
+        Using b As New Drawing.Bitmap(40, 30)
+            b.Save(main, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Using b As New Drawing.Bitmap(20, 10)
+            b.Save(before, Drawing.Imaging.ImageFormat.Bmp)
+        End Using
+        Dim shown As Drawing.Size
+        OpenClient("Ann Lee", Sub(f)
+                                  f.TabControl1.SelectedTab = f.TabPage3
+                                  Answer(Of frmToolsPictureAddEdit)(Sub(p)
+                                                                        ChooseFiles(IO.Path.Combine(folder, "nobody.jpg"), main)
+                                                                        p.btnFindPicture.PerformClick()
+                                                                        shown = p.PictureBox1.Image.Size
+                                                                        p.btnSaveAndClose.PerformClick()
+                                                                    End Sub)
+                                  f.btnFindPicture.PerformClick()
+                                  f.radPictureBefore.Checked = True
+                                  Answer(Of frmToolsPictureAddEdit)(Sub(p)
+                                                                        ChooseFiles(before)
+                                                                        p.btnFindPicture.PerformClick()
+                                                                        p.btnSaveAndClose.PerformClick()
+                                                                    End Sub)
+                                  f.btnFindPicture.PerformClick()
+                                  f.btnSaveAndClose.PerformClick()
+                              End Sub)
+        Assert.Equal(New Drawing.Size(40, 30), shown)
+        Assert.Single(Messages)
+        Assert.Contains("nobody.jpg", Messages(0))
+        Assert.Equal(main, SalesTests.Text("select ImageNameMain as V from CustomersMain where FullName='Ann Lee'"))
+        Assert.Equal(before, SalesTests.Text("select ImageNameBefore as V from CustomersMain where FullName='Ann Lee'"))
+        Dim mainSize, beforeSize As Drawing.Size
+        OpenClient("Ann Lee", Sub(f)
+                                  mainSize = f.picMain.Image.Size
+                                  beforeSize = f.picBefore.Image.Size
+                              End Sub)
+        Assert.Equal(New Drawing.Size(40, 30), mainSize)
+        Assert.Equal(New Drawing.Size(20, 10), beforeSize)
+    End Sub
+
+    <Fact>
+    Public Sub WebcamWithoutACaptureDeviceOpensAndCloses()
+        Salon()
+        Dim devices() As String
+        Dim canStart As Boolean = True
+        OpenClient("Ann Lee", Sub(f)
+                                  f.TabControl1.SelectedTab = f.TabPage3
+                                  Answer(Of frmToolsWebcam)(Sub(w)
+                                                                devices = w.lstDevices.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray()
+                                                                canStart = w.btnStartPreview.Enabled
+                                                                w.btnClose.PerformClick()
+                                                            End Sub)
+                                  f.btnTakePicture.PerformClick()
+                              End Sub)
+        Assert.Equal({"No Capture Device"}, devices)
+        Assert.False(canStart)
+        Assert.Empty(Messages)
+        Assert.Null(OpenForm(Of frmToolsWebcam)())
     End Sub
 
 End Class
