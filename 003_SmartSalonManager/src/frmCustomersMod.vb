@@ -489,13 +489,19 @@ Public Class frmCustomersMod
         End If
     End Sub
     Sub LoadImages()
-        ' One Try covers all three pictures. If the main picture fails, for example because its
-        ' path is empty or missing, Before and After are not loaded either. Errors are swallowed.
+        ' Each picture is tried on its own, so an empty or missing path leaves only its own box
+        ' as it was. Errors are swallowed.
         Try
             picMain.Image = Image.FromFile(strImageNameMain)
             ' Reached only when the main picture loaded.
             picMain.BackgroundImageLayout = ImageLayout.None
+        Catch
+        End Try
+        Try
             picBefore.Image = Image.FromFile(strImageNameBefore)
+        Catch
+        End Try
+        Try
             picAfter.Image = Image.FromFile(strImageNameAfter)
         Catch
         End Try

@@ -226,24 +226,28 @@ Public Class ClientRecordsTests
             b.Save(before, Drawing.Imaging.ImageFormat.Bmp)
         End Using
         Dim shown As Drawing.Size
+        Dim beforeAtOnce As Drawing.Image = Nothing
         OpenClient("Ann Lee", Sub(f)
                                   f.TabControl1.SelectedTab = f.TabPage3
+                                  f.radPictureBefore.Checked = True
                                   Answer(Of frmToolsPictureAddEdit)(Sub(p)
-                                                                        ChooseFiles(IO.Path.Combine(folder, "nobody.jpg"), main)
+                                                                        ChooseFiles(IO.Path.Combine(folder, "nobody.jpg"), before)
+                                                                        p.btnFindPicture.PerformClick()
+                                                                        p.btnSaveAndClose.PerformClick()
+                                                                    End Sub)
+                                  f.btnFindPicture.PerformClick()
+                                  beforeAtOnce = f.picBefore.Image
+                                  f.radPictureMain.Checked = True
+                                  Answer(Of frmToolsPictureAddEdit)(Sub(p)
+                                                                        ChooseFiles(main)
                                                                         p.btnFindPicture.PerformClick()
                                                                         shown = p.PictureBox1.Image.Size
                                                                         p.btnSaveAndClose.PerformClick()
                                                                     End Sub)
                                   f.btnFindPicture.PerformClick()
-                                  f.radPictureBefore.Checked = True
-                                  Answer(Of frmToolsPictureAddEdit)(Sub(p)
-                                                                        ChooseFiles(before)
-                                                                        p.btnFindPicture.PerformClick()
-                                                                        p.btnSaveAndClose.PerformClick()
-                                                                    End Sub)
-                                  f.btnFindPicture.PerformClick()
                                   f.btnSaveAndClose.PerformClick()
                               End Sub)
+        Assert.NotNull(beforeAtOnce) ' shown before the client has a main picture
         Assert.Equal(New Drawing.Size(40, 30), shown)
         Assert.Single(Messages)
         Assert.Contains("nobody.jpg", Messages(0))
