@@ -172,6 +172,7 @@ Public Class ClientRecordsTests
     <Fact>
     Public Sub FormulasPrint()
         Salon()
+        RunSQL("insert into CustomersNotes (CustomerID, Subject, Details, NoteType, AppID) select ID, 'Allergy', 'Latex', 'Notes', AppID from CustomersMain", "test")
         Dim printed() As String
         OpenClient("Ann Lee", Sub(f)
                                   Answer(Of frmCustomersNotes)(Sub(n)
@@ -194,7 +195,7 @@ Public Class ClientRecordsTests
                                   f.btnFormulas.PerformClick()
                               End Sub)
         Assert.Equal({"Invalid subject."}, Messages)
-        Assert.Equal({"Base: 6N + 20 vol", "Toner: 9V, 10 min"}, printed)
+        Assert.Equal({"Base: 6N + 20 vol", "Toner: 9V, 10 min"}, printed) ' formulas only, not the client's notes
     End Sub
 
     ''' <summary>Answers the next file dialogs with these paths in turn, typed as a user types them.</summary>
