@@ -124,7 +124,7 @@ Public Class frmCustomersVisits
     Private Sub radFutureVisits_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radFutureVisits.CheckedChanged
         txtDetail.Text = ""
         If radFutureVisits.Checked Then
-            strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate > '" & Date.Now & "' order by StartDate DESC"
+            strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate > '" & Date.Now & "' and Deleted =0 order by StartDate DESC"
             Call FillDataGrid()
         End If
     End Sub

@@ -45,6 +45,7 @@ Public Class ClientRecordsTests
         Visit(-3, "Colour", 0, 1)
         Visit(-2, "Perm", 1, 0)
         Visit(5, "Trim", 0, 0)
+        Visit(6, "Moved", 1, 0) ' the row a move leaves behind
         Dim past(), future(), noShows() As String
         Dim detail As String = ""
         OpenClient("Ann Lee", Sub(f)
