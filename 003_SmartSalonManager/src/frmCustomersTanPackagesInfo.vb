@@ -1,7 +1,7 @@
 Imports system.Data.SqlServerCe
 
 ''' <summary>
-''' Read-only window listing the tanning packages of the customer selected in frmCustomersMain.
+''' Read-only window listing the tanning packages of the customer shown in frmCustomersMod.
 ''' </summary>
 Public Class frmCustomersTanPackagesInfo
     '*****************************************************************************
@@ -44,14 +44,14 @@ Public Class frmCustomersTanPackagesInfo
             ' parameter.
             strSQL = "select * from LiveTanningPackages" & strPublicAppInitials & " where CustomerID=@CustomerID"
             cmdCustomersMain = New SqlCeCommand(strSQL, conCustomersMain)
-            cmdCustomersMain.Parameters.AddWithValue("@CustomerID", frmCustomersMain.intCustomerID)
+            cmdCustomersMain.Parameters.AddWithValue("@CustomerID", frmCustomersMod.intCustomerID)
             drCustomersMain = cmdCustomersMain.ExecuteReader()
 
             ' This first read only tests that at least one package row exists; the listed text
             ' comes from GetTanPackagesInfo on its own connection, so both queries must keep the
             ' same table and filter.
             If drCustomersMain.Read() Then
-                strPackageInfo = strPackageInfo & GetTanPackagesInfo(frmCustomersMain.intCustomerID)
+                strPackageInfo = strPackageInfo & GetTanPackagesInfo(frmCustomersMod.intCustomerID)
             Else
                 ' The name shown comes from the frmCustomersMod text boxes, not from the database.
                 MsgBox(frmCustomersMod.txtFirstName.Text & " " & frmCustomersMod.txtLastName.Text & " has no Live Tanning Packages.")
@@ -87,7 +87,7 @@ Public Class frmCustomersTanPackagesInfo
             conRewardsPoints = New SqlCeConnection(strPublicConnectionString)
             conRewardsPoints.Open()
             cmdRewardsPoints = New SqlCeCommand(strSQL, conRewardsPoints)
-            cmdRewardsPoints.Parameters.AddWithValue("@CustomerID", frmCustomersMain.intCustomerID)
+            cmdRewardsPoints.Parameters.AddWithValue("@CustomerID", CustomerID)
             drRewardsPoints = cmdRewardsPoints.ExecuteReader()
 
             Do While drRewardsPoints.Read()

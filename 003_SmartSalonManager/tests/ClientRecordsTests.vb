@@ -170,6 +170,33 @@ Public Class ClientRecordsTests
         Assert.Equal({"Zoe Ray has no Live Tanning Packages."}, Messages)
     End Sub
 
+    ''' <summary>The client form opened from an appointment shows that client's packages, not the clients list's choice.</summary>
+    <Fact>
+    Public Sub TanPackagesOfAClientOpenedFromAnAppointment()
+        Dim book As frmApptsMain = ApptsTests.OpenBook()
+        RunSQL("update CustomersMain set PreferredEmployeeID=0, Birthday='1/1/1990', Anniversary='1/1/2010'", "test")
+        RunSQL("insert into TanningPackagesSs (ItemCode, PackageName, PackageType, NumberOfTans) values ('T1', 'Ten Tans', 'Number Of Tans', 10)", "test")
+        RunSQL("insert into LiveTanningPackagesSs (CustomerID, PackageID, PackageType, MaxNumberOfTans, NumberOfTansUsed) select ID, 1, 'Number Of Tans', 10, 4 from CustomersMain", "test")
+        Dim info As String = ""
+        Answer(Of frmApptsEdit)(Sub(a)
+                                    a.cmbCustomerName.SelectedIndex = 0
+                                    Answer(Of frmCustomersMod)(Sub(f)
+                                                                   Answer(Of frmCustomersTanPackagesInfo)(Sub(t)
+                                                                                                              info = t.txtServiceDescription.Text
+                                                                                                              t.Close()
+                                                                                                          End Sub)
+                                                                   f.TabControl1.SelectedTab = f.TabPage4
+                                                                   f.btnTanPackages.PerformClick()
+                                                                   f.Close()
+                                                               End Sub)
+                                    a.btnEditClient.PerformClick()
+                                    a.Close()
+                                End Sub)
+        ApptsTests.DoubleClick(book.Schedule1, ApptsTests.Slot(book.Schedule1, 0, 60))
+        Assert.DoesNotContain("Ann Lee has no Live Tanning Packages.", Messages)
+        Assert.Contains("Number Of Tans Used: 4", info)
+    End Sub
+
     <Fact>
     Public Sub FormulasPrint()
         Salon()
