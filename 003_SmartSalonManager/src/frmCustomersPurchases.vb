@@ -11,6 +11,8 @@ Public Class frmCustomersPurchases
     Private Sub frmCustomersPurchases_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Esc now closes the form.
         Me.CancelButton = btnClose
+        ' The form is reused, so a sale chosen in an earlier opening (of another client) is forgotten.
+        intCurrentRowDBID = 0
         FillDataGrid()
     End Sub
 

@@ -17,10 +17,11 @@ Public Class ClientRecordsTests
         list.btnEdit.PerformClick()
     End Sub
 
-    ''' <summary>The salon of SalesTests with Ann Lee's row as the client form saves it.</summary>
+    ''' <summary>The salon of SalesTests with Ann Lee's row as the client form saves it, and a second client, Zoe Ray.</summary>
     Private Shared Sub Salon()
         SalesTests.SalonWithProduct()
         RunSQL("update CustomersMain set PreferredEmployeeID=0, Birthday='1/1/1990', Anniversary='1/1/2010'", "test")
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, PreferredEmployeeID, Birthday, Anniversary, AppID) values ('Zoe', 'Ray', 'Zoe Ray', 0, '1/1/1990', '1/1/2010', '" & strPublicAppID & "')", "test")
     End Sub
 
     Private Shared Function Rows(ByVal grid As DataGridView, ByVal column As Integer) As String()
@@ -130,7 +131,22 @@ Public Class ClientRecordsTests
                                   f.TabControl1.SelectedTab = f.TabPage4
                                   f.btnPurchases.PerformClick()
                               End Sub)
+        Dim zoeSales As Integer = -1
+        OpenClient("Zoe Ray", Sub(f)
+                                  Answer(Of frmCustomersPurchases)(Sub(p)
+                                                                       zoeSales = Rows(p.DataGridView1, 2).Length
+                                                                       Answer(Of frmCustomersPurchasesDetail)(Sub(d)
+                                                                                                                  opened = True
+                                                                                                                  d.Close()
+                                                                                                              End Sub)
+                                                                       p.btnViewPurchaseDetail.PerformClick() ' Ann's sale chosen in the last opening
+                                                                       p.Close()
+                                                                   End Sub)
+                                  f.TabControl1.SelectedTab = f.TabPage4
+                                  f.btnPurchases.PerformClick()
+                              End Sub)
         Assert.Empty(Messages)
+        Assert.Equal(0, zoeSales)
         Assert.Equal({"140", "51"}, sales.OrderBy(Function(t) t).ToArray())
         Assert.False(opened)
         Assert.Equal({"Shampoo", "Cut"}, all)
@@ -146,7 +162,6 @@ Public Class ClientRecordsTests
     Public Sub TanPackagesOfAClient()
         Salon()
         TwoSales()
-        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, PreferredEmployeeID, Birthday, Anniversary, AppID) values ('Zoe', 'Ray', 'Zoe Ray', 0, '1/1/1990', '1/1/2010', '" & strPublicAppID & "')", "test")
         Dim info As String = ""
         OpenClient("Ann Lee", Sub(f)
                                   Answer(Of frmCustomersTanPackagesInfo)(Sub(t)
