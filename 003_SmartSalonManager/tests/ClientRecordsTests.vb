@@ -1,7 +1,7 @@
 ''' <summary>
 ''' What the client form shows of a client's records: visits, purchases and their detail by type,
 ''' tan packages, printed formulas, a picture from a file and the webcam, each reached from the
-''' main window's Clients list.
+''' main window's Clients list (tan packages also from an appointment).
 ''' </summary>
 Public Class ClientRecordsTests
 
@@ -24,15 +24,18 @@ Public Class ClientRecordsTests
         RunSQL("insert into CustomersMain (FirstName, LastName, FullName, PreferredEmployeeID, Birthday, Anniversary, AppID) values ('Zoe', 'Ray', 'Zoe Ray', 0, '1/1/1990', '1/1/2010', '" & strPublicAppID & "')", "test")
     End Sub
 
+    ''' <summary>The texts of one column of a grid's rows.</summary>
     Private Shared Function Rows(ByVal grid As DataGridView, ByVal column As Integer) As String()
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) "" & r.Cells(column).Value.ToString()).ToArray()
     End Function
 
+    ''' <summary>A click on a grid row, as the form's CellClick handler receives it.</summary>
     Private Shared Sub Click(ByVal form As Form, ByVal grid As DataGridView, ByVal row As Integer)
         grid.CurrentCell = grid.Rows(row).Cells(1)
         form.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {grid, New DataGridViewCellEventArgs(1, row)})
     End Sub
 
+    ''' <summary>An appointment row of Ann Lee's, days from today, as the appointment book stores it.</summary>
     Private Shared Sub Visit(ByVal days As Integer, ByVal service As String, ByVal deleted As Integer, ByVal noShow As Integer)
         Dim d As Date = Date.Today.AddDays(days)
         RunSQL("insert into SsAppointmentsMain (StartDate, StartTime, CustomerID, CustomerName, Service1Name, Service2Name, Deleted, NoShow) values ('" &
