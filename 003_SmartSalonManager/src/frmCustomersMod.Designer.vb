@@ -644,7 +644,6 @@ Partial Class frmCustomersMod
         Me.btnRererralInfo.TabIndex = 190
         Me.btnRererralInfo.Text = "Referral Info"
         Me.btnRererralInfo.UseVisualStyleBackColor = True
-        Me.btnRererralInfo.Visible = False
         '
         'dtChangeFirstVisitDate
         '

@@ -329,4 +329,31 @@ Public Class ClientRecordsTests
         Assert.Null(OpenForm(Of frmToolsWebcam)())
     End Sub
 
+    <Fact>
+    Public Sub ReferralIsSavedAndOfferedForTheNextClient()
+        Salon()
+        Dim offered() As String
+        OpenClient("Ann Lee", Sub(f)
+                                  f.TabControl1.SelectedTab = f.TabPage2
+                                  Answer(Of frmCustomersReferralInfo)(Sub(r)
+                                                                          r.btnSaveAndClose.PerformClick()
+                                                                          r.cmbReferredBy.Text = "Zoe Ray"
+                                                                          r.btnSaveAndClose.PerformClick()
+                                                                      End Sub)
+                                  f.btnRererralInfo.PerformClick()
+                              End Sub)
+        OpenClient("Zoe Ray", Sub(f)
+                                  f.TabControl1.SelectedTab = f.TabPage2
+                                  Answer(Of frmCustomersReferralInfo)(Sub(r)
+                                                                          offered = r.cmbReferredBy.Items.Cast(Of Object)().Select(Function(i) "" & i.ToString()).Where(Function(i) i <> "").ToArray()
+                                                                          r.btnClose.PerformClick()
+                                                                      End Sub)
+                                  f.btnRererralInfo.PerformClick()
+                              End Sub)
+        Assert.Equal({"Please choose or enter a referral name."}, Messages.ToArray())
+        Assert.Equal(1, CInt(New DBGetSet().GetRecordCount("select ID from CustomersMain where FullName='Ann Lee' and ReferredBy='Zoe Ray'")))
+        Assert.Equal(0, CInt(New DBGetSet().GetRecordCount("select ID from CustomersMain where FullName='Zoe Ray' and ReferredBy='Zoe Ray'")))
+        Assert.Equal({"Zoe Ray"}, offered)
+    End Sub
+
 End Class

@@ -54,4 +54,27 @@ Public Class LicenceTests
         Assert.Equal(0, CInt(New DBGetSet().GetRecordCount("select ID from Settings" & strPublicAppInitials & " where EnableLoyaltyPoints = 1")))
     End Sub
 
+    <Fact>
+    Public Sub CountChecksWarnOnlyWhenTheEditionsLimitIsPassed()
+        Dim main As frmMain = SettingsTests.FirstStart()
+        For i As Integer = 1 To 4
+            RunSQL("Insert into EmployeesMain (FullName, AppID) Values ('Employee " & i & "', '" & strPublicAppID & "')", "test")
+        Next
+        For i As Integer = 1 To 51
+            RunSQL("Insert into ItemsMainSalon (ItemType, ItemCode, ItemName, AppID) Values ('" & If(i Mod 2 = 0, "Products", "Services") & "', 'C" & i & "', 'Item " & i & "', '" & strPublicAppID & "')", "test")
+        Next
+        Dim timer As Timer = CType(GetType(frmMain).GetField("_timLicenseCompliance", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(main), Timer)
+        Dim tick As Reflection.MethodInfo = GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Assert.Equal("trial", strPublicAppType)
+        tick.Invoke(timer, {EventArgs.Empty})
+        Assert.Empty(Messages)
+
+        strPublicAppType = "Lite"
+        tick.Invoke(timer, {EventArgs.Empty})
+        Assert.Equal(2, Messages.Count)
+        Assert.StartsWith("You have entered 4 Employees." & vbCrLf & "Your license allows you up to 3 Employee(s).", Messages(0))
+        Assert.StartsWith("You have entered 51 Products/Services." & vbCrLf & "Your license allows you up to 50 Products/Services.", Messages(1))
+        Assert.Equal(30000, timer.Interval)
+    End Sub
+
 End Class
