@@ -484,11 +484,9 @@ Partial Class frmMain
         '
         'EmployeeMessagingToolStripMenuItem
         '
-        Me.EmployeeMessagingToolStripMenuItem.Enabled = False
         Me.EmployeeMessagingToolStripMenuItem.Name = "EmployeeMessagingToolStripMenuItem"
         Me.EmployeeMessagingToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
         Me.EmployeeMessagingToolStripMenuItem.Text = "&Employee Messaging"
-        Me.EmployeeMessagingToolStripMenuItem.Visible = False
         '
         'RemindersToolStripMenuItem
         '

@@ -503,7 +503,6 @@ Partial Class frmSettingsMain
         '
         'btnTextMessageSettings
         '
-        Me.btnTextMessageSettings.Enabled = False
         Me.btnTextMessageSettings.Image = My.Resources.Resources._0157_mobile_phone
         Me.btnTextMessageSettings.Location = New System.Drawing.Point(6, 241)
         Me.btnTextMessageSettings.Name = "btnTextMessageSettings"

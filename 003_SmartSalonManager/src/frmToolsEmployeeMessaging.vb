@@ -90,8 +90,8 @@ Public Class frmToolsEmployeeMessaging
             response = MessageBox.Show(msg, "", MessageBoxButtons.YesNo)
             If response = System.Windows.Forms.DialogResult.Yes Then
                 ' The settings section name is built from the app initials, so each app keeps its
-                ' own suffix.
-                Dim suffix As String = GetStringSetting("Settings" & strPublicAppInitials, "SMSSuffix1")
+                ' own carrier; GetSMSSuffix turns the carrier into its gateway.
+                Dim suffix As String = GetStringSetting("Settings" & strPublicAppInitials, "SMSCarrier1")
                 ' The text box caps the message at 120 characters.
                 SendSMSMessage(strSelectedCellPhoneNumber, GetSMSSuffix(suffix), txtMessage.Text)
             End If
