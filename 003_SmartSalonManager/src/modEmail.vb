@@ -38,7 +38,7 @@ Module modEmail
     Private Sub GetSMTP()
         Try
             Dim sSQL As String
-            sSQL = "select ID, SMTPHost, EmailFromAddress, EmailUserName, EmailPassword from SettingsMain"
+            sSQL = "select ID, SMTPHost, EmailAddress, EmailUserName, EmailPassword from SettingsMain"
 
             Dim objConnection As New SqlCeConnection(strPublicConnectionString)
             objConnection.Open()
@@ -50,7 +50,7 @@ Module modEmail
             ' throw, which is logged, and the fields after it keep their previous values.
             If objDataReader.Read() Then
                 strSMTPHost = objDataReader("SMTPHost")
-                strEmailFromAddress = objDataReader("EmailFromAddress")
+                strEmailFromAddress = objDataReader("EmailAddress")
                 strEmailUserName = objDataReader("EmailUserName")
                 strEmailPassword = objDataReader("EmailPassword")
             End If
