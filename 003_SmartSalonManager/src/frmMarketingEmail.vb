@@ -97,7 +97,7 @@ Public Class frmMarketingEmail
                 client.UseDefaultCredentials = False
 
                 client.Credentials = basicAuthenticationInfo
-                ' An empty or invalid address throws here. That ends the whole loop, so later
+                ' An invalid address throws here. That ends the whole loop, so later
                 ' customers get nothing and the count covers only earlier sends.
                 msg.To.Add(New MailAddress("" & SQLRS.Item("Email")))
 
@@ -182,7 +182,7 @@ Public Class frmMarketingEmail
 
             While rs.Read()
                 ' Prefixing "" turns database nulls into empty strings.
-                Call WriteInfo("" & rs.Item("FullName"), "" & rs.Item("Email"))
+                If "" & rs.Item("Email") <> "" Then Call WriteInfo("" & rs.Item("FullName"), "" & rs.Item("Email"))
             End While
             rs.Close()
             _connSmart.Close()

@@ -19,12 +19,12 @@ Public Class MarketingTests
         main.SettingsToolStripMenuItem.PerformClick()
     End Sub
 
-    ''' <summary>Clients with no postal code: picking the city from its list must not pick the blank postal code; Group Email keeps the state list.</summary>
+    ''' <summary>Clients with no postal code: picking the city from its list must not pick the blank postal code; Group Email keeps the state list and leaves out the client with no e-mail.</summary>
     <Fact>
     Public Sub GroupEmailReachesEachClientOfTheCity()
         Dim main As frmMain = SettingsTests.FirstStart()
         SetEmailSettings(main)
-        For Each client As String() In {New String() {"Ingrid Dahl", "Bergen", "ingrid@example.com", "Vestland"}, New String() {"Ola Nilsen", "Bergen", "ola@example.com", "Vestland"}, New String() {"Kari Holm", "Molde", "kari@example.com", "Møre"}}
+        For Each client As String() In {New String() {"Ingrid Dahl", "Bergen", "ingrid@example.com", "Vestland"}, New String() {"Knut Lie", "Bergen", "", "Vestland"}, New String() {"Ola Nilsen", "Bergen", "ola@example.com", "Vestland"}, New String() {"Kari Holm", "Molde", "kari@example.com", "Møre"}}
             RunSQL("Insert into CustomersMain (FullName, City, Email, State, AppID) Values ('" & client(0) & "', '" & client(1) & "', '" & client(2) & "', '" & client(3) & "', '" & strPublicAppID & "')", "test")
         Next
         Dim selected As String = Nothing
@@ -44,7 +44,7 @@ Public Class MarketingTests
                                         f.Close()
                                     End Sub)
         main.ToolStripButtonMarketing.PerformClick()
-        Assert.Equal("2 Customer(s) selected.", selected)
+        Assert.Equal("3 Customer(s) selected.", selected)
         Assert.Equal(2, states)
         Assert.Contains("Email Message must not be blank.", Messages)
         Assert.Contains("2 Message(s) sent.", Messages)
