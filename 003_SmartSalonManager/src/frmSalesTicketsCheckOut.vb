@@ -1004,7 +1004,7 @@ Public Class frmSalesTicketsCheckOut
                 If dr("ExpirationType") = "Weeks" Then
                     GetGiftCertExpireDate = Date.Today.AddDays(dr("ExpirationAmount") * 7)
                 Else
-                    If dr("ExpirationType") = "Month" Then
+                    If dr("ExpirationType") = "Months" Then
                         GetGiftCertExpireDate = Date.Today.AddMonths(dr("ExpirationAmount"))
                     Else
                         GetGiftCertExpireDate = Date.Today.AddYears(dr("ExpirationAmount"))

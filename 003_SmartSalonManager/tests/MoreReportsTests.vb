@@ -1,5 +1,6 @@
 ''' <summary>
-''' Reports that other forms open: the gift certificates printed after a checkout sells them.
+''' Reports that other forms open: the gift certificates printed after a checkout sells them, and
+''' their expiry; the day's item sales at day close; End Of Day counting today's sales only.
 ''' </summary>
 Public Class MoreReportsTests
 
@@ -32,6 +33,24 @@ Public Class MoreReportsTests
         Assert.Equal({"Ann Lee", "Ann Lee"}, printed.Select(Function(r) r("CustomerName").ToString()))
         Assert.Equal({25.0, 25.0}, printed.Select(Function(r) CDbl(r("Amount"))))
         Assert.DoesNotContain(400, printed.Select(Function(r) CInt(r("CurrentGiftCertNumber"))))
+    End Sub
+
+    <Fact>
+    Public Sub GiftCertificateOfTwelveMonthsExpiresInAYear()
+        SalesTests.SalonWithProduct()
+        RunSQL("insert into GiftCertsMain (ItemCode, GiftCertName, ExpirationAmount, ExpirationType, Price, AppID) values ('GC25', 'Gift 25', 12, 'Months', 25, '" & strPublicAppID & "')", "test")
+        Answer(Of frmRptGiftCertificate)(Sub(f) f.Close())
+        SalesTests.NewTicket(1, Sub(li)
+                                    li.radGiftCertificates.Checked = True
+                                    li.cmbDescription.SelectedIndex = 0
+                                    li.btnAddItem.PerformClick()
+                                End Sub,
+                             Sub(c)
+                                 c.txtCash.Text = "5000"
+                                 c.btnProcessPayment.PerformClick()
+                             End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal(Date.Today.AddMonths(12), CDate(SalesTests.Text("select ExpireDate as V from LiveGiftCerts")))
     End Sub
 
 End Class
