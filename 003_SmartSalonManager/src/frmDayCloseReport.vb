@@ -259,7 +259,7 @@ Public Class frmDayCloseReport
             strUpdateQuery &= "CheckSales=" & dblCheckSales & ", "
             strUpdateQuery &= "CreditCardSales=" & dblCreditCardSales & ", "
             strUpdateQuery &= "ClosingCashDateTime='" & Date.Now & "', "
-            strUpdateQuery += "ServicePackageSales=" & GetItemAmounts("ServicePackages") & ", "
+            strUpdateQuery += "ServicePackageSales=" & GetItemAmounts("Service Packages") & ", "
             strUpdateQuery += "ProductSales=" & GetItemAmounts("Products") & ", "
             strUpdateQuery += "ServiceSales=" & GetItemAmounts("Services") & ", "
             strUpdateQuery &= "Variance=" & dblVariance & " "
@@ -288,12 +288,14 @@ Public Class frmDayCloseReport
 
         Try
             Dim strSelectQuery As String
-            strSelectQuery = "SELECT ID from SalesTicketsMainSalon where CreationDateTime='" & Date.Today & "'"
+            strSelectQuery = "SELECT ID from SalesTicketsMainSalon where CreationDateTime>=@Today and CreationDateTime<@Tomorrow"
 
             Dim objCE_Cmd As SqlCeCommand, cnCE As SqlCeConnection, drCE As SqlCeDataReader
             cnCE = New SqlCeConnection(strPublicConnectionString)
             cnCE.Open()
             objCE_Cmd = New SqlCeCommand(strSelectQuery, cnCE)
+            objCE_Cmd.Parameters.AddWithValue("@Today", Date.Today)
+            objCE_Cmd.Parameters.AddWithValue("@Tomorrow", Date.Today.AddDays(1))
 
             drCE = objCE_Cmd.ExecuteReader
 

@@ -53,4 +53,37 @@ Public Class MoreReportsTests
         Assert.Equal(Date.Today.AddMonths(12), CDate(SalesTests.Text("select ExpireDate as V from LiveGiftCerts")))
     End Sub
 
+    ''' <summary>A ticket saved and paid today (with its time of day): a product, a service and a service package; the day opened and closed.</summary>
+    <Fact>
+    Public Sub DayCloseAddsUpTodaysItemSales()
+        SalesTests.SalonWithProduct()
+        RunSQL("insert into ItemsMainSalon (ItemType, ItemCode, ItemName, Price, AppID) values ('Services', 'S1', 'Cut', 30, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ItemsMainSalon (ItemType, ItemCode, ItemName, Price, AppID) values ('Service Packages', 'K1', 'Five Cuts', 100, '" & strPublicAppID & "')", "test")
+        SalesTests.NewTicket(1, Sub(li)
+                                    SalesTests.AddShampoo(li, "1")
+                                    For Each kind As RadioButton In {li.radServices, li.radServicePackages}
+                                        kind.Checked = True
+                                        li.cmbDescription.SelectedIndex = 0
+                                        li.btnAddItem.PerformClick()
+                                    Next
+                                End Sub,
+                             Sub(c)
+                                 c.txtCash.Text = "20000"
+                                 c.btnProcessPayment.PerformClick()
+                             End Sub)
+        MessageAnswer = DialogResult.Yes
+        Answer(Of frmDayCloseReport)(Sub(f)
+                                         f.txtOpeningCash.Text = "100"
+                                         f.btnSaveAndClose.PerformClick()
+                                     End Sub)
+        Smart_Salon_Manager.My.MyProject.Forms.frmMain.DayCloseToolStripMenuItem.PerformClick()
+        Answer(Of frmDayCloseReport)(Sub(f)
+                                         f.txtClosingCash.Text = "251"
+                                         f.btnSaveAndClose.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Smart_Salon_Manager.My.MyProject.Forms.frmMain.DayCloseToolStripMenuItem.PerformClick()
+        Assert.Equal("20 30 100", SalesTests.Text("select ProductSales || ' ' || ServiceSales || ' ' || ServicePackageSales as V from DayClose" & strPublicAppInitials))
+    End Sub
+
 End Class
