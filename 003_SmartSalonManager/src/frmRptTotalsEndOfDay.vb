@@ -34,10 +34,10 @@ Public Class frmRptTotalsEndOfDay
         Dim ReportName As String = "End Of Day - All"
 
         Dim strSQL As String
-        ' The sales window runs from yesterday to tomorrow, and between includes both ends. Run on
-        ' day D, it covers D-1 through D+1. Tips in GetTips use only DatePurchased equal to today.
+        ' The sales window runs from today to tomorrow. Checkout dates a sale at midnight, so an
+        ' earlier day's sales stay out. Tips in GetTips use only DatePurchased equal to today.
         strSQL = "select * from SalesMain where DateOfSale between  '" _
-            & TranslateDates.MakeUSDate(Date.Now.AddDays(-1).ToShortDateString) _
+            & TranslateDates.MakeUSDate(Date.Now.ToShortDateString) _
             & "' and '" _
             & TranslateDates.MakeUSDate(Date.Now.AddDays(1).ToShortDateString()) _
             & "'"
@@ -79,7 +79,7 @@ Public Class frmRptTotalsEndOfDay
 
         Dim strSQL As String
         strSQL = "select * from SalesMain where DateOfSale between '" _
-            & TranslateDates.MakeUSDate(Date.Now.AddDays(-1).ToShortDateString) _
+            & TranslateDates.MakeUSDate(Date.Now.ToShortDateString) _
             & "' and '" _
             & TranslateDates.MakeUSDate(Date.Now.AddDays(1).ToShortDateString()) _
             & "' and EmployeeID1=" & intEmployeeID
@@ -100,7 +100,7 @@ Public Class frmRptTotalsEndOfDay
         End Try
 
         strSQL = "select * from SalesMain where DateOfSale between '" _
-            & TranslateDates.MakeUSDate(Date.Now.AddDays(-1).ToShortDateString) _
+            & TranslateDates.MakeUSDate(Date.Now.ToShortDateString) _
             & "' and '" _
             & TranslateDates.MakeUSDate(Date.Now.AddDays(1).ToShortDateString()) _
             & "' and EmployeeID2=" & intEmployeeID
@@ -167,7 +167,7 @@ Public Class frmRptTotalsEndOfDay
         Try
             Dim strSQL As String
             strSQL = "select SUM(" & FieldName & ") as TotalAmount from SalesMain where DateOfSale between '" _
-                & TranslateDates.MakeUSDate(Date.Now.AddDays(-1).ToShortDateString) _
+                & TranslateDates.MakeUSDate(Date.Now.ToShortDateString) _
                 & "' and '" _
                 & TranslateDates.MakeUSDate(Date.Now.AddDays(1).ToShortDateString()) _
                 & "'"
@@ -197,7 +197,7 @@ Public Class frmRptTotalsEndOfDay
         Try
             Dim strSQL As String
             strSQL = "select SUM(" & FieldName & ") as TotalAmount from SalesMain where DateOfSale between '" _
-                & TranslateDates.MakeUSDate(Date.Now.AddDays(-1).ToShortDateString) _
+                & TranslateDates.MakeUSDate(Date.Now.ToShortDateString) _
                 & "' and '" _
                 & TranslateDates.MakeUSDate(Date.Now.AddDays(1).ToShortDateString()) _
                 & "' and EmployeeID1=" & intEmployeeID
@@ -226,7 +226,7 @@ Public Class frmRptTotalsEndOfDay
         Try
             Dim strSQL As String
             strSQL = "select SUM(" & FieldName & ") as TotalAmount from SalesMain where DateOfSale between '" _
-                & TranslateDates.MakeUSDate(Date.Now.AddDays(-1).ToShortDateString) _
+                & TranslateDates.MakeUSDate(Date.Now.ToShortDateString) _
                 & "' and '" _
                 & TranslateDates.MakeUSDate(Date.Now.AddDays(1).ToShortDateString()) _
                 & "' and EmployeeID2=" & intEmployeeID

@@ -86,4 +86,20 @@ Public Class MoreReportsTests
         Assert.Equal("20 30 100", SalesTests.Text("select ProductSales || ' ' || ServiceSales || ' ' || ServicePackageSales as V from DayClose" & strPublicAppInitials))
     End Sub
 
+    <Fact>
+    Public Sub EndOfDayLeavesOutYesterdaysSales()
+        Dim main As frmMain = ReportsTests.StartWithData()
+        For Each d As Integer In {-1, 0}
+            RunSQL("insert into SalesMain (DateOfSale, CustomerID, EmployeeID1, EmployeeID2, PaymentType, CashAmount, CheckAmount, CreditCardAmount, TotalAmount, AppID) values ('" & Date.Today.AddDays(d).ToString("MM/dd/yyyy") & "', 1, 1, 0, 'Cash', " & (50 - d * 10) & ", 0, 0, 50, '5')", "test")
+        Next
+        ' All employees, then the sales' employee alone.
+        For Each pick As Integer In {0, 1}
+            Dim rows = ReportsTests.ReportRows(Of frmRptTotalsEndOfDay)(main.EndOfDayToolStripMenuItem, Sub(f)
+                                                                                                          f.cmbEmployee.SelectedIndex = pick
+                                                                                                          f.btnGenerate.PerformClick()
+                                                                                                      End Sub)
+            Assert.Equal({50.0}, rows.Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r("Cash"))))
+        Next
+    End Sub
+
 End Class
