@@ -1,5 +1,6 @@
 ''' <summary>
-''' Reports that other forms open: the gift certificates printed after a checkout sells them.
+''' Reports that other forms open: the gift certificates printed after a checkout sells them, and
+''' their expiry; the day's item sales at day close; End Of Day counting today's sales only.
 ''' </summary>
 Public Class MoreReportsTests
 
@@ -32,6 +33,73 @@ Public Class MoreReportsTests
         Assert.Equal({"Ann Lee", "Ann Lee"}, printed.Select(Function(r) r("CustomerName").ToString()))
         Assert.Equal({25.0, 25.0}, printed.Select(Function(r) CDbl(r("Amount"))))
         Assert.DoesNotContain(400, printed.Select(Function(r) CInt(r("CurrentGiftCertNumber"))))
+    End Sub
+
+    <Fact>
+    Public Sub GiftCertificateOfTwelveMonthsExpiresInAYear()
+        SalesTests.SalonWithProduct()
+        RunSQL("insert into GiftCertsMain (ItemCode, GiftCertName, ExpirationAmount, ExpirationType, Price, AppID) values ('GC25', 'Gift 25', 12, 'Months', 25, '" & strPublicAppID & "')", "test")
+        Answer(Of frmRptGiftCertificate)(Sub(f) f.Close())
+        SalesTests.NewTicket(1, Sub(li)
+                                    li.radGiftCertificates.Checked = True
+                                    li.cmbDescription.SelectedIndex = 0
+                                    li.btnAddItem.PerformClick()
+                                End Sub,
+                             Sub(c)
+                                 c.txtCash.Text = "5000"
+                                 c.btnProcessPayment.PerformClick()
+                             End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal(Date.Today.AddMonths(12), CDate(SalesTests.Text("select ExpireDate as V from LiveGiftCerts")))
+    End Sub
+
+    ''' <summary>A ticket saved and paid today (with its time of day): a product, a service and a service package; the day opened and closed.</summary>
+    <Fact>
+    Public Sub DayCloseAddsUpTodaysItemSales()
+        SalesTests.SalonWithProduct()
+        RunSQL("insert into ItemsMainSalon (ItemType, ItemCode, ItemName, Price, AppID) values ('Services', 'S1', 'Cut', 30, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ItemsMainSalon (ItemType, ItemCode, ItemName, Price, AppID) values ('Service Packages', 'K1', 'Five Cuts', 100, '" & strPublicAppID & "')", "test")
+        SalesTests.NewTicket(1, Sub(li)
+                                    SalesTests.AddShampoo(li, "1")
+                                    For Each kind As RadioButton In {li.radServices, li.radServicePackages}
+                                        kind.Checked = True
+                                        li.cmbDescription.SelectedIndex = 0
+                                        li.btnAddItem.PerformClick()
+                                    Next
+                                End Sub,
+                             Sub(c)
+                                 c.txtCash.Text = "20000"
+                                 c.btnProcessPayment.PerformClick()
+                             End Sub)
+        MessageAnswer = DialogResult.Yes
+        Answer(Of frmDayCloseReport)(Sub(f)
+                                         f.txtOpeningCash.Text = "100"
+                                         f.btnSaveAndClose.PerformClick()
+                                     End Sub)
+        Smart_Salon_Manager.My.MyProject.Forms.frmMain.DayCloseToolStripMenuItem.PerformClick()
+        Answer(Of frmDayCloseReport)(Sub(f)
+                                         f.txtClosingCash.Text = "251"
+                                         f.btnSaveAndClose.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Smart_Salon_Manager.My.MyProject.Forms.frmMain.DayCloseToolStripMenuItem.PerformClick()
+        Assert.Equal("20 30 100", SalesTests.Text("select ProductSales || ' ' || ServiceSales || ' ' || ServicePackageSales as V from DayClose" & strPublicAppInitials))
+    End Sub
+
+    <Fact>
+    Public Sub EndOfDayLeavesOutYesterdaysSales()
+        Dim main As frmMain = ReportsTests.StartWithData()
+        For Each d As Integer In {-1, 0}
+            RunSQL("insert into SalesMain (DateOfSale, CustomerID, EmployeeID1, EmployeeID2, PaymentType, CashAmount, CheckAmount, CreditCardAmount, TotalAmount, AppID) values ('" & Date.Today.AddDays(d).ToString("MM/dd/yyyy") & "', 1, 1, 0, 'Cash', " & (50 - d * 10) & ", 0, 0, 50, '5')", "test")
+        Next
+        ' All employees, then the sales' employee alone.
+        For Each pick As Integer In {0, 1}
+            Dim rows = ReportsTests.ReportRows(Of frmRptTotalsEndOfDay)(main.EndOfDayToolStripMenuItem, Sub(f)
+                                                                                                          f.cmbEmployee.SelectedIndex = pick
+                                                                                                          f.btnGenerate.PerformClick()
+                                                                                                      End Sub)
+            Assert.Equal({50.0}, rows.Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r("Cash"))))
+        Next
     End Sub
 
 End Class
