@@ -793,16 +793,12 @@ Public Class frmApptsEdit
     End Sub
 
 
-    ''' <summary>
-    ''' The customer ID here is read from frmCustomersMain.intCustomerID, not from the combo
-    ''' selection.
-    ''' </summary>
     Private Sub GetApptMsg()
 
         Try
             Dim sSQL As String
             sSQL = "select ID, EnableCustomerApptMsg, CustomerApptMessage" & _
-            " from CustomersMain where ID=" & frmCustomersMain.intCustomerID
+            " from CustomersMain where ID=" & frmApptsMain.intCustomerIDAdd
 
             Dim conn As New SqlCeConnection(strPublicConnectionString)
             conn.Open()

@@ -35,7 +35,7 @@ Public Class ApptsTests
         Answer(Of frmToolsUnregisteredSoftware)(Sub(f) f.btnContinue.PerformClick())
         Answer(Of frmSettingsMain)(Sub(f) f.Close())
         Dim main As frmMain = StartProgram()
-        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, ContactPhone, AppID) values ('Ann', 'Lee', 'Ann Lee', '555-0101', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, ContactPhone, EnableCustomerApptMsg, AppID) values ('Ann', 'Lee', 'Ann Lee', '555-0101', 0, '" & strPublicAppID & "')", "test")
         RunSQL("insert into ItemsMainSalon (ItemCode, ItemName, ItemType, Price, Cost, OnlineDuration, AppID) values ('CUT', 'Haircut', 'Services', 25, 0, 30, '" & strPublicAppID & "')", "test")
         MessageAnswer = DialogResult.Yes
         Answer(Of frmApptsEmployeeQuickAdd)(Sub(f)
@@ -106,6 +106,36 @@ Public Class ApptsTests
         report.Show()
         report.btnGenerate.PerformClick()
         Assert.Equal(2, Count("select * from rptDeletedAppointments where CustomerName='Ann Lee'"))
+    End Sub
+
+    ''' <summary>Picking a client shows that client's appointment message, once; picking another client shows none.</summary>
+    <Fact>
+    Public Sub PickedClientsAppointmentMessage()
+        Dim book As frmApptsMain = OpenBook()
+        RunSQL("update CustomersMain set PreferredEmployeeID=0, Birthday='1/1/1990', Anniversary='1/1/2010'", "test")
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, EnableCustomerApptMsg, AppID) values ('Zoe', 'Ray', 'Zoe Ray', 0, '" & strPublicAppID & "')", "test")
+        Messages.Clear()
+        Smart_Salon_Manager.My.MyProject.Forms.frmMain.ToolStripButtonClients.PerformClick()
+        Dim list As frmCustomersMain = OpenForm(Of frmCustomersMain)()
+        list.ListBox1.SelectedIndex = list.ListBox1.FindStringExact("Ann Lee")
+        Answer(Of frmCustomersMod)(Sub(f)
+                                       f.TabControl1.SelectedTab = f.TabPage2
+                                       f.chkEnableCustomerApptMsg.Checked = True
+                                       Answer(Of frmCustomersApptMsg)(Sub(m)
+                                                                          m.txtMessage.Text = "Allergic to ammonia dyes"
+                                                                          m.btnSaveAndClose.PerformClick()
+                                                                      End Sub)
+                                       f.btnApptMsg.PerformClick()
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        list.btnEdit.PerformClick()
+        Answer(Of frmApptsEdit)(Sub(f)
+                                    f.cmbCustomerName.SelectedIndex = f.cmbCustomerName.FindStringExact("Zoe Ray")
+                                    f.cmbCustomerName.SelectedIndex = f.cmbCustomerName.FindStringExact("Ann Lee")
+                                    f.Close()
+                                End Sub)
+        DoubleClick(book.Schedule1, Slot(book.Schedule1, 0, 60))
+        Assert.Equal({"Allergic to ammonia dyes"}, Messages.ToArray())
     End Sub
 
     ''' <summary>Books a weekly series of four (the first and three more a week apart) and blocks time off.</summary>
