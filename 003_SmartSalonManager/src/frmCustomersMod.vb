@@ -385,6 +385,9 @@ Public Class frmCustomersMod
         picMain.Image = Nothing
         picBefore.Image = Nothing
         picAfter.Image = Nothing
+        strImageNameMain = ""
+        strImageNameBefore = ""
+        strImageNameAfter = ""
         cmbCategory.Text = ""
         txtStreet2.Text = ""
         txtProductDiscount.Text = ""

@@ -310,6 +310,20 @@ Public Class ClientRecordsTests
     End Sub
 
     <Fact>
+    Public Sub NewClientIsSavedWithoutTheLastOpenedClientsPictures()
+        Salon()
+        RunSQL("update CustomersMain set ImageNameMain='C:\ann.jpg', ImageNameBefore='C:\ann-before.bmp'", "test")
+        OpenClient("Ann Lee", Sub(f) f.Close())
+        Answer(Of frmCustomersMod)(Sub(f)
+                                       f.txtFirstName.Text = "Cora"
+                                       f.txtLastName.Text = "Dunn"
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        OpenForm(Of frmCustomersMain)().btnAdd.PerformClick()
+        Assert.Equal(1, CInt(New DBGetSet().GetRecordCount("select ID from CustomersMain where FullName='Cora Dunn' and ImageNameMain='' and ImageNameBefore=''")))
+    End Sub
+
+    <Fact>
     Public Sub WebcamWithoutACaptureDeviceOpensAndCloses()
         Salon()
         Dim devices() As String
