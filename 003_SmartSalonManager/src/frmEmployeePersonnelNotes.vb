@@ -154,8 +154,7 @@ Public Class frmEmployeePersonnelNotes
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         strButtonClicked = "Delete"
-        ' Only a row whose AppID contains strPublicAppID and whose ID matches is deleted.
-        strSQL = "DELETE FROM EmployeePersonnelNotes where AppID LIKE '%" & strPublicAppID & "%' and ID=" & intNoteID
+        strSQL = "DELETE FROM EmployeePersonnelNotes where ID=" & intNoteID
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
 
         PauseTime(0)

@@ -98,8 +98,8 @@ Public Class frmEmployeesMod
                 txtCellPhone.Text = "" & dr("CellPhone")
                 txtEmail.Text = "" & dr("Email")
                 txtJobTitle.Text = "" & dr("JobTitle")
-                txtServiceCommission.Text = Val("" & dr("ServiceCommission"))
-                txtProductCommission.Text = Val("" & dr("ProductCommission"))
+                txtServiceCommission.Text = Val("" & dr("ServiceCommission")) * 100
+                txtProductCommission.Text = Val("" & dr("ProductCommission")) * 100
                 txtLoginID.Text = "" & dr("LoginID")
                 txtPassword.Text = "" & dr("TechPassword")
                 chkIncludeInApptNotebook.Checked = IsTrue(dr("IncludeInApptNotebook" & strPublicAppInitials))
@@ -164,8 +164,8 @@ Public Class frmEmployeesMod
             cmd.Parameters.AddWithValue("@CellPhone", txtCellPhone.Text)
             cmd.Parameters.AddWithValue("@Email", LCase(txtEmail.Text))
             cmd.Parameters.AddWithValue("@JobTitle", txtJobTitle.Text)
-            cmd.Parameters.AddWithValue("@ServiceCommission", Val(txtServiceCommission.Text))
-            cmd.Parameters.AddWithValue("@ProductCommission", Val(txtProductCommission.Text))
+            cmd.Parameters.AddWithValue("@ServiceCommission", Val(txtServiceCommission.Text) / 100)
+            cmd.Parameters.AddWithValue("@ProductCommission", Val(txtProductCommission.Text) / 100)
             cmd.Parameters.AddWithValue("@LoginID", txtLoginID.Text.Trim)
             cmd.Parameters.AddWithValue("@TechPassword", txtPassword.Text)
             cmd.Parameters.AddWithValue("@IncludeInApptNotebook", If(chkIncludeInApptNotebook.Checked, 1, 0))

@@ -83,4 +83,64 @@ Public Class EmployeesTests
         Assert.Equal({"Mia Stone"}, Names(list.ListBox1))
     End Sub
 
+    <Fact>
+    Public Sub DeleteOneOfTwoPersonnelNotes()
+        Dim main As frmMain = ClientsTests.Started()
+        main.ToolStripButtonEmployees.PerformClick()
+        Dim list As frmEmployeesMain = OpenForm(Of frmEmployeesMain)()
+        Answer(Of frmEmployeesMod)(Sub(f)
+                                       f.txtFirstName.Text = "Dana"
+                                       f.txtLastName.Text = "Hill"
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        list.btnAdd.PerformClick()
+        list.ListBox1.SelectedIndex = 0
+        Answer(Of frmEmployeePersonnelNotes)(Sub(f)
+                                                 For Each subject As String In {"Start", "Review"}
+                                                     f.txtSubject.Text = subject
+                                                     f.txtDetails.Text = "Fine"
+                                                     f.btnAdd.PerformClick()
+                                                 Next
+                                                 f.ListBox1.SelectedIndex = f.ListBox1.FindStringExact("Start")
+                                                 f.btnDelete.PerformClick()
+                                                 f.Close()
+                                             End Sub)
+        Answer(Of frmEmployeesMod)(Sub(f)
+                                       f.btnNotes.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        list.btnEdit.PerformClick()
+        Assert.Empty(Messages)
+        Assert.Equal(1, CInt(New DBGetSet().GetRecordCount("select ID from EmployeePersonnelNotes where Subject='Review'")))
+        Assert.Equal(0, CInt(New DBGetSet().GetRecordCount("select ID from EmployeePersonnelNotes where Subject='Start'")))
+    End Sub
+
+    ''' <summary>A commission typed as a percentage on the employee form: that share of a sale at checkout, shown back as typed.</summary>
+    <Fact>
+    Public Sub CommissionPercentFromTheEmployeeFormAtCheckout()
+        SalesTests.SalonWithProduct()
+        Smart_Salon_Manager.My.MyProject.Forms.frmMain.ToolStripButtonEmployees.PerformClick()
+        Dim list As frmEmployeesMain = OpenForm(Of frmEmployeesMain)()
+        list.ListBox1.SelectedIndex = list.ListBox1.FindStringExact("Bea Stylist")
+        Answer(Of frmEmployeesMod)(Sub(f)
+                                       f.txtFirstName.Text = "Bea"
+                                       f.txtProductCommission.Text = "15"
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        list.btnEdit.PerformClick()
+        Dim shown As String = ""
+        list.ListBox1.SelectedIndex = list.ListBox1.FindStringExact("Bea Stylist")
+        Answer(Of frmEmployeesMod)(Sub(f)
+                                       shown = f.txtProductCommission.Text
+                                       f.Close()
+                                   End Sub)
+        list.btnEdit.PerformClick()
+        Assert.Equal("15", shown)
+        SalesTests.NewTicket(1, Sub(li) SalesTests.AddShampoo(li, "2"), Sub(c)
+                                                                          c.txtCash.Text = "5000"
+                                                                          c.btnProcessPayment.PerformClick()
+                                                                      End Sub)
+        Assert.Equal(6, SalesTests.Number("select Employee1Commission as V from SalesMain")) ' 15% of 2 x 20.00
+    End Sub
+
 End Class
