@@ -807,7 +807,7 @@ Public Class frmApptsEdit
             Dim dr As SqlCeDataReader = cmd.ExecuteReader
 
             If dr.Read Then
-                If dr.Item("EnableCustomerApptMsg") = True Then
+                If "" & dr.Item("EnableCustomerApptMsg") = "True" Then
                     MsgBox(dr.Item("CustomerApptMessage"))
                 End If
             End If

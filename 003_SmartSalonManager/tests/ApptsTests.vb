@@ -35,7 +35,7 @@ Public Class ApptsTests
         Answer(Of frmToolsUnregisteredSoftware)(Sub(f) f.btnContinue.PerformClick())
         Answer(Of frmSettingsMain)(Sub(f) f.Close())
         Dim main As frmMain = StartProgram()
-        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, ContactPhone, EnableCustomerApptMsg, AppID) values ('Ann', 'Lee', 'Ann Lee', '555-0101', 0, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, ContactPhone, AppID) values ('Ann', 'Lee', 'Ann Lee', '555-0101', '" & strPublicAppID & "')", "test")
         RunSQL("insert into ItemsMainSalon (ItemCode, ItemName, ItemType, Price, Cost, OnlineDuration, AppID) values ('CUT', 'Haircut', 'Services', 25, 0, 30, '" & strPublicAppID & "')", "test")
         MessageAnswer = DialogResult.Yes
         Answer(Of frmApptsEmployeeQuickAdd)(Sub(f)
@@ -108,12 +108,12 @@ Public Class ApptsTests
         Assert.Equal(2, Count("select * from rptDeletedAppointments where CustomerName='Ann Lee'"))
     End Sub
 
-    ''' <summary>Picking a client shows that client's appointment message, once; picking another client shows none.</summary>
+    ''' <summary>Picking a client shows that client's appointment message, once; picking another client (its flag never set, as a client added at the ticket window) shows none.</summary>
     <Fact>
     Public Sub PickedClientsAppointmentMessage()
         Dim book As frmApptsMain = OpenBook()
         RunSQL("update CustomersMain set PreferredEmployeeID=0, Birthday='1/1/1990', Anniversary='1/1/2010'", "test")
-        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, EnableCustomerApptMsg, AppID) values ('Zoe', 'Ray', 'Zoe Ray', 0, '" & strPublicAppID & "')", "test")
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, AppID) values ('Zoe', 'Ray', 'Zoe Ray', '" & strPublicAppID & "')", "test")
         Messages.Clear()
         Smart_Salon_Manager.My.MyProject.Forms.frmMain.ToolStripButtonClients.PerformClick()
         Dim list As frmCustomersMain = OpenForm(Of frmCustomersMain)()
