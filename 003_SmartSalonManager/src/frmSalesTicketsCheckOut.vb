@@ -361,6 +361,7 @@ Public Class frmSalesTicketsCheckOut
     Private Sub frmSalesTicketsCheckOut_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         frmSalesTicketsMain.intCustomerID = 0
         frmSalesTicketsMain.intEmployee1ID = 0
+        frmSalesTicketsMain.intEmployee2ID = 0
         frmSalesTicketsMod.ClosedOrderEnableDisable(False)
         frmSalesTicketsMain.FillDataGrid("select ID, OrderNumber, CreationDateTime, CustomerName from SalesTicketsMainSalon where AppID LIKE '%" & strPublicAppID & "%' and Closed=0 order by OrderNumber")
     End Sub
@@ -414,7 +415,7 @@ Public Class frmSalesTicketsCheckOut
                     dblEmployee1Commission = GetEmployeeCommission(intEmployee1ID, "Product", Val("" & dr("TotalProducts")))
                     dblEmployee1Commission = dblEmployee1Commission + GetEmployeeCommission(intEmployee1ID, "Service", Val("" & dr("TotalServices")))
                 Else
-                    dblEmployee1Commission = GetEmployeeCommission(intEmployee1ID, "Product", Val("" & dr("TotalProducts"))) / 2
+                    dblEmployee1Commission = (GetEmployeeCommission(intEmployee1ID, "Product", Val("" & dr("TotalProducts"))) + GetEmployeeCommission(intEmployee1ID, "Service", Val("" & dr("TotalServices")))) / 2
                     dblEmployee2Commission = dblEmployee1Commission
                 End If
                 Dim GrossProfit As Double
@@ -658,7 +659,7 @@ Public Class frmSalesTicketsCheckOut
         strSQL = "Update SalesTicketsMainSalon SET Closed=1, ClosedDateTime='" & TranslateDates.MakeUSDateLongDate(Date.Now) _
             & "' where ID=" & intSalesTicketsMainID
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name())
-        frmSalesTicketsMod.lblOrderStatus.Text = "Closed Ticket"
+        frmSalesTicketsMod.lblOrderStatus.Text = "Closed Sales Ticket"
     End Sub
     Private Sub ClearFields()
         txtDispSubTotal.Text = 0

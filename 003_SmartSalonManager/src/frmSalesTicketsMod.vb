@@ -190,9 +190,8 @@ Public Class frmSalesTicketsMod
                 CityStateZIPAppendCode += "" & dr("City") & PostalAppendCode & "" & dr("State") & " " & "" & dr("PostalCode") & vbNewLine
                 CityStateZIPAppendCode += "" & dr("ContactPhone") & vbNewLine
                 If booPublicEnableLoyaltyPoints = True Then
-                    ' The points line has no trailing newline, and Val turns a blank or null
-                    ' balance into 0.
-                    CityStateZIPAppendCode = CityStateZIPAppendCode & "Loyalty Points " & Val("" & dr("LoyaltyPoints"))
+                    ' The points line has no trailing newline.
+                    CityStateZIPAppendCode = CityStateZIPAppendCode & "Loyalty Points " & GetNumberOfLoyaltyPointsForThisCustomer(dr("ID"))
                     frmSalesTicketsMain.intCustomerID = dr("ID")
                     txtLoyaltyPoints.Text = GetNumberOfLoyaltyPointsForThisCustomer(frmSalesTicketsMain.intCustomerID)
                 End If
@@ -416,6 +415,10 @@ Public Class frmSalesTicketsMod
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If lblOrderStatus.Text = "Closed Sales Ticket" Then
+            MsgBox("Ticket is closed.")
+            Exit Sub
+        End If
         ' The flag is true only around an explicit save, so the "Order Saved" message is skipped
         ' when checkout triggers the save.
         booClickedSaveButton = True

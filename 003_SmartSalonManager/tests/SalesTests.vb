@@ -130,18 +130,31 @@ Public Class SalesTests
     <Fact>
     Public Sub SplitPaymentAndTipSplitBetweenTwoEmployees()
         SalonWithProduct()
-        NewTicket(2, Sub(li) AddShampoo(li, "1"),
+        RunSQL("update EmployeesMain set ProductCommission=0.2, ServiceCommission=0.1", "test")
+        RunSQL("insert into ItemsMainSalon (ItemType, ItemCode, ItemName, Price, Tax1, Tax2, Cost, AppID) values ('Services', 'S1', 'Cut', 30, 0, 0, 0, '" & strPublicAppID & "')", "test")
+        NewTicket(2, Sub(li)
+                         AddShampoo(li, "1")
+                         li.radServices.Checked = True
+                         li.cmbDescription.SelectedIndex = 0
+                         li.btnAddItem.PerformClick()
+                     End Sub,
                   Sub(c)
                       c.txtCash.Text = "1000"
-                      c.txtCreditCard.Text = "1100"
+                      c.txtCreditCard.Text = "4100"
                       c.txtTipAmt.Text = "301"
                       c.btnProcessPayment.PerformClick()
                   End Sub)
         Assert.Equal(10, Number("select CashAmount as V from SalesMain"))
-        Assert.Equal(11, Number("select CreditCardAmount as V from SalesMain"))
+        Assert.Equal(41, Number("select CreditCardAmount as V from SalesMain"))
         Assert.Equal("CreditCard", Text("select PaymentType as V from SalesMain"))
         Assert.Equal(2, Number("select count(*) as V from TipsMain" & strPublicAppInitials))
         Assert.Equal(3.01, Number("select sum(Amount) as V from TipsMain" & strPublicAppInitials), 2)
         Assert.Equal(1.5, Number("select min(Amount) as V from TipsMain" & strPublicAppInitials), 2)
+        Assert.Equal("3.5 3.5", Text("select Employee1Commission || ' ' || Employee2Commission as V from SalesMain")) ' half of 20% of 20.00 and 10% of 30.00 each
+        NewTicket(1, Sub(li) AddShampoo(li, "1"), Sub(c)
+                                                      c.txtCash.Text = "2100"
+                                                      c.btnProcessPayment.PerformClick()
+                                                  End Sub)
+        Assert.Equal(0, Number("select Employee2ID as V from SalesTicketsMainSalon where ID=(select max(ID) from SalesTicketsMainSalon)")) ' the next ticket has employee 1 only
     End Sub
 End Class

@@ -253,7 +253,24 @@ Public Class TicketsTests
         Assert.Contains("Points to be redeemed is greater than total points available.", Messages)
         Assert.Equal("18.00", due) ' 21.00 less the 3.00 that 30 points are worth at 10 a dollar
         Assert.Equal("True", SalesTests.Text("select Closed as V from SalesTicketsMainSalon where ID=(select max(ID) from SalesTicketsMainSalon)"))
-        Assert.Equal(30, GetNumberOfLoyaltyPointsForThisCustomer(CInt(SalesTests.Number("select ID as V from CustomersMain where FullName='Ann Lee'")))) ' 40 + 20 - 30
+        Dim info As String = ""
+        Ticket("Ann Lee", Sub(m) info = m.txtCustomerInfo.Text)
+        Assert.EndsWith("Loyalty Points 30", info) ' 40 + 20 - 30
+    End Sub
+    <Fact>
+    Public Sub SaveAfterCheckoutKeepsTheTicketPaid()
+        Salon()
+        Ticket("Ann Lee", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              c.txtCash.Text = "2100"
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                              m.btnSave.PerformClick()
+                          End Sub)
+        Assert.Equal("True", Closed("Ann Lee"))
+        Assert.Contains("Ticket is closed.", Messages)
     End Sub
     <Fact>
     Public Sub CheckoutPrintsTheReceiptAndOpensTheDrawer()
