@@ -95,7 +95,7 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub LoadResourceAppts()
 
-        If Not CheckSecurityAccess("ResourceAppointments") Then Exit Sub
+        If Not CheckSecurityAccess("ResourceAppts") Then Exit Sub
 
         If (strLoadedModule <> "ResourceAppointments") Then
 

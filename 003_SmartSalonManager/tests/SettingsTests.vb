@@ -76,6 +76,37 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub LoginGivenResourceApptsOpensTheResourceSchedule()
+        Dim main As frmMain = FirstStart()
+        RunSQL("Insert into EmployeesMain (FirstName, LastName, LoginID, TechPassword, AppID) Values ('Ada', 'Berg', 'ada', 'secret', '" & strPublicAppID & "')", "test")
+        RunSQL("Insert into ResourcesMain" & strPublicAppInitials & " (ResourceName) Values ('Sauna')", "test")
+        Answer(Of frmSettingsSecurity)(Sub(f)
+                                           f.chkUseSecurity.Checked = True
+                                           f.txtAdminPassword.Text = "boss"
+                                           f.txtAdminPassword2.Text = "boss"
+                                           f.btnSaveAndClose.PerformClick()
+                                       End Sub)
+        main.SecuritySettingsToolStripMenuItem.PerformClick()
+        Answer(Of frmToolsSecuritySettings)(Sub(f)
+                                                f.cmbLoginID.SelectedItem = "ada"
+                                                f.grdSecurity.Rows(10).Cells("View").Value = True
+                                                f.btnSave.PerformClick()
+                                                f.Close()
+                                            End Sub)
+        main.ModuleAccessToolStripMenuItem.PerformClick()
+        Answer(Of frmToolsLogin)(Sub(f)
+                                     f.txtLoginID.Text = "ada"
+                                     f.txtPassword.Text = "secret"
+                                     f.btnLogin.PerformClick()
+                                 End Sub)
+        main = Restart()
+        main.ToolStripButton2.PerformClick()
+        Application.DoEvents()
+        Assert.NotNull(OpenForm(Of frmResourceApptsMain)())
+        Assert.DoesNotContain(Messages, Function(m) m.StartsWith("Access to"))
+    End Sub
+
+    <Fact>
     Public Sub AboutAndSelectDatabase()
         Dim main As frmMain = FirstStart()
         Dim about As String = Nothing
