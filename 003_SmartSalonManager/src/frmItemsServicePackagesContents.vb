@@ -156,8 +156,6 @@ Public Class frmItemsServicePackagesContents
             Dim objcmd As New SqlServerCe.SqlCeCommand(strSQL, objconn)
             objcmd.Parameters.AddWithValue("@ItemName", cmbService.Text)
             Dim mydatareader As SqlServerCe.SqlCeDataReader = objcmd.ExecuteReader
-            ' The service drop-down is emptied here. It stays empty until something refills it.
-            cmbService.Items.Clear()
             If Not mydatareader.Read Then
                 MsgBox("Invalid Service Name.", MsgBoxStyle.Information)
                 booPassValidations = False
@@ -170,14 +168,13 @@ Public Class frmItemsServicePackagesContents
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
         Try
-            ' The duplicate check uses intServiceID, not the typed name, and matches the service
-            ' in any package, not only this one.
-            strSQL = "select ID, ServiceID from ServicePackagesContents where ServiceID = " & intServiceID
+            ' The duplicate check uses intServiceID, not the typed name, and looks only in this
+            ' package.
+            strSQL = "select ID, ServiceID from ServicePackagesContents where ServicePackageID = " & intMainItemID & " and ServiceID = " & intServiceID
             Dim objconn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             objconn.Open()
             Dim objcmd As New SqlServerCe.SqlCeCommand(strSQL, objconn)
             Dim mydatareader As SqlServerCe.SqlCeDataReader = objcmd.ExecuteReader
-            cmbService.Items.Clear()
             If mydatareader.Read Then
                 MsgBox("Duplicate Service.", MsgBoxStyle.Information)
                 booPassValidations = False

@@ -93,4 +93,30 @@ Public Class ItemsTests
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from ServicePackagesContents where ServicePackageID=(select ID from ItemsMainSalon where ItemName='Bridal' and Price=120)")))
     End Sub
 
+    <Fact>
+    Public Sub PackageTakesSeveralServicesAndOneAnotherPackageHolds()
+        Dim main As frmMain = ClientsTests.Started()
+        RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Cut', 'Services', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Color', 'Services', '" & strPublicAppID & "')", "test")
+        ' Cut is in another package already.
+        RunSQL("insert into ServicePackagesContents (ServicePackageID, ServiceID) select 99, ID from ItemsMainSalon where ItemName='Cut'", "test")
+        main.ToolStripButtonServicePackages.PerformClick()
+        Dim shown As String() = Nothing
+        Answer(Of frmItemsServicePackagesContents)(Sub(f)
+                                                       For Each service As String In {"Cut", "Color", "Cut"}
+                                                           f.cmbService.SelectedIndex = f.cmbService.FindStringExact(service)
+                                                           f.btnAdd.PerformClick()
+                                                       Next
+                                                       shown = Names(f.ListBox1)
+                                                       f.btnClose.PerformClick()
+                                                   End Sub)
+        Answer(Of frmItemsServicePackagesMod)(Sub(f)
+                                                  f.btnAddEditItems.PerformClick()
+                                                  f.btnClose.PerformClick()
+                                              End Sub)
+        OpenForm(Of frmServicePackagesMain)().btnAdd.PerformClick()
+        Assert.Equal({"Color", "Cut"}, shown)
+        Assert.Equal({"Duplicate Service."}, Messages)
+    End Sub
+
 End Class
