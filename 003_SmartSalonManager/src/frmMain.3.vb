@@ -248,6 +248,7 @@ Partial Public Class frmMain
 
                 strPublicOvertimeType = "" & dr("OvertimeType")
                 If strPublicOvertimeType = "" Then strPublicOvertimeType = "Pay Period"
+                intPublicDailyWeeklyOvertimeHours = Val("" & dr("DailyWeeklyOvertimeHours"))
                 strPublicRoundingType = "" & dr("RoundingType")
             End If
 

@@ -247,6 +247,7 @@ Public Class frmRptMultipleEmployeePayroll
     End Sub
     Private Function GetDailyOvertimeMinutes(ByVal EmployeeID As Integer) As Integer
         Dim dblOvertimeMinutes As Integer
+        Dim dblTotalOvertimeMinutes As Double
         Dim dtmStartDate As DateTime = dtFrom.Value
         Dim dtmEndDate As DateTime = dtTo.Value
 
@@ -269,9 +270,8 @@ Public Class frmRptMultipleEmployeePayroll
             Do While dr.Read = True
                 dblOvertimeMinutes = GetDailyOvertimeMinutes2(dr.Item("WorkDate"), dr.Item("EmployeeID"))
                 'Test to see if overtime minutes exceeds settings for overtime
-                If (dblOvertimeMinutes * 60) > intPublicDailyWeeklyOvertimeHours Then
-                Else
-
+                If dblOvertimeMinutes > (intPublicDailyWeeklyOvertimeHours * 60) Then
+                    dblTotalOvertimeMinutes += dblOvertimeMinutes - (intPublicDailyWeeklyOvertimeHours * 60)
                 End If
 
             Loop
@@ -281,6 +281,7 @@ Public Class frmRptMultipleEmployeePayroll
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name()
             LogError(strPublicProcedureName & ": " & ex.Message & " ")
         End Try
+        Return dblTotalOvertimeMinutes
     End Function
     ''' <summary>
     ''' Returns the TotalMinutes of the first row for that date and employee. When there is no row,
@@ -321,7 +322,7 @@ Public Class frmRptMultipleEmployeePayroll
         ' This routine gets the total minutes worked from the tmpRptPayPeriodTotals then
         ' calculates if the weekly overtime was exceeded.
         Dim dblTotalMinutesWorked As Integer
-        Dim dblOvertimeMinutes As Integer = 0
+        Dim dblOvertimeMinutes As Double = 0
         Dim dtmStartDate As DateTime = dtFrom.Value
         Dim dtmEndDate As DateTime = dtTo.Value
         Try
@@ -347,10 +348,9 @@ Public Class frmRptMultipleEmployeePayroll
                 ' The test is a strict greater-than on fractional hours. 2400 minutes against a 40
                 ' hour limit is exactly 40 and yields no overtime.
                 If (dblTotalMinutesWorked / 60) > intPublicDailyWeeklyOvertimeHours Then
-                    ' dblOvertimeMinutes is an Integer, so the hours over the limit are rounded to
-                    ' a whole number (ties to even) before the multiply by 60. With a 40 hour
-                    ' limit: 2700 minutes is 45 h, giving 5 and then 300 minutes; 2490 minutes is
-                    ' 41.5 h, giving 2 and then 120 minutes; 2430 minutes is 40.5 h, giving 0.
+                    ' The hours over the limit, then in minutes. With a 40 hour limit: 2700
+                    ' minutes is 45 h, giving 5 and then 300 minutes; 2490 minutes is 41.5 h,
+                    ' giving 1.5 and then 90 minutes.
                     dblOvertimeMinutes = (dblTotalMinutesWorked / 60) - intPublicDailyWeeklyOvertimeHours
                     dblOvertimeMinutes = dblOvertimeMinutes * 60
                 Else

@@ -206,18 +206,18 @@ Public Class FinancialReportsTests
         Assert.Equal({150.0}, Numbers(printout, "TotalSales"))
     End Sub
 
-    <Fact>
-    Public Sub PayrollSplitsOvertimeOverThePayPeriod()
-        Dim main As frmMain = ReportsTests.StartWithData()
-        ' Overtime after 16 hours in the pay period; the time clock window loads that setting.
-        RunSQL("delete from SettingsSs", "test")
-        RunSQL("insert into SettingsSs (OvertimeType, DailyWeeklyOvertimeHours) values ('Pay Period', 16)", "test")
-        main.ClockInOutToolStripMenuItem.PerformClick()
-        OpenForm(Of frmTimeClockMain)().Close()
-        ' Emp Able (10.00 an hour, 15.00 overtime) worked 9 and 8 hours inside the range, 8 outside.
-        For Each d As Object() In {New Object() {"11/10/2026", 9}, New Object() {"11/12/2026", 8}, New Object() {"11/20/2026", 8}}
-            RunSQL("insert into SsTimeTransactions (TransactionDate, EmployeeID, TimeIn, TimeOut, Hours, Minutes) values ('" & d(0) & "', 1, '" & d(0) & " 8:00:00 AM', '" & d(0) & " 5:00:00 PM', " & d(1) & ", 0)", "test")
-        Next
+    ''' <summary>Sets the overtime rule in Time Clock Settings, then runs Payroll for 10-12 Nov 2026 and returns its rows.</summary>
+    Private Shared Function Payroll(ByVal main As frmMain, ByVal daily As Boolean, ByVal hours As String) As DataTable
+        Answer(Of frmSettingsTimeClock)(Sub(f)
+                                            If daily Then f.radDailyOvertime.Checked = True Else f.radWeeklyOvertime.Checked = True
+                                            f.txtDailyWeeklyOvertimeHours.Text = hours
+                                            f.btnSaveAndClose.PerformClick()
+                                        End Sub)
+        Answer(Of frmSettingsMain)(Sub(f)
+                                       f.btnTimeClockSettings.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        main.SettingsToolStripMenuItem.PerformClick()
         Dim rows As DataTable = Nothing
         Answer(Of frmRptMultipleEmployeePayrollDisplay)(Sub(f)
                                                             rows = ReportsTests.ViewerRows(f)
@@ -230,11 +230,28 @@ Public Class FinancialReportsTests
                                                      f.Close()
                                                  End Sub)
         main.PayrollToolStripMenuItem.PerformClick()
+        Return rows
+    End Function
+
+    <Fact>
+    Public Sub PayrollSplitsOvertimeOverThePayPeriodOrPerDay()
+        Dim main As frmMain = ReportsTests.StartWithData()
+        ' Emp Able (10.00 an hour, 15.00 overtime) worked 9 and 12.5 hours inside the range, 8 outside.
+        For Each d As Object() In {New Object() {"11/10/2026", 9, 0}, New Object() {"11/12/2026", 12, 30}, New Object() {"11/20/2026", 8, 0}}
+            RunSQL("insert into SsTimeTransactions (TransactionDate, EmployeeID, TimeIn, TimeOut, Hours, Minutes) values ('" & d(0) & "', 1, '" & d(0) & " 8:00:00 AM', '" & d(0) & " 5:00:00 PM', " & d(1) & ", " & d(2) & ")", "test")
+        Next
+        ' Over 20 hours in the pay period, as set right after the start.
+        Dim rows As DataTable = Payroll(main, False, "20")
         Assert.Equal({"Emp Able"}, ReportsTests.Column(rows, "Employee"))
+        Assert.Equal({20.0}, Numbers(rows, "RegularTime"))
+        Assert.Equal({200.0}, Numbers(rows, "RegularPay"))
+        Assert.Equal({1.5}, Numbers(rows, "OverTime"))
+        Assert.Equal({22.5}, Numbers(rows, "OTPay"))
+        ' Over 8 hours a day: 1 hour on the 10th and 4.5 on the 12th.
+        rows = Payroll(main, True, "8")
         Assert.Equal({16.0}, Numbers(rows, "RegularTime"))
-        Assert.Equal({160.0}, Numbers(rows, "RegularPay"))
-        Assert.Equal({1.0}, Numbers(rows, "OverTime"))
-        Assert.Equal({15.0}, Numbers(rows, "OTPay"))
+        Assert.Equal({5.5}, Numbers(rows, "OverTime"))
+        Assert.Equal({82.5}, Numbers(rows, "OTPay"))
         Assert.Empty(Messages)
     End Sub
 
