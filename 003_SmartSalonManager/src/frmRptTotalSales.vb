@@ -181,6 +181,9 @@ Public Class frmRptTotalSales
         ElseIf strPublicReportName = "Monthly Sales" Then
             dtStartDate.Value = Date.Now.AddMonths(-1)
             dtEndDate.Value = Date.Now
+        ElseIf strPublicReportName = "Quarterly Sales" Then
+            dtStartDate.Value = Date.Now.AddMonths(-3)
+            dtEndDate.Value = Date.Now
         ElseIf strPublicReportName = "Yearly Sales" Then
             dtStartDate.Value = Date.Now.AddYears(-1)
             dtEndDate.Value = Date.Now

@@ -255,4 +255,12 @@ Public Class FinancialReportsTests
         Assert.Empty(Messages)
     End Sub
 
+    <Fact>
+    Public Sub QuarterlySalesCoverTheLastThreeMonths()
+        Dim main As frmMain = SettingsTests.FirstStart()
+        Dim shown As String = ""
+        ReportsTests.ReportRows(Of frmRptTotalSales)(main.QuarterlySalesToolStripMenuItem, Sub(f) shown = f.dtStartDate.Value.Date & "-" & f.dtEndDate.Value.Date)
+        Assert.Equal(Date.Today.AddMonths(-3) & "-" & Date.Today, shown)
+    End Sub
+
 End Class
