@@ -322,7 +322,7 @@ Partial Public Class frmMain
                     frmToolsReminderPopup.Show()
                 ElseIf strType = "Text Message" Then 'stored by frmRemindersMod for its Email choice
                     Dim intMainID As Integer = SQLdr.Item("RemindersMainID")
-                    SendEmail(GetReminderEmailAddress(CBool(GetNumberValue(strPublicAppInitials & "RemindersMain", "CustomerReminder", intMainID)), intMainID), "" & GetStringValue(strPublicAppInitials & "RemindersMain", "ReminderName", intMainID), "" & GetStringValue(strPublicAppInitials & "RemindersMain", "ReminderNotes", intMainID), False)
+                    SendEmail(GetReminderEmailAddress(GetStringValue(strPublicAppInitials & "RemindersMain", "CustomerReminder", intMainID) = "True", intMainID), "" & GetStringValue(strPublicAppInitials & "RemindersMain", "ReminderName", intMainID), "" & GetStringValue(strPublicAppInitials & "RemindersMain", "ReminderNotes", intMainID), False)
                     ' Sent once: the item is dismissed so later ticks do not send it again.
                     Dim cmdSent As New SqlCeCommand("Update " & strPublicAppInitials & "RemindersItems SET Dismissed=1 where ID=@ID", sqlconn)
                     cmdSent.Parameters.AddWithValue("@ID", intRemindersItemID)

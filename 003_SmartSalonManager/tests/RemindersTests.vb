@@ -11,11 +11,15 @@ Public Class RemindersTests
         main.SettingsToolStripMenuItem.PerformClick()
         MarketingTests.SetEmailSettings(main)
         RunSQL("Insert into EmployeesMain (FullName, Email, AppID) Values ('Siri Berg', 'siri@example.com', '" & strPublicAppID & "')", "test")
+        RunSQL("Insert into CustomersMain (FullName, Email, AppID) Values ('Ola Dahl', 'ola@example.com', '" & strPublicAppID & "')", "test")
         main = SettingsTests.Restart()
         Answer(Of frmRemindersMain)(Sub(f)
                                         Answer(Of frmRemindersMod)(Sub(m) AddReminder(m, True, "Order foils", "Call the supplier."))
                                         f.btnAdd.PerformClick()
-                                        Answer(Of frmRemindersMod)(Sub(m) AddReminder(m, False, "Staff meeting", "Bring the rota."))
+                                        Answer(Of frmRemindersMod)(Sub(m)
+                                                                       m.radReminderForClient.Checked = True
+                                                                       AddReminder(m, False, "Colour follow-up", "Book the next colour.", "Ola Dahl")
+                                                                   End Sub)
                                         f.btnAdd.PerformClick()
                                         f.Close()
                                     End Sub)
@@ -27,7 +31,7 @@ Public Class RemindersTests
         Assert.Equal("Call the supplier.", popup.txtNotes.Text)
         Dim mail As List(Of String) = ReceivedMail()
         Assert.Equal(1, mail.Count)
-        Assert.True(mail(0).Contains("To: siri@example.com") AndAlso mail(0).Contains("Subject: Staff meeting") AndAlso mail(0).Contains("Bring the rota."))
+        Assert.True(mail(0).Contains("To: ola@example.com") AndAlso mail(0).Contains("Subject: Colour follow-up") AndAlso mail(0).Contains("Book the next colour."))
     End Sub
 
     <Fact>
@@ -65,9 +69,10 @@ Public Class RemindersTests
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from " & strPublicAppInitials & "RemindersItems where StartDate='" & Today.AddDays(7) & "' and StartTime='9:00 AM' and Dismissed=0")))
     End Sub
 
-    Private Shared Sub AddReminder(ByVal f As frmRemindersMod, ByVal popup As Boolean, ByVal name As String, ByVal notes As String)
-        f.radReminderForEmployee.Checked = True
-        f.cmbClientEmployee.SelectedIndex = f.cmbClientEmployee.FindStringExact("Siri Berg")
+    ''' <summary>Fills and saves the reminder form; an employee's reminder unless the client radio is already checked.</summary>
+    Private Shared Sub AddReminder(ByVal f As frmRemindersMod, ByVal popup As Boolean, ByVal name As String, ByVal notes As String, Optional ByVal who As String = "Siri Berg")
+        If Not f.radReminderForClient.Checked Then f.radReminderForEmployee.Checked = True
+        f.cmbClientEmployee.SelectedIndex = f.cmbClientEmployee.FindStringExact(who)
         f.radReminderTypePopup.Checked = popup
         f.radReminderTypeEmail.Checked = Not popup
         f.txtReminderName.Text = name
