@@ -170,10 +170,11 @@ Public Class frmItemsServicePackagesContents
         Try
             ' The duplicate check uses intServiceID, not the typed name, and looks only in this
             ' package.
-            strSQL = "select ID, ServiceID from ServicePackagesContents where ServicePackageID = " & intMainItemID & " and ServiceID = " & intServiceID
+            strSQL = "select ID, ServiceID from ServicePackagesContents where ServicePackageID = @ServicePackageID and ServiceID = " & intServiceID
             Dim objconn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             objconn.Open()
             Dim objcmd As New SqlServerCe.SqlCeCommand(strSQL, objconn)
+            objcmd.Parameters.AddWithValue("@ServicePackageID", intMainItemID)
             Dim mydatareader As SqlServerCe.SqlCeDataReader = objcmd.ExecuteReader
             If mydatareader.Read Then
                 MsgBox("Duplicate Service.", MsgBoxStyle.Information)

@@ -4,6 +4,20 @@
 ''' </summary>
 Public Class MoreReportsTests
 
+    ''' <summary>A ticket for client 1 selling the first gift certificate in the given quantity, paid 50.00 cash.</summary>
+    Private Shared Sub SellGiftCertificates(ByVal qty As String)
+        SalesTests.NewTicket(1, Sub(li)
+                                    li.radGiftCertificates.Checked = True
+                                    li.cmbDescription.SelectedIndex = 0
+                                    li.txtQty.Text = qty
+                                    li.btnAddItem.PerformClick()
+                                End Sub,
+                             Sub(c)
+                                 c.txtCash.Text = "5000"
+                                 c.btnProcessPayment.PerformClick()
+                             End Sub)
+    End Sub
+
     <Fact>
     Public Sub CheckoutPrintsEachGiftCertificateSold()
         SalesTests.SalonWithProduct()
@@ -18,16 +32,7 @@ Public Class MoreReportsTests
                                                  f.Close()
                                              End Sub)
         Next
-        SalesTests.NewTicket(1, Sub(li)
-                                    li.radGiftCertificates.Checked = True
-                                    li.cmbDescription.SelectedIndex = 0
-                                    li.txtQty.Text = "2"
-                                    li.btnAddItem.PerformClick()
-                                End Sub,
-                             Sub(c)
-                                 c.txtCash.Text = "5000"
-                                 c.btnProcessPayment.PerformClick()
-                             End Sub)
+        SellGiftCertificates("2")
         Assert.Empty(Messages)
         Assert.Equal(2, printed.Count)
         Assert.Equal({"Ann Lee", "Ann Lee"}, printed.Select(Function(r) r("CustomerName").ToString()))
@@ -40,15 +45,7 @@ Public Class MoreReportsTests
         SalesTests.SalonWithProduct()
         RunSQL("insert into GiftCertsMain (ItemCode, GiftCertName, ExpirationAmount, ExpirationType, Price, AppID) values ('GC25', 'Gift 25', 12, 'Months', 25, '" & strPublicAppID & "')", "test")
         Answer(Of frmRptGiftCertificate)(Sub(f) f.Close())
-        SalesTests.NewTicket(1, Sub(li)
-                                    li.radGiftCertificates.Checked = True
-                                    li.cmbDescription.SelectedIndex = 0
-                                    li.btnAddItem.PerformClick()
-                                End Sub,
-                             Sub(c)
-                                 c.txtCash.Text = "5000"
-                                 c.btnProcessPayment.PerformClick()
-                             End Sub)
+        SellGiftCertificates("1")
         Assert.Empty(Messages)
         Assert.Equal(Date.Today.AddMonths(12), CDate(SalesTests.Text("select ExpireDate as V from LiveGiftCerts")))
     End Sub

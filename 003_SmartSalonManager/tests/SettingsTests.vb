@@ -38,10 +38,8 @@ Public Class SettingsTests
         Assert.Equal("Tromsø", GetStringSetting("SettingsMain", "City"))
     End Sub
 
-    <Fact>
-    Public Sub LoginValidationLetsKnownLoginInAndRefusesWrongPassword()
-        Dim main As frmMain = FirstStart()
-        RunSQL("Insert into EmployeesMain (FirstName, LastName, LoginID, TechPassword, AppID) Values ('Ada', 'Berg', 'ada', 'secret', '" & strPublicAppID & "')", "test")
+    ''' <summary>Tools: Security Settings turns login validation on; Module Access gives login "ada" the View right of the given row.</summary>
+    Private Shared Sub SecurityOnWithViewRight(ByVal main As frmMain, ByVal row As Integer)
         Answer(Of frmSettingsSecurity)(Sub(f)
                                            f.chkUseSecurity.Checked = True
                                            f.txtAdminPassword.Text = "boss"
@@ -51,11 +49,18 @@ Public Class SettingsTests
         main.SecuritySettingsToolStripMenuItem.PerformClick()
         Answer(Of frmToolsSecuritySettings)(Sub(f)
                                                 f.cmbLoginID.SelectedItem = "ada"
-                                                f.grdSecurity.Rows(1).Cells("View").Value = True
+                                                f.grdSecurity.Rows(row).Cells("View").Value = True
                                                 f.btnSave.PerformClick()
                                                 f.Close()
                                             End Sub)
         main.ModuleAccessToolStripMenuItem.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub LoginValidationLetsKnownLoginInAndRefusesWrongPassword()
+        Dim main As frmMain = FirstStart()
+        RunSQL("Insert into EmployeesMain (FirstName, LastName, LoginID, TechPassword, AppID) Values ('Ada', 'Berg', 'ada', 'secret', '" & strPublicAppID & "')", "test")
+        SecurityOnWithViewRight(main, 1)
         Answer(Of frmToolsLogin)(Sub(f)
                                      f.txtLoginID.Text = "ada"
                                      f.txtPassword.Text = "wrong"
@@ -80,20 +85,7 @@ Public Class SettingsTests
         Dim main As frmMain = FirstStart()
         RunSQL("Insert into EmployeesMain (FirstName, LastName, LoginID, TechPassword, AppID) Values ('Ada', 'Berg', 'ada', 'secret', '" & strPublicAppID & "')", "test")
         RunSQL("Insert into ResourcesMain" & strPublicAppInitials & " (ResourceName) Values ('Sauna')", "test")
-        Answer(Of frmSettingsSecurity)(Sub(f)
-                                           f.chkUseSecurity.Checked = True
-                                           f.txtAdminPassword.Text = "boss"
-                                           f.txtAdminPassword2.Text = "boss"
-                                           f.btnSaveAndClose.PerformClick()
-                                       End Sub)
-        main.SecuritySettingsToolStripMenuItem.PerformClick()
-        Answer(Of frmToolsSecuritySettings)(Sub(f)
-                                                f.cmbLoginID.SelectedItem = "ada"
-                                                f.grdSecurity.Rows(10).Cells("View").Value = True
-                                                f.btnSave.PerformClick()
-                                                f.Close()
-                                            End Sub)
-        main.ModuleAccessToolStripMenuItem.PerformClick()
+        SecurityOnWithViewRight(main, 10)
         Answer(Of frmToolsLogin)(Sub(f)
                                      f.txtLoginID.Text = "ada"
                                      f.txtPassword.Text = "secret"
