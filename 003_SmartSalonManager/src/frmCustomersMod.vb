@@ -382,6 +382,7 @@ Public Class frmCustomersMod
         txtLID.Text = ""
         txtPassword.Text = ""
         txtLastLogin.Text = ""
+        chkEnableCustomerApptMsg.Checked = False
         picMain.Image = Nothing
         picBefore.Image = Nothing
         picAfter.Image = Nothing

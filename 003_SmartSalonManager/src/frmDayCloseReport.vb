@@ -280,7 +280,7 @@ Public Class frmDayCloseReport
 
     ''' <summary>
     ''' This returns the day's TotalPrice sum for one ItemType, added up ticket by ticket over
-    ''' tickets created today. It returns 0 when there are none.
+    ''' checked-out tickets created today. It returns 0 when there are none.
     ''' </summary>
     Private Function GetItemAmounts(ByVal ItemType As String)
 
@@ -288,7 +288,7 @@ Public Class frmDayCloseReport
 
         Try
             Dim strSelectQuery As String
-            strSelectQuery = "SELECT ID from SalesTicketsMainSalon where CreationDateTime>=@Today and CreationDateTime<@Tomorrow"
+            strSelectQuery = "SELECT ID from SalesTicketsMainSalon where Closed=1 and CreationDateTime>=@Today and CreationDateTime<@Tomorrow"
 
             Dim objCE_Cmd As SqlCeCommand, cnCE As SqlCeConnection, drCE As SqlCeDataReader
             cnCE = New SqlCeConnection(strPublicConnectionString)

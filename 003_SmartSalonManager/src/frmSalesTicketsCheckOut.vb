@@ -777,7 +777,7 @@ Public Class frmSalesTicketsCheckOut
             strSQL = strSQL & ") Values ( "
             strSQL = strSQL & "'" & TranslateDates.MakeUSDate(Date.Today.ToShortDateString) & "',"
             strSQL = strSQL & "" & intSalesTicketsMainID & ","
-            strSQL = strSQL & "" & frmSalesTicketsMain.intEmployee2ID & ","
+            strSQL = strSQL & "" & intEmployee2ID & ","
             strSQL = strSQL & "" & intCustomerID & ","
             strSQL = strSQL & "" & dblEmployee2TipSplit & ""
             strSQL = strSQL & ")"

@@ -404,6 +404,7 @@ Public Class frmSalesTicketsMain
 
         ' Tells the check-out form which form opened it.
         strPublicFrmSalesTicketsCheckOutCalledFrom = "frmSalesTicketsMain"
+        GetCustomerID()
         frmSalesTicketsCheckOut.ShowDialog()
 
     End Sub

@@ -51,7 +51,7 @@ Public Class frmSalesTicketsMod
 
         If frmSalesTicketsMain.strButtonClicked = "Edit" Then
             Me.Text = frmSalesTicketsMain.strButtonClicked & " Sales Ticket"
-            If frmSalesTicketsMain.radClosedInvoices.Checked = True Then
+            If GetStringValue("SalesTicketsMainSalon", "Closed", frmSalesTicketsMain.intSalesTicketsMainID) = "True" Then
                 lblOrderStatus.Text = "Closed Sales Ticket"
                 ClosedOrderEnableDisable(False)
             Else
@@ -407,6 +407,7 @@ Public Class frmSalesTicketsMod
         txtCustomerInfo.Text = ""
         cmbEmployee1.Text = ""
         cmbEmployee2.Text = ""
+        frmSalesTicketsMain.intEmployee2ID = 0
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

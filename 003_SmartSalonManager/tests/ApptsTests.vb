@@ -108,7 +108,7 @@ Public Class ApptsTests
         Assert.Equal(2, Count("select * from rptDeletedAppointments where CustomerName='Ann Lee'"))
     End Sub
 
-    ''' <summary>Picking a client shows that client's appointment message, once; picking another client (its flag never set, as a client added at the ticket window) shows none.</summary>
+    ''' <summary>Picking a client shows that client's appointment message, once; picking another client (its flag never set, as a client added at the ticket window, or a client added on the client form after her) shows none.</summary>
     <Fact>
     Public Sub PickedClientsAppointmentMessage()
         Dim book As frmApptsMain = OpenBook()
@@ -129,8 +129,15 @@ Public Class ApptsTests
                                        f.btnSaveAndClose.PerformClick()
                                    End Sub)
         list.btnEdit.PerformClick()
+        Answer(Of frmCustomersMod)(Sub(f)
+                                       f.txtFirstName.Text = "Cora"
+                                       f.txtLastName.Text = "Dunn"
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        list.btnAdd.PerformClick()
         Answer(Of frmApptsEdit)(Sub(f)
                                     f.cmbCustomerName.SelectedIndex = f.cmbCustomerName.FindStringExact("Zoe Ray")
+                                    f.cmbCustomerName.SelectedIndex = f.cmbCustomerName.FindStringExact("Cora Dunn")
                                     f.cmbCustomerName.SelectedIndex = f.cmbCustomerName.FindStringExact("Ann Lee")
                                     f.Close()
                                 End Sub)

@@ -271,6 +271,43 @@ Public Class TicketsTests
                           End Sub)
         Assert.Equal("True", Closed("Ann Lee"))
         Assert.Contains("Ticket is closed.", Messages)
+        Messages.Clear() ' found by its number from the Open list, then Edit and Save
+        Dim list As frmSalesTicketsMain = SalesList()
+        list.txtFindOrderID.Text = SalesTests.Text("select OrderNumber as V from SalesTicketsMainSalon")
+        list.btnFind.PerformClick()
+        ClickRow(list.DataGridView1, "Ann Lee")
+        Answer(Of frmSalesTicketsMod)(Sub(m)
+                                          m.btnSave.PerformClick()
+                                          m.Close()
+                                      End Sub)
+        list.btnEdit.PerformClick()
+        Assert.Equal("True", Closed("Ann Lee"))
+        Assert.Contains("Ticket is closed.", Messages)
+    End Sub
+    ''' <summary>Ann's ticket with two employees, then Bob's with employee 1 only, both saved unpaid; Ann's checked out from the list with a tip.</summary>
+    <Fact>
+    Public Sub CheckOutFromTheListPaysTheTicketsClientAndEmployees()
+        Salon()
+        Ticket("Ann Lee", Sub(m)
+                              m.cmbEmployee2.SelectedIndex = 1
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              m.btnSave.PerformClick()
+                          End Sub)
+        Ticket("Bob Ray", Sub(m)
+                              Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
+                              m.btnSave.PerformClick()
+                          End Sub)
+        Assert.Equal(0, SalesTests.Number("select Employee2ID as V from SalesTicketsMainSalon where CustomerName='Bob Ray'"))
+        Dim list As frmSalesTicketsMain = SalesList()
+        ClickRow(list.DataGridView1, "Ann Lee")
+        Answer(Of frmSalesTicketsCheckOut)(Sub(c)
+                                               c.chkPrintSalesTicket.Checked = False
+                                               c.txtTipAmt.Text = "600"
+                                               c.txtCash.Text = "2700"
+                                               c.btnProcessPayment.PerformClick()
+                                           End Sub)
+        list.btnCheckOut.PerformClick()
+        Assert.Equal("Bea Stylist 3, Cy Tech 3", SalesTests.Text("select group_concat(e.FullName || ' ' || t.Amount, ', ') as V from TipsMain" & strPublicAppInitials & " t join EmployeesMain e on e.ID=t.EmployeeID join CustomersMain c on c.ID=t.CustomerID where c.FullName='Ann Lee'"))
     End Sub
     <Fact>
     Public Sub CheckoutPrintsTheReceiptAndOpensTheDrawer()
