@@ -50,7 +50,7 @@ Public Class MoreReportsTests
         Assert.Equal(Date.Today.AddMonths(12), CDate(SalesTests.Text("select ExpireDate as V from LiveGiftCerts")))
     End Sub
 
-    ''' <summary>A ticket saved and paid today (with its time of day): a product, a service and a service package; a second ticket left unpaid; the day opened and closed.</summary>
+    ''' <summary>A ticket saved and paid today (with its time of day): a product, a service and a service package; a second ticket saved and left unpaid; the day opened and closed.</summary>
     <Fact>
     Public Sub DayCloseAddsUpTodaysItemSales()
         SalesTests.SalonWithProduct()
@@ -69,7 +69,7 @@ Public Class MoreReportsTests
                                  c.btnProcessPayment.PerformClick()
                              End Sub)
         MessageAnswer = DialogResult.Yes
-        SalesTests.NewTicket(1, Sub(li) SalesTests.AddShampoo(li, "1"), Nothing)
+        SalesTests.NewTicket(1, Sub(li) SalesTests.AddShampoo(li, "1"), Sub(c) c.Close()) ' saved as checkout opens, then left unpaid
         Answer(Of frmDayCloseReport)(Sub(f)
                                          f.txtOpeningCash.Text = "100"
                                          f.btnSaveAndClose.PerformClick()
