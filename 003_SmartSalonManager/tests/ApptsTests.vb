@@ -129,12 +129,7 @@ Public Class ApptsTests
                                        f.btnSaveAndClose.PerformClick()
                                    End Sub)
         list.btnEdit.PerformClick()
-        Answer(Of frmCustomersMod)(Sub(f)
-                                       f.txtFirstName.Text = "Cora"
-                                       f.txtLastName.Text = "Dunn"
-                                       f.btnSaveAndClose.PerformClick()
-                                   End Sub)
-        list.btnAdd.PerformClick()
+        ClientsTests.AddClient(list, "Cora", "Dunn")
         Answer(Of frmApptsEdit)(Sub(f)
                                     f.cmbCustomerName.SelectedIndex = f.cmbCustomerName.FindStringExact("Zoe Ray")
                                     f.cmbCustomerName.SelectedIndex = f.cmbCustomerName.FindStringExact("Cora Dunn")

@@ -9,7 +9,7 @@ Public Class ClientsTests
         Return StartProgram()
     End Function
 
-    Private Shared Sub AddClient(ByVal list As frmCustomersMain, ByVal first As String, ByVal last As String)
+    Friend Shared Sub AddClient(ByVal list As frmCustomersMain, ByVal first As String, ByVal last As String)
         Answer(Of frmCustomersMod)(Sub(f)
                                        f.txtFirstName.Text = first
                                        f.txtLastName.Text = last
