@@ -407,6 +407,7 @@ Public Class frmSalesTicketsMod
         txtCustomerInfo.Text = ""
         cmbEmployee1.Text = ""
         cmbEmployee2.Text = ""
+        frmSalesTicketsMain.intEmployee1ID = 0
         frmSalesTicketsMain.intEmployee2ID = 0
     End Sub
 

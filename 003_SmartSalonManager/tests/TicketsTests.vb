@@ -23,8 +23,8 @@ Public Class TicketsTests
         Return Smart_Salon_Manager.My.MyProject.Forms.frmSalesTicketsMain
     End Function
 
-    ''' <summary>Sales, Add, the client, employee 1, then the work on the ticket window (closed after); no work where no ticket window may open.</summary>
-    Private Shared Sub Ticket(ByVal client As String, ByVal work As Action(Of frmSalesTicketsMod))
+    ''' <summary>Sales, Add, the client, employee 1 (unless left empty), then the work on the ticket window (closed after); no work where no ticket window may open.</summary>
+    Private Shared Sub Ticket(ByVal client As String, ByVal work As Action(Of frmSalesTicketsMod), Optional ByVal employee1 As Boolean = True)
         Answer(Of frmSalesTicketsFindCustomer)(Sub(f)
                                                    f.cmbFind.Text = client
                                                    f.btnSelectCustomer.PerformClick()
@@ -32,7 +32,7 @@ Public Class TicketsTests
                                                End Sub)
         If work IsNot Nothing Then
             Answer(Of frmSalesTicketsMod)(Sub(m)
-                                              m.cmbEmployee1.SelectedIndex = 0
+                                              If employee1 Then m.cmbEmployee1.SelectedIndex = 0
                                               work(m)
                                               If m.Visible Then m.Close()
                                           End Sub)
@@ -284,7 +284,7 @@ Public Class TicketsTests
         Assert.Equal("True", Closed("Ann Lee"))
         Assert.Contains("Ticket is closed.", Messages)
     End Sub
-    ''' <summary>Ann's ticket with two employees, then Bob's with employee 1 only, both saved unpaid; Ann's checked out from the list with a tip.</summary>
+    ''' <summary>Ann's ticket with two employees, then Bob's with no employee, both saved unpaid (Bob's tip refused); Ann's checked out from the list with a tip.</summary>
     <Fact>
     Public Sub CheckOutFromTheListPaysTheTicketsClientAndEmployees()
         Salon()
@@ -296,8 +296,15 @@ Public Class TicketsTests
         Ticket("Bob Ray", Sub(m)
                               Items(m, Sub(li) SalesTests.AddShampoo(li, "1"))
                               m.btnSave.PerformClick()
-                          End Sub)
-        Assert.Equal(0, SalesTests.Number("select Employee2ID as V from SalesTicketsMainSalon where CustomerName='Bob Ray'"))
+                              CheckOut(m, Sub(c)
+                                              c.chkPrintSalesTicket.Checked = False
+                                              c.txtTipAmt.Text = "300"
+                                              c.txtCash.Text = "2400"
+                                              c.btnProcessPayment.PerformClick()
+                                          End Sub)
+                          End Sub, False)
+        Assert.Equal("0 0", SalesTests.Text("select Employee1ID || ' ' || Employee2ID as V from SalesTicketsMainSalon where CustomerName='Bob Ray'"))
+        Assert.Contains("A tip needs an employee on the sales ticket.", Messages)
         Dim list As frmSalesTicketsMain = SalesList()
         ClickRow(list.DataGridView1, "Ann Lee")
         Answer(Of frmSalesTicketsCheckOut)(Sub(c)
