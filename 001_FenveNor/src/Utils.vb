@@ -124,6 +124,9 @@ Module Utils
             Catch ex As Exception
 
                 IsValidDBConnection = False
+            Finally
+                If rs IsNot Nothing Then rs.Close()
+                If sqlCeConn IsNot Nothing Then sqlCeConn.Close()
             End Try
         Else
             Try
@@ -143,6 +146,9 @@ Module Utils
                 sqlConn.Close()
             Catch ex As Exception
                 IsValidDBConnection = False
+            Finally
+                If sqlRs IsNot Nothing Then sqlRs.Close()
+                If sqlConn IsNot Nothing Then sqlConn.Close()
             End Try
 
         End If
