@@ -67,13 +67,14 @@ Public Class frmMain
         End
     End Sub
     ''' <summary>
-    ''' Each failed check shows the message and then tries again. The only way out of the loop is
-    ''' for IsValidDBConnection to return True.
+    ''' Each failed check shows the message and then tries again. Choosing Cancel ends the tool;
+    ''' otherwise the loop only exits when IsValidDBConnection returns True.
     ''' </summary>
     Private Sub GetDB()
         Do While Not IsValidDBConnection()
-            MsgBox("There was a problem accessing your database." &
-                Environment.NewLine & "Database has not been updated.")
+            If MsgBox("There was a problem accessing your database." &
+                Environment.NewLine & "Database has not been updated.",
+                MsgBoxStyle.RetryCancel) = MsgBoxResult.Cancel Then End
         Loop
     End Sub
     ''' <summary>

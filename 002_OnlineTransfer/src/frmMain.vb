@@ -71,8 +71,8 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Returns False only for a blank or null company email. An unknown customer ID or a wrong
-    ''' password ends the process outright.
+    ''' Returns False for a blank or null company email or a failed online check. An unknown
+    ''' customer ID or a wrong password ends the process outright.
     ''' </summary>
     Private Function PassMainValidations() As Boolean
         Dim booResult As Boolean = True
