@@ -483,8 +483,8 @@ Partial Module modCheckTables
             TextField(strTableName, "CustomName3FieldName", 50)
             TextField(strTableName, "CustomName4FieldName", 50)
             TextField(strTableName, "CustomName5FieldName", 50)
-            ' The column name is passed exactly as written here, dot included.
-            TextField(strTableName, "CustomUtils.DateFieldName", 50)
+            ' The column name is passed exactly as written here.
+            TextField(strTableName, "CustomDateFieldName", 50)
             MemoField(strTableName, "ValidateLogin")
 
         Catch ex As Exception
