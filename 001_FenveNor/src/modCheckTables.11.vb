@@ -364,6 +364,7 @@ Partial Module modCheckTables
     Public Sub BaAppointmentsOnline()
         Try
             strTableName = "BaAppointmentsOnline"
+            CreateTable(strTableName)
             NumericField(strTableName, "CustomerID")
             MemoField(strTableName, "EmailAddress")
             MemoField(strTableName, "ContactPhone")
