@@ -356,7 +356,7 @@ Partial Module modCheckTables
             NumericField(strTableName, "CustomerID")
             TextField(strTableName, "CustomerName", 50)
             NumericField(strTableName, "EmployeeID")
-            BooleanField(strTableName, "ServiceID")
+            NumericField(strTableName, "ServiceID")
             TextField(strTableName, "AppID", 20)
         Catch e As Exception
             LogError("modCheckTables: " & MethodBase.GetCurrentMethod().Name & ": " & e.Message & " ")
