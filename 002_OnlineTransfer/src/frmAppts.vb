@@ -52,7 +52,7 @@ Public Class frmAppts
         ProcessEmployees()    'Process employees and put online
         PauseTime(0)
         ProcessServices()     'Processes service items and put online
-        If Not GetOffLineBooleanValue("SettingsOnline" & strPublicAppInitialstoXFR, "EnableOnlineBooking") Then
+        If GetOffLineBooleanValue("SettingsOnline" & strPublicAppInitialstoXFR, "EnableOnlineBooking") Then
             'GetOnline scheduling and get it into offline data base for posting
             PauseTime(0)
             RunSchedulingRoutines()
@@ -78,14 +78,16 @@ Public Class frmAppts
         'Transfers records to online database
         Dim strSQL = "DELETE FROM CustomersMain where SYSAFENCustomerID=" & intPublicSYSAFENCustomerID
         RunOnlineSQL(strSQL, Me.Name.ToString & ":" & strPublicProcedureName)
+        Dim cnt As SqlServerCe.SqlCeConnection = Nothing
+        Dim dr As SqlServerCe.SqlCeDataReader = Nothing
         Try
             strSQL = "Select * from CustomersMain where AppID LIKE '%" & strPublicAppIDtoXFR & "%' and EnableOnline=1"
 
             Dim cmd As SqlServerCe.SqlCeCommand
-            Dim cnt As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
+            cnt = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             cnt.Open()
             cmd = New SqlServerCe.SqlCeCommand(strSQL, cnt)
-            Dim dr As SqlServerCe.SqlCeDataReader = cmd.ExecuteReader
+            dr = cmd.ExecuteReader
             Do While dr.Read
                 AddOffLineClients(intPublicSYSAFENCustomerID, dr("ID"), "" & dr("FirstName"), "" & dr("LastName"), "" & dr("FullName"), "" & dr("Email"), "" & dr("Password"), "" & dr("ContactPhone"), "" & dr("LID"))
             Loop
@@ -94,6 +96,9 @@ Public Class frmAppts
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cnt IsNot Nothing Then cnt.Close()
         End Try
     End Sub
     Private Sub ProcessEmployees()
@@ -156,7 +161,7 @@ Public Class frmAppts
             cmd = New SqlServerCe.SqlCeCommand(strSQL, cnt)
             dr = cmd.ExecuteReader
             Do While dr.Read
-                AddOfflineEmployeeSchedule(dr("SundayWork"), dr("sundayStartTime"), dr("SundayEndTime"), dr("MondayWork"), dr("MonayStartTime"), dr("MondayEndTime"), dr("TuesdayWork"), dr("TuesdayStartTime"), dr("TuesdayEndTime"), dr("WednesdayWork"), dr("WednesdayStartTime"), dr("WednesdayEndTime"), dr("ThursdayWork"), dr("ThursdayStartTime"), dr("ThursdayEndTime"), dr("FridayWork"), dr("FridayStartTime"), dr("FridayEndTime"), dr("SaturdayWork"), dr("SaturdayStartTime"), dr("SaturdayEndTime"))
+                AddOfflineEmployeeSchedule(dr("SundayWork"), dr("sundayStartTime"), dr("SundayEndTime"), dr("MondayWork"), dr("MondayStartTime"), dr("MondayEndTime"), dr("TuesdayWork"), dr("TuesdayStartTime"), dr("TuesdayEndTime"), dr("WednesdayWork"), dr("WednesdayStartTime"), dr("WednesdayEndTime"), dr("ThursdayWork"), dr("ThursdayStartTime"), dr("ThursdayEndTime"), dr("FridayWork"), dr("FridayStartTime"), dr("FridayEndTime"), dr("SaturdayWork"), dr("SaturdayStartTime"), dr("SaturdayEndTime"))
             Loop
             dr.Close()
             cnt.Close()
@@ -183,6 +188,7 @@ Public Class frmAppts
             Do While dr.Read
                 'transfer for 1 month
                 Do While datCur <= Date.Now.AddMonths(1)
+                    datCur = datCur.AddDays(1)
                 Loop
             Loop
             dr.Close()
@@ -393,8 +399,9 @@ Public Class frmAppts
         strSQL = strSQL & "SalonBookingSummaryMessageSubject='" & SqlText(strSalonBookingSummaryMessageSubject) & "',"             'Message sent to salon business owner on booking
         strSQL = strSQL & "SalonBookingSummaryMessageBody='" & SqlText(strSalonBookingSummaryMessageBody) & "',"                'Message sent to salon business owner on booking
         strSQL = strSQL & "SalonApptWebMsg='" & SqlText(strSalonApptWebMsg) & "'" 'Website Welcome Message
+        strSQL = strSQL & " where SYSAFENCustomerID=" & intPublicSYSAFENCustomerID
 
-        RunSQL(strSQL, Me.Name.ToString & ":" & strPublicProcedureName)
+        RunOnlineSQL(strSQL, Me.Name.ToString & ":" & strPublicProcedureName)
     End Sub
 
     Private Sub AddOfflineEmployeeTimeOff(ByVal EmployeeID As Integer, ByVal EmployeeName As String, ByVal DateScheduled As Date)
@@ -426,7 +433,7 @@ Public Class frmAppts
         strSQL = strSQL & "StartTime, "
         strSQL = strSQL & "Length "
         strSQL = strSQL & ")VALUES ("
-        strSQL = strSQL & "" & intPublicSYSAFENCustomerID & "',"       'This comes from the settings
+        strSQL = strSQL & "" & intPublicSYSAFENCustomerID & ","       'This comes from the settings
         strSQL = strSQL & "" & EmployeeID & ","                 'This comes from employee records
         strSQL = strSQL & "'" & DateTimeOFf & "',"
         strSQL = strSQL & "'" & StartTime & "',"
@@ -473,7 +480,7 @@ Public Class frmAppts
         strSQL = strSQL & "'" & TuesdayEndTime & "',"
         strSQL = strSQL & "" & WednesdayWork & "',"       'This comes from the settings
         strSQL = strSQL & "" & WednesdayStartTime & ","                 'This comes from employee records
-        strSQL = strSQL & "'" & ThursdayEndTime & "',"
+        strSQL = strSQL & "'" & WednesdayEndTime & "',"
         strSQL = strSQL & "" & ThursdayWork & "',"       'This comes from the settings
         strSQL = strSQL & "" & ThursdayStartTime & ","                 'This comes from employee records
         strSQL = strSQL & "'" & ThursdayEndTime & "',"
@@ -725,7 +732,7 @@ Public Class frmAppts
             strSQL = strSQL & "'" & SqlText(CustomerName) & "',"
             strSQL = strSQL & "'" & DateSched & "',"
             strSQL = strSQL & "'" & SqlText(ApptStartTime) & "',"
-            strSQL = strSQL & "'" & strInsert & "'"
+            strSQL = strSQL & "'" & TimeBlockedOut & "'"
             strSQL = strSQL & ")"
 
             RunOnlineSQL(strSQL, Me.Name.ToString & ":" & strPublicProcedureName)
@@ -734,7 +741,7 @@ Public Class frmAppts
     Private Sub GetParameters()
         'Read paramater set atstaup statup. Validate parrameter  
 
-        strParameter = System.Environment.GetCommandLineArgs()(0)
+        strParameter = Microsoft.VisualBasic.Interaction.Command()
         If Val(strParameter) = 0 Then       '0 if not passed to program
             MsgBox("Invalid Customer ID.", MsgBoxStyle.Information)
             End
