@@ -90,10 +90,10 @@ Public Class frmMain
                 strSQL = "Select ID, CustomerID, CustomerPassword from SettingsOnline" & strPublicAppInitialstoXFR
 
                 'Set up our connections and data readers etc etc 
-                Dim cnSSODB As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
+                Using cnSSODB As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
                 cnSSODB.Open()
                 Dim cmdSSODB As New SqlCeCommand(strSQL, cnSSODB)
-                Dim drSSODB As SqlCeDataReader = cmdSSODB.ExecuteReader()
+                Using drSSODB As SqlCeDataReader = cmdSSODB.ExecuteReader()
 
                 'Using two data readers and connections to meet the requirements of each DB.
                 If drSSODB.Read Then
@@ -106,8 +106,8 @@ Public Class frmMain
                         "Please check your Online Settings by clicking Tools/Settings.")
                 End If
 
-                drSSODB.Close()
-                cnSSODB.Close()
+                End Using
+                End Using
 
             Catch exprocedure As Exception
                 strPublicProcedureName = MethodBase.GetCurrentMethod.Name
@@ -118,10 +118,10 @@ Public Class frmMain
             Try
                 Dim strMainSQL As String
                 strMainSQL = "select * from BusinessSettings where SYSAFENCustomerID = " & intPublicSYSAFENCustomerID
-                Dim cnBBTDB As SqlConnection = New SqlConnection(strPublicOnlineConnectionString)
+                Using cnBBTDB As SqlConnection = New SqlConnection(strPublicOnlineConnectionString)
                 cnBBTDB.Open()
                 Dim cmdBBTDB As New SqlCommand(strMainSQL, cnBBTDB)
-                Dim drBBTDB As SqlDataReader = cmdBBTDB.ExecuteReader()
+                Using drBBTDB As SqlDataReader = cmdBBTDB.ExecuteReader()
                 If drBBTDB.Read = False Then
                     MsgBox("Invalid Customer ID." & vbNewLine & _
                         "If you are unsure of your customer id, please contact SYSAFEN support.", MsgBoxStyle.Information)
@@ -146,9 +146,10 @@ Public Class frmMain
                         booOnlineReportsAccess = False
                     End If
                 End If
-                drBBTDB.Close()
-                cnBBTDB.Close()
+                End Using
+                End Using
             Catch exprocedure As Exception
+                booResult = False
                 strPublicProcedureName = MethodBase.GetCurrentMethod.Name
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exprocedure.Message & " ")
             End Try
