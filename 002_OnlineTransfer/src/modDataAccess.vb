@@ -2,8 +2,8 @@ Imports System.Data.SqlServerCe
 Module modDataAccess
     'Subroutine to execute SQL statements
     Public Sub RunSQL(ByVal SQL As String, ByVal ProcedureName As String)
+        Dim cn As New SqlCeConnection
         Try
-            Dim cn As New SqlCeConnection
             Dim cm As New SqlCeCommand
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
@@ -12,6 +12,8 @@ Module modDataAccess
             cn.Close()
         Catch ex As Exception
             LogError(ProcedureName & ": " & ex.Message & " ")
+        Finally
+            cn.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -19,8 +21,8 @@ Module modDataAccess
     ''' strPublicOnlineConnectionString.
     ''' </summary>
     Public Sub RunOnlineSQL(ByVal SQL As String, ByVal ProcedureName As String)
+        Dim cn As New SqlClient.SqlConnection
         Try
-            Dim cn As New SqlClient.SqlConnection
             Dim cm As New SqlClient.SqlCommand
             cn = New SqlClient.SqlConnection(strPublicOnlineConnectionString)
             cn.Open()
@@ -29,6 +31,8 @@ Module modDataAccess
             cn.Close()
         Catch ex As Exception
             LogError(ProcedureName & ": " & ex.Message & " ")
+        Finally
+            cn.Dispose()
         End Try
     End Sub
 End Module
