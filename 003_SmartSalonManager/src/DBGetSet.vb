@@ -7,11 +7,12 @@ Public Class DBGetSet
     ''' </summary>
     Function GetRecordCount(ByVal SQLStatement As String)
         Dim result As Object = 0
+        Dim cn As SqlCeConnection = Nothing
+        Dim dr As SqlCeDataReader = Nothing
 
         Try
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
+            cn = New SqlCeConnection(strPublicConnectionString)
             Dim cmd As SqlCeCommand
-            Dim dr As SqlCeDataReader
             cn.Open()
             cmd = New SqlCeCommand(SQLStatement, cn)
             dr = cmd.ExecuteReader()
@@ -23,6 +24,9 @@ Public Class DBGetSet
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             modUtils.LogError("clsDBGetSet:" & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
         Return result
