@@ -29,6 +29,8 @@ Public Class MarketingProcs
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             modUtils.LogError("MarketingProcs: " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
     ''' <summary>
@@ -36,8 +38,9 @@ Public Class MarketingProcs
     ''' never receive NULL from here. On failure the error is logged and the row is skipped.
     ''' </summary>
     Sub WriteReportInfo(ByVal FullName As String, ByVal Street As String, ByVal City As String, ByVal State As String, ByVal PostalCode As String)
+        Dim cn As SqlCeConnection = Nothing
         Try
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
+            cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             Dim strSQL As String
 
@@ -66,14 +69,16 @@ Public Class MarketingProcs
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             modUtils.LogError("MarketingProcs: " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
     Sub UpdateData(ByVal SQL As String)
+        Dim dr As SqlCeDataReader = Nothing
+        Dim cn As SqlCeConnection = Nothing
         Try
             Dim strSQL As String
-            Dim dr As SqlCeDataReader
             Dim cmd As SqlCeCommand
-            Dim cn As SqlCeConnection
 
             strSQL = SQL
             cn = New SqlCeConnection(strPublicConnectionString)
@@ -90,14 +95,17 @@ Public Class MarketingProcs
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             modUtils.LogError("MarketingProcs: " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
     Sub GetBirthdayCustomers(ByVal BirthdayStartMonth As Integer, ByVal BirthdayEndMonth As Integer)
 
+        Dim cn As SqlCeConnection = Nothing
+        Dim dr As SqlCeDataReader = Nothing
         Try
-            Dim cn As SqlCeConnection
             Dim cmd As SqlCeCommand
-            Dim dr As SqlCeDataReader
             Dim strSQL As String
 
             ' The labels are written in City order, so their identity IDs follow that order.
@@ -123,6 +131,9 @@ Public Class MarketingProcs
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             modUtils.LogError("MarketingProcs: " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 
