@@ -122,14 +122,14 @@ Public Class TranslateDates
         ElseIf IsYearMonthDay(CurrCulture) Then
             Try
                 strDate = DateToChange
-                ' Splits on "/" only, so no time is carried into the result.
+                ' Splits on "/" only; the time after the day piece is carried over as it is.
                 strArray = strDate.Split("/".ToCharArray)
                 '[0]=year, [1]=month, [2]=day
                 intYear = CInt(strArray(0))
                 intMonth = CInt(strArray(1))
-                intDay = CInt(strArray(2))
+                intDay = CInt(strArray(2).Split(" ".ToCharArray)(0))
 
-                MakeUSDateLongDate = intMonth & "/" & intDay & "/" & intYear
+                MakeUSDateLongDate = intMonth & "/" & intDay & "/" & intYear & Mid(strArray(2), InStr(strArray(2) & " ", " "))
             Catch ex As Exception
                 'do nothing
                 MakeUSDateLongDate = DateToChange
@@ -214,8 +214,8 @@ Public Class TranslateDates
                 '[0]=year, [1]=month, [2]=day
                 intYear = CInt(strArray(0))
                 intMonth = CInt(strArray(1))
-                intDay = CInt(strArray(2))
-                MakeNonUSDateLongDate = intMonth & "/" & intDay & "/" & intYear
+                intDay = CInt(strArray(2).Split(" ".ToCharArray)(0))
+                MakeNonUSDateLongDate = intMonth & "/" & intDay & "/" & intYear & Mid(strArray(2), InStr(strArray(2) & " ", " "))
             Catch ex As Exception
                 'do nothing
                 MakeNonUSDateLongDate = DateToChange
