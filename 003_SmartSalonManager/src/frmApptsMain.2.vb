@@ -118,11 +118,11 @@ Partial Public Class frmApptsMain
                 "AppointmentsMain where StartDate = @StartDate and Deleted =0"
                 Dim c As New DBGetSet
 
-                Dim myConnection As New SqlCeConnection(strPublicConnectionString)
+                Using myConnection As New SqlCeConnection(strPublicConnectionString)
                 myConnection.Open()
                 Dim Command As New SqlCeCommand(strSql, myConnection)
                 Command.Parameters.AddWithValue("@StartDate", TranslateDates.MakeUSDate(dtStartDate))
-                Dim objAppointmentReader As SqlCeDataReader = Command.ExecuteReader
+                Using objAppointmentReader As SqlCeDataReader = Command.ExecuteReader
 
                 Schedule1.AutoRedraw = False
 
@@ -165,7 +165,9 @@ Partial Public Class frmApptsMain
                     
                 Loop
                 objAppointmentReader.Close()
+                End Using
                 myConnection.Close()
+                End Using
 
             Catch ex As Exception
                 strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
@@ -184,12 +186,12 @@ Partial Public Class frmApptsMain
                 Dim strSql As String = "select * from " + strPublicAppInitials + _
                 "AppointmentsMain where StartDate BETWEEN @StartDate and @EndDate AND Deleted =0"
 
-                Dim myConnection As New SqlCeConnection(strPublicConnectionString)
+                Using myConnection As New SqlCeConnection(strPublicConnectionString)
                 myConnection.Open()
                 Dim Command As New SqlCeCommand(strSql, myConnection)
                 Command.Parameters.AddWithValue("@StartDate", TranslateDates.MakeUSDate(dtPublicApptStartDate.ToShortDateString))
                 Command.Parameters.AddWithValue("@EndDate", TranslateDates.MakeUSDate(dtPublicApptEndDate.ToShortDateString))
-                Dim objAppointmentReader As SqlCeDataReader = Command.ExecuteReader
+                Using objAppointmentReader As SqlCeDataReader = Command.ExecuteReader
 
                 Schedule1.AutoRedraw = False
 
@@ -225,7 +227,9 @@ Partial Public Class frmApptsMain
 
                 Loop
                 objAppointmentReader.Close()
+                End Using
                 myConnection.Close()
+                End Using
 
             Catch ex As Exception
                 strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
