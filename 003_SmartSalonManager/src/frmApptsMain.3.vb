@@ -280,7 +280,6 @@ Partial Public Class frmApptsMain
             Dim mycommand1 As New SqlCeCommand(sqlAppts, myconnection1)
             Dim reader1 As SqlCeDataReader = mycommand1.ExecuteReader()
 
-            Schedule1.RoomCollection.Clear()
             Do While reader1.Read
 
                 ' Each appointment has its own Try, so a failure for one customer is logged and
