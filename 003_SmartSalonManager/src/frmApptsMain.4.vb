@@ -50,7 +50,7 @@ Partial Public Class frmApptsMain
             Dim dbAppIDReader As SqlCeDataReader
             Dim strAppID As String
 
-            strAppID = "select ImageNameMain from CustomersMain where FullName = '" & intCustomerIDClicked & "'" _
+            strAppID = "select ImageNameMain from CustomersMain where ID=" & intCustomerIDClicked _
                     & " and AppID LIKE @AppID"
 
             dbAppIDCon = New SqlCeConnection(strPublicConnectionString)
@@ -59,14 +59,13 @@ Partial Public Class frmApptsMain
             objAppIDCmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             dbAppIDReader = objAppIDCmd.ExecuteReader
             If dbAppIDReader.Read Then
-                If Not IsDBNull(dbAppIDReader!ImageNameMain) Then
-                    PictureBox1.Image = Image.FromFile(dbAppIDReader!ImageName)
+                If "" & dbAppIDReader!ImageNameMain <> "" Then
+                    PictureBox1.Image = Image.FromFile(dbAppIDReader!ImageNameMain)
                     PictureBox1.Visible = True
                 End If
-                If dbAppIDReader!ImageName = "" Then
+                If "" & dbAppIDReader!ImageNameMain = "" Then
                     PictureBox1.Visible = False
                 End If
-                PictureBox1.Visible = False
             End If
             dbAppIDReader.Close()
             dbAppIDCon.Close()
@@ -146,6 +145,7 @@ Partial Public Class frmApptsMain
             dbReader.Close()
             dbCon.Close()
         Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
     End Sub
@@ -158,6 +158,7 @@ Partial Public Class frmApptsMain
             MyMessage = "Cannot Edit Appointment.  Client has already arrived" & vbCrLf
             MyMessage = MyMessage & "You can modify the appointment in Sales Tickets."
             MsgBox(MyMessage)
+            Exit Sub
         End If
         ' ShowDialog is modal, so strButtonClicked reads "Edit" only while the editor is open and
         ' is cleared once it closes.
@@ -170,11 +171,11 @@ Partial Public Class frmApptsMain
     ''' filter.
     ''' </summary>
     Private Sub ColorEmployeesDayOff2()
+        Dim dbCon As SqlCeConnection = Nothing
+        Dim dbReader As SqlCeDataReader = Nothing
         Try
             Dim strSQL As String
             Dim objCmd As SqlCeCommand
-            Dim dbCon As SqlCeConnection
-            Dim dbReader As SqlCeDataReader
             Dim MyRoom As Gravitybox.Objects.Room
             Dim r As Integer
 
@@ -202,6 +203,8 @@ Partial Public Class frmApptsMain
             dbReader.Close()
             dbCon.Close()
         Catch ex As Exception
+            If dbReader IsNot Nothing Then dbReader.Close()
+            If dbCon IsNot Nothing Then dbCon.Close()
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -343,16 +346,20 @@ Partial Public Class frmApptsMain
             objCmd = New SqlCeCommand(strSQL, dbCon)
             objCmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             dbReader = objCmd.ExecuteReader
-            r = Val(dbReader.Item("NotebookSortOrder" & strPublicAppInitials)) - 1
-            MyRoom = Schedule1.RoomCollection(r)
-            t = CInt(DateDiff(DateInterval.Minute, dtEndTime, DateAdd("h", 15, dbReader.Item("StartTime"))))
-            AreaIndex = intColoredAreaCollection
+            Do While dbReader.Read()
+                r = Val(dbReader.Item("NotebookSortOrder" & strPublicAppInitials)) - 1
+                MyRoom = Schedule1.RoomCollection(r)
+                t = CInt(DateDiff(DateInterval.Minute, dtEndTime, DateAdd("h", 15, dbReader.Item("StartTime"))))
+                AreaIndex = intColoredAreaCollection
 
-            Schedule1.ColoredAreaCollection.Add(AreaIndex, Color.LightGray, dbReader.Item("EndTime"), t, MyRoom)
-            intColoredAreaCollection = intColoredAreaCollection + 1
+                Schedule1.ColoredAreaCollection.Add(AreaIndex, Color.LightGray, dbReader.Item("EndTime"), t, MyRoom)
+                intColoredAreaCollection = intColoredAreaCollection + 1
+            Loop
             dbReader.Close()
             dbCon.Close()
         Catch ex As Exception
+            If dbReader IsNot Nothing Then dbReader.Close()
+            If dbCon IsNot Nothing Then dbCon.Close()
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
