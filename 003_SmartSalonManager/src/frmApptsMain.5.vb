@@ -16,6 +16,7 @@ Partial Public Class frmApptsMain
         strSQL = strSQL & "CheckOut= '" & Checkout & "',"
         strSQL = strSQL & "VoidOrder= '" & VoidOrder & "',"
         strSQL += "AppID= '" & WriteAppID("OrdersMain", intID) & "'"
+        strSQL += " where ID=" & intID
 
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
     End Sub
@@ -39,10 +40,10 @@ Partial Public Class frmApptsMain
     Public Function GetServiceDescriptionDisplay(ByVal ApptID As Integer)
 
         GetServiceDescriptionDisplay = strClientName & ControlChars.NewLine
+        Dim conn As SqlServerCe.SqlCeConnection = Nothing
         Try
             Dim strSQL As String = ""
             Dim cmd As SqlServerCe.SqlCeCommand
-            Dim conn As SqlServerCe.SqlCeConnection
             Dim rs As SqlServerCe.SqlCeDataReader
             conn = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             conn.Open()
@@ -54,6 +55,7 @@ Partial Public Class frmApptsMain
             rs.Close()
             conn.Close()
         Catch ex As Exception
+            If conn IsNot Nothing Then conn.Close()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
     End Function
@@ -460,9 +462,9 @@ Partial Public Class frmApptsMain
         Dim strService2Name, strService3Name, strService4Name, strService5Name As String
         Dim strNotes, strServiceDescription As String
 
+        Dim conn As SqlServerCe.SqlCeConnection = Nothing
         Try
             Dim cmd As SqlServerCe.SqlCeCommand
-            Dim conn As SqlServerCe.SqlCeConnection
             Dim rs As SqlServerCe.SqlCeDataReader
             Dim strSQL As String = "SELECT * from " & strPublicAppInitials & "AppointmentsMain where RefID=@RefID"
 
@@ -543,8 +545,10 @@ Partial Public Class frmApptsMain
             rs.Close()
             conn.Close()
         Catch ex As Exception
+            If conn IsNot Nothing Then conn.Close()
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+            Exit Sub
         End Try
         ' The old key is kept here because the next line overwrites strRefID, and the soft delete
         ' at the end must hit the original row, not the new one.
@@ -558,7 +562,7 @@ Partial Public Class frmApptsMain
         ' BeforeAppointmentMove, so that handler must run first for the new row to land in the
         ' right slot.
         InsertApptRecord(True, dtStartDate, dtStartTime, intCustomerID, strCustomerName, _
-                        strRoomMoveTo, intEmployeeID, strMovePhone, intCellColor, intLength, _
+                        strRoomMoveTo, intEmployeeID, strPhone, intCellColor, intLength, _
                         intCustomerArrived, strApptType, intDeletedincludereminder, intEmailReminder, _
                         strRefID, intServiceCategory1ID, dtStartDate, intService1ID, strService1Name, intService2ID, strService2Name, _
                         intService3ID, strService3Name, intService4ID, strService4Name, _
