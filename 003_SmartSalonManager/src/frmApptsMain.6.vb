@@ -97,6 +97,8 @@ Partial Public Class frmApptsMain
                 ' the Yes answer.
                 If dr("CustomerInService") = 1 Then
                     MsgBox("Client has already been marked 'In-Service'")
+                    dr.Close()
+                    conn.Close()
                     Exit Sub
                 Else
                     strQuestion = "Toggle " & dr("CustomerName") & " In-Service?"
@@ -140,6 +142,8 @@ Partial Public Class frmApptsMain
                 ' creates no further ticket for the appointment.
                 If dr("CustomerArrived") = 1 Then
                     MsgBox("Client has already arrived.")
+                    dr.Close()
+                    conn.Close()
                     Exit Sub
                 Else
                     strQuestion = "Mark " & dr("CustomerName") & " Arrived?"
@@ -191,12 +195,14 @@ Partial Public Class frmApptsMain
                     RunSQL(SQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
 
                 End If
-                dr.Close()
-                conn.Close()
             End If
+            dr.Close()
+            conn.Close()
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ":" & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
 
@@ -287,10 +293,14 @@ Partial Public Class frmApptsMain
                 ' arrival check comes first.
                 If dr("CustomerArrived") = True Then
                     MsgBox("Client has already arrived.")
+                    dr.Close()
+                    conn.Close()
                     Exit Sub
                 End If
                 If dr("CustomerInService") = True Then
                     MsgBox("Client is in service.")
+                    dr.Close()
+                    conn.Close()
                     Exit Sub
                 End If
                 strReminderEmailAddress = GetEmailAddress(dr("CustomerID"))
@@ -479,6 +489,7 @@ Partial Public Class frmApptsMain
         If booClientArrived = True Then
             strMsg = "Cannot Edit Appointment.  Client has already arrived." & vbCrLf
             MsgBox(strMsg)
+            Exit Sub
         End If
 
         ' ShowDialog blocks, so "Edit" is visible to the dialog only while it is open and is
