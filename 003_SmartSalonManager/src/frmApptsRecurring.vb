@@ -166,6 +166,7 @@ Public Class frmApptsRecurring
         cmbWhichDate.Items.Add("29th")
         cmbWhichDate.Items.Add("30th")
         cmbWhichDate.Items.Add("31st")
+        cmbWhichWeek.Items.Clear()
         cmbWhichWeek.Items.Add("1st")
         cmbWhichWeek.Items.Add("2nd")
         cmbWhichWeek.Items.Add("3rd")
@@ -301,12 +302,13 @@ Public Class frmApptsRecurring
     Private Sub FigureOutWhichWeek()
         Dim datSelectedDate As Date
         Dim iWeekOfYr As Integer
-        iWeekOfYr = DatePart("w", datSelectedDate.Month & "-1-" & datSelectedDate.Year, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+        datSelectedDate = frmApptsMain.dtStartTime
+        iWeekOfYr = datSelectedDate.Day
         intWeekNumber = 1
-        'Compensate for the first week of the month being at least 4 days long
-        If datSelectedDate.DayOfWeek > DayOfWeek.Tuesday Then
-            Do While iWeekOfYr - 1 <= datSelectedDate.DayOfWeek
-                iWeekOfYr = iWeekOfYr + 7
+        'Count the whole weeks of the month that come before the selected day
+        If datSelectedDate.Day > 7 Then
+            Do While iWeekOfYr > 7
+                iWeekOfYr = iWeekOfYr - 7
                 intWeekNumber = intWeekNumber + 1
             Loop
         End If
@@ -366,7 +368,7 @@ Public Class frmApptsRecurring
             Else
             End If
         End If
-        If strTypeOfRecur = "EveryNumOfWeeks" Then
+        If strTypeOfRecur = "Weekly" Then
             REM: If RadDateEveryMonth then ensure that which date is entered.
             REM: If RadDayEveryMonth then ensure that which week is entered.
             REM: If radMonthsInAdvance is checked the cmbMonthsInAdvance must contain a number greater than zero
@@ -467,9 +469,7 @@ Public Class frmApptsRecurring
 
         REM: Get the year wanted.   The basis of this assumption is that we want the NEXT month
         strSelectedYear = NewDate.Year.ToString
-        ' Under loose typing, the string year plus 1 is added as a number, so "2024" becomes 2025
-        ' before it is stored back as text.
-        If NewDate.Month.ToString = "12" Then strSelectedYear = (NewDate.Year.ToString + 1)
+        ' The year stays that of NewDate, since the month below is also taken from NewDate.
 
         Try
             REM: Select the NEXT month - not the CURRENT month
@@ -478,101 +478,100 @@ Public Class frmApptsRecurring
             REM: that has preceeded the selected appt date
             If cmbWhichDate.Text = "1st" Then
                 intSelectedMonth = NewDate.Month
-                ' The month-first string is turned into a Date by implicit conversion, which
-                ' parses with the current culture. A day the month lacks, such as 6/31, throws and
-                ' lands in the Catch.
-                NewDate = intSelectedMonth.ToString + "/1/" & strSelectedYear
+                ' The date is built from its numeric parts, so no text is parsed. A day the month
+                ' lacks, such as 6/31, throws and lands in the Catch.
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 1)
                 REM: 12-1-2002
             ElseIf cmbWhichDate.Text = "2nd" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/2/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 2)
             ElseIf cmbWhichDate.Text = "3rd" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/3/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 3)
             ElseIf cmbWhichDate.Text = "4th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/4/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 4)
             ElseIf cmbWhichDate.Text = "5th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/5/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 5)
             ElseIf cmbWhichDate.Text = "6th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/6/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 6)
             ElseIf cmbWhichDate.Text = "7th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/7/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 7)
             ElseIf cmbWhichDate.Text = "8th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/8/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 8)
             ElseIf cmbWhichDate.Text = "9th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/9/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 9)
             ElseIf cmbWhichDate.Text = "10th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/10/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 10)
             ElseIf cmbWhichDate.Text = "11th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/11/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 11)
             ElseIf cmbWhichDate.Text = "12th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/12/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 12)
             ElseIf cmbWhichDate.Text = "13th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/13/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 13)
             ElseIf cmbWhichDate.Text = "14th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/14/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 14)
             ElseIf cmbWhichDate.Text = "15th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/15/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 15)
             ElseIf cmbWhichDate.Text = "16th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/16/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 16)
             ElseIf cmbWhichDate.Text = "17th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/17/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 17)
             ElseIf cmbWhichDate.Text = "18th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/18/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 18)
             ElseIf cmbWhichDate.Text = "19th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/19/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 19)
             ElseIf cmbWhichDate.Text = "20th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/20/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 20)
             ElseIf cmbWhichDate.Text = "21st" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/21/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 21)
             ElseIf cmbWhichDate.Text = "22nd" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/22/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 22)
             ElseIf cmbWhichDate.Text = "23rd" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/23/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 23)
             ElseIf cmbWhichDate.Text = "24th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/24/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 24)
             ElseIf cmbWhichDate.Text = "25th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/25/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 25)
             ElseIf cmbWhichDate.Text = "26th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/26/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 26)
             ElseIf cmbWhichDate.Text = "27th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/27/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 27)
             ElseIf cmbWhichDate.Text = "28th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/28/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 28)
             ElseIf cmbWhichDate.Text = "29th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/29/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 29)
             ElseIf cmbWhichDate.Text = "30th" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/30/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 30)
             ElseIf cmbWhichDate.Text = "31st" Then
                 intSelectedMonth = NewDate.Month
-                NewDate = intSelectedMonth.ToString + "/31/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), intSelectedMonth, 31)
             End If
             ' If cmbWhichDate holds none of the listed texts, NewDate is returned unchanged.
             GetNextMonthsScheduledDateDateEveryMonth = NewDate
@@ -586,22 +585,23 @@ Public Class frmApptsRecurring
             REM: is not done in December (lol.)
             If NewDate.Month.ToString = "6" And cmbWhichDate.Text = "31st" Then
                 ' Thirty-day months cannot hold a 31st, so the day is clamped to the 30th.
-                NewDate = NewDate.Month.ToString + "/30/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), NewDate.Month, 30)
             ElseIf NewDate.Month.ToString = "9" And cmbWhichDate.Text = "31st" Then
-                NewDate = NewDate.Month.ToString + "/30/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), NewDate.Month, 30)
             ElseIf NewDate.Month.ToString = "4" And cmbWhichDate.Text = "31st" Then
-                NewDate = NewDate.Month.ToString + "/30/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), NewDate.Month, 30)
             ElseIf NewDate.Month.ToString = "11" And cmbWhichDate.Text = "31st" Then
-                NewDate = NewDate.Month.ToString + "/30/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), NewDate.Month, 30)
             ElseIf NewDate.Month.ToString = "2" And cmbWhichDate.Text = "31st" Then
-                ' February is clamped to the 28th. In a leap year "29th" parses without error and
+                ' February is clamped to the 28th. In a leap year "29th" is a valid date and
                 ' never reaches here, but "30th" and "31st" still become the 28th.
-                NewDate = NewDate.Month.ToString + "/28/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), NewDate.Month, 28)
             ElseIf NewDate.Month.ToString = "2" And cmbWhichDate.Text = "30th" Then
-                NewDate = NewDate.Month.ToString + "/28/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), NewDate.Month, 28)
             ElseIf NewDate.Month.ToString = "2" And cmbWhichDate.Text = "29th" Then
-                NewDate = NewDate.Month.ToString + "/28/" & strSelectedYear
+                NewDate = New Date(CInt(strSelectedYear), NewDate.Month, 28)
             End If
+            GetNextMonthsScheduledDateDateEveryMonth = NewDate
         End Try
     End Function
 
@@ -766,7 +766,7 @@ Public Class frmApptsRecurring
             If strTypeOfRecur = "Monthly" Then
                 REM: The first is already create yet; subsequent calls each week 
                 REM: moves ahead with one in time to frmApptsMain.datStartdate
-                datWithIncrement = datWithIncrement.AddMonths(1)
+                datWithIncrement = datWithIncrement.AddMonths(Math.Max(1, CInt(Val(cmbEveryNumOfMonths.Text))))
             End If
 
         End If
@@ -806,7 +806,7 @@ Public Class frmApptsRecurring
                 REM: Adjust the scheduled date to the selected month like this this actually is a once a month sub
                 REM: Redo datWithIncrement 
                 REM: This increments the appt period by the period selected (every month/monthsinadvance
-                datWithIncrement = datWithIncrement.AddMonths(1)
+                datWithIncrement = datWithIncrement.AddMonths(Math.Max(1, CInt(Val(cmbEveryNumOfMonths.Text))))
             End If
         Loop
     End Sub
@@ -880,8 +880,8 @@ Public Class frmApptsRecurring
             ' For example, 4 visits every 2 weeks gives 4 * 14 = 56 days after dtStartDate.
             datAlteredDate = datAlteredDate.AddDays(NumberOfAppointments * (7 * intRecurFrequency))
         ElseIf strTypeOfRecur = "Monthly" Then
-            REM: This accounts for appts every month
-            datAlteredDate = datAlteredDate.AddMonths(NumberOfAppointments)
+            REM: This accounts for appts every selected number of months
+            datAlteredDate = datAlteredDate.AddMonths(NumberOfAppointments * Math.Max(1, intRecurFrequency))
         End If
         GetEndRecurDate = datAlteredDate
     End Function
@@ -911,7 +911,7 @@ Public Class frmApptsRecurring
 
     Private Sub btnHelp_Click(sender As System.Object, e As System.EventArgs) Handles btnHelp.Click
         Dim strFullPath As String
-        strFullPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        strFullPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
         RunExternalProgram(strFullPath & "\SSAppointments.pdf")
     End Sub
 End Class
