@@ -9,8 +9,9 @@ Public Class frmApptsWaitingListAdd
     Dim TranslateDates As New TranslateDates
     Dim booPassValidations As Boolean
     ''' <summary>
-    ''' These IDs change only in the SelectedIndexChanged handlers; typing text without picking an
-    ''' item leaves them as they were (0 on a new form).
+    ''' These IDs are set in the SelectedIndexChanged handlers; typing text without picking an
+    ''' item leaves them as they were (0 on a new form), except that Validations resets
+    ''' intCustomerID to 0 when no client item is selected.
     ''' </summary>
     Dim intCustomerID As Integer
     Dim intEmployeeID As Integer
@@ -172,13 +173,13 @@ Public Class frmApptsWaitingListAdd
             Exit Sub
         End If
 
-        If cmbService.Text = "" Then
+        If cmbService.Text = "" OrElse cmbService.SelectedIndex = -1 Then
             booPassValidations = False
             MsgBox("Invalid Service.", MsgBoxStyle.Information)
             Exit Sub
         End If
 
-        If cmbRequestedEmployee.Text = "" Then
+        If cmbRequestedEmployee.Text = "" OrElse cmbRequestedEmployee.SelectedIndex = -1 Then
             booPassValidations = False
             MsgBox("Invalid Employee name.", MsgBoxStyle.Information)
             Exit Sub
@@ -192,6 +193,7 @@ Public Class frmApptsWaitingListAdd
         Dim strSQL As String
         Try
             ' Existence is judged by intCustomerID rather than by the typed text.
+            If cmbCustomerName.SelectedIndex = -1 Then intCustomerID = 0
             strSQL = "SELECT ID from CustomersMain where ID=" & intCustomerID
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
@@ -210,12 +212,15 @@ Public Class frmApptsWaitingListAdd
                     booPassValidations = False
                     MsgBox("Please enter/choose another customer name.")
                     cmbCustomerName.Text = ""
+                    dr.Close()
+                    cn.Close()
                     Exit Sub
                 End If
             End If
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            booPassValidations = False
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString + ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
