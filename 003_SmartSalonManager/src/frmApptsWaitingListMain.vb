@@ -4,7 +4,7 @@ Public Class frmApptsWaitingListMain
     Dim TranslateDates As New TranslateDates
     ''' <summary>
     ''' Holds the temp-table ID of the in-service row last clicked, or 0 if the click could not read
-    ''' one.
+    ''' one or the temp table has been rebuilt since.
     ''' </summary>
     Dim intInServiceID As Integer
     Public intWaitingListMainID As Integer
@@ -28,6 +28,7 @@ Public Class frmApptsWaitingListMain
         ' CreateTables then makes it again empty and UpdateTempTables refills it. Without the
         ' drop, the CREATE fails silently and every refresh appends the same appointments again.
         PublicDropTable("tmpInService" & strPublicLoginID)
+        intInServiceID = 0
         FillDataGridWaitingForService()
         FillDataGridInService()
     End Sub
@@ -150,10 +151,10 @@ Public Class frmApptsWaitingListMain
                 "AppointmentsMain where StartDate='" & TranslateDates.MakeUSDate(Date.Now.ToShortDateString) & _
                 "' and CustomerInService=1 order by StartTime"
 
-            Dim conn As New SqlCeConnection(strPublicConnectionString)
+            Using conn As New SqlCeConnection(strPublicConnectionString)
             conn.Open()
             Dim cmd As New SqlCeCommand(strSQL, conn)
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader
+            Using dr As SqlCeDataReader = cmd.ExecuteReader
             While dr.Read = True
                 ' The employee ID is looked up by the employee's name, not read from the
                 ' appointment row.
@@ -164,7 +165,9 @@ Public Class frmApptsWaitingListMain
             End While
 
             dr.Close()
+            End Using
             conn.Close()
+            End Using
 
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
@@ -255,6 +258,8 @@ Public Class frmApptsWaitingListMain
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
     End Sub
 
@@ -296,6 +301,7 @@ Public Class frmApptsWaitingListMain
         If result.Equals(DialogResult.Yes) Then
             strSQL = "DELETE FROM WaitingListMain where ID=" & intWaitingListMainID
             RunSQL(strSQL, Me.Name.ToString() + ":" + System.Reflection.MethodBase.GetCurrentMethod().Name)
+            intWaitingListMainID = 0
         End If
         PauseTime(0)
         ' Only the waiting grid is reloaded, because the delete touches WaitingListMain alone.
