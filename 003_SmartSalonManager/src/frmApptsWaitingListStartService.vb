@@ -57,11 +57,11 @@ Public Class frmApptsWaitingListStartService
         Loop
     End Sub
     Private Sub ReadData()
+        Dim sqlconn As SqlCeConnection = Nothing
+        Dim sqlrdr As SqlCeDataReader = Nothing
         Try
             Dim strSQL As String
-            Dim sqlconn As SqlCeConnection
             Dim sqlcmd As SqlCeCommand
-            Dim sqlrdr As SqlCeDataReader
             ' The row is picked by the ID that frmApptsWaitingListMain currently holds, so that
             ' form must set it before this one loads.
             strSQL = "SELECT * from WaitingListMain where ID =" & frmApptsWaitingListMain.intWaitingListMainID
@@ -71,18 +71,21 @@ Public Class frmApptsWaitingListStartService
             sqlrdr = sqlcmd.ExecuteReader
             ' If no row matches, the customer box stays empty and Validations rejects the start.
             If sqlrdr.Read Then
-                Me.txtCustomer.Text = CStr(sqlrdr("CustomerName"))
                 Me.cmbEmployee.Text = CStr(GetEmployeeName(sqlrdr("EmployeeRequestedID")))
                 intCustomerID = CInt(sqlrdr("CustomerID"))
                 intEmployeeID = CInt(sqlrdr("EmployeeRequestedID"))
                 intService1ID = CInt(sqlrdr("ServiceID"))
                 intServiceCategoryID = CInt(GetCategoryIDFromServiceID(intService1ID))
+                Me.txtCustomer.Text = CStr(sqlrdr("CustomerName"))
             End If
             sqlrdr.Close()
             sqlconn.Close()
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If sqlrdr IsNot Nothing Then sqlrdr.Close()
+            If sqlconn IsNot Nothing Then sqlconn.Close()
         End Try
         ' Defaults to the current clock time, which need not match a listed slot, such as 10:07.
         Me.cmbTime.Text = Date.Now.ToShortTimeString
@@ -115,7 +118,7 @@ Public Class frmApptsWaitingListStartService
             MsgBox("Invalid Customer.")
             Exit Sub
         End If
-        If Trim(cmbTime.Text) = "" Then
+        If Trim(cmbTime.Text) = "" OrElse Not IsDate(cmbTime.Text) Then
             booPassValidations = False
             MsgBox("Invalid Time.")
             Exit Sub
