@@ -17,10 +17,11 @@ Public Class frmCustomersNotes
         strSQL = "select * from CustomersNotes where AppID='" & Replace(strPublicAppID, "'", "''") & "' AND NoteType='" & Replace(strPublicNoteType, "'", "''") & "' AND CustomerID = " & intCustomerID & " order by Subject"
 
         Me.ListBox1.Items.Clear()
+        Dim dbconnection As SqlCeConnection = Nothing
+        Dim dbreader As SqlCeDataReader = Nothing
         Try
-            Dim dbconnection As New SqlCeConnection(strPublicConnectionString)
+            dbconnection = New SqlCeConnection(strPublicConnectionString)
             Dim dbCommand As SqlCeCommand
-            Dim dbreader As SqlCeDataReader
             dbconnection.Open()
             dbCommand = New SqlCeCommand(strSQL, dbconnection)
             dbreader = dbCommand.ExecuteReader
@@ -33,6 +34,9 @@ Public Class frmCustomersNotes
             dbconnection.Close()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dbreader IsNot Nothing Then dbreader.Dispose()
+            If dbconnection IsNot Nothing Then dbconnection.Dispose()
         End Try
 
     End Sub
@@ -91,7 +95,6 @@ Public Class frmCustomersNotes
         ' Zero means no entry is selected, so nothing is written. Update then stops here, and
         ' btnUpdate_Click clears the fields instead.
         If intNoteID = 0 Then Exit Sub
-        If Me.strButtonClicked = "Add" Then intNoteID = GetMainID("CustomersNotes", "Subject")
 
         ' Only an UPDATE is issued, so a row with ID = intNoteID must already exist; otherwise no
         ' row changes and nothing is saved.
@@ -130,10 +133,11 @@ Public Class frmCustomersNotes
 
     Private Sub ReadData()
 
+        Dim dbconnection As SqlCeConnection = Nothing
+        Dim dbreader As SqlCeDataReader = Nothing
         Try
-            Dim dbconnection As New SqlCeConnection(strPublicConnectionString)
+            dbconnection = New SqlCeConnection(strPublicConnectionString)
             Dim dbCommand As SqlCeCommand
-            Dim dbreader As SqlCeDataReader
             Dim strSQL As String = "select * from CustomersNotes where ID=" & intNoteID
 
             dbconnection.Open()
@@ -152,6 +156,9 @@ Public Class frmCustomersNotes
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dbreader IsNot Nothing Then dbreader.Dispose()
+            If dbconnection IsNot Nothing Then dbconnection.Dispose()
         End Try
 
     End Sub
@@ -190,8 +197,12 @@ Public Class frmCustomersNotes
 
     Private Sub ListBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Try
-            ' After the list is cleared, SelectedItem is Nothing and reading Value throws. The
-            ' empty Catch ignores this, and intNoteID keeps its earlier value.
+            ' After the list is cleared, SelectedItem is Nothing, so no entry is chosen and
+            ' intNoteID is reset to zero.
+            If ListBox1.SelectedItem Is Nothing Then
+                intNoteID = 0
+                Exit Sub
+            End If
             intNoteID = CType(ListBox1.SelectedItem, VDPair).Value
             ReadData()
         Catch ex As Exception
