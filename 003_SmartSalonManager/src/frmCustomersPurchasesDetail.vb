@@ -40,15 +40,20 @@ Public Class frmCustomersPurchasesDetail
             End With
             Dim customerAdapter As New SqlCeDataAdapter(strSQLCmd)
             Dim clientsDataSet As New DataSet()
-            connection.Open()
-            customerAdapter.Fill(clientsDataSet)
-            connection.Close()
+            Try
+                connection.Open()
+                customerAdapter.Fill(clientsDataSet)
+                connection.Close()
+            Finally
+                connection.Dispose()
+            End Try
             DataGridView1.DataSource = clientsDataSet.Tables(0)
             SetupGrid()
             PauseTime(0)
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+            DataGridView1.DataSource = Nothing
         End Try
     End Sub
 
@@ -152,9 +157,10 @@ Public Class frmCustomersPurchasesDetail
 
     Private Sub GetTotal()
         Dim objCmd As SqlCeCommand
-        Dim objDR As SqlCeDataReader
+        Dim objDR As SqlCeDataReader = Nothing
+        Dim connection As SqlCeConnection = Nothing
         Try
-            Dim connection As New System.Data.SqlServerCe.SqlCeConnection(strPublicConnectionString)
+            connection = New System.Data.SqlServerCe.SqlCeConnection(strPublicConnectionString)
             connection.Open()
 
             objCmd = New SqlCeCommand(strTotalSQL, connection)
@@ -168,7 +174,11 @@ Public Class frmCustomersPurchasesDetail
             objDR.Close()
             connection.Close()
         Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If objDR IsNot Nothing Then objDR.Close()
+            If connection IsNot Nothing Then connection.Dispose()
         End Try
     End Sub
 
