@@ -33,10 +33,10 @@ Public Class frmCustomersReferralInfo
     'Populate all combo boxes.
     Private Sub PopulateCombos()
         cmbReferredBy.Items.Clear()
+        Dim mySqlCmd As SqlServerCe.SqlCeCommand
+        Dim myConn As SqlServerCe.SqlCeConnection = Nothing
+        Dim MyDR As SqlServerCe.SqlCeDataReader = Nothing
         Try
-            Dim mySqlCmd As SqlServerCe.SqlCeCommand
-            Dim myConn As SqlServerCe.SqlCeConnection
-            Dim MyDR As SqlServerCe.SqlCeDataReader
             ' DISTINCT lists each referral name once, sorted by name.
             Dim sql_string As String = "SELECT DISTINCT ReferredBy from CustomersMain where AppID LIKE @AppID order by ReferredBy"
 
@@ -56,6 +56,9 @@ Public Class frmCustomersReferralInfo
             ' Failures are only logged, so the form still opens with whatever names loaded.
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If MyDR IsNot Nothing Then MyDR.Close()
+            If myConn IsNot Nothing Then myConn.Close()
         End Try
 
     End Sub
