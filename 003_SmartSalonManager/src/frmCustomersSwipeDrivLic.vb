@@ -3,7 +3,7 @@ Public Class frmCustomersSwipeDrivLic
 
     'This form has loaded
     Private Sub frmCustomersSwipeDrivLic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-
+        Form_Load()
     End Sub
 
     'This form only uses real work variables.
@@ -15,7 +15,7 @@ Public Class frmCustomersSwipeDrivLic
     End Sub
 
     'The user clicked the close button.
-    Private Sub btnClose_Click()
+    Private Sub btnClose_Click() Handles btnClose.Click
         GetFirstAndLastName()
         Me.Close()
     End Sub
