@@ -78,10 +78,10 @@ Public Class frmCustomersTanPackagesInfo
         '*      modUtilsAppts.GetPackageName()                               *
         '*********************************************************************
         Dim strReturnValue As String = ""
+        Dim conRewardsPoints As SqlCeConnection = Nothing
+        Dim drRewardsPoints As SqlCeDataReader = Nothing
         Try
             Dim cmdRewardsPoints As SqlCeCommand
-            Dim conRewardsPoints As SqlCeConnection
-            Dim drRewardsPoints As SqlCeDataReader
 
             strSQL = "select * from LiveTanningPackages" & strPublicAppInitials & " where CustomerID=@CustomerID"
             conRewardsPoints = New SqlCeConnection(strPublicConnectionString)
@@ -109,6 +109,8 @@ Public Class frmCustomersTanPackagesInfo
         Catch excp As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & excp.Message & " ")
+            If drRewardsPoints IsNot Nothing Then drRewardsPoints.Close()
+            If conRewardsPoints IsNot Nothing Then conRewardsPoints.Close()
         End Try
         Return strReturnValue
     End Function
