@@ -82,6 +82,8 @@ Public Class frmDayCloseReport
                     ' lands here, because "" & DBNull gives "" and Val("") is 0.
                     If Val("" & drCE("ClosingCash")) = 0 Then
                         SetupForDayClose()
+                        drCE.Close()
+                        cnCE.Close()
                         Exit Sub
                     Else
                         dblClosingCash = Val(drCE("ClosingCash"))
@@ -170,7 +172,7 @@ Public Class frmDayCloseReport
             ' against Date.Today formatted the same way, so both must use the same format.
             strInsertString = strInsertString & "'" & Date.Today & "'," 'OpeningCashDateTime
             strInsertString = strInsertString & "@OpeningCashUser," 'OpeningCashUser
-            strInsertString = strInsertString & "" & Val(txtOpeningCash.Text) & ", " 'OpeningCash
+            strInsertString = strInsertString & "" & ParseCashText(txtOpeningCash.Text) & ", " 'OpeningCash
             strInsertString = strInsertString & 0 & "," 'ClosingCash 
             strInsertString = strInsertString & 0 & "," 'CashSales
             strInsertString = strInsertString & 0 & "," 'CreditCardSales
@@ -235,7 +237,7 @@ Public Class frmDayCloseReport
         Me.dblCashSales = dblCashSales
         ' This is the drawer's cash gain for the day. For example, opening 100 and closing 350
         ' gives 250.
-        dblCashAmountAtEndOfDay = Val(txtClosingCash.Text) - Val(txtOpeningCash.Text)
+        dblCashAmountAtEndOfDay = ParseCashText(txtClosingCash.Text) - ParseCashText(txtOpeningCash.Text)
         If dblCashSales = dblCashAmountAtEndOfDay Then
             dblVariance = 0
         Else
@@ -254,7 +256,7 @@ Public Class frmDayCloseReport
 
             'SELECT and compile totals for items
             Dim strUpdateQuery = "Update DayClose" & strPublicAppInitials & " SET "
-            strUpdateQuery &= "ClosingCash=" & Val(txtClosingCash.Text) & ", "
+            strUpdateQuery &= "ClosingCash=" & ParseCashText(txtClosingCash.Text) & ", "
             strUpdateQuery &= "CashSales=" & dblCashSales & ", "
             strUpdateQuery &= "CheckSales=" & dblCheckSales & ", "
             strUpdateQuery &= "CreditCardSales=" & dblCreditCardSales & ", "
@@ -270,6 +272,7 @@ Public Class frmDayCloseReport
 
             objCE_Cmd = New SqlCeCommand(strUpdateQuery, cnCE)
             objCE_Cmd.ExecuteNonQuery()
+            cnCE.Close()
 
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
@@ -342,13 +345,13 @@ Public Class frmDayCloseReport
     End Sub
 
     Private Sub txtClosingCash_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtClosingCash.LostFocus
-        ' Val reads non-numeric text as 0. The box is then reformatted to the app's rounding
+        ' Non-numeric text reads as 0. The box is then reformatted to the app's rounding
         ' places.
-        txtClosingCash.Text = FormatNumber(Val(txtClosingCash.Text), intPublicRoundingDecimalPlaces)
+        txtClosingCash.Text = FormatNumber(ParseCashText(txtClosingCash.Text), intPublicRoundingDecimalPlaces)
     End Sub
 
     Private Sub txtOpeningCash_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOpeningCash.LostFocus
-        txtOpeningCash.Text = FormatNumber(Val(txtOpeningCash.Text), intPublicRoundingDecimalPlaces)
+        txtOpeningCash.Text = FormatNumber(ParseCashText(txtOpeningCash.Text), intPublicRoundingDecimalPlaces)
     End Sub
 
     Private Sub SetupForDayOpen()
@@ -384,5 +387,13 @@ Public Class frmDayCloseReport
 
     Private Sub GetClosingCash()
     End Sub
+
+    Private Function ParseCashText(ByVal strText As String) As Double
+        Dim dblValue As Double
+        If Double.TryParse(strText, System.Globalization.NumberStyles.Number, System.Globalization.CultureInfo.CurrentCulture, dblValue) Then
+            Return dblValue
+        End If
+        Return Val(strText)
+    End Function
 
 End Class
