@@ -49,10 +49,10 @@ Public Class frmEmployeeDepartmentsMod
 
             strSQL = "SELECT * from DepartmentsMain where ID=" & CStr(intdepartmentid)
 
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
+            Using cn As New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             Dim cmd As New SqlCeCommand(strSQL, cn)
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader
+            Using dr As SqlCeDataReader = cmd.ExecuteReader
 
             If dr.Read Then
                 ' Concatenating with "" turns a DBNull name into an empty string; with no matching
@@ -60,7 +60,9 @@ Public Class frmEmployeeDepartmentsMod
                 txtDepartmentName.Text = "" & dr("DepartmentName")
             End If
             dr.Close()
+            End Using
             cn.Close()
+            End Using
         Catch ex As Exception
             Dim strErrorCatch As String = String.Concat(Me.Name.ToString, ": ", strPublicProcedureName, ": ", ex.Message, " ")
             LogError(strErrorCatch)
