@@ -63,10 +63,6 @@ Public Class frmEmployeePersonnelNotes
 
         ' Add also writes through an UPDATE, so a row with intNoteID must already exist for the
         ' text to be saved.
-        If strButtonClicked = "Add" Then
-            intNoteID = GetMainIDNoAppID("EmployeePersonnelNotes", "Subject")
-        End If
-
         strSQL = "Update EmployeePersonnelNotes SET "
         strSQL = strSQL & "EmployeeID=" & frmEmployeesMain.intEmployeeID & ", "
         ' Single quotes are doubled so the text cannot end the SQL literal; O'Neil becomes
@@ -166,12 +162,12 @@ Public Class frmEmployeePersonnelNotes
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
 
         Try
-            ' When the list is cleared or nothing is selected, the cast throws and the empty Catch
-            ' swallows it, so intNoteID keeps the previous note's ID.
+            ' When the list is cleared or nothing is selected, the cast throws and the Catch
+            ' resets intNoteID to 0, so no note counts as selected.
             intNoteID = CType(CType(ListBox1.SelectedItem, VDPair).Value, Integer)
             ReadData()
         Catch ex As Exception
-
+            intNoteID = 0
         End Try
 
     End Sub
