@@ -38,6 +38,7 @@ Public Class frmEmployeeServiceExclusions
         PauseTime(1)
 
         'reset listbox
+        intServiceExclusionID = 0
         ListBox1.Items.Clear()
 
         'gets records array
@@ -50,9 +51,11 @@ Public Class frmEmployeeServiceExclusions
             ' Names are stored in the temp table so the list can be sorted by service name.
             strSQL = "select * from tmpEmployeeServiceExclusions" & strPublicLoginID & " order by ServiceName"
             dbConnection = New SqlCeConnection(strPublicConnectionString)
+            Using dbConnection
             dbConnection.Open()
             dbCommand = New SqlCeCommand(strSQL, dbConnection)
             dbReader = dbCommand.ExecuteReader()
+            Using dbReader
             Do While dbReader.Read
                 ' Each item's value is the temp-table ID, not the ServiceID. The delete maps it
                 ' back through GetTempTableServiceID.
@@ -60,7 +63,9 @@ Public Class frmEmployeeServiceExclusions
                 Me.ListBox1.Items.Add(List)
             Loop
             dbReader.Close()
+            End Using
             dbConnection.Close()
+            End Using
 
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -86,18 +91,21 @@ Public Class frmEmployeeServiceExclusions
             'get selected items into temp file
             strSQL = "SELECT ID, ServiceID from " & strPublicAppInitials & "EmployeesServiceExclusions where EmployeeID=" & frmEmployeesMain.intEmployeeID
 
-            Dim dbConnection As New SqlCeConnection(strPublicConnectionString)
+            Using dbConnection As New SqlCeConnection(strPublicConnectionString)
             dbConnection.Open()
             Dim dbCommand As New SqlCeCommand(strSQL, dbConnection)
             Dim dbReader As SqlCeDataReader
             dbReader = dbCommand.ExecuteReader()
+            Using dbReader
             Do While dbReader.Read
                 ' Each exclusion row becomes one temp row, so duplicates in the source table show
                 ' up twice in the list.
                 AddToTempTable(dbReader("ServiceID"))
             Loop
             dbReader.Close()
+            End Using
             dbConnection.Close()
+            End Using
 
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -154,15 +162,18 @@ Public Class frmEmployeeServiceExclusions
         Try
             Dim dbReader As SqlCeDataReader
             strSQL = "SELECT ID, ServiceID from tmpEmployeeServiceExclusions" & strPublicLoginID & " where ID=" & ID
-            Dim dbConnection As New SqlCeConnection(strPublicConnectionString)
+            Using dbConnection As New SqlCeConnection(strPublicConnectionString)
             dbConnection.Open()
             Dim dbCommand As New SqlCeCommand(strSQL, dbConnection)
             dbReader = dbCommand.ExecuteReader()
+            Using dbReader
             If dbReader.Read Then
                 GetTempTableServiceID = dbReader("ServiceID")
             End If
             dbReader.Close()
+            End Using
             dbConnection.Close()
+            End Using
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
