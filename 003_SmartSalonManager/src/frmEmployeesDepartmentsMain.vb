@@ -75,8 +75,13 @@ Public Class frmEmployeesDepartmentsMain
     End Sub
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Try
-            ' When the list is cleared SelectedItem is Nothing; the empty Catch absorbs that, so
-            ' the previous ID and name stay in place.
+            ' When the list is cleared SelectedItem is Nothing; the selection flag is then reset,
+            ' so a row must be picked again before the next delete or edit.
+            If ListBox1.SelectedItem Is Nothing Then
+                booGridClicked = False
+                btnEdit.Enabled = False
+                Exit Sub
+            End If
             intDepartmentID = CType(ListBox1.SelectedItem, VDPair).Value
             strTechnicianName = ListBox1.Text
 
