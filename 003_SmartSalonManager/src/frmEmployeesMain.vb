@@ -33,10 +33,10 @@ Public Class frmEmployeesMain
     Public Sub FillListBox()
         PauseTime(1)
         ListBox1.Items.Clear()
+        Dim objConnection As SqlCeConnection = Nothing
+        Dim objDR As SqlCeDataReader = Nothing
         Try
-            Dim objConnection As SqlCeConnection
             Dim objCommand As SqlCeCommand
-            Dim objDR As SqlCeDataReader
             Dim strSql As String
             strSql = "select ID, FullName, LastName from EmployeesMain where AppID LIKE @AppID order by LastName"
             objConnection = New SqlCeConnection(strPublicConnectionString)
@@ -53,6 +53,9 @@ Public Class frmEmployeesMain
             objConnection.Close()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If objDR IsNot Nothing Then objDR.Close()
+            If objConnection IsNot Nothing Then objConnection.Close()
         End Try
     End Sub
 
@@ -163,9 +166,9 @@ Public Class frmEmployeesMain
     End Sub
     Private Sub PopulateCombos()
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
-        Dim objConnection As SqlCeConnection
+        Dim objConnection As SqlCeConnection = Nothing
         Dim objCommand As SqlCeCommand
-        Dim objDR As SqlCeDataReader
+        Dim objDR As SqlCeDataReader = Nothing
         Dim strSql As String
         cmbFind.Items.Clear()
 
@@ -183,6 +186,9 @@ Public Class frmEmployeesMain
             objConnection.Close()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If objDR IsNot Nothing Then objDR.Close()
+            If objConnection IsNot Nothing Then objConnection.Close()
         End Try
     End Sub
 
@@ -192,10 +198,11 @@ Public Class frmEmployeesMain
         FillListBoxFind()
     End Sub
     Public Sub FillListBoxFind()
+        strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
         ListBox1.Items.Clear()
-        Dim objConnection As SqlCeConnection
+        Dim objConnection As SqlCeConnection = Nothing
         Dim objCommand As SqlCeCommand
-        Dim objDR As SqlCeDataReader
+        Dim objDR As SqlCeDataReader = Nothing
         Dim strSql As String
         Try
             strSql = "select ID, FullName, LastName from EmployeesMain where AppID LIKE @AppID and FullName like @Find"
@@ -214,6 +221,9 @@ Public Class frmEmployeesMain
             objConnection.Close()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If objDR IsNot Nothing Then objDR.Close()
+            If objConnection IsNot Nothing Then objConnection.Close()
         End Try
     End Sub
     Private Sub frmEmployeesMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
