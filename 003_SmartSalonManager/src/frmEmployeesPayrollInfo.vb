@@ -51,11 +51,11 @@ Public Class frmEmployeesPayrollInfo
 
     Private Sub PopulateCombos()
         Dim sql As String
+        Dim MyConnection As SqlCeConnection = Nothing
+        Dim MyDataReader As SqlCeDataReader = Nothing
         Try
             sql = "SELECT ID, DepartmentName FROM DepartmentsMain where AppID LIKE @AppID order by DepartmentName"
 
-            Dim MyConnection As SqlCeConnection
-            Dim MyDataReader As SqlCeDataReader
             Dim MyCommand As SqlCeCommand
 
             MyConnection = New SqlCeConnection(strPublicConnectionString)
@@ -75,6 +75,9 @@ Public Class frmEmployeesPayrollInfo
             MyConnection.Close()
         Catch ex As Exception
             MsgBox(strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If MyDataReader IsNot Nothing Then MyDataReader.Dispose()
+            If MyConnection IsNot Nothing Then MyConnection.Dispose()
         End Try
     End Sub
 
