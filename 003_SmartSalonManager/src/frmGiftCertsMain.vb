@@ -73,6 +73,9 @@ Public Class frmGiftCertsMain
             ' Errors are reported with the procedure name set on entry, and the list is left
             ' partly filled.
             MsgBox(strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
@@ -88,6 +91,7 @@ Public Class frmGiftCertsMain
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         ' Value carries the certificate ID, and the list text is the name shown for the row.
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
         intGiftCertID = CInt(CType(ListBox1.SelectedItem, VDPair).Value)
         strGiftCertName = ListBox1.Text
         ' Edit, Delete and double-click do nothing until a row with a positive ID has been
@@ -179,6 +183,9 @@ Public Class frmGiftCertsMain
 
         Catch ex As Exception
             MsgBox(strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 
