@@ -88,6 +88,9 @@ Public Class frmItemsMain
 
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If myReader IsNot Nothing Then myReader.Dispose()
+            If myConnection IsNot Nothing Then myConnection.Dispose()
         End Try
     End Sub
 
@@ -223,11 +226,11 @@ Public Class frmItemsMain
             strSQL = "select ID, ItemName from ItemsMainSalon where ItemType=@ItemType order by ItemName"
 
 
-            Dim myConnection As New SqlCeConnection(strPublicConnectionString)
+            Using myConnection As New SqlCeConnection(strPublicConnectionString)
             myConnection.Open()
             Dim myCommand As New SqlCeCommand(strSQL, myConnection)
             myCommand.Parameters.AddWithValue("@ItemType", If(strPublicItemType, ""))
-            Dim myReader As SqlCeDataReader = myCommand.ExecuteReader()
+            Using myReader As SqlCeDataReader = myCommand.ExecuteReader()
             While (myReader.Read())
 
 
@@ -235,7 +238,9 @@ Public Class frmItemsMain
 
             End While
             myReader.Close()
+            End Using
             myConnection.Close()
+            End Using
 
 
 
@@ -287,6 +292,9 @@ Public Class frmItemsMain
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If myReader IsNot Nothing Then myReader.Dispose()
+            If myConnection IsNot Nothing Then myConnection.Dispose()
         End Try
     End Sub
 
