@@ -137,6 +137,8 @@ Public Class frmItemsMod
         Dim reader As SqlServerCe.SqlCeDataReader
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name()
 
+        connection = Nothing
+        reader = Nothing
         Try
             'Read data from ItemsMain table
             strSQLString = "SELECT * FROM ItemsMainSalon where ID=" & frmItemsMain.intItemID
@@ -157,17 +159,19 @@ Public Class frmItemsMod
                 Else
                     chkEnableOnline.Checked = False
                 End If
+                ' A NULL Price leaves the cleared "0.00"; a NULL Notes gives an empty box.
+                If Not IsDBNull(reader("Price")) Then
+                    txtPrice.Text = FormatNumber2(CDbl(reader("Price")))
+                End If
+                txtNotes.Text = "" & reader("Notes")
 
             End If
-            ' Price and Notes have no "" guard, so a NULL in either throws and is logged, leaving
-            ' the earlier fields filled.
-            txtPrice.Text = FormatNumber2(CDbl(reader("Price")))
-            txtNotes.Text = CStr(reader("Notes"))
-            reader.Close()
-            connection.Close()
 
         Catch exError As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If connection IsNot Nothing Then connection.Close()
         End Try
     End Sub
 
@@ -204,7 +208,7 @@ Public Class frmItemsMod
         strSQL = strSQL & "EnableOnline=" & intOnlineEnabled & ", "
         strSQL = strSQL & "ItemName='" & Replace(txtItemName.Text, "'", "''") & "', "
         ' Val reads the leading number: "12.50" gives 12.5, and empty or non-numeric text gives 0.
-        strSQL = strSQL & "Price=" & Val(txtPrice.Text) & ", "
+        strSQL = strSQL & "Price=" & Val(txtPrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
         strSQL += "AppID ='" & WriteAppID("ItemsMain", frmItemsMain.intItemID) & "', "
         strSQL = strSQL & "Notes='" & Replace(txtNotes.Text, "'", "''") & "' "
 
