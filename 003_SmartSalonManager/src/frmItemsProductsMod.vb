@@ -167,13 +167,15 @@ Public Class frmItemsProductsMod
 
     Private Sub ReadData()
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
+        Dim cn As SqlCeConnection = Nothing
+        Dim dr As SqlCeDataReader = Nothing
         Try
             ' intItemID is an Integer, so only digits are concatenated into the query.
             strSQL = "SELECT * from ItemsMainSalon where ID=" & intItemID
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
+            cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             Dim cmd As New SqlCeCommand(strSQL, cn)
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader()
+            dr = cmd.ExecuteReader()
             If dr.Read() Then
                 ' Prefixing with "" maps a NULL column to empty text instead of raising an error.
                 txtItemCode.Text = "" & dr!ItemCode
@@ -195,17 +197,17 @@ Public Class frmItemsProductsMod
                 txtNormalPrice.Text = FormatNumber2(Val(dr!NormalPrice))
 
 
-                dtSaleStartDate.Value = dr!SaleStartDate
-                dtSaleEndDate.Value = dr!SaleEndDate
+                If Not IsDBNull(dr!SaleStartDate) Then dtSaleStartDate.Value = dr!SaleStartDate
+                If Not IsDBNull(dr!SaleEndDate) Then dtSaleEndDate.Value = dr!SaleEndDate
 
-                chkTax1.Checked = dr!Tax1
-                chkTax2.Checked = dr!Tax2
-                chkDisplayOnline.Checked = dr!DisplayOnline
-                cmbOnlineDuration.Text = dr!OnlineDuration
+                chkTax1.Checked = Not IsDBNull(dr!Tax1) AndAlso CBool(dr!Tax1)
+                chkTax2.Checked = Not IsDBNull(dr!Tax2) AndAlso CBool(dr!Tax2)
+                chkDisplayOnline.Checked = Not IsDBNull(dr!DisplayOnline) AndAlso CBool(dr!DisplayOnline)
+                cmbOnlineDuration.Text = "" & dr!OnlineDuration
 
-                txtNotes.Text = dr!Notes
-                txtStockLevel.Text = dr!StockLevel
-                txtReorderQty.Text = dr!ReorderQty
+                txtNotes.Text = "" & dr!Notes
+                txtStockLevel.Text = "" & dr!StockLevel
+                txtReorderQty.Text = "" & dr!ReorderQty
                 strImageName = "" & dr!ImageName
             End If
 
@@ -217,6 +219,8 @@ Public Class frmItemsProductsMod
             cn.Close()
         Catch Exp As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & Exp.Message & " ")
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 
@@ -237,12 +241,12 @@ Public Class frmItemsProductsMod
         strSQL = strSQL & "ItemName=@ItemName, "
         ' Val reads only the leading number. "12abc" saves 12, and blank or non-numeric text saves
         ' 0.
-        strSQL = strSQL & "Quantity=" & Val(txtQty.Text) & ", "
+        strSQL = strSQL & "Quantity=" & Val(txtQty.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
         strSQL = strSQL & "SupplierID=" & intSupplierID & ", "
-        strSQL = strSQL & "Price=" & Val(txtPrice.Text) & ", "
-        strSQL = strSQL & "NormalPrice=" & Val(txtNormalPrice.Text) & ", "
-        strSQL = strSQL & "SalePrice=" & Val(txtSalePrice.Text) & ", "
-        strSQL = strSQL & "Cost=" & Val(txtCost.Text) & ", "
+        strSQL = strSQL & "Price=" & Val(txtPrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "NormalPrice=" & Val(txtNormalPrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "SalePrice=" & Val(txtSalePrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "Cost=" & Val(txtCost.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
         ' ToShortDateString drops the time, so only the date part reaches the database.
         strSQL = strSQL & "SaleStartDate='" & TranslateDates.MakeUSDate(dtSaleStartDate.Value.ToShortDateString) & "', "
         strSQL = strSQL & "SaleEndDate='" & TranslateDates.MakeUSDate(dtSaleEndDate.Value.ToShortDateString) & "', "
@@ -281,6 +285,8 @@ Public Class frmItemsProductsMod
             cn.Close()
         Catch Exp As Exception
             LogError(Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod().Name & ": " & Exp.Message & " ")
+            booPassValidations = False
+            MsgBox("Unable to save the product.")
         End Try
 
     End Sub
@@ -292,6 +298,7 @@ Public Class frmItemsProductsMod
         Validations()
         If booPassValidations = True Then
             WriteData()
+            If booPassValidations = False Then Exit Sub
             ' The fields are cleared before the list refresh and close. FormClosing refreshes the
             ' list again.
             ClearFields()
@@ -365,6 +372,8 @@ Public Class frmItemsProductsMod
                 If dr.Read() Then
                     booPassValidations = False
                     MsgBox("Invalid Product Name.")
+                    dr.Close()
+                    cn.Close()
                     Exit Sub
                 End If
                 dr.Close()
@@ -385,6 +394,8 @@ Public Class frmItemsProductsMod
                 If dr2.Read() Then
                     booPassValidations = False
                     MsgBox("Invalid Product Code.")
+                    dr2.Close()
+                    cn2.Close()
                     Exit Sub
                 End If
                 dr2.Close()
