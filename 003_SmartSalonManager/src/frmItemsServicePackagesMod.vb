@@ -97,12 +97,14 @@ Public Class frmItemsServicePackagesMod
     End Sub
     Private Sub ReadData()
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
+        Dim cn As SqlCeConnection = Nothing
+        Dim dr As SqlCeDataReader = Nothing
         Try
             strSQL = "SELECT * from ItemsMainSalon where ID=" & intItemID
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
+            cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             Dim cmd As New SqlCeCommand(strSQL, cn)
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader
+            dr = cmd.ExecuteReader
 
             If dr.Read Then
                 If Not IsDBNull(dr.Item("CategoryID")) Then
@@ -131,6 +133,9 @@ Public Class frmItemsServicePackagesMod
             cn.Close()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
@@ -147,10 +152,10 @@ Public Class frmItemsServicePackagesMod
         strSQL = strSQL & "ItemName='" & Replace(txtItemName.Text, "'", "''") & "', "
         ' Val reads only the leading number: "12.50" gives 12.5, "1,250" gives 1, and text with no
         ' number gives 0.
-        strSQL = strSQL & "Price=" & Val(txtPrice.Text) & ", "
-        strSQL = strSQL & "NormalPrice=" & Val(txtNormalPrice.Text) & ", "
-        strSQL = strSQL & "SalePrice=" & Val(txtSalePrice.Text) & ", "
-        strSQL = strSQL & "Cost=" & Val(txtCost.Text) & ", "
+        strSQL = strSQL & "Price=" & Val(txtPrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "NormalPrice=" & Val(txtNormalPrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "SalePrice=" & Val(txtSalePrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "Cost=" & Val(txtCost.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
         ' Dates are written as text in the current culture's format and depend on the database
         ' parsing that format.
         strSQL = strSQL & "SaleStartDate=" & "'" & dtSaleStartDate.Value & "', "
@@ -250,12 +255,14 @@ Public Class frmItemsServicePackagesMod
                 Dim cmd As New SqlCeCommand(strSQL, cn)
                 cmd.Parameters.AddWithValue("@CategoryName", cmbCategory.Text)
                 Dim dr As SqlCeDataReader = cmd.ExecuteReader
-                cmbCategory.Items.Clear()
                 If Not dr.Read Then
                     booPassValidations = False
                     MsgBox("Invalid Category.  Please choose from the list of categories.", MsgBoxStyle.Information)
+                    dr.Close()
+                    cn.Close()
                     Exit Sub
                 End If
+                intCategoryID = dr.Item("ID")
                 dr.Close()
                 cn.Close()
             Catch ex As Exception
@@ -276,6 +283,8 @@ Public Class frmItemsServicePackagesMod
                 If dr.Read Then
                     booPassValidations = False
                     MsgBox("Duplicate Product Name.")
+                    dr.Close()
+                    cn.Close()
                     Exit Sub
                 End If
                 dr.Close()
@@ -297,6 +306,8 @@ Public Class frmItemsServicePackagesMod
                     If dr.Read Then
                         booPassValidations = False
                         MsgBox("Duplicate Product Code.")
+                        dr.Close()
+                        cn.Close()
                         Exit Sub
                     End If
                     dr.Close()
