@@ -76,11 +76,11 @@ Public Class frmItemsServicesMod
         End Try
     End Sub
     Private Sub ReadData()
+        Dim cn As SqlCeConnection = Nothing
+        Dim cmd As SqlCeCommand
+        Dim dr As SqlCeDataReader = Nothing
         Try
             strSQL = "SELECT * from ItemsMainSalon where ID=" & intItemID
-            Dim cn As SqlCeConnection
-            Dim cmd As SqlCeCommand
-            Dim dr As SqlCeDataReader
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             cmd = New SqlCeCommand(strSQL, cn)
@@ -112,6 +112,9 @@ Public Class frmItemsServicesMod
         Catch ex As Exception
             strPublicProcedureName = (MethodBase.GetCurrentMethod().Name)
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
     Private Sub WriteData()
@@ -121,17 +124,17 @@ Public Class frmItemsServicesMod
         ' Single quotes are doubled so the text stays inside the SQL literal: O'Neil is written as
         ' O''Neil.
         strSQL += "ItemCode='" & txtItemCode.Text.Replace("'", "''") & "', "
-        ' intCategoryID is set only by cmbCategory_SelectedIndexChanged_1. Typing a category name
-        ' without picking it from the list keeps the previous ID, which is 0 on a new service.
+        ' intCategoryID is set by cmbCategory_SelectedIndexChanged_1 and by Validations when the
+        ' typed category name matches a category row.
         strSQL += "CategoryID=" & intCategoryID & ", "
         strSQL += "Category='" & cmbCategory.Text.Replace("'", "''") & "', "
         strSQL += "ItemName='" & txtItemName.Text.Replace("'", "''") & "', "
         ' Val reads the leading number and ignores the rest, so "12.50abc" becomes 12.5 and ""
         ' becomes 0.
-        strSQL += "Price=" & Val(txtPrice.Text) & ", "
-        strSQL += "NormalPrice=" & Val(txtNormalPrice.Text) & ", "
-        strSQL += "SalePrice=" & Val(txtSalePrice.Text) & ", "
-        strSQL += "Cost=" & Val(txtCost.Text) & ", "
+        strSQL += "Price=" & Val(txtPrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL += "NormalPrice=" & Val(txtNormalPrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL += "SalePrice=" & Val(txtSalePrice.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL += "Cost=" & Val(txtCost.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
         strSQL += "SaleStartDate='" & objTranslate.MakeUSDate(dtSaleStartDate.Value) & "', "
         strSQL += "SaleEndDate='" & objTranslate.MakeUSDate(dtSaleEndDate.Value) & "', "
         ' CheckState concatenates as its number, so the column gets 1 for checked and 0 for
@@ -224,8 +227,11 @@ Public Class frmItemsServicesMod
                     If dr.Read = False Then
                         booPassValidations = False
                         MsgBox("Invalid Category.  Please choose from the list of categories.", vbInformation)
+                        dr.Close()
+                        cn.Close()
                         Exit Sub
                     End If
+                    intCategoryID = dr("ID")
                     dr.Close()
                     cn.Close()
                 Catch ex As Exception
