@@ -15,7 +15,7 @@ Partial Public Class frmMain
         Dim tdsPing As New TranslateDates
         ' Single quotes are doubled so that names with apostrophes stay inside their SQL literals.
         ' Only the row for this login, app and machine is updated.
-        strSQL = "Update LiveLogins SET LastPing = '" & tdsPing.MakeUSDate(Now.ToShortDateString) & "' where LoginID='" & Replace(modPublicVars.strPublicLoginID, "'", "''") & "' and AppID='%" & Replace(modPublicVars.strPublicAppID, "'", "''") _
+        strSQL = "Update LiveLogins SET LastPing = '" & tdsPing.MakeUSDateLongDate(Now) & "' where LoginID='" & Replace(modPublicVars.strPublicLoginID, "'", "''") & "' and AppID LIKE '%" & Replace(modPublicVars.strPublicAppID, "'", "''") _
         & "%' and MachineName='" & Replace(Environment.MachineName.ToString, "'", "''") & "'"
         RunSQL(strSQL, Me.Name.ToString & ":" & MethodInfo.GetCurrentMethod.Name)
     End Sub
@@ -25,8 +25,8 @@ Partial Public Class frmMain
         If modPublicVars.strPublicLoginID = "admin" Then Exit Sub
         Dim strSQL As String
         Dim cmd As SqlCeCommand
-        Dim cn As SqlCeConnection
-        Dim rsData As SqlCeDataReader
+        Dim cn As SqlCeConnection = Nothing
+        Dim rsData As SqlCeDataReader = Nothing
         Try
             ' Rows are sorted oldest ping first and only the first row is read, so at most one
             ' stale session is removed per call.
@@ -55,6 +55,9 @@ Partial Public Class frmMain
         Catch ex As Exception
             modPublicVars.strPublicProcedureName = MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If rsData IsNot Nothing Then rsData.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
