@@ -16,14 +16,14 @@ Partial Public Class frmMain
 
 
         LogIn()
-        ' Only these two login IDs get modify rights. At this point the ID is always melraVio,
-        ' because it was set at the top of Load.
-        If strPublicLoginID = "melraVio" Or strPublicLoginID = "admin" Then
-            booPublicSecurityAllowModify = True
-        End If
         ' ValidateLogin runs after LogIn, so the LiveLogins row inserted above carries melraVio and
         ' not any ID chosen in the login dialog.
         ValidateLogin()
+        ' Only these two login IDs get modify rights. The check follows ValidateLogin, so it sees
+        ' the ID chosen in the login dialog.
+        If strPublicLoginID = "melraVio" Or strPublicLoginID = "admin" Then
+            booPublicSecurityAllowModify = True
+        End If
         SetupCaption()
         CheckLoginPingTime()
         CheckDuplicatedLogin()
@@ -309,11 +309,11 @@ Partial Public Class frmMain
         Try
             strSQL = "select * from SecuritySettings" & strPublicAppInitials & " where LoginID=@LoginID"
 
-            Dim ConMyLoc As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
+            Using ConMyLoc As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             ConMyLoc.Open()
             Dim Command As New SqlServerCe.SqlCeCommand(strSQL, ConMyLoc)
             Command.Parameters.AddWithValue("@LoginID", "" & strPublicLoginID)
-            Dim dr As SqlServerCe.SqlCeDataReader = Command.ExecuteReader
+            Using dr As SqlServerCe.SqlCeDataReader = Command.ExecuteReader
 
             If dr.Read() Then
                 If dr(ModuleToAccess & "View") = True Then
@@ -322,7 +322,9 @@ Partial Public Class frmMain
             End If
 
             dr.Close()
+            End Using
             ConMyLoc.Close()
+            End Using
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
