@@ -60,6 +60,9 @@ Partial Public Class frmMain
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If drCEData IsNot Nothing Then drCEData.Close()
+            If cnCEDatabaseConnection IsNot Nothing Then cnCEDatabaseConnection.Close()
         End Try
 
         'now service packages
@@ -85,6 +88,9 @@ Partial Public Class frmMain
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If drCEData IsNot Nothing Then drCEData.Close()
+            If cnCEDatabaseConnection IsNot Nothing Then cnCEDatabaseConnection.Close()
         End Try
 
         'now Products
@@ -110,6 +116,9 @@ Partial Public Class frmMain
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If drCEData IsNot Nothing Then drCEData.Close()
+            If cnCEDatabaseConnection IsNot Nothing Then cnCEDatabaseConnection.Close()
         End Try
 
     End Sub
@@ -152,7 +161,11 @@ Partial Public Class frmMain
             drCEData.Close()
             cnCEDatabaseConnection.Close()
         Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If drCEData IsNot Nothing Then drCEData.Close()
+            If cnCEDatabaseConnection IsNot Nothing Then cnCEDatabaseConnection.Close()
         End Try
 
         'now service packages
@@ -176,12 +189,16 @@ Partial Public Class frmMain
             drCEData.Close()
             cnCEDatabaseConnection.Close()
         Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If drCEData IsNot Nothing Then drCEData.Close()
+            If cnCEDatabaseConnection IsNot Nothing Then cnCEDatabaseConnection.Close()
         End Try
 
         'now Products
         Try
-            strSQL = "select ID, Price, SalePrice, SaleStartDate, SaleEndDate, NormalPrice, CurrentPricingType from ItemsMainSalon where ItemType='Product' and CurrentPricingType = 'Sales Pricing' and '" & ClassTranslateDates.MakeUSDate(Date.Now.ToShortDateString) & "' > SaleEndDate"
+            strSQL = "select ID, Price, SalePrice, SaleStartDate, SaleEndDate, NormalPrice, CurrentPricingType from ItemsMainSalon where ItemType='Products' and CurrentPricingType = 'Sales Pricing' and '" & ClassTranslateDates.MakeUSDate(Date.Now.ToShortDateString) & "' > SaleEndDate"
             cnCEDatabaseConnection = New SqlCeConnection(strPublicConnectionString)
             cnCEDatabaseConnection.Open()
 
@@ -200,7 +217,11 @@ Partial Public Class frmMain
             drCEData.Close()
             cnCEDatabaseConnection.Close()
         Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If drCEData IsNot Nothing Then drCEData.Close()
+            If cnCEDatabaseConnection IsNot Nothing Then cnCEDatabaseConnection.Close()
         End Try
 
     End Sub
@@ -269,10 +290,11 @@ Partial Public Class frmMain
             .CheckFileExists = True
             .InitialDirectory = "C:\CalvaTor\db"
 
-            .ShowDialog()
-            strFile = System.IO.Path.GetFileName(.FileName)
-            'after the user clicks OK, the selected filename is returned in the OpenFileDialogÂ’s [.FileName] property
-            strDBToBackup = .FileName
+            If .ShowDialog() = Windows.Forms.DialogResult.OK Then
+                strFile = System.IO.Path.GetFileName(.FileName)
+                'after the user clicks OK, the selected filename is returned in the OpenFileDialogÂ’s [.FileName] property
+                strDBToBackup = .FileName
+            End If
             ' make sure things get cleaned up nicelyÂ…
             .Dispose()
         End With
@@ -503,10 +525,12 @@ Partial Public Class frmMain
         If strPublicSoftwareType = "Lite" Then
             LiteVersionMessage()
         Else
+            Dim strPreviousModule As String = strLoadedModule
             strLoadedModule = "Marketing"
             ' Marketing opens as a modal dialog rather than as a child in the main area. It is
             ' recorded in strLoadedModule before it is shown.
             frmMarketingMain.ShowDialog()
+            strLoadedModule = strPreviousModule
         End If
     End Sub
 
