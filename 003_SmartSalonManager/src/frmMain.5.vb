@@ -186,7 +186,7 @@ Partial Public Class frmMain
         ElseIf strLoadedModule = "Products" Then
             frmItemsProductsMain.Size = New System.Drawing.Size(intPublicResizeWidth, intPublicResizeHeight)
         ElseIf strLoadedModule = "Service Packages" Then
-            frmItemsMain.Size = New System.Drawing.Size(intPublicResizeWidth, intPublicResizeHeight)
+            frmServicePackagesMain.Size = New System.Drawing.Size(intPublicResizeWidth, intPublicResizeHeight)
         ElseIf strLoadedModule = "Suppliers" Then
             frmSuppliersMain.Size = New System.Drawing.Size(intPublicResizeWidth, intPublicResizeHeight)
         ElseIf strLoadedModule = "Sales Tickets" Then
@@ -269,9 +269,9 @@ Partial Public Class frmMain
             Dim SQLdr As SqlCeDataReader
             SQLdr = SQLcmd.ExecuteReader
             If SQLdr.Read Then
-                If IsDBNull(SQLdr.Item("SMSDayCloseSentToday")) Then DayCloseSMSSentToday = False : Exit Function
-                If SQLdr.Item("SMSDayCloseSentToday") = False Then DayCloseSMSSentToday = False : Exit Function
-                If SQLdr.Item("SMSDayCloseSentToday") = True Then DayCloseSMSSentToday = True : Exit Function
+                If IsDBNull(SQLdr.Item("SMSDayCloseSentToday")) Then DayCloseSMSSentToday = False : SQLdr.Close() : sqlconn.Close() : Exit Function
+                If SQLdr.Item("SMSDayCloseSentToday") = False Then DayCloseSMSSentToday = False : SQLdr.Close() : sqlconn.Close() : Exit Function
+                If SQLdr.Item("SMSDayCloseSentToday") = True Then DayCloseSMSSentToday = True : SQLdr.Close() : sqlconn.Close() : Exit Function
             End If
             SQLdr.Close()
             sqlconn.Close()
