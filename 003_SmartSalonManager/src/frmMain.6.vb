@@ -29,22 +29,24 @@ Partial Public Class frmMain
         rtnVal = MessageBox.Show(strMsg, "", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
         If rtnVal.Equals(System.Windows.Forms.DialogResult.Yes) Then
 
+            Dim sqlCnt As SqlCeConnection = Nothing
+            Dim sqlRd As SqlCeDataReader = Nothing
+
             Try
 
-                ' Counter appended to each RefID. It starts at 0 and grows by 3 per row.
+                ' Counter written as each RefID. It starts at 0 and grows by 3 per row.
                 Dim intNextRefID As Integer = 0
                 strSQL = "select ID, RefID from " & strPublicAppInitials & "AppointmentsMain"
-                Dim sqlCnt As New SqlCeConnection(strPublicConnectionString)
+                sqlCnt = New SqlCeConnection(strPublicConnectionString)
                 sqlCnt.Open()
                 Dim sqlCmd As New SqlCeCommand(strSQL, sqlCnt)
-                Dim sqlRd As SqlCeDataReader = sqlCmd.ExecuteReader
+                sqlRd = sqlCmd.ExecuteReader
 
                 While sqlRd.Read
 
-                    ' The & operator joins the values as text rather than adding them. For
-                    ' example, RefID "A12" on the third row (counter 6) is written back as "A126",
-                    ' so each pass appends more digits.
-                    WriteTextValue(strPublicAppInitials & "AppointmentsMain", "RefID", sqlRd("RefID") & intNextRefID, CInt(sqlRd("ID")))
+                    ' Each RefID is replaced by the counter value, so repeated passes give the
+                    ' same result.
+                    WriteTextValue(strPublicAppInitials & "AppointmentsMain", "RefID", intNextRefID.ToString(), CInt(sqlRd("ID")))
                     intNextRefID = intNextRefID + 3
 
                 End While
@@ -53,10 +55,15 @@ Partial Public Class frmMain
                 sqlCnt.Close()
 
             Catch ex As Exception
-                ' Errors are only logged. The completion message below is still shown after a
+                ' Errors are logged and reported. The completion message below is skipped after a
                 ' failure, including one part-way through the rows.
                 strPublicProcedureName = MethodBase.GetCurrentMethod.Name()
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+                MsgBox("Reindexing did not complete." & ChrW(13) & ChrW(10) & ex.Message)
+                Exit Sub
+            Finally
+                If sqlRd IsNot Nothing Then sqlRd.Close()
+                If sqlCnt IsNot Nothing Then sqlCnt.Close()
             End Try
 
             MsgBox("Reindexing is Complete.")
