@@ -46,7 +46,11 @@ Public Class frmRemindersMain
             Dim cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
 
-            strSQL = "select ID, ReminderName from " & strPublicAppInitials & "RemindersMain order by ReminderName"
+            ' A select of this table already placed in strSQL (such as the find query) is kept;
+            ' any other statement left there falls back to the full list.
+            If strSQL Is Nothing OrElse Not strSQL.StartsWith("select ID, ReminderName from " & strPublicAppInitials & "RemindersMain ") Then
+                strSQL = "select ID, ReminderName from " & strPublicAppInitials & "RemindersMain order by ReminderName"
+            End If
 
             Dim cmd As SqlCeCommand = New SqlCeCommand(strSQL, cn)
 
@@ -75,13 +79,17 @@ Public Class frmRemindersMain
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Try
-            ' When the selection is cleared, SelectedItem is Nothing and this line throws. The
-            ' empty Catch swallows it, so intReminderID and strReminderName keep the previous
-            ' selection.
+            ' When the selection is cleared, SelectedItem is Nothing, so the ID and the flag are
+            ' reset and Delete does nothing until an item is selected again.
+            If Me.ListBox1.SelectedItem Is Nothing Then
+                intReminderID = 0
+                booGridClicked = False
+                Exit Sub
+            End If
             intReminderID = CType(Me.ListBox1.SelectedItem, VDPair).Value
             strReminderName = Me.ListBox1.Text
-            ' Only a positive ID enables Delete. Nothing in this form sets the flag back to False
-            ' after Load, so later clicks reuse the last ID.
+            ' Only a positive ID enables Delete. The flag is set back to False only when the
+            ' selection is cleared.
             If intReminderID > 0 Then
                 booGridClicked = True
             End If
