@@ -66,6 +66,7 @@ Public Class frmReportPrintBarcodeLabels
 
     Private Sub ClearFields()
         cmbItem.Text = ""
+        strItemCode = ""
         cmbNumberOfPages.Text = ""
     End Sub
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
@@ -92,6 +93,16 @@ Public Class frmReportPrintBarcodeLabels
             Exit Sub
         End If
 
+        ' A typed name that matches a list entry takes that entry's code.
+        If String.IsNullOrEmpty(strItemCode) AndAlso cmbItem.FindStringExact(cmbItem.Text) >= 0 Then
+            strItemCode = CType(cmbItem.Items(cmbItem.FindStringExact(cmbItem.Text)), VDPair).Value
+        End If
+        If String.IsNullOrEmpty(strItemCode) Then
+            booPassValidations = False
+            MsgBox("Invalid Item.")
+            Exit Sub
+        End If
+
 
     End Sub
     Private Sub WriteData()
@@ -109,7 +120,7 @@ Public Class frmReportPrintBarcodeLabels
         Dim intNumber As Integer
         Dim strSql As String
         Dim objRs As SqlCeCommand
-        Dim objConnection As SqlCeConnection
+        Dim objConnection As SqlCeConnection = Nothing
 
         ' Val returns 0 for empty or non-numeric text. For example, "3" gives 3 × 30 = 90 rows,
         ' one per label.
@@ -143,14 +154,16 @@ Public Class frmReportPrintBarcodeLabels
             Catch ex As Exception
                 strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+            Finally
+                If objConnection IsNot Nothing Then objConnection.Close()
             End Try
         Next
     End Sub
     Private Sub CreateTable()
+        Dim objConnectionSql As SqlCeConnection = Nothing
         Try
             Dim strSql As String
             Dim objRsSql As SqlCeCommand
-            Dim objConnectionSql As SqlCeConnection
 
             strSql = "CREATE TABLE rptBarCodeLabels ("
             strSql = strSql & "ID INTEGER IDENTITY(1,1) NOT NULL, "
@@ -165,16 +178,22 @@ Public Class frmReportPrintBarcodeLabels
             objRsSql.ExecuteNonQuery()
         Catch ex As Exception
 
+        Finally
+            If objConnectionSql IsNot Nothing Then objConnectionSql.Close()
         End Try
     End Sub
     Private Sub cmbItem_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbItem.SelectedIndexChanged
         Try
             ' The item code is set only when a list entry is selected. ItemName is written from
-            ' the combo's text, so typed text keeps whatever code was set before.
+            ' the combo's text; typing clears the code, so a typed name must match a list entry.
             strItemCode = CType(cmbItem.SelectedItem, VDPair).Value
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub cmbItem_TextUpdate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbItem.TextUpdate
+        strItemCode = ""
     End Sub
 
 End Class
