@@ -67,8 +67,8 @@ Public Class frmResourceWaitingListStartService
 
     Private Sub ReadData()
         Dim cmdTemp As SqlCeCommand
-        Dim cnnDB As SqlCeConnection
-        Dim rdrTemp As SqlCeDataReader
+        Dim cnnDB As SqlCeConnection = Nothing
+        Dim rdrTemp As SqlCeDataReader = Nothing
         Dim strCommand As String
         Try
             'Fill the form with all available data
@@ -99,6 +99,10 @@ Public Class frmResourceWaitingListStartService
             Dim strError As String
             strError = Me.Name.ToString & ": " & strPublicProcedureName & ": " & excError.Message & " "
             LogError(strError)
+            txtCustomer.Text = ""
+        Finally
+            If rdrTemp IsNot Nothing Then rdrTemp.Close()
+            If cnnDB IsNot Nothing Then cnnDB.Close()
         End Try
         ' This runs even when the read fails. The current time may not match any 15-minute slot,
         ' and whatever text is in cmbTime is what gets booked.
@@ -138,7 +142,7 @@ Public Class frmResourceWaitingListStartService
             Exit Sub
         End If
 
-        If Trim(cmbTime.Text) = "" Then
+        If Trim(cmbTime.Text) = "" OrElse Not IsDate(cmbTime.Text) Then
             booPassValidations = False
             MsgBox("Invalid Time.")
             Exit Sub
