@@ -46,6 +46,8 @@ Public Class frmRptApptSingleEmployeeSchedule
     Private Sub UpdateData()
         Dim strBusinessName As String = GetStringSetting("SettingsMain", "BusinessName")
         Dim strSQL As String
+        Dim cn As SqlServerCe.SqlCeConnection = Nothing
+        Dim dr As SqlServerCe.SqlCeDataReader = Nothing
         Try
             ' BETWEEN includes both the start and end dates. The table name carries the
             ' app-initials prefix.
@@ -54,13 +56,13 @@ Public Class frmRptApptSingleEmployeeSchedule
                     "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & _
                     "' And EmployeeName = @EmployeeName and Deleted=0" & _
                     " order by StartDate, StartTime"
-            Dim cn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
+            cn = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             cn.Open()
             Dim cmd As New SqlServerCe.SqlCeCommand(strSQL, cn)
             ' Appointments are matched on the employee's displayed name, not the ID, so the text
             ' must equal the stored EmployeeName.
             cmd.Parameters.AddWithValue("@EmployeeName", ComboBox1.Text)
-            Dim dr As SqlServerCe.SqlCeDataReader = cmd.ExecuteReader
+            dr = cmd.ExecuteReader
             Do While dr.Read = True
                 ' Val returns 0 for an empty or non-numeric Length, so such rows show "0 hrs".
                 ' Prefixing "" turns DBNull text fields into empty strings.
@@ -77,12 +79,15 @@ Public Class frmRptApptSingleEmployeeSchedule
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
     Private Sub WriteReportInfo(ByVal EmployeeName As String, ByVal StartDate As Date, ByVal StartTime As Date, ByVal CustomerName As String, ByVal Phone As String, ByVal Length As Integer, ByVal ServiceDescription As String)
         ' Length arrives in minutes and is stored as display text, e.g. 90 becomes "1.5 hrs" and
         ' 45 becomes "0.75 hrs".
-        Dim strLength As String = CStr(Length / 60) & " hrs"
+        Dim strLength As String = CStr(Math.Round(Length / 60, 2)) & " hrs"
         Dim strSQL As String
 
         strSQL = "Insert into rptApptSingleEmployeeSchedule("
@@ -96,8 +101,8 @@ Public Class frmRptApptSingleEmployeeSchedule
         strSQL += ") Values ( "
         ' Single quotes are doubled so a name like O'Brien stays inside the SQL string literal.
         strSQL += "'" & Replace(EmployeeName, "'", "''") & "',"
-        strSQL += "'" & StartDate & "',"
-        strSQL += "'" & StartTime & "',"
+        strSQL += "'" & StartDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "',"
+        strSQL += "'" & StartTime.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "',"
         strSQL += "'" & Replace(CustomerName, "'", "''") & "',"
         strSQL += "'" & Replace(Phone, "'", "''") & "',"
         strSQL += "'" & strLength & "',"
