@@ -25,17 +25,21 @@ Public Class frmRptBarCodeLabelsShow
     Private Sub ConnectToDB2()
         Try
 
-            Dim cn2 As New SqlCeConnection(strPublicConnectionString)
+            Using cn2 As New SqlCeConnection(strPublicConnectionString)
 
-            Dim cn3 As New SqlCeConnection(strPublicConnectionString)
-            Dim cn4 As New SqlCeConnection(strPublicConnectionString)
-            Dim daBarCodeLabels As New SqlCeDataAdapter("select * from rptBarCodeLabels", cn2)
+            Using cn3 As New SqlCeConnection(strPublicConnectionString)
+            Using cn4 As New SqlCeConnection(strPublicConnectionString)
+            Using daBarCodeLabels As New SqlCeDataAdapter("select * from rptBarCodeLabels", cn2)
           
             ds = New DataSet
          
             ' The DataSet table gets the same name as the source table rptBarCodeLabels before it
             ' is handed to the report.
             daBarCodeLabels.Fill(ds, "rptBarCodeLabels")
+            End Using
+            End Using
+            End Using
+            End Using
          
             Dim rpt5 As New frmRptBarCodeLabels
             rpt5.SetDataSource(ds)
