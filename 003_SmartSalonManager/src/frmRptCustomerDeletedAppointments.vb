@@ -26,18 +26,19 @@ Public Class frmRptCustomerDeletedAppointments
 
         Dim strLogo1, strSQL As String
          
+        Dim cnMain As SqlCeConnection = Nothing
+        Dim drMain As SqlCeDataReader = Nothing
         Try
 
-            ' Both bounds are date-only strings, so they mean midnight, and the start bound is
-            ' moved back one day. Example: start 5th, end 10th selects deleted appointments from
-            ' the 4th 00:00 through the 10th 00:00.
+            ' Both bounds are date-only strings, so they mean midnight. Example: start 5th, end
+            ' 10th selects deleted appointments from the 5th 00:00 through the 10th 00:00.
             strSQL = "select * from " & strPublicAppInitials & "AppointmentsMain where " & _
-                "StartDate BETWEEN '" & TranslateDates.MakeUSDate(Me.dtStartDate.Value.AddDays(-1).ToShortDateString) & "' AND '" & TranslateDates.MakeUSDate(Me.dtEndDate.Value.ToShortDateString) & "' And Deleted = 1"
+                "StartDate BETWEEN '" & TranslateDates.MakeUSDate(Me.dtStartDate.Value.ToShortDateString) & "' AND '" & TranslateDates.MakeUSDate(Me.dtEndDate.Value.ToShortDateString) & "' And Deleted = 1"
 
-            Dim cnMain As New SqlCeConnection(strPublicConnectionString)
+            cnMain = New SqlCeConnection(strPublicConnectionString)
             cnMain.Open()
             Dim cmdMain As New SqlCeCommand(strSQL, cnMain)
-            Dim drMain As SqlCeDataReader = cmdMain.ExecuteReader()
+            drMain = cmdMain.ExecuteReader()
          
             While drMain.Read() = True
                 WriteReportInfo(drMain.Item("StartDate"), drMain.Item("CustomerName"), drMain.Item("EmployeeName"), drMain.Item("Service1Name"), strBusinessName, strLogo1)
@@ -49,6 +50,9 @@ Public Class frmRptCustomerDeletedAppointments
         Catch ex As Exception
             strPublicProcedureName = MethodBase.GetCurrentMethod.Name 'Gets the current procedures name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If drMain IsNot Nothing Then drMain.Close()
+            If cnMain IsNot Nothing Then cnMain.Close()
         End Try
 
     End Sub
