@@ -4,27 +4,29 @@ Public Class frmRptCustomerLastVisit
 
     Private Sub UpdateData()
         Dim objTranslateDates As New TranslateDates
+        Dim objcn As SqlCeConnection = Nothing
+        Dim objReader As SqlCeDataReader = Nothing
         Try
             Dim strSQL As String
-            ' The start date is moved back one day before the inclusive BETWEEN, so a range
-            ' starting on the 10th matches from the 9th onward.
+            ' The start date is used as is in the inclusive BETWEEN, so a range
+            ' starting on the 10th matches from the 10th onward.
             strSQL = "select FullName, ContactPhone, LastVisit from CustomersMain where LastVisit " & _
-                        "BETWEEN '" & objTranslateDates.MakeUSDate(dtStartDate.Value.AddDays(-1.0R).ToShortDateString()) & "' and '" & objTranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString()) & _
+                        "BETWEEN '" & objTranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString()) & "' and '" & objTranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString()) & _
                         "' AND AppID like @AppID Order By LastVisit"
             Dim objCommand As SqlCeCommand
-            Dim objcn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
+            objcn = New SqlCeConnection(strPublicConnectionString)
             objcn.Open()
             objCommand = New SqlCeCommand(strSQL, objcn)
             ' The % on both sides makes this a substring match, so any AppID containing the
             ' current one is included.
             objCommand.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
-            Dim objReader As SqlCeDataReader = objCommand.ExecuteReader()
+            objReader = objCommand.ExecuteReader()
 
             While objReader.Read()
-                ' A null FullName, ContactPhone or LastVisit makes the conversion throw, which
-                ' ends the loop; rows already inserted stay in the report table.
-                Call WriteReportInfo(CStr(objReader.Item("FullName")), _
-                                     CStr(objReader.Item("ContactPhone")), _
+                ' A null FullName or ContactPhone is written as an empty string; LastVisit
+                ' cannot be null here because the BETWEEN filter excludes null values.
+                Call WriteReportInfo(objReader.Item("FullName").ToString(), _
+                                     objReader.Item("ContactPhone").ToString(), _
                                      CDate(objReader.Item("LastVisit")), "", CStr(GetStringSetting("SettingsMain", "BusinessName")))
             End While
             objReader.Close()
@@ -34,6 +36,9 @@ Public Class frmRptCustomerLastVisit
             ' written.
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             Call LogError(Me.Name.ToString + ": " + strPublicProcedureName + ": " + ex.Message + " ")
+        Finally
+            If objReader IsNot Nothing Then objReader.Close()
+            If objcn IsNot Nothing Then objcn.Close()
         End Try
     End Sub
     Private Sub WriteReportInfo(ByVal FullName As String, _
@@ -51,7 +56,7 @@ Public Class frmRptCustomerLastVisit
         strSQL = strSQL & ") Values ( "
         strSQL = strSQL + "'" & Replace(FullName, "'", "''") & "',"
         strSQL = strSQL + "'" & Replace(ContactPhone, "'", "''") & "',"
-        strSQL = strSQL + "'" & CStr(LastVisit) & "',"
+        strSQL = strSQL + "'" & LastVisit.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "',"
         strSQL = strSQL + "'" & Replace(BusinessName, "'", "''") & "',"
         strSQL = strSQL + "'" & Replace(Logo1, "'", "''") & "'"
         strSQL = strSQL & ")"
