@@ -25,6 +25,13 @@ Public Class frmRptCustomerList
         ' The report reads this fixed path back through the Logo1 column, so it must match the
         ' path used in UpdateData.
         tmpImage.Save("c:\CalvaTor\tmpLogo1.bmp")
+        tmpPen.Dispose()
+        drawBackground.Dispose()
+        drawBrushH.Dispose()
+        drawBrushG.Dispose()
+        drawBrushF.Dispose()
+        tmpImage1.Dispose()
+        tmpImage.Dispose()
 
         ' This tells UpdateData to store the blank image's path instead of strPublicLogo1; it must
         ' be set before UpdateData runs.
@@ -115,7 +122,7 @@ Public Class frmRptCustomerList
 
         Try
             ' Each row opens and closes its own connection.
-            Dim cn As New SqlCeConnection(modPublicVars.strPublicConnectionString)
+            Using cn As New SqlCeConnection(modPublicVars.strPublicConnectionString)
             cn.Open()
 
             strSQL = "Insert into rptCustomerList("
@@ -144,7 +151,7 @@ Public Class frmRptCustomerList
             cmd.Parameters.AddWithValue("@BusinessName", BusinessName)
             cmd.Parameters.AddWithValue("@Logo1", Logo1)
             cmd.ExecuteNonQuery()
-            cn.Close()
+            End Using
 
         Catch ex As Exception
             modPublicVars.strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
