@@ -11,11 +11,10 @@ Public Class frmRptCustomerNoShows
     Private Sub UpdateData()
         Dim BusinessName As String = GetStringSetting("SettingsMain", "BusinessName")
         Dim strSQL As String
-        ' Only rows with CustomerInService and Deleted both 0 count as no-shows. The lower bound
-        ' is the day before the picked start date, so picking 10 March through 12 March queries 9
-        ' March through 12 March, with BETWEEN including both ends.
+        ' Only rows with CustomerInService and Deleted both 0 count as no-shows. Picking 10 March
+        ' through 12 March queries 10 March through 12 March, with BETWEEN including both ends.
         Dim strSQLSource As String = "select StartDate, StartTime, CustomerName, Service1Name from " & strPublicAppInitials & "AppointmentsMain " & _
-                               "where CustomerInService=0 and Deleted=0 and StartDate between " & "'" & TranslateDates.MakeUSDate(dtStartDate.Value.AddDays(-1).ToShortDateString) & "'" & " and " & "'" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & "'" & " order by StartDate"
+                               "where CustomerInService=0 and Deleted=0 and StartDate between " & "'" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "'" & " and " & "'" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & "'" & " order by StartDate"
         Dim conn As SqlCeConnection
         Dim cmdGetRecords As SqlCeCommand
         Dim rdr As SqlCeDataReader
@@ -39,6 +38,9 @@ Public Class frmRptCustomerNoShows
         Catch e
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & e.Message & " ")
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
 
@@ -54,7 +56,7 @@ Public Class frmRptCustomerNoShows
         strSQL = strSQL & "BusinessName"
         strSQL = strSQL & ") Values ( "
         strSQL = strSQL & "'" & TranslateDates.MakeUSDate(CStr(NoShowDate)) & "',"
-        strSQL = strSQL & "'" & CStr(NoShowTime) & "',"
+        strSQL = strSQL & "'" & NoShowTime.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "',"
         ' Quotes are doubled so an apostrophe keeps the literal intact, for example O'Neil becomes
         ' O''Neil.
         strSQL = strSQL & "'" & Replace(FullName, "'", "''") & "',"
