@@ -69,13 +69,14 @@ Public Class frmRptCustomerPurchases
         strSQL = "select StartDate, StartTime, CustomerName, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerInService=false and Deleted=false and StartDate between '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' and '" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & "' order by StartDate"
         ' Any failure, including a null column that CDate or CStr cannot convert, is logged and
         ' stops the loop. Rows already written stay in the table.
+        Dim cnHist As SqlCeConnection = Nothing
+        Dim drHist As SqlCeDataReader = Nothing
         Try
-            Dim cnHist As SqlCeConnection
             cnHist = New SqlCeConnection(strPublicConnectionString)
             cnHist.Open()
             Dim cmdHist As SqlCeCommand
             cmdHist = New SqlCeCommand(strSQL, cnHist)
-            Dim drHist As SqlCeDataReader = cmdHist.ExecuteReader
+            drHist = cmdHist.ExecuteReader
             While drHist.Read
                 ' Each row is written separately and opens its own connection. The business name
                 ' setting is read again for every row.
@@ -87,6 +88,9 @@ Public Class frmRptCustomerPurchases
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
 
+        Finally
+            If drHist IsNot Nothing Then drHist.Close()
+            If cnHist IsNot Nothing Then cnHist.Close()
         End Try
 
     End Sub
@@ -96,8 +100,8 @@ Public Class frmRptCustomerPurchases
     ''' Date-to-string conversion. A failure is logged and loses only that row.
     ''' </summary>
     Private Sub WriteReportInfo(ByVal NoShowDate As Date, ByVal NoShowTime As Date, ByVal FullName As String, ByVal Services As String, ByVal BusinessName As String, ByVal Logo1 As String)
+        Dim cn2 As SqlCeConnection = Nothing
         Try
-            Dim cn2 As SqlCeConnection
 
             cn2 = New SqlCeConnection(strPublicConnectionString)
             cn2.Open()
@@ -125,6 +129,8 @@ Public Class frmRptCustomerPurchases
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
 
+        Finally
+            If cn2 IsNot Nothing Then cn2.Close()
         End Try
     End Sub
 
@@ -152,6 +158,8 @@ Public Class frmRptCustomerPurchases
 
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
