@@ -46,6 +46,9 @@ Public Class frmRptCustomerVisits
     Catch ex As Exception
       strPublicProcedureName = GetCurrentMethod.Name
       LogError(Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+    Finally
+      If dr IsNot Nothing Then dr.Close()
+      If cn IsNot Nothing Then cn.Close()
     End Try
   End Sub
 
