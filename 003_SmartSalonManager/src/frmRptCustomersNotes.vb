@@ -33,19 +33,20 @@ Public Class frmRptCustomersNotes
         ' so concatenating it cannot break the statement.
         strSQL = "select * from CustomersNotes where CustomerID=" & CStr(intCustomerID) & " and NoteType='Formulas'"
         Try
-            Dim cnHist As SqlCeConnection
-            cnHist = New SqlCeConnection(strPublicConnectionString)
-            cnHist.Open()
-            Dim cmdHist As SqlCeCommand
-            cmdHist = New SqlCeCommand(strSQL, cnHist)
-            Dim drHist As SqlCeDataReader = cmdHist.ExecuteReader
-            While drHist.Read
-                ' Prefixing "" turns a DBNull Subject or Details into an empty string instead of
-                ' throwing.
-                Me.WriteReportInfo("" & drHist("Subject"), "" & drHist("Details"))
-            End While
-            drHist.Close()
-            cnHist.Close()
+            Using cnHist As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
+                cnHist.Open()
+                Dim cmdHist As SqlCeCommand
+                cmdHist = New SqlCeCommand(strSQL, cnHist)
+                Using drHist As SqlCeDataReader = cmdHist.ExecuteReader
+                    While drHist.Read
+                        ' Prefixing "" turns a DBNull Subject or Details into an empty string instead of
+                        ' throwing.
+                        Me.WriteReportInfo("" & drHist("Subject"), "" & drHist("Details"))
+                    End While
+                    drHist.Close()
+                End Using
+                cnHist.Close()
+            End Using
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
