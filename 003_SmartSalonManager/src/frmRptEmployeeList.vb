@@ -68,12 +68,14 @@ Public Class frmRptEmployeeList
          Dim reader As System.Data.SqlServerCe.SqlCeDataReader
          Dim command As System.Data.SqlServerCe.SqlCeCommand
          Dim connection As New System.Data.SqlServerCe.SqlCeConnection(strPublicConnectionString)
+         Using connection
          connection.Open()
          command = New System.Data.SqlServerCe.SqlCeCommand(strSQL, connection)
          ' The wildcards match any APPID containing the current ID, so "1" also matches "12" and
          ' "21".
          command.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
          reader = command.ExecuteReader()
+         Using reader
          While reader.Read()
             ' Prefixing "" turns a DBNull column into an empty string, so employees with missing
             ' phones or e-mail still produce a row.
@@ -86,7 +88,9 @@ Public Class frmRptEmployeeList
                              "")
          End While
          reader.Close()
+         End Using
          connection.Close()
+         End Using
 
       Catch ex As Exception
          strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
