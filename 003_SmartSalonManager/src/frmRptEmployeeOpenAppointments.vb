@@ -10,9 +10,9 @@ Public Class frmRptEmployeeOpenAppointments
         Dim BusinessName As String 'Main client name from Settings Table
 
         Dim strCmdText As String
-        Dim cn As SqlCeConnection
+        Dim cn As SqlCeConnection = Nothing
         Dim cmd As SqlCeCommand
-        Dim dr As SqlCeDataReader
+        Dim dr As SqlCeDataReader = Nothing
 
         Dim ex As Exception
 
@@ -53,6 +53,9 @@ Public Class frmRptEmployeeOpenAppointments
         Catch ex
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Dispose()
+            If cn IsNot Nothing Then cn.Dispose()
         End Try
     End Sub
     Private Sub WriteReportInfo(ByVal NoShowDate As Date, ByVal NoShowTime As Date, ByVal FullName As String, ByVal Services As String, ByVal BusinessName As String, ByVal Logo1 As String)
