@@ -20,10 +20,10 @@ Public Class frmRptProductSales
     Private Sub UpdateData()
         Dim strSQL As String
         Dim cmdToExecute As SqlCeCommand
-        Dim cnnToDatabase As SqlCeConnection
+        Dim cnnToDatabase As SqlCeConnection = Nothing
         Dim dblGrossProfit As Double
         Dim dblNetProfit As Double
-        Dim adoReader As SqlCeDataReader
+        Dim adoReader As SqlCeDataReader = Nothing
 
         ' An ID of 0 is the "All Employees" entry added in PopulateCombos. Any other ID filters on
         ' EmployeeID1 only.
@@ -47,8 +47,8 @@ Public Class frmRptProductSales
                 'GROSS PROFIT = Total price - total cost   (product cost+no tax)
                 'NET PROFIT - Total price - total cost - tax (product cost)
                 GetItemInfo(adoReader!ID)
-                ' One item row with TotalCost 4, Qty 3 and TotalPrice 20 gives 20 - 4 * 3 = 8.
-                dblGrossProfit = dblItemTotalPrice - (dblItemCost * intItemQty)
+                ' One item row with TotalCost 4, Qty 3 and TotalPrice 20 gives 20 - 4 = 16.
+                dblGrossProfit = dblItemTotalPrice - dblItemCost
                 ' Prefixing "" lets Val turn a DBNull tax into 0. With taxes of 1 and 0.5, a gross
                 ' of 8 gives a net of 6.5.
                 dblNetProfit = dblGrossProfit - (Val("" & adoReader!TotalTax1) + Val("" & adoReader!TotalTax2))
@@ -58,7 +58,7 @@ Public Class frmRptProductSales
                 ' quantity and totals are then 0.
                 WriteReportInfo(adoReader!DateOfSale, GetCustomerName(adoReader!CustomerID), GetEmployeeName(adoReader!EmployeeID1), GetEmployeeName(adoReader!EmployeeID2), _
                                 strItemItemCode, strItemItemName, _
-                                intItemQty, dblItemCost, (dblItemCost * intItemQty), dblItemTotalPrice, dblGrossProfit, dblNetProfit, _
+                                intItemQty, dblItemCost, dblItemCost, dblItemTotalPrice, dblGrossProfit, dblNetProfit, _
                                 GetStringSetting("SettingsMain", "BusinessName"), "")
             Loop
             adoReader.Close()
@@ -66,6 +66,9 @@ Public Class frmRptProductSales
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If adoReader IsNot Nothing Then adoReader.Close()
+            If cnnToDatabase IsNot Nothing Then cnnToDatabase.Close()
         End Try
     End Sub
 
@@ -85,8 +88,9 @@ Public Class frmRptProductSales
             strSQL = "select ID, ItemCode, ItemName, SinglePrice, Qty, TotalCost, TotalPrice from SalesItems where ItemType='Products' AND SalesID=" & SalesTicketID
             cmdToExecute = New SqlCeCommand(strSQL, cnnToDatabase)
             adoReader = cmdToExecute.ExecuteReader
-            ' Totals are reset so they do not carry over from the previous sale. The item code and
-            ' name are not reset.
+            ' Totals, item code and name are reset so they do not carry over from the previous sale.
+            strItemItemCode = ""
+            strItemItemName = ""
             intItemQty = 0
             dblItemCost = 0
             dblItemTotalPrice = 0
@@ -104,6 +108,7 @@ Public Class frmRptProductSales
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+            Throw
         End Try
     End Sub
 
@@ -147,11 +152,11 @@ Public Class frmRptProductSales
         sql = sql & "'" & Replace(ItemCode, "'", "''") & "',"
         sql = sql & "'" & Replace(ItemName, "'", "''") & "',"
         sql = sql & "" & Qty & ","
-        sql = sql & "" & ItemCost & ","
-        sql = sql & "" & TTLCost & ","
-        sql = sql & "" & TTLPrice & ","
-        sql = sql & "" & GrossProfit & ","
-        sql = sql & "" & NetProfit & ","
+        sql = sql & "" & ItemCost.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+        sql = sql & "" & TTLCost.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+        sql = sql & "" & TTLPrice.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+        sql = sql & "" & GrossProfit.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+        sql = sql & "" & NetProfit.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
         sql = sql & "'" & Replace(BusinessName, "'", "''") & "',"
         sql = sql & "'" & Replace(Logo1, "'", "''") & "'"
         sql = sql & ")"
