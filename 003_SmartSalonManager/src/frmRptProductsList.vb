@@ -39,13 +39,15 @@ Public Class frmRptProductsList
         ' The % signs make this a contains match, so any AppID merely containing strPublicAppID is
         ' included.
         Dim strSQL As String = "select * from ItemsMainSalon where ItemType='Products' and AppID LIKE @AppID"
+        Dim SqlConnection1 As SqlCeConnection = Nothing
+        Dim SqlDataReader1 As SqlCeDataReader = Nothing
         Try
-            Dim SqlConnection1 As New SqlCeConnection(strPublicConnectionString)
+            SqlConnection1 = New SqlCeConnection(strPublicConnectionString)
             SqlConnection1.Open()
 
             Dim SqlCommand1 As New SqlCeCommand(strSQL, SqlConnection1)
             SqlCommand1.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
-            Dim SqlDataReader1 As SqlCeDataReader = SqlCommand1.ExecuteReader()
+            SqlDataReader1 = SqlCommand1.ExecuteReader()
 
             While SqlDataReader1.Read()
                 ' Prefixing "" turns a null column into an empty string, and Val then gives 0. For
@@ -57,6 +59,9 @@ Public Class frmRptProductsList
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If SqlDataReader1 IsNot Nothing Then SqlDataReader1.Close()
+            If SqlConnection1 IsNot Nothing Then SqlConnection1.Close()
         End Try
     End Sub
     ''' <summary>
@@ -79,8 +84,8 @@ Public Class frmRptProductsList
         strSQL = strSQL & "'" & Replace(ItemCode, "'", "''") & "',"
         strSQL = strSQL & "'" & Replace(Category, "'", "''") & "',"
         strSQL = strSQL & "'" & Replace(Brand, "'", "''") & "',"
-        strSQL = strSQL & "" & Price & ","
-        strSQL = strSQL & "" & Cost & ","
+        strSQL = strSQL & "" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+        strSQL = strSQL & "" & Cost.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
 
         strSQL = strSQL & "'" & Replace(BusinessName, "'", "''") & "',"
         strSQL = strSQL & "'" & Replace(Logo1, "'", "''") & "'"
