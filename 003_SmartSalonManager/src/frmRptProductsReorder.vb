@@ -20,11 +20,11 @@ Public Class frmRptProductsReorder
         ' listed. Rows are not limited by AppID.
         Dim strSQL As String = "select * from ItemsMainSalon where ItemType='Products' and Quantity < StockLevel"
         Try
-            Dim SqlConnection1 As New SqlCeConnection(strPublicConnectionString)
+            Using SqlConnection1 As New SqlCeConnection(strPublicConnectionString)
             SqlConnection1.Open()
 
             Dim SqlCommand1 As New SqlCeCommand(strSQL, SqlConnection1)
-            Dim SqlDataReader1 As SqlCeDataReader = SqlCommand1.ExecuteReader()
+            Using SqlDataReader1 As SqlCeDataReader = SqlCommand1.ExecuteReader()
 
             While SqlDataReader1.Read()
                 ' Columns are passed without the "" prefix, so a null value fails conversion and
@@ -32,7 +32,9 @@ Public Class frmRptProductsReorder
                 WriteReportInfo(SqlDataReader1("ItemCode"), SqlDataReader1("ItemName"), SqlDataReader1("Brand"), SqlDataReader1("Quantity"), GetSupplierName(SqlDataReader1("SupplierID")), SqlDataReader1("ReorderQty"), GetStringSetting("SettingsMain", "BusinessName"), "")
             End While
             SqlDataReader1.Close()
+            End Using
             SqlConnection1.Close()
+            End Using
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
