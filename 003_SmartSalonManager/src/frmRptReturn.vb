@@ -61,6 +61,8 @@ Public Class frmRptReturn
         ' should stay between them.
         PauseTime(1)
 
+        GetLogos()
+
         If modUtils2.ValidateImage(strLogo2) = False Then
             CreateBlankImage1()
         End If
@@ -99,6 +101,13 @@ Public Class frmRptReturn
         gr.FillRectangle(whiteBrush, 0, 0, 230, 180)
         ' This path must match the one assigned to strLogo1 and strLogo2 in UpdaterptReturn.
         bmp.Save("c:\CalvaTor\tmpLogo1.bmp")
+        pen.Dispose()
+        whiteBrush.Dispose()
+        greenBrush.Dispose()
+        yellowBrush.Dispose()
+        vermillionBrush.Dispose()
+        gr.Dispose()
+        bmp.Dispose()
         booCreatedBlankImage1 = True
     End Sub
 
@@ -115,6 +124,13 @@ Public Class frmRptReturn
         gr.FillRectangle(whiteBrush, 0, 0, 230, 180)
         ' This path must match the one assigned to strLogo10 and strLogo3 in UpdaterptReturn.
         bmp.Save("c:\CalvaTor\tmpLogo2.bmp")
+        pen.Dispose()
+        whiteBrush.Dispose()
+        greenBrush.Dispose()
+        yellowBrush.Dispose()
+        vermillionBrush.Dispose()
+        gr.Dispose()
+        bmp.Dispose()
         booCreatedBlankImage2 = True
     End Sub
 
@@ -162,11 +178,11 @@ Public Class frmRptReturn
     ''' values empty or zero and the later steps still run.
     ''' </summary>
     Private Sub UpdaterptReturn()
-        Dim dtDateCreated As DateTime
+        Dim dtDateCreated As DateTime = DateTime.Now
 
         'Get Images
-        strLogo2 = "c:\CalvaTor\tmpLogo1.bmp"
-        strLogo3 = "c:\CalvaTor\tmpLogo2.bmp"
+        If booCreatedBlankImage1 = True Then strLogo2 = "c:\CalvaTor\tmpLogo1.bmp"
+        If booCreatedBlankImage2 = True Then strLogo3 = "c:\CalvaTor\tmpLogo2.bmp"
 
         'Get Order Number
         Dim intOrderNumber As Integer
@@ -212,22 +228,26 @@ Public Class frmRptReturn
             Dim dr As SqlCeDataReader
             strSQL = "select * from SettingsMain"
             cn = New SqlCeConnection(strPublicConnectionString)
-            cn.Open()
-            cmd = New SqlCeCommand(strSQL, cn)
-            dr = cmd.ExecuteReader
-            ' Only the first SettingsMain row is used. With no rows, the business fields stay
-            ' empty.
-            If dr.Read Then
-                strCoName = "" & dr.Item("BusinessName")
-                strCoStreet = "" & dr.Item("Street")
-                ' For example, City "Austin", State "TX" and PostalCode "78701" give "Austin, TX
-                ' 78701". With all three empty, the result is just the separators.
-                strCoCityStateZip = "" & dr.Item("City") & ", " & dr.Item("State") & " " & dr.Item("PostalCode")
-                strCoPhone = "" & dr.Item("Phone")
-                strCoEmail = "" & dr.Item("EmailAddress")
-            End If
-            dr.Close()
-            cn.Close()
+            dr = Nothing
+            Try
+                cn.Open()
+                cmd = New SqlCeCommand(strSQL, cn)
+                dr = cmd.ExecuteReader
+                ' Only the first SettingsMain row is used. With no rows, the business fields stay
+                ' empty.
+                If dr.Read Then
+                    strCoName = "" & dr.Item("BusinessName")
+                    strCoStreet = "" & dr.Item("Street")
+                    ' For example, City "Austin", State "TX" and PostalCode "78701" give "Austin, TX
+                    ' 78701". With all three empty, the result is just the separators.
+                    strCoCityStateZip = "" & dr.Item("City") & ", " & dr.Item("State") & " " & dr.Item("PostalCode")
+                    strCoPhone = "" & dr.Item("Phone")
+                    strCoEmail = "" & dr.Item("EmailAddress")
+                End If
+            Finally
+                If dr IsNot Nothing Then dr.Close()
+                cn.Close()
+            End Try
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -346,6 +366,8 @@ Public Class frmRptReturn
                                     0, 0, 0, dblTax1Amount, dblTaxes, dblTotal,
                                     strJobSymptoms, strPaid, strTaxName, "" & dr.Item("ItemCode"), "" & dr.Item("ItemName"), Val("" & dr.Item("TotalPrice")), Val("" & dr.Item("SinglePrice")), Val("" & dr.Item("Qty")), strLogo2, strLogo3)
             End While
+            dr.Close()
+            cn.Close()
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -367,8 +389,8 @@ Public Class frmRptReturn
 
         Dim StrSql As String
 
+        Dim cn As New SqlCeConnection(strPublicConnectionString)
         Try
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             ' The column list and the values list must keep the same order and count. Every column
             ' named here must also exist in CreateTables.
@@ -477,6 +499,8 @@ Public Class frmRptReturn
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            cn.Close()
         End Try
 
     End Sub
@@ -532,6 +556,8 @@ Public Class frmRptReturn
             ' Every failure here is silent, including the case where the table already exists.
             cmd.ExecuteNonQuery()
         Catch ex As Exception
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
@@ -550,15 +576,15 @@ Public Class frmRptReturn
             Dim cmd As SqlCeCommand
             Dim cn As SqlCeConnection
             Dim dr As SqlCeDataReader
-            Dim strSQL As String = "select ID, Logo2, Logo3 from SettingsMain"
+            Dim strSQL As String = "select ID, Logo1, Logo2 from SettingsMain"
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             cmd = New SqlCeCommand(strSQL, cn)
             dr = cmd.ExecuteReader
 
             If dr.Read Then
-                strLogo2 = "" & dr.Item("Logo2")
-                strLogo3 = "" & dr.Item("Logo3")
+                strLogo2 = "" & dr.Item("Logo1")
+                strLogo3 = "" & dr.Item("Logo2")
             End If
             dr.Close()
             cn.Close()
