@@ -11,16 +11,16 @@ Public Class frmRptSalesTicketsContaining
     Dim strItemType As String
 
     Private Sub UpdateData()
-        ' The range runs from the day before the chosen start through the end date, both bounds
-        ' inclusive under BETWEEN. For example, 5 to 10 March queries 4 March to 10 March. Dates
-        ' are passed through MakeUSDate and inlined as text, while the app ID is a parameter.
+        ' The range runs from the chosen start through the end date, both bounds inclusive under
+        ' BETWEEN. For example, 5 to 10 March queries 5 March to 10 March. Dates are passed
+        ' through MakeUSDate and inlined as text, while the app ID is a parameter.
         Dim strSQL As String = "select * from SalesMain where AppID LIKE @AppID" & _
                                 " AND DateOfSale BETWEEN '" & _
-                                TranslateDates.MakeUSDate(dtStartDate.Value.AddDays(-1).ToShortDateString) & "' and '" & _
+                                TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' and '" & _
                                 TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & "' order by DateOfSale"
         Try
             'set connection
-            Dim conn As New SqlCeConnection(strPublicConnectionString)
+            Using conn As New SqlCeConnection(strPublicConnectionString)
             conn.Open()
 
             'set command
@@ -29,7 +29,7 @@ Public Class frmRptSalesTicketsContaining
             cmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
 
             'get reader
-            Dim oREader As SqlCeDataReader = cmd.ExecuteReader
+            Using oREader As SqlCeDataReader = cmd.ExecuteReader
             While oREader.Read
                 If IsItemPartOfSale(CInt(oREader("ID"))) Then
                     ' GetItemInfo reads strSalesDate and strCustomer, so both fields must be set
@@ -41,7 +41,9 @@ Public Class frmRptSalesTicketsContaining
             End While
 
             oREader.Close()
+            End Using
             conn.Close()
+            End Using
 
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod().Name
@@ -98,7 +100,7 @@ Public Class frmRptSalesTicketsContaining
         strSQL = strSQL & "'" & Replace(Customer, "'", "''") & "',"
         strSQL = strSQL & "'" & Replace(ItemName, "'", "''") & "',"
         strSQL = strSQL & "" & Qty & ","
-        strSQL = strSQL & "" & Price & ","
+        strSQL = strSQL & "" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
         strSQL = strSQL & "'" & Replace(Businessname, "'", "''") & "',"
         strSQL = strSQL & "'" & Replace(logo1, "'", "''") & "'"
 
