@@ -10,23 +10,25 @@ Public Class frmRptServicesList
 
         Try
             Dim cmdSelect As SqlCeCommand
-            Dim dbConn As New SqlCeConnection(strPublicConnectionString)
+            Using dbConn As New SqlCeConnection(strPublicConnectionString)
             dbConn.Open()
 
             cmdSelect = New SqlCeCommand(SQl, dbConn)
-            Dim rdr As SqlCeDataReader = cmdSelect.ExecuteReader
+            Using rdr As SqlCeDataReader = cmdSelect.ExecuteReader
 
             Do While rdr.Read
                 ' Prefixing "" turns a null column into an empty string. The business name is
                 ' repeated on each row for the report, and Logo1 is always empty.
-                WriteReportInfo("" & rdr.Item("ItemName"), "" & rdr.Item("ItemCode"), "" & rdr.Item("Category"), rdr.Item("Price"), GetStringSetting("SettingsMain", "BusinessName"), "")
+                WriteReportInfo("" & rdr.Item("ItemName"), "" & rdr.Item("ItemCode"), "" & rdr.Item("Category"), Convert.ToString(rdr.Item("Price"), System.Globalization.CultureInfo.InvariantCulture), GetStringSetting("SettingsMain", "BusinessName"), "")
 
             Loop
 
             rdr.Close()
+            End Using
 
 
             dbConn.Close()
+            End Using
 
         Catch ex As Exception
             ' Errors are logged, not raised, so rows written before a failure still reach the
