@@ -42,6 +42,13 @@ Public Class frmRptTotalSales
         g.FillRectangle(WhiteBrush, 0, 0, 230, 180)
 
         image.Save("c:\CalvaTor\tmpLogo1.bmp")
+        g.Dispose()
+        RedBrush.Dispose()
+        BlueBrush.Dispose()
+        GreenBrush.Dispose()
+        WhiteBrush.Dispose()
+        BlackPen.Dispose()
+        image.Dispose()
 
         ' Once set, this flag stays True for the life of the form, so UpdateData uses the blank
         ' image from then on.
@@ -96,7 +103,7 @@ Public Class frmRptTotalSales
                                 Val("" & rs.Item("GrossProfit")), _
                                 Val("" & rs.Item("NetProfit")), _
                                 GetStringSetting("SettingsMain", "BusinessName"), _
-                                "")
+                                DisplayImage1)
 
             Loop
             rs.Close()
@@ -106,6 +113,9 @@ Public Class frmRptTotalSales
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If rs IsNot Nothing Then rs.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
@@ -121,9 +131,10 @@ Public Class frmRptTotalSales
                                 ByVal Logo1 As String)
         Dim strSQL As String
 
+        Dim cn As SqlCeConnection = Nothing
         Try
 
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
+            cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
 
             'Create SQL statement
@@ -139,12 +150,12 @@ Public Class frmRptTotalSales
             strSQL += ") Values ( "
             strSQL += "'" & Me.TranslateDates.MakeUSDate(DateOfSale.ToShortDateString) & "',"
             strSQL += "@PaymentType,"
-            ' Amounts go into the SQL as text in the current culture's number format, so they
-            ' parse only where the decimal separator is a period.
-            strSQL += "" & SubTotal & ","
-            strSQL += "" & TotalWithTax & ","
-            strSQL += "" & GrossProfit & ","
-            strSQL += "" & NetProfit & ","
+            ' Amounts go into the SQL as text in the invariant number format, so the decimal
+            ' separator is always a period.
+            strSQL += "" & SubTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+            strSQL += "" & TotalWithTax.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+            strSQL += "" & GrossProfit.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+            strSQL += "" & NetProfit.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
             strSQL += "@BusinessName,"
             strSQL += "@Logo1"
             strSQL += ")"
@@ -160,6 +171,8 @@ Public Class frmRptTotalSales
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 
@@ -205,9 +218,8 @@ Public Class frmRptTotalSales
             intYear = intYear - 1
         End If
 
-        ' The string is built month first, so it is read correctly only under a month/day/year
-        ' culture.
-        dtStartDate.Value = CStr(intLastMonthNumInQuarter) & "/" & 1 & "/" & CStr(intYear)
+        ' The date is built from its parts, so it does not depend on the culture.
+        dtStartDate.Value = New Date(intYear, intLastMonthNumInQuarter, 1)
         ' Adding one month and then subtracting one day gives the last day of the month. For
         ' example, 2/1 becomes 3/1 and then 2/28, or 2/29 in a leap year.
         dtEndDate.Value = dtStartDate.Value.AddMonths(1)
@@ -250,6 +262,8 @@ Public Class frmRptTotalSales
 
         Catch ex As Exception
 
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 
