@@ -160,7 +160,7 @@ Public Class frmRptTotalSalesByCategory
         strSQL += "'" & TranslateDates.MakeUSDate(DateOfSale.ToShortDateString) & "',"
         strSQL += "'" & Replace(ItemName, "'", "''") & "',"
         strSQL += "'" & Replace(ItemCode, "'", "''") & "',"
-        strSQL += "" & AmtPaid & ","
+        strSQL += "" & AmtPaid.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
         strSQL += "'" & Replace(BusinessName, "'", "''") & "',"
         strSQL += "'" & Replace(Logo1, "'", "''") & "'"
 
