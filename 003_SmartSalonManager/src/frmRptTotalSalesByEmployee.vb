@@ -75,6 +75,13 @@ Public Class frmRptTotalSalesByEmployee
         graphic1.FillRectangle(MySolidBrush6, 0, 0, 230, 180)
 
         MyImage.Save("c:\CalvaTor\tmpLogo1.bmp")
+        MyPen.Dispose()
+        MySolidBrush.Dispose()
+        MySolidBrush2.Dispose()
+        MySolidBrush3.Dispose()
+        MySolidBrush6.Dispose()
+        graphic1.Dispose()
+        MyImage.Dispose()
         booCreatedBlankImage1 = True
     End Sub
     Private Sub UpdateData()
@@ -217,6 +224,8 @@ Public Class frmRptTotalSalesByEmployee
 
             cmd.ExecuteNonQuery()
         Catch ex As Exception
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
