@@ -89,9 +89,8 @@ Public Class frmSalesTicketsFindCustomer
         ' Apostrophes are doubled so a name such as O'Neil stays inside one SQL string literal.
         strSQL = strSQL & "FirstName='" & Replace(strFirstname, "'", "''") & "', "
         strSQL = strSQL & "LastName='" & Replace(strLastName, "'", "''") & "', "
-        ' The stored FullName is first and last joined by one space, which equals cmbFind.Text
-        ' only when two words were typed; Validations later matches on that exact text.
-        strSQL = strSQL & "FullName='" & Replace(strFirstname, "'", "''") & " " & Replace(strLastName, "'", "''") & "', "
+        ' The stored FullName is cmbFind.Text as typed; Validations later matches on that exact text.
+        strSQL = strSQL & "FullName='" & Replace(cmbFind.Text, "'", "''") & "', "
         strSQL = strSQL & "Street='', "
         strSQL = strSQL & "City='', "
         strSQL = strSQL & "State='', "
@@ -120,12 +119,12 @@ Public Class frmSalesTicketsFindCustomer
         Try
             'Splitting the strName and setting properties in class
             Dim catNameparts As String = cmbFind.Text
-            ' Split is on each single space: "Ann Lee" gives Ann and Lee; "Ann Marie Lee" gives
-            ' Ann and Marie, and any later words are dropped.
-            Dim CatNames() As String = catNameparts.Split(CType(" ", String).ToCharArray)
+            ' Split is on the first space: "Ann Lee" gives Ann and Lee; "Ann Marie Lee" gives
+            ' Ann and Marie Lee; a single word gives an empty last name.
+            Dim CatNames() As String = catNameparts.Split(CType(" ", String).ToCharArray, 2)
 
             strFirstname = CatNames(0)
-            strLastName = CatNames(1)
+            strLastName = If(CatNames.Length > 1, Trim(CatNames(1)), "")
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -286,7 +285,7 @@ Public Class frmSalesTicketsFindCustomer
             SqlConnection.Open()
             sqlCommand = New SqlCeCommand(strSQL, SqlConnection)
             ' Passing only needs some row in this AppID with exactly this FullName; intCustomerID
-            ' is left as it stands and is reset to 0 only on failure.
+            ' takes that row's ID when still 0 and is reset to 0 on failure.
             sqlCommand.Parameters.AddWithValue("@FullName", cmbFind.Text)
             SQLReader = sqlCommand.ExecuteReader
 
@@ -294,6 +293,8 @@ Public Class frmSalesTicketsFindCustomer
                 booPassValidations = False
                 frmSalesTicketsMain.intCustomerID = 0
                 MsgBox("Invalid Customer.")
+            ElseIf frmSalesTicketsMain.intCustomerID = 0 Then
+                frmSalesTicketsMain.intCustomerID = SQLReader.Item("ID")
             End If
 
             SQLReader.Close()
