@@ -50,6 +50,7 @@ Partial Public Class frmSalesTicketsLineItems
                 myReader.Close()
                 myConnection.Close()
             Catch ex As Exception
+                booPassValidations = False
                 strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod.Name
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
@@ -73,6 +74,7 @@ Partial Public Class frmSalesTicketsLineItems
                 myReader.Close()
                 myConnection.Close()
             Catch ex As Exception
+                booPassValidations = False
                 strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod.Name
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
@@ -100,6 +102,7 @@ Partial Public Class frmSalesTicketsLineItems
                     myReader.Close()
                     myConnection.Close()
                 Catch ex As Exception
+                    booPassValidations = False
                     strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod.Name
                     LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
                 End Try
@@ -169,9 +172,9 @@ Partial Public Class frmSalesTicketsLineItems
             Dim myCommand As New SqlCeCommand(strSQL, myConnection)
             Dim myReader As SqlCeDataReader = myCommand.ExecuteReader()
             If myReader.Read Then
-                ' SUM over no rows yields NULL. "" & DBNull gives "", and Val("") is 0, so an
+                ' SUM over no rows yields NULL. Converting DBNull gives "", and Val("") is 0, so an
                 ' empty ticket totals 0 rather than raising an error.
-                GetTotals2 = Val("" & myReader("TTLPrice"))
+                GetTotals2 = Val(Convert.ToString(myReader("TTLPrice"), Globalization.CultureInfo.InvariantCulture))
             End If
             myReader.Close()
             myConnection.Close()
@@ -193,7 +196,7 @@ Partial Public Class frmSalesTicketsLineItems
             Dim myCommand As New SqlCeCommand(strSQL, myConnection)
             Dim myReader As SqlCeDataReader = myCommand.ExecuteReader()
             If myReader.Read Then
-                GetTotalsTax1 = Val("" & myReader("TTLTax1"))
+                GetTotalsTax1 = Val(Convert.ToString(myReader("TTLTax1"), Globalization.CultureInfo.InvariantCulture))
             End If
             myReader.Close()
             myConnection.Close()
@@ -215,7 +218,7 @@ Partial Public Class frmSalesTicketsLineItems
             Dim myCommand As New SqlCeCommand(strSQL, myConnection)
             Dim myReader As SqlCeDataReader = myCommand.ExecuteReader()
             If myReader.Read Then
-                GetTotalsTax2 = Val("" & myReader("TTLTax2"))
+                GetTotalsTax2 = Val(Convert.ToString(myReader("TTLTax2"), Globalization.CultureInfo.InvariantCulture))
             End If
             myReader.Close()
             myConnection.Close()
