@@ -130,6 +130,7 @@ Public Class frmSalesTicketsMain
 
             ' The query is a single select, so the result is always the first table.
             DataGridView1.DataSource = ds.Tables(0)
+            intCurrentRowDBID = 0
 
             SetupGrid()
 
@@ -531,7 +532,7 @@ Public Class frmSalesTicketsMain
     Private Sub btnHelp_Click(sender As System.Object, e As System.EventArgs) Handles btnHelp.Click
 
         ' The help file is expected beside the running assembly under the name SSSalesTickets.pdf.
-        Dim strDirectoryAndFileName As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase) & "\SSSalesTickets.pdf"
+        Dim strDirectoryAndFileName As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\SSSalesTickets.pdf"
         RunExternalProgram(strDirectoryAndFileName)
 
     End Sub
@@ -565,6 +566,9 @@ Public Class frmSalesTicketsMain
         Catch ex As Exception
             Dim strErrorLog As String = Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " "
             LogError(strErrorLog)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
         Return booFound
     End Function
