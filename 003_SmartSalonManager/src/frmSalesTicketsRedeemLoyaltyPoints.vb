@@ -37,7 +37,7 @@ Public Class frmSalesTicketsRedeemLoyaltyPoints
     End Sub
 
     Private Sub WriteData()
-        Dim dblDollarAmount As Integer
+        Dim dblDollarAmount As Double
         Dim dblPointsToBeRedeemed As Double
         dblPointsToBeRedeemed = Val(txtPointsToBeRedeemed.Text)
         dblDollarAmount = GetDollarAmountOfLoyaltyPoints(dblPointsToBeRedeemed)

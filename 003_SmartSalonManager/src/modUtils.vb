@@ -1749,14 +1749,13 @@ Module modUtils
             frmMain.timLicenseCompliance.Interval = 600000
         End If
     End Sub
-    Function GetDollarAmountOfLoyaltyPoints(ByVal NumberOfPoints As Integer) As Integer
-        Dim intNumberOfDollarsFromPoints As Integer = 0
+    Function GetDollarAmountOfLoyaltyPoints(ByVal NumberOfPoints As Integer) As Double
+        Dim intNumberOfDollarsFromPoints As Double = 0
         Dim intDivisor As Integer = 0
         'Get the redemption point for the salon
         intDivisor = GetNumberSetting("Settings" & strPublicAppInitials, "RedemptionPoint")
-        ' / divides as floating point, but the result ends up in an Integer, so fractional amounts
-        ' do not survive. With a RedemptionPoint of 100, 250 points gives 2.5 before that
-        ' conversion.
+        ' / divides as floating point and the cents are kept. With a RedemptionPoint of 100, 250
+        ' points gives 2.5.
         intNumberOfDollarsFromPoints = FormatNumber2(NumberOfPoints / intDivisor)
 
         Return intNumberOfDollarsFromPoints
