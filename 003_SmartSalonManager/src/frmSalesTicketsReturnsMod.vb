@@ -257,6 +257,7 @@ Public Class frmSalesTicketsReturnsMod
             cnnDB.Open()
             strSQL = "Select FullName, LastName from CustomersMain" & _
                         " where ID=" & frmSalesTicketsMain.intReturnCustomerID
+            cnnDB.Close()
             cnnDB = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             cnnDB.Open()
             Dim cmdDB As New SqlServerCe.SqlCeCommand(strSQL, cnnDB)
@@ -288,7 +289,7 @@ Public Class frmSalesTicketsReturnsMod
 
     Private Sub WriteTotals()
         strSQL = "Update ReturnsMain" & strPublicAppInitials & " SET "
-        strSQL = strSQL & "TotalAmount=" & Val(txtProducts.Text) & ", "
+        strSQL = strSQL & "TotalAmount=" & Val(txtProducts.Text) + Val(txtTax1.Text) + Val(txtTax2.Text) & ", "
         strSQL = strSQL & "TotalTax1=" & Val(txtTax1.Text) & ", "
         strSQL = strSQL & "TotalTax2=" & Val(txtTax2.Text) & " "
         strSQL = strSQL & "where ID=" & frmSalesTicketsMain.intReturnMainID
@@ -302,6 +303,7 @@ Public Class frmSalesTicketsReturnsMod
             cnnDB.Open()
             strSQL = "Select ItemCode, Loc1PartQty, Loc2PartQty, Loc3PartQty, Loc4PartQty, Loc5PartQty " & _
                         "from SalesTicketsItemsSalon where ItemType='Parts' and ReturnMainID=" & frmSalesTicketsMain.intReturnMainID
+            cnnDB.Close()
             cnnDB = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             cnnDB.Open()
             Dim cmdDB As New SqlServerCe.SqlCeCommand(strSQL, cnnDB)
