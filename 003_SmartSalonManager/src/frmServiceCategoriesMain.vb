@@ -97,8 +97,8 @@ Public Class frmServiceCategoriesMain
         'date:		    7 / 5 / 2010
         '------------------------------------------------------------------------------
         Try
-            ' With no selection the cast yields Nothing and the call throws; the empty Catch then
-            ' leaves intCategoryID and strCategoryName holding their earlier values.
+            ' With no selection the cast yields Nothing and the call throws; the Catch then disarms
+            ' the delete button, leaving intCategoryID and strCategoryName holding their earlier values.
             intCategoryID = CType(ListBox1.SelectedItem, VDPair).Value
             strCategoryName = ListBox1.Text
             ' Only a positive ID arms the delete button; btnDelete_Click exits early until this
@@ -109,7 +109,7 @@ Public Class frmServiceCategoriesMain
             End If
 
         Catch ex As Exception
-
+            booGridClicked = False
         End Try
 
     End Sub
@@ -249,6 +249,20 @@ Public Class frmServiceCategoriesMain
         'date:		    7 / 5 / 2010
         '------------------------------------------------------------------------------
         strSQL = "select ID, CategoryName from ServiceCategoriesMain where CategoryName like '%" & Replace(cmbFind.Text, "'", "''") & "%' and AppID LIKE '%" & Replace(strPublicAppID, "'", "''") & "%'"
-        Call FillListBox()
+        strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
+        ListBox1.Items.Clear()
+        Try
+            Dim cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
+            cn.Open()
+            Dim cmd As SqlCeCommand = New SqlCeCommand(strSQL, cn)
+            Dim dr As SqlCeDataReader = cmd.ExecuteReader
+            Do While dr.Read
+                ListBox1.Items.Add(New VDPair(dr.Item("ID"), "" & dr.Item("CategoryName")))
+            Loop
+            dr.Close()
+            cn.Close()
+        Catch ex As Exception
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        End Try
     End Sub
 End Class
