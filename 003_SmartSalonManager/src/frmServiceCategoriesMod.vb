@@ -102,7 +102,9 @@ Public Class frmServiceCategoriesMod
     End Sub
 
     Private Sub btnChooseNewColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChooseNewColor.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         ' ToArgb keeps the alpha byte, so FromArgb gives back the same colour.
         intColor = ColorDialog1.Color.ToArgb
         PictureBox1.BackColor = Color.FromArgb(intColor)
@@ -133,6 +135,8 @@ Public Class frmServiceCategoriesMod
                 If myDataReader.Read Then
                     booPassValidations = False
                     MsgBox("Invalid category.")
+                    myDataReader.Close()
+                    DatabaseConnection.Close()
                     Exit Sub
                 End If
                 myDataReader.Close()
