@@ -21,10 +21,10 @@ Public Class frmSettingsAdditionalPayReceiptFields
             ' same way so it updates the table read here.
             strSQL = "SELECT ID, AdditionalPaymentReceiptField1, AdditionalPaymentReceiptField2 from Settings" & strPublicAppInitials
             Dim cmd As SqlCeCommand
-            Dim cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
+            Using cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             cmd = New SqlCeCommand(strSQL, cn)
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader()
+            Using dr As SqlCeDataReader = cmd.ExecuteReader()
             ' Only the first row is read. If the table is empty, both boxes stay blank.
             If dr.Read() Then
                 ' Prefixing "" turns a DBNull column into an empty string instead of raising an
@@ -33,7 +33,9 @@ Public Class frmSettingsAdditionalPayReceiptFields
                 txtAdditionalPaymentReceiptField2.Text = "" & dr("AdditionalPaymentReceiptField2")
             End If
             dr.Close()
+            End Using
             cn.Close()
+            End Using
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
