@@ -24,17 +24,19 @@ Public Class frmSettingsApptOptions
         Try
             strSQL = "SELECT * from Settings" & strPublicAppInitials
             Dim cmd As SqlCeCommand
-            Dim cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
+            Using cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             cmd = New SqlCeCommand(strSQL, cn)
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader()
+            Using dr As SqlCeDataReader = cmd.ExecuteReader()
             If dr.Read() Then
                 ' Setting Text accepts a stored value that is not in the list. A DBNull value
                 ' becomes empty and then fails validation on save.
                 cmbDefaultApptInterval.Text = "" & dr("DefaultApptInterval")
             End If
             dr.Close()
+            End Using
             cn.Close()
+            End Using
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
