@@ -13,11 +13,11 @@ Public Class frmSettingsEmailSettings
     End Sub
 
     Private Sub ReadData()
+        Dim dsr As SqlCeDataReader = Nothing
+        Dim dscmd As SqlCeCommand = Nothing
+        Dim cn As SqlCeConnection = Nothing
         Try
             strSQL = "SELECT * from SettingsMain"
-            Dim dsr As SqlCeDataReader
-            Dim dscmd As SqlCeCommand
-            Dim cn As SqlCeConnection
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
 
@@ -49,6 +49,10 @@ Public Class frmSettingsEmailSettings
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod().Name
 
             LogError(Me.Name.ToString + ": " + strPublicProcedureName + ": " + ex.Message + " ")
+        Finally
+            If dsr IsNot Nothing Then dsr.Dispose()
+            If dscmd IsNot Nothing Then dscmd.Dispose()
+            If cn IsNot Nothing Then cn.Dispose()
         End Try
     End Sub
 
