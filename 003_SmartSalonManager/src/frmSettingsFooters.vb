@@ -62,9 +62,9 @@ Public Class frmSettingsFooters
 
     Private Sub ReadData()
         'declarations
-        Dim cn As SqlCeConnection
+        Dim cn As SqlCeConnection = Nothing
         Dim cmd As SqlCeCommand
-        Dim dr As SqlCeDataReader
+        Dim dr As SqlCeDataReader = Nothing
 
         Try
             'create sql statement
@@ -86,13 +86,13 @@ Public Class frmSettingsFooters
 
             End If
 
-            'clean up
-            dr.Close()
-            cn.Close()
-
         Catch ex As Exception
             ' Failures are only logged, so the form still opens.
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            'clean up
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 End Class
