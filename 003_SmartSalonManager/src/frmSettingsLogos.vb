@@ -25,9 +25,9 @@ Public Class frmSettingsLogos
         ' Lets the error log name this method.
         strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod.Name
 
-        Dim conn As SqlCeConnection
+        Dim conn As SqlCeConnection = Nothing
         Dim cmd As SqlCeCommand
-        Dim dr As SqlCeDataReader
+        Dim dr As SqlCeDataReader = Nothing
 
         Try
 
@@ -42,9 +42,9 @@ Public Class frmSettingsLogos
 
             If dr.Read Then
 
-                ' A null Logo1 or Logo2 cannot convert to String, so the assignment throws and the
+                ' A null Logo2 cannot convert to String, so the assignment throws and the
                 ' error is logged.
-                strImageName1 = dr.Item("Logo1")
+                strImageName1 = dr.Item("Logo1").ToString()
                 strImageName2 = dr.Item("Logo2")
 
             End If
@@ -55,6 +55,11 @@ Public Class frmSettingsLogos
         Catch ex As Exception
 
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+
+        Finally
+
+            If dr IsNot Nothing Then dr.Close()
+            If conn IsNot Nothing Then conn.Close()
 
         End Try
 
@@ -70,7 +75,9 @@ Public Class frmSettingsLogos
         Try
             ' An empty, missing or unreadable path throws and is ignored, leaving the box blank.
             ' FromFile keeps the file locked until the image is disposed.
-            PictureBox1.Image = Image.FromFile(strImageName1)
+            Using img As Image = Image.FromFile(strImageName1)
+                PictureBox1.Image = New Bitmap(img)
+            End Using
 
         Catch
 
@@ -80,7 +87,9 @@ Public Class frmSettingsLogos
     Private Sub LoadLogo2()
 
         Try
-            PictureBox2.Image = Image.FromFile("" & strImageName2)
+            Using img As Image = Image.FromFile("" & strImageName2)
+                PictureBox2.Image = New Bitmap(img)
+            End Using
 
         Catch
 
