@@ -105,6 +105,8 @@ Public Class frmSettingsMain
 
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             modUtils.LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
         ' This second read is independent of the first, so a failure in SettingsMain still lets
@@ -165,6 +167,8 @@ Public Class frmSettingsMain
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             modUtils.LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
         ' These four values come from the user's settings, not the database.
         cmbScreenResolution.Text = My.Settings.ScreenResolution
@@ -345,10 +349,14 @@ Public Class frmSettingsMain
         chkPrintSalesTickets.Checked = False
         chkUseEmployeeSchedule.Checked = False
         chkUSBCashDrawer.Checked = False
+        chkPrintReceipts.Checked = False
         cmbScreenResolution.Text = ""
         chkEnableLoyaltyPoints.Checked = False
         chkPrePopulateCustomerLists.Checked = False
         chkEnableReminders.Checked = False
+        chkAutoSizeColumns.Checked = False
+        chkColorTimeOff.Checked = False
+        chkColorDayOff2.Checked = False
         txtAutoBackupLocation.Text = ""
 
     End Sub
@@ -522,6 +530,7 @@ Public Class frmSettingsMain
         cmbWorkdayStartTime.Items.Add("11:30 PM")
 
         ' Lengths are whole hours from 1 to 24, stored as Integer items.
+        cmbWorkdayLength.Items.Clear()
         For intCount As Integer = 1 To 24
             cmbWorkdayLength.Items.Add(intCount)
         Next
