@@ -14,10 +14,10 @@ Public Class frmSettingsReceiptPrinterFooter
 
         Try
             strSQL = "SELECT * from Settings" & strPublicAppInitials
-            Dim dbConnection As New SqlCeConnection(strPublicConnectionString)
+            Using dbConnection As New SqlCeConnection(strPublicConnectionString)
             dbConnection.Open()
             Dim myCommand As SqlCeCommand = New SqlCeCommand(strSQL, dbConnection)
-            Dim myReader As SqlCeDataReader = myCommand.ExecuteReader()
+            Using myReader As SqlCeDataReader = myCommand.ExecuteReader()
             ' Only the first row is used. With no row, the fields stay as cleared.
             If myReader.Read Then
                 ' Concatenating with "" turns a NULL column into an empty string instead of
@@ -27,7 +27,9 @@ Public Class frmSettingsReceiptPrinterFooter
                 txtReceiptFooterLine3.Text = "" & myReader("ReceiptFooterLine3")
             End If
             myReader.Close()
+            End Using
             dbConnection.Close()
+            End Using
         Catch ex As Exception
             ' Read errors are only logged, and the dialog still opens.
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
