@@ -18,6 +18,7 @@ Public Class frmSettingsReminders
         ' The combo's Suggest autocomplete matches typed text against these strings, but its
         ' default drop-down style still accepts text that is not one of them.
         cmbWorkdayStartTime.Items.Add("12:00 AM")
+        cmbWorkdayStartTime.Items.Add("12:30 AM")
         cmbWorkdayStartTime.Items.Add("1:00 AM")
         cmbWorkdayStartTime.Items.Add("1:30 AM")
         cmbWorkdayStartTime.Items.Add("2:00 AM")
