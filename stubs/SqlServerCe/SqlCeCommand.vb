@@ -4,6 +4,10 @@ Imports Mono.Data.Sqlite
 Namespace System.Data.SqlServerCe
 
     Public Class SqlCeCommand
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
         Public Property CommandText As String = ""
         Public Property CommandType As CommandType = CommandType.Text

@@ -4,6 +4,11 @@ Imports Mono.Data.Sqlite
 Namespace System.Data.SqlServerCe
 
     Public Class SqlCeConnection
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
+        End Sub
 
         Private _connectionString As String = ""
         Private _file As String

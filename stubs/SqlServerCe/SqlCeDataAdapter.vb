@@ -2,6 +2,10 @@
 Namespace System.Data.SqlServerCe
 
     Public Class SqlCeDataAdapter
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
         Friend SelectCommand As SqlCeCommand
         Friend Builder As SqlCeCommandBuilder

@@ -4,6 +4,11 @@ Imports Mono.Data.Sqlite
 Namespace System.Data.SqlServerCe
 
     Public Class SqlCeDataReader
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
+        End Sub
 
         Private ReadOnly _names As New List(Of String)
         Private ReadOnly _types As New List(Of String)
