@@ -30,9 +30,9 @@ Public Class frmRptEmployeeCommissions
             servicecommrate = GetNumberValue("EmployeesMain", "ServiceCommission", intCombobox1ID)
             prodcommrate = GetNumberValue("EmployeesMain", "ProductCommission", intCombobox1ID)
 
-            ' The range starts one day before the picked start date and both ends drop the time of
-            ' day. For example, picking 10 March to 20 March queries from 9 March to 20 March.
-            strSQL = "select * from SalesMain where DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.AddDays(-1).ToShortDateString) & "' AND " & _
+            ' Both ends drop the time of day. For example, picking 10 March to 20 March queries
+            ' from 10 March to 20 March.
+            strSQL = "select * from SalesMain where DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' AND " & _
                                                                          "'" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & "' And EmployeeID1 = " & _
                                                                          intCombobox1ID & " AND AppID = @AppID"
 
@@ -58,7 +58,7 @@ Public Class frmRptEmployeeCommissions
 
         ' This second pass picks up sales where the employee is the second employee. It has its
         ' own Try, so a failure in the first pass still lets this one run.
-        strSQL = "select * from SalesMain where DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.AddDays(-1).ToShortDateString) & "' AND " & _
+        strSQL = "select * from SalesMain where DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' AND " & _
                                                                 "'" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & "' And EmployeeID2 = " & _
                                                                 intCombobox1ID & " AND AppID = @AppID"
 
