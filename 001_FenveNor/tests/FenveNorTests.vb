@@ -10,10 +10,12 @@ Public Class FenveNorTests
         Assert.Equal(0, Rows("SELECT ID, SortName FROM CustomersMain").Count)
         Assert.Equal(0, Rows("SELECT ID FROM SettingsMain").Count)
         Assert.Equal(0, Rows("SELECT ID, ItemName, TotalPrice FROM ReturnsItemsSs").Count)
+        Assert.Equal(0, Rows("SELECT ID, CustomerID, Comments FROM BaAppointmentsOnline").Count)
 
         RunSQL("INSERT INTO SettingsMain (BusinessName) VALUES ('Salon')", "")
         RunSQL("INSERT INTO CustomersMain (FirstName, LastName) VALUES ('Jo', 'O''Hara')", "")
         RunSQL("INSERT INTO CustomersMain (FirstName, LastName, SortName) VALUES ('Ann', 'Lee', 'Kept')", "")
+        RunSQL("INSERT INTO WaitingListInService (CustomerName, ServiceID) VALUES ('Jo', 12)", "")
         Dim second As Process = StartFenveNor(folder)
         Assert.True(second.WaitForExit(180000), "FenveNor did not exit by itself")
 
@@ -22,6 +24,7 @@ Public Class FenveNorTests
         Assert.Equal("O'Hara Jo", customers(0)!SortName)
         Assert.Equal("Kept", customers(1)!SortName)
         Assert.Equal("Salon", Rows("SELECT BusinessName FROM SettingsMain")(0)!BusinessName)
+        Assert.Equal(12D, Rows("SELECT ServiceID FROM WaitingListInService")(0)!ServiceID)
     End Sub
 
     <Fact>

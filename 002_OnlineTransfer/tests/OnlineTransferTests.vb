@@ -26,6 +26,13 @@ Public Class OnlineTransferTests
                 Assert.Equal(2, f.OnlineRows("select * from EmployeesMain", "ID").Count)
             End Using
         Next
+        Using f As New TransferFixture
+            f.SeedSalon()
+            SeedStaleOnlineRows(f)
+            f.OnlineSql("DROP TABLE BusinessSettings")
+            Assert.DoesNotContain(Done, f.RunTransfer("ss", "5"))
+            Assert.Equal(2, f.OnlineRows("select * from EmployeesMain", "ID").Count)
+        End Using
     End Sub
 
     <Fact>

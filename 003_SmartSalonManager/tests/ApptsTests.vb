@@ -290,11 +290,10 @@ Public Class ApptsTests
         Assert.Equal(2, opened.Count)
         Assert.Equal(1, Count("select ID from rptApptSingleEmployeeSchedule where CustomerName='Ann Lee'"))
 
-        Dim oldRef As String = CStr(Value("select RefID from SsAppointmentsMain", "RefID"))
         MessageAnswer = DialogResult.Yes
         OpenForm(Of frmMain)().ReindexAppointmentsToolStripMenuItem.PerformClick()
         Assert.Contains("Reindexing is Complete.", Messages)
-        Assert.Equal(oldRef & "0", CStr(Value("select RefID from SsAppointmentsMain", "RefID")))
+        Assert.Equal("0", CStr(Value("select RefID from SsAppointmentsMain", "RefID")))
     End Sub
 
     ''' <summary>Day, week and month views load the appointments of their range; the interval setting picks the grid's step; an employee's hours show white on their grey column.</summary>

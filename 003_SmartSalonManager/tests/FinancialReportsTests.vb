@@ -51,6 +51,15 @@ Public Class FinancialReportsTests
         Dim shown As String = ""
         ReportsTests.ReportRows(Of frmRptTotalSales)(main.LastCalendarMonthToolStripMenuItem, Sub(f) shown = f.dtStartDate.Value.Date & "-" & f.dtEndDate.Value.Date)
         Assert.Equal(first & "-" & first.AddMonths(1).AddDays(-1), shown)
+        ' The same under a culture that reads dates day first.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            ReportsTests.ReportRows(Of frmRptTotalSales)(main.LastCalendarMonthToolStripMenuItem, Sub(f) shown = f.dtStartDate.Value.Date & "-" & f.dtEndDate.Value.Date)
+            Assert.Equal(first & "-" & first.AddMonths(1).AddDays(-1), shown)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         Dim tips = ReportsTests.ReportRows(Of frmRptTotalTips)(main.TotalTipsToolStripMenuItem, Sub(f)
                                                                                                     Range(f)
                                                                                                     f.btnGenerate.PerformClick()
@@ -82,6 +91,9 @@ Public Class FinancialReportsTests
                                                                                                           End Sub)
         Assert.Equal({"Product Able", "Product Able"}, ReportsTests.Column(products, "ItemName"))
         Assert.Equal({20.0, 20.0}, Numbers(products, "TTLPrice"))
+        ' The line's TotalCost (2 x 4) is the cost; gross profit is the price less that cost.
+        Assert.Equal({8.0, 8.0}, Numbers(products, "TTLCost"))
+        Assert.Equal({12.0, 12.0}, Numbers(products, "GrossProfit"))
         Dim tickets = ReportsTests.ReportRows(Of frmRptSalesTicketsContaining)(main.SalesTicketsContainingASpecificServiceToolStripMenuItem, Sub(f)
                                                                                                                                                f.ComboBox1.Text = "Service Baker"
                                                                                                                                                Range(f)
@@ -204,6 +216,16 @@ Public Class FinancialReportsTests
         Assert.Equal({150.0}, Numbers(printout, "CashSales"))
         Assert.Equal({10.0}, Numbers(printout, "Variance"))
         Assert.Equal({150.0}, Numbers(printout, "TotalSales"))
+
+        ' An opening cash of a thousand, shown with its group separator, counts in full at close.
+        RunSQL("update DayCloseSs set OpeningCash=1000, ClosingCash=0 where ID=1", "test")
+        Answer(Of frmDayCloseReport)(Sub(f)
+                                         f.txtClosingCash.Text = "1140"
+                                         f.btnSaveAndClose.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        main.DayCloseToolStripMenuItem.PerformClick()
+        Assert.Equal(10.0, CDbl(GetNumberValue("DayCloseSs", "Variance", 1)))
     End Sub
 
     ''' <summary>Sets the overtime rule in Time Clock Settings, then runs Payroll for 10-12 Nov 2026 and returns its rows.</summary>

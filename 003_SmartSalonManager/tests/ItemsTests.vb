@@ -41,6 +41,15 @@ Public Class ItemsTests
         AddCategory("Hair")
         Assert.Contains("Invalid category.", Messages)
         Assert.Equal(2, CInt(db.GetRecordCount("select ID from ServiceCategoriesMain")))
+        Dim found As String() = Nothing
+        Answer(Of frmServiceCategoriesMain)(Sub(f)
+                                                f.cmbFind.Text = "Na"
+                                                f.btnFind.PerformClick()
+                                                found = Names(f.ListBox1)
+                                                f.Close()
+                                            End Sub)
+        list.btnServiceCategories.PerformClick()
+        Assert.Equal({"Nails"}, found)
 
         AddService("Perm", "")
         Assert.Contains("Invalid service duration.", Messages)
@@ -69,7 +78,9 @@ Public Class ItemsTests
         Dim main As frmMain = ClientsTests.Started()
         Dim db As New DBGetSet()
         RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Cut', 'Services', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ServiceCategoriesMain (CategoryName, AppID) values ('Hair', '" & strPublicAppID & "')", "test")
         main.ToolStripButtonServicePackages.PerformClick()
+        Dim categories As Integer
         Dim list As frmServicePackagesMain = OpenForm(Of frmServicePackagesMain)()
         Answer(Of frmItemsServicePackagesContents)(Sub(f)
                                                        f.cmbService.Text = "Cut"
@@ -80,8 +91,10 @@ Public Class ItemsTests
         Answer(Of frmItemsServicePackagesMod)(Sub(f)
                                                   f.txtItemName.Text = "Bridal"
                                                   f.txtItemCode.Text = "BR1"
+                                                  f.cmbCategory.Text = "Hair"
                                                   f.txtPrice.Text = "abc"
                                                   f.btnSave.PerformClick()
+                                                  categories = f.cmbCategory.Items.Count
                                                   f.txtPrice.Text = "120"
                                                   f.btnSave.PerformClick()
                                                   f.btnAddEditItems.PerformClick()
@@ -89,6 +102,7 @@ Public Class ItemsTests
                                               End Sub)
         list.btnAdd.PerformClick()
         Assert.Contains("Invalid Price.", Messages)
+        Assert.Equal(1, categories)
         Assert.Equal({"Bridal"}, Names(list.ListBox1))
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from ServicePackagesContents where ServicePackageID=(select ID from ItemsMainSalon where ItemName='Bridal' and Price=120)")))
     End Sub

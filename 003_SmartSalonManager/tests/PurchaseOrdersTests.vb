@@ -111,10 +111,11 @@ Public Class PurchaseOrdersTests
         Dim main As frmMain = ClientsTests.Started()
         Dim db As New DBGetSet()
         ' Accepts the colour dialog (Mono's CommonDialog form) as a user would.
+        Dim pick As DialogResult = DialogResult.OK
         Dim picker As New Timer With {.Interval = 50}
         AddHandler picker.Tick, Sub()
                                     For Each open As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Visible AndAlso o.GetType().Name = "DialogForm").ToList()
-                                        open.DialogResult = DialogResult.OK
+                                        open.DialogResult = pick
                                     Next
                                 End Sub
         picker.Start()
@@ -125,6 +126,9 @@ Public Class PurchaseOrdersTests
         Assert.Equal({"Invalid category."}, Messages.ToArray())
         RunSQL("insert into ItemsMainSalon (ItemName, ItemType, CategoryID, AppID) select 'Cut', 'Services', ID, AppID from ServiceCategoriesMain where CategoryName='Hair'", "test")
         SaveCategory("Hair", Drawing.Color.Gold, 0)
+        ' Cancelling the colour dialog keeps the saved colour.
+        pick = DialogResult.Cancel
+        SaveCategory("Nails", Drawing.Color.Red, 1)
         picker.Dispose()
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from ServiceCategoriesMain where CategoryName='Hair' and Color=" & Drawing.Color.Gold.ToArgb())))
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from ServiceCategoriesMain where CategoryName='Nails' and Color=" & Drawing.Color.Plum.ToArgb())))

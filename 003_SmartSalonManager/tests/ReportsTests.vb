@@ -79,6 +79,7 @@ Public Class ReportsTests
     Public Sub ClientReports()
         Dim main As frmMain = StartWithData()
         Assert.Equal({"Ann Able", "Bob Baker", "Cal Cole"}, Column(ReportRows(Of frmRptCustomerList)(main.ClientListToolStripMenuItem, Nothing), "FullName"))
+        RunSQL("update CustomersMain set ContactPhone = NULL where FullName = 'Ann Able'", "test") ' a client with no contact phone still counts
         Dim lastVisit = ReportRows(Of frmRptCustomerLastVisit)(main.LastVisitToolStripMenuItem, Sub(f)
                                                                                                      Range(f.dtStartDate, f.dtEndDate)
                                                                                                      f.btnRunReport.PerformClick()
@@ -99,6 +100,13 @@ Public Class ReportsTests
                                                                                                                       f.btnGenerate.PerformClick()
                                                                                                                   End Sub)
         Assert.Equal({"Ann Able", "Bob Baker"}, Column(deleted, "CustomerName"))
+        ' A range starting on the 11th leaves out the 10th.
+        deleted = ReportRows(Of frmRptCustomerDeletedAppointments)(main.DeletedAppointmentsToolStripMenuItem, Sub(f)
+                                                                                                                 Range(f.dtStartDate, f.dtEndDate)
+                                                                                                                 f.dtStartDate.Value = New Date(2026, 11, 11)
+                                                                                                                 f.btnGenerate.PerformClick()
+                                                                                                             End Sub)
+        Assert.Equal({"Bob Baker"}, Column(deleted, "CustomerName"))
         Assert.Empty(Messages)
     End Sub
 

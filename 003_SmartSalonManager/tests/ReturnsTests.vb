@@ -89,6 +89,12 @@ Public Class ReturnsTests
                                  c.btnProcessPayment.PerformClick()
                              End Sub)
         SecondTax()
+        ' A logo chosen in the settings is the return receipt's first logo.
+        Dim logo As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReturnsTestsLogo.bmp")
+        Using image As New Drawing.Bitmap(4, 4)
+            image.Save(logo)
+        End Using
+        RunSQL("update SettingsMain set Logo1='" & logo & "'", "test")
         NewReturn(Sub(li) ReturnShampoo(li, "1"),
                   Sub(m)
                       total = m.txtTotal.Text
@@ -98,6 +104,7 @@ Public Class ReturnsTests
         Assert.Equal({"Shampoo"}, ReportsTests.Column(payment, "ItemName")) ' the sale's payment receipt
         Assert.Equal("21.00", total) ' 20.00 + 5% tax, no second tax without two-level taxation
         Assert.Equal({"Shampoo"}, ReportsTests.Column(receipt, "ItemName"))
+        Assert.Equal({logo}, ReportsTests.Column(receipt, "Logo1"))
         Assert.Equal("True", SalesTests.Text("select Closed as V from ReturnsMain" & strPublicAppInitials & " where CustomerName='Ann Lee'"))
         Assert.Equal("Cash", SalesTests.Text("select PaymentType as V from SalesMain where OrderType='Return'"))
         Assert.Equal(-21.0, ReturnSale("TotalAmountWithTax"))

@@ -139,6 +139,11 @@ Public Class TicketsTests
         list.btnDelete.PerformClick()
         Assert.Equal("Ann Lee", Names(list.DataGridView1))
         Assert.Equal(1, SalesTests.Number("select count(*) as V from SalesTicketsItemsSalon"))
+        ClickRow(list.DataGridView1, "Ann Lee")
+        list.radClosedInvoices.Checked = True
+        list.btnDelete.PerformClick() ' the open ticket picked before is not in this view
+        list.radOpenInvoices.Checked = True
+        Assert.Equal("Ann Lee", Names(list.DataGridView1))
 
         ClickRow(list.DataGridView1, "Ann Lee")
         Answer(Of frmSalesTicketsCheckOut)(Sub(c)
