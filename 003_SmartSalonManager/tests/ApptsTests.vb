@@ -80,8 +80,17 @@ Public Class ApptsTests
         Assert.Equal(1, Count(Booked & " and Length=30 and Service1Name='Haircut'"))
         Assert.Equal(#9:00:00 AM#.TimeOfDay, CDate(Value("select StartTime from SsAppointmentsMain", "StartTime")).TimeOfDay)
 
+        RunSQL("update CustomersMain set ImageNameMain=''", "test")
+        Click(sched, Slot(sched, 0, 60))
+        Assert.DoesNotContain(Messages, Function(m) m.Contains("PopulateImage"))
+        Dim photo As String = IO.Path.Combine(IO.Path.GetTempPath(), "ann-lee.png")
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(photo)
+        End Using
+        RunSQL("update CustomersMain set ImageNameMain='" & photo & "'", "test")
         Click(sched, Slot(sched, 0, 60))
         Assert.Contains("Ann Lee", book.txtServiceDescription.Text)
+        Assert.True(book.PictureBox1.Visible AndAlso book.PictureBox1.Image IsNot Nothing)
         Answer(Of frmApptsEdit)(Sub(f)
                                     Assert.Equal("Ann Lee", f.cmbCustomerName.Text)
                                     f.cmbDuration.Text = "45"
@@ -98,6 +107,7 @@ Public Class ApptsTests
         Click(sched, Slot(sched, 0, 65))
         Drag(sched, Slot(sched, 0, 65), Slot(sched, 0, 125))
         Assert.Equal(#10:00:00 AM#.TimeOfDay, CDate(Value(Replace(Booked, "ID", "StartTime") & " and Length=60", "StartTime")).TimeOfDay)
+        Assert.Equal(1, Count(Booked & " and Phone='555-0101'"))
 
         Click(sched, Slot(sched, 0, 125))
         Input(sched, "OnKeyDown", New KeyEventArgs(Keys.Delete))

@@ -19,6 +19,11 @@ Public Class SettingsTests
     <Fact>
     Public Sub SettingsAreSavedAndUsedAfterRestart()
         Dim main As frmMain = FirstStart()
+        Answer(Of frmSettingsMain)(Sub(f)
+                                       f.chkColorTimeOff.Checked = True
+                                       f.Close()
+                                   End Sub)
+        main.SettingsToolStripMenuItem.PerformClick()
         Answer(Of frmSettingsTaxation)(Sub(f)
                                            f.txtTax1Name.Text = "GST"
                                            f.txtTax1Rate.Text = "7.5"
@@ -36,6 +41,7 @@ Public Class SettingsTests
         Assert.StartsWith("Shear Bliss - ", main.Text)
         Assert.Equal(0.075, dblPublicTax1Rate, 6)
         Assert.Equal("Tromsø", GetStringSetting("SettingsMain", "City"))
+        Assert.False(GetBooleanSetting("Settings" & strPublicAppInitials, "ColorTimeOff"))
     End Sub
 
     ''' <summary>Tools: Security Settings turns login validation on; Module Access gives login "ada" the View right of the given row.</summary>
