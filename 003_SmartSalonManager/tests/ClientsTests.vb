@@ -82,6 +82,7 @@ Public Class ClientsTests
         Dim db As New DBGetSet()
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from CustomersNotes where Subject='Allergy' and Details='Latex gloves'")))
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from CustomersNotes where NoteType='Notes'")))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from CustomersNotes"))) ' no placeholder rows left by Add
 
         main.ToolStripButtonCustomerID.PerformClick()
         Dim lookup As frmToolsCustomerID = OpenForm(Of frmToolsCustomerID)()

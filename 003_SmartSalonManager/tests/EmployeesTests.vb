@@ -81,6 +81,29 @@ Public Class EmployeesTests
         list.ListBox1.SelectedIndex = 0
         list.btnDelete.PerformClick()
         Assert.Equal({"Mia Stone"}, Names(list.ListBox1))
+
+        ' A second Delete with nothing picked since the first removes no other exclusion.
+        RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Dye', 'Services', '" & strPublicAppID & "')", "test")
+        list.ListBox1.SelectedIndex = 0
+        Dim left() As String = Nothing
+        Answer(Of frmEmployeeServiceExclusionsAdd)(Sub(f)
+                                                       f.lstServices.SelectedIndex = f.lstServices.FindStringExact("Dye")
+                                                       f.btnAdd.PerformClick()
+                                                   End Sub)
+        Answer(Of frmEmployeeServiceExclusions)(Sub(f)
+                                                    f.btnAdd.PerformClick()
+                                                    f.ListBox1.SelectedIndex = f.ListBox1.FindStringExact("Cut")
+                                                    f.btnDelete.PerformClick()
+                                                    f.btnDelete.PerformClick()
+                                                    left = Names(f.ListBox1)
+                                                    f.Close()
+                                                End Sub)
+        Answer(Of frmEmployeesMod)(Sub(f)
+                                       f.btnServiceExclusions.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        list.btnEdit.PerformClick()
+        Assert.Equal({"Dye"}, left)
     End Sub
 
     <Fact>
@@ -113,6 +136,7 @@ Public Class EmployeesTests
         Assert.Empty(Messages)
         Assert.Equal(1, CInt(New DBGetSet().GetRecordCount("select ID from EmployeePersonnelNotes where Subject='Review'")))
         Assert.Equal(0, CInt(New DBGetSet().GetRecordCount("select ID from EmployeePersonnelNotes where Subject='Start'")))
+        Assert.Equal(1, CInt(New DBGetSet().GetRecordCount("select ID from EmployeePersonnelNotes"))) ' no placeholder rows left by Add
     End Sub
 
     ''' <summary>A commission typed as a percentage on the employee form: that share of a sale at checkout, shown back as typed.</summary>
