@@ -936,7 +936,7 @@ Public Class frmApptsEdit
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Dim strExecutingDirectory As String
-        strExecutingDirectory = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        strExecutingDirectory = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
         modUtils.RunExternalProgram(strExecutingDirectory & "\SSAppointments.pdf")
 

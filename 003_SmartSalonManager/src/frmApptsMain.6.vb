@@ -510,7 +510,7 @@ Partial Public Class frmApptsMain
     Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
         Dim strAppPath As String
         ' The help PDF is looked for in the folder of the running assembly.
-        strAppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        strAppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
         RunExternalProgram(strAppPath & "\SSAppointments.pdf")
     End Sub
 

@@ -53,7 +53,7 @@ Public Class frmHome
 
         Dim strFullyQualifiedPathName As String = _
             System.IO.Path.GetDirectoryName( _
-                System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase _
+                System.Reflection.Assembly.GetExecutingAssembly().Location _
                 )
 
         Call RunExternalProgram(strFullyQualifiedPathName & "\ssmanual.pdf")

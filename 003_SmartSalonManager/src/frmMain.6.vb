@@ -151,28 +151,28 @@ Partial Public Class frmMain
 
     Private Sub FullManualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         RunExternalProgram(strLoadedDirectory & "\ssmanual.pdf")
 
     End Sub
 
     Private Sub SecuritySettingsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecuritySettingsToolStripMenuItem1.Click
 
-        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         RunExternalProgram(strLoadedDirectory & "\sssecuritysettings.pdf")
 
     End Sub
 
     Private Sub OnlineBookingToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnlineBookingToolStripMenuItem1.Click
 
-        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         RunExternalProgram(strLoadedDirectory & "\ssOnlineBooking.pdf")
 
     End Sub
 
     Private Sub SalesTicketsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesTicketsToolStripMenuItem.Click
 
-        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         RunExternalProgram(strLoadedDirectory & "\SSSalesTickets.pdf")
 
     End Sub
@@ -205,7 +205,7 @@ Partial Public Class frmMain
 
     Private Sub AppointmentSchedulingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AppointmentSchedulingToolStripMenuItem.Click
 
-        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         RunExternalProgram(strLoadedDirectory & "\SSAppointments.pdf")
 
     End Sub
@@ -319,7 +319,7 @@ Partial Public Class frmMain
 
     Private Sub GiftCertificatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiftCertificatesToolStripMenuItem.Click
 
-        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        Dim strLoadedDirectory As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         RunExternalProgram(strLoadedDirectory & "\SSGiftCerts.pdf")
 
     End Sub

@@ -376,7 +376,7 @@ Public Class frmOnlineApptsMod
         'Start external program.  This can be a program, text file, web browser, etc.  Whatever you 
         'want to open using its native Windows program
         '----------------------------------------------------
-        Dim strPath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        Dim strPath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         RunExternalProgram(strPath & "\ssOnlineBooking.pdf")
     End Sub
 

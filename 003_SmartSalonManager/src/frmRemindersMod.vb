@@ -355,6 +355,7 @@ Public Class frmRemindersMod
     Private Sub PopulateStartTime()
         cmbStartTime.Items.Clear()
         cmbStartTime.Items.Add("12:00 AM")
+        cmbStartTime.Items.Add("12:30 AM")
         cmbStartTime.Items.Add("1:00 AM")
         cmbStartTime.Items.Add("1:30 AM")
         cmbStartTime.Items.Add("2:00 AM")

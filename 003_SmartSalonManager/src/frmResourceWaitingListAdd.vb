@@ -174,13 +174,13 @@ Public Class frmResourceWaitingListAdd
             Exit Sub
         End If
 
-        If cmbService.Text = "" Then
+        If cmbService.Text = "" OrElse cmbService.SelectedIndex = -1 Then
             booPassValidations = False
             MsgBox("Invalid Service.", vbInformation)
             Exit Sub
         End If
 
-        If cmbRequestedEmployee.Text = "" Then
+        If cmbRequestedEmployee.Text = "" OrElse cmbRequestedEmployee.SelectedIndex = -1 Then
             booPassValidations = False
             MsgBox("Invalid Employee name.", vbInformation)
             Exit Sub
@@ -193,8 +193,9 @@ Public Class frmResourceWaitingListAdd
             Dim drSelect As SqlCeDataReader
             Dim strSQL As String
 
-            ' The lookup uses the ID from the last list selection, not the typed text. If nothing
-            ' was ever selected, the ID is 0.
+            ' The lookup uses the ID of the selected list item, not the typed text. With no item
+            ' selected, the ID is 0.
+            If cmbCustomerName.SelectedIndex = -1 Then intCustomerID = 0
             strSQL = "SELECT ID from CustomersMain where ID=" & intCustomerID
 
             conSelect = New SqlCeConnection(strPublicConnectionString)
@@ -214,6 +215,8 @@ Public Class frmResourceWaitingListAdd
                     MsgBox("Please enter/choose another customer name.")
                     ' Clearing the text makes the next save attempt stop at the empty-name check.
                     cmbCustomerName.Text = ""
+                    drSelect.Close()
+                    conSelect.Close()
                     Exit Sub
                 End If
             End If
@@ -221,6 +224,7 @@ Public Class frmResourceWaitingListAdd
             conSelect.Close()
 
         Catch ex As Exception
+            booPassValidations = False
             strPublicProcedureName = Reflection.MethodInfo.GetCurrentMethod.Name()
             Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try

@@ -2,7 +2,8 @@ Imports System.Data.SqlServerCe
 
 Public Class frmResourceWaitingListMain
     ''' <summary>
-    ''' Holds the ID of the selected tmpInService row, or 0 when the last click could not read one.
+    ''' Holds the ID of the selected tmpInService row, or 0 when the last click could not read one
+    ''' or the temp table has been rebuilt since.
     ''' </summary>
     Dim intInServiceID As Integer
 
@@ -25,6 +26,7 @@ Public Class frmResourceWaitingListMain
         ' Dropped first so that each refresh rebuilds the in-service list instead of appending the
         ' same appointments again.
         PublicDropTable("tmpInService" & strPublicLoginID)
+        intInServiceID = 0
         FillDataGridWaitingForService()
         FillDataGridInService()
     End Sub
@@ -140,14 +142,16 @@ Public Class frmResourceWaitingListMain
     End Sub
 
     Private Sub UpdateTempTables()
+        Dim objConnection2 As SqlCeConnection = Nothing
+        Dim objReader As SqlCeDataReader = Nothing
         Try
             ' StartDate is matched as text against today's short date in the current culture. Rows
             ' stored in another date format are never picked up.
             Dim strSQL As String = "SELECT * from " & strPublicAppInitials & "AppointmentsMain where StartDate='" & System.DateTime.Now.ToShortDateString & "' and CustomerInService=1 order by StartTime"
-            Dim objConnection2 As New SqlCeConnection(strPublicConnectionString)
+            objConnection2 = New SqlCeConnection(strPublicConnectionString)
             objConnection2.Open()
             Dim objCommand As New SqlCeCommand(strSQL, objConnection2)
-            Dim objReader As SqlCeDataReader = objCommand.ExecuteReader
+            objReader = objCommand.ExecuteReader
 
             While objReader.Read
                 ' EmployeeID is looked up from the employee name instead of being read from the
@@ -159,6 +163,9 @@ Public Class frmResourceWaitingListMain
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If objReader IsNot Nothing Then objReader.Close()
+            If objConnection2 IsNot Nothing Then objConnection2.Close()
         End Try
     End Sub
     Private Sub WriteWaitingForService(ByVal DateTimeEntered As Date, ByVal CustomerID As Integer, ByVal CustomerName As String, ByVal EmployeeRequestedID As Integer, ByVal EmployeeName As String, ByVal ServiceID As Integer, ByVal ServiceName As String, ByVal WaitingListMainID As Integer)
@@ -214,11 +221,12 @@ Public Class frmResourceWaitingListMain
     End Sub
 
     Private Sub CreateTables()
+        Dim objConnection As SqlCeConnection = Nothing
         Try
 
 
             Dim objCommand As SqlCeCommand
-            Dim objConnection As New SqlCeConnection(strPublicConnectionString)
+            objConnection = New SqlCeConnection(strPublicConnectionString)
             objConnection.Open()
 
             ' Column order here fixes the indices SetupGrid uses: 0 ID, 1 ApptID, 2 CustomerID, 3
@@ -243,6 +251,8 @@ Public Class frmResourceWaitingListMain
             ' Errors here, such as the table already existing, are not logged; only the procedure
             ' name is recorded.
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
+        Finally
+            If objConnection IsNot Nothing Then objConnection.Close()
         End Try
     End Sub
     Private Sub dgvWaitingForService_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
@@ -276,6 +286,7 @@ Public Class frmResourceWaitingListMain
         If Response.Equals(DialogResult.Yes) Then
             strSQL = "DELETE FROM " & strPublicAppInitials & "ResourceWaitingListMain where ID=" & intWaitingListMainID
             RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod().Name)
+            intWaitingListMainID = 0
         End If
 
         PauseTime(0)

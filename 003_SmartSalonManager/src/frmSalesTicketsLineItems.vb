@@ -432,7 +432,7 @@ Partial Public Class frmSalesTicketsLineItems
     End Sub
 
     Private Sub btnHelp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHelp.Click
-        Dim path As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        Dim path As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
         RunExternalProgram(path & "\SSSalesTickets.pdf")
     End Sub
 

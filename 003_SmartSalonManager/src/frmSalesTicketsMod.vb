@@ -764,8 +764,8 @@ Public Class frmSalesTicketsMod
     End Function
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
-        ' The PDF is looked for in the directory taken from the assembly's CodeBase.
-        Dim path As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        ' The PDF is looked for in the directory the assembly is loaded from.
+        Dim path As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
         RunExternalProgram(path & "\SSSalesTickets.pdf")
     End Sub
 

@@ -482,6 +482,7 @@ Public Class frmSettingsMain
 
         cmbWorkdayStartTime.Items.Clear()
         cmbWorkdayStartTime.Items.Add("12:00 AM")
+        cmbWorkdayStartTime.Items.Add("12:30 AM")
         cmbWorkdayStartTime.Items.Add("1:00 AM")
         cmbWorkdayStartTime.Items.Add("1:30 AM")
         cmbWorkdayStartTime.Items.Add("2:00 AM")

@@ -141,7 +141,7 @@ Public Class frmSettingsSecurity
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Dim strProgramPath As String
-        strProgramPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        strProgramPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         RunExternalProgram(strProgramPath & "\sssecuritysettings.pdf")
     End Sub
 

@@ -70,6 +70,7 @@ Public Class frmSettingsTextMessage
         ' a time value. The combo stays editable, so typed text is saved as typed.
         cmbSMSDayCloseReportTime.Items.Clear()
         cmbSMSDayCloseReportTime.Items.Add("12:00 AM")
+        cmbSMSDayCloseReportTime.Items.Add("12:30 AM")
         cmbSMSDayCloseReportTime.Items.Add("1:00 AM")
         cmbSMSDayCloseReportTime.Items.Add("1:30 AM")
         cmbSMSDayCloseReportTime.Items.Add("2:00 AM")
@@ -123,6 +124,7 @@ Public Class frmSettingsTextMessage
 
         txtSMSAppointmentReminderTime.Items.Clear()
         txtSMSAppointmentReminderTime.Items.Add("12:00 AM")
+        txtSMSAppointmentReminderTime.Items.Add("12:30 AM")
         txtSMSAppointmentReminderTime.Items.Add("1:00 AM")
         txtSMSAppointmentReminderTime.Items.Add("1:30 AM")
         txtSMSAppointmentReminderTime.Items.Add("2:00 AM")

@@ -194,7 +194,7 @@ Module modUtils2
     End Function
     Public Sub DisplayHelp(ByVal HelpFile As String)
         Dim strPrgmStartupPath As String
-        strPrgmStartupPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+        strPrgmStartupPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         RunExternalProgram(strPrgmStartupPath & "\" & HelpFile)
     End Sub
     Public Sub AutoBackup()
