@@ -150,7 +150,7 @@ Public Class ApptsTests
         Assert.Equal({"Allergic to ammonia dyes"}, Messages.ToArray())
     End Sub
 
-    ''' <summary>Books a weekly series of four (the first and three more a week apart) and blocks time off.</summary>
+    ''' <summary>Books a weekly series of four (the first and three more a week apart), a series on the 1st of the next twelve months (one of them in December), and blocks time off.</summary>
     <Fact>
     Public Sub RecurringSeriesAndTimeOff()
         Dim book As frmApptsMain = OpenBook()
@@ -173,6 +173,24 @@ Public Class ApptsTests
         Assert.Equal(4, Count("select ID from SsAppointmentsMain where Deleted=0 and CustomerName='Ann Lee' and RecurringID=" & series))
         Dim last As Date = CDate(Value("select StartDate from SsAppointmentsMain order by StartDate desc", "StartDate"))
         Assert.Equal(Date.Today.AddDays(21), last.Date)
+
+        Answer(Of frmApptsEdit)(Sub(f)
+                                    f.cmbCustomerName.SelectedIndex = 0
+                                    f.cmbService1.Text = "Haircut"
+                                    f.chkRecurringAppointment.Checked = True
+                                    f.btnSaveAndClose.PerformClick()
+                                End Sub)
+        Answer(Of frmApptsRecurring)(Sub(f)
+                                         f.radRecurMonthly.Checked = True
+                                         f.cmbWhichDate.Text = "1st"
+                                         f.cmbDuration.Text = "30"
+                                         f.radEndAfter.Checked = True
+                                         f.txtNumOfOccurances.Text = "12"
+                                         f.btnSaveAndClose.PerformClick()
+                                     End Sub)
+        DoubleClick(sched, Slot(sched, 0, 120))
+        last = CDate(Value("select StartDate from SsAppointmentsMain order by StartDate desc", "StartDate"))
+        Assert.Equal(New Date(Date.Today.AddMonths(12).Year, Date.Today.AddMonths(12).Month, 1), last.Date)
 
         Answer(Of frmApptsEdit)(Sub(f)
                                     f.cmbDuration.Text = "60"

@@ -13,6 +13,7 @@ Public Class RemindersTests
         RunSQL("Insert into EmployeesMain (FullName, Email, AppID) Values ('Siri Berg', 'siri@example.com', '" & strPublicAppID & "')", "test")
         RunSQL("Insert into CustomersMain (FullName, Email, AppID) Values ('Ola Dahl', 'ola@example.com', '" & strPublicAppID & "')", "test")
         main = SettingsTests.Restart()
+        Dim found As Integer = -1
         Answer(Of frmRemindersMain)(Sub(f)
                                         Answer(Of frmRemindersMod)(Sub(m) AddReminder(m, True, "Order foils", "Call the supplier."))
                                         f.btnAdd.PerformClick()
@@ -21,9 +22,13 @@ Public Class RemindersTests
                                                                        AddReminder(m, False, "Colour follow-up", "Book the next colour.", "Ola Dahl")
                                                                    End Sub)
                                         f.btnAdd.PerformClick()
+                                        f.cmbFind.Text = "foils"
+                                        f.btnFind.PerformClick()
+                                        found = f.ListBox1.Items.Count
                                         f.Close()
                                     End Sub)
         main.ToolStripButtonReminders.PerformClick()
+        Assert.Equal(1, found)
         Dim timer As Timer = CType(GetType(frmMain).GetField("_tim1Minute", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(main), Timer)
         GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(timer, {EventArgs.Empty})
         Dim popup As frmToolsReminderPopup = Application.OpenForms.OfType(Of frmToolsReminderPopup)().Single()
