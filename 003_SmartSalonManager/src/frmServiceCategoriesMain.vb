@@ -44,7 +44,7 @@ Public Class frmServiceCategoriesMain
         Call PopulateCombos()
 
     End Sub
-    Public Sub FillListBox()
+    Public Sub FillListBox(Optional ByVal strFindSQL As String = "")
         '------------------------------------------------------------------------------
         'procedure:	    FillListBox (frmServiceCategoriesMain -> Form) 
         'description:	This routine fills the listbox with records
@@ -62,6 +62,8 @@ Public Class frmServiceCategoriesMain
             Dim cmd As SqlCeCommand
             cn.Open()
             strSQL = "select ID, CategoryName from ServiceCategoriesMain where AppID LIKE @AppID order by CategoryName"
+            ' Find hands in its own select, which replaces the full list.
+            If strFindSQL <> "" Then strSQL = strFindSQL
 
             cmd = New SqlCeCommand(strSQL, cn)
             ' The wildcards go inside the parameter value, so AppID matches when strPublicAppID
@@ -249,20 +251,6 @@ Public Class frmServiceCategoriesMain
         'date:		    7 / 5 / 2010
         '------------------------------------------------------------------------------
         strSQL = "select ID, CategoryName from ServiceCategoriesMain where CategoryName like '%" & Replace(cmbFind.Text, "'", "''") & "%' and AppID LIKE '%" & Replace(strPublicAppID, "'", "''") & "%'"
-        strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
-        ListBox1.Items.Clear()
-        Try
-            Dim cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
-            cn.Open()
-            Dim cmd As SqlCeCommand = New SqlCeCommand(strSQL, cn)
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader
-            Do While dr.Read
-                ListBox1.Items.Add(New VDPair(dr.Item("ID"), "" & dr.Item("CategoryName")))
-            Loop
-            dr.Close()
-            cn.Close()
-        Catch ex As Exception
-            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
-        End Try
+        Call FillListBox(strSQL)
     End Sub
 End Class

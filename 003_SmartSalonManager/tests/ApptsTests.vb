@@ -155,40 +155,31 @@ Public Class ApptsTests
     Public Sub RecurringSeriesAndTimeOff()
         Dim book As frmApptsMain = OpenBook()
         Dim sched As Gravitybox.Controls.Schedule = book.Schedule1
-        Answer(Of frmApptsEdit)(Sub(f)
-                                    f.cmbCustomerName.SelectedIndex = 0
-                                    f.cmbService1.Text = "Haircut"
-                                    f.chkRecurringAppointment.Checked = True
-                                    f.btnSaveAndClose.PerformClick()
-                                End Sub)
-        Answer(Of frmApptsRecurring)(Sub(f)
-                                         f.cmbDuration.Text = "30"
-                                         f.radEndAfter.Checked = True
-                                         f.txtNumOfOccurances.Text = "3"
-                                         f.btnSaveAndClose.PerformClick()
-                                     End Sub)
-        DoubleClick(sched, Slot(sched, 0, 60))
+        ' Books Ann's Haircut as a series: weekly, or monthly on the 1st, ending after the occurrences given.
+        Dim bookSeries = Sub(monthly As Boolean, occurrences As String, minute As Integer)
+                             Answer(Of frmApptsEdit)(Sub(f)
+                                                         f.cmbCustomerName.SelectedIndex = 0
+                                                         f.cmbService1.Text = "Haircut"
+                                                         f.chkRecurringAppointment.Checked = True
+                                                         f.btnSaveAndClose.PerformClick()
+                                                     End Sub)
+                             Answer(Of frmApptsRecurring)(Sub(f)
+                                                              If monthly Then f.radRecurMonthly.Checked = True : f.cmbWhichDate.Text = "1st"
+                                                              f.cmbDuration.Text = "30"
+                                                              f.radEndAfter.Checked = True
+                                                              f.txtNumOfOccurances.Text = occurrences
+                                                              f.btnSaveAndClose.PerformClick()
+                                                          End Sub)
+                             DoubleClick(sched, Slot(sched, 0, minute))
+                         End Sub
+        bookSeries(False, "3", 60)
         Dim series As Integer = CInt(Value("select ID from SsRecurringAppointments", "ID"))
         Assert.True(series > 0)
         Assert.Equal(4, Count("select ID from SsAppointmentsMain where Deleted=0 and CustomerName='Ann Lee' and RecurringID=" & series))
         Dim last As Date = CDate(Value("select StartDate from SsAppointmentsMain order by StartDate desc", "StartDate"))
         Assert.Equal(Date.Today.AddDays(21), last.Date)
 
-        Answer(Of frmApptsEdit)(Sub(f)
-                                    f.cmbCustomerName.SelectedIndex = 0
-                                    f.cmbService1.Text = "Haircut"
-                                    f.chkRecurringAppointment.Checked = True
-                                    f.btnSaveAndClose.PerformClick()
-                                End Sub)
-        Answer(Of frmApptsRecurring)(Sub(f)
-                                         f.radRecurMonthly.Checked = True
-                                         f.cmbWhichDate.Text = "1st"
-                                         f.cmbDuration.Text = "30"
-                                         f.radEndAfter.Checked = True
-                                         f.txtNumOfOccurances.Text = "12"
-                                         f.btnSaveAndClose.PerformClick()
-                                     End Sub)
-        DoubleClick(sched, Slot(sched, 0, 120))
+        bookSeries(True, "12", 120)
         last = CDate(Value("select StartDate from SsAppointmentsMain order by StartDate desc", "StartDate"))
         Assert.Equal(New Date(Date.Today.AddMonths(12).Year, Date.Today.AddMonths(12).Month, 1), last.Date)
 
