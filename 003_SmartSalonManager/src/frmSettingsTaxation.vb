@@ -59,7 +59,7 @@ Public Class frmSettingsTaxation
 
                 ' Rates are stored as fractions and shown as percentages, so 0.075 displays as
                 ' 7.5. A null rate becomes "" and Val gives 0.
-                txtTax1Rate.Text = "" & Val("" & dr.Item("Tax1Rate")) * 100
+                txtTax1Rate.Text = (Val(Convert.ToString(dr.Item("Tax1Rate"), System.Globalization.CultureInfo.InvariantCulture)) * 100).ToString(System.Globalization.CultureInfo.InvariantCulture)
                 ' This depends on the Enable or Disable call above having already run. When one
                 ' level is stored, the tax 2 boxes load blank and are saved blank.
                 If txtTax2Name.Enabled = True Then
@@ -68,7 +68,7 @@ Public Class frmSettingsTaxation
                     txtTax2Name.Text = ""
                 End If
                 If txtTax2Rate.Enabled = True Then
-                    txtTax2Rate.Text = "" & Val("" & dr.Item("Tax2Rate")) * 100
+                    txtTax2Rate.Text = (Val(Convert.ToString(dr.Item("Tax2Rate"), System.Globalization.CultureInfo.InvariantCulture)) * 100).ToString(System.Globalization.CultureInfo.InvariantCulture)
                 Else
                     txtTax2Rate.Text = ""
                 End If
@@ -113,8 +113,8 @@ Public Class frmSettingsTaxation
         strSQL = strSQL & "Tax2Name='" & Replace(txtTax2Name.Text, "'", "''") & "', "
         ' This reverses the *100 in ReadData, so 7.5 is saved as 0.075. Val reads digits only up
         ' to the first character it cannot parse, so "7,5" saves as 0.07.
-        strSQL = strSQL & "Tax1Rate=" & Val(txtTax1Rate.Text) * 0.01 & ", "
-        strSQL = strSQL & "Tax2Rate=" & Val(txtTax2Rate.Text) * 0.01 & " "
+        strSQL = strSQL & "Tax1Rate=" & (Val(txtTax1Rate.Text) * 0.01).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "Tax2Rate=" & (Val(txtTax2Rate.Text) * 0.01).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
         Call RunSQL(strSQL, Me.Name.ToString & ":" & MethodBase.GetCurrentMethod.Name)
     End Sub
     Private Sub Enable2LevelsTaxation()
