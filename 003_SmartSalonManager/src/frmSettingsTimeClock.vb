@@ -112,10 +112,10 @@ Public Class frmSettingsTimeClock
         Dim strSQL As String
         Try
             strSQL = "SELECT * from Settings" & strPublicAppInitials
-            Dim cnn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
+            Using cnn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
             cnn.Open()
             Dim cmd As SqlCeCommand = New SqlCeCommand(strSQL, cnn)
-            Dim drSettings As SqlCeDataReader = cmd.ExecuteReader()
+            Using drSettings As SqlCeDataReader = cmd.ExecuteReader()
 
             If drSettings.Read Then
 
@@ -133,7 +133,7 @@ Public Class frmSettingsTimeClock
                 ' Prefixing "" turns a DBNull into an empty string before comparing.
                 If "" & drSettings.Item("RoundingType") = "15 Minute" Then
                     radRound15Minutes.Checked = True
-                ElseIf drSettings.Item("RoundingType") = "30 Minute" Then
+                ElseIf "" & drSettings.Item("RoundingType") = "30 Minute" Then
                     radRound30Minutes.Checked = True
                 Else
                     ' Anything else, including "None", checks the hidden No Rounding radio, so a
@@ -159,7 +159,9 @@ Public Class frmSettingsTimeClock
 
             End If
             drSettings.Close()
+            End Using
             cnn.Close()
+            End Using
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             MsgBox(strPublicProcedureName & ": " & ex.Message & " ")
