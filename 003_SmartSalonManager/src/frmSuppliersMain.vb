@@ -41,16 +41,21 @@ Public Class frmSuppliersMain
         End If
     End Sub
 
-    Public Sub FillListBox()
+    Public Sub FillListBox(Optional ByVal strFindSQL As String = "")
         Dim Cmd As SqlCeCommand
-        Dim Dr As SqlCeDataReader
-        Dim Connection As SqlCeConnection
+        Dim Dr As SqlCeDataReader = Nothing
+        Dim Connection As SqlCeConnection = Nothing
 
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
         PauseTime(1)
         ListBox1.Items.Clear()
+        ' Clearing may raise no SelectedIndexChanged, so the old selection is dropped here.
+        booGridClicked = False
+        btnEdit.Enabled = False
         Try
             strSQL = "select ID, CompanyName from SuppliersMain where AppID LIKE @AppID order by CompanyName"
+            ' Find hands in its own select, which replaces the full list.
+            If strFindSQL <> "" Then strSQL = strFindSQL
             Connection = New SqlCeConnection(strPublicConnectionString)
             Connection.Open()
             Cmd = New SqlCeCommand(strSQL, Connection)
@@ -68,6 +73,9 @@ Public Class frmSuppliersMain
             Connection.Close()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If Dr IsNot Nothing Then Dr.Close()
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Sub
 
@@ -81,8 +89,8 @@ Public Class frmSuppliersMain
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Try
-            ' With no selection, SelectedItem is Nothing and reading Value throws; the empty Catch
-            ' leaves intSupplierID and booGridClicked as they were.
+            ' With no selection, SelectedItem is Nothing and reading Value throws; the Catch
+            ' clears booGridClicked and disables Edit.
             intSupplierID = CInt(DirectCast((ListBox1.SelectedItem), VDPair).Value)
             strTechnicianName = ListBox1.Text
 
@@ -92,6 +100,8 @@ Public Class frmSuppliersMain
                 btnEdit.Enabled = True
             End If
         Catch ex As Exception
+            booGridClicked = False
+            btnEdit.Enabled = False
         End Try
     End Sub
 
@@ -164,8 +174,8 @@ Public Class frmSuppliersMain
 
     Private Sub PopulateCombos()
         Dim Cmd As SqlCeCommand
-        Dim Dr As SqlCeDataReader
-        Dim Connection As SqlCeConnection
+        Dim Dr As SqlCeDataReader = Nothing
+        Dim Connection As SqlCeConnection = Nothing
 
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
         cmbFind.Items.Clear()
@@ -184,14 +194,17 @@ Public Class frmSuppliersMain
             Connection.Close()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If Dr IsNot Nothing Then Dr.Close()
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
 
     End Sub
 
     Private Sub btnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
-        strSQL = "select ID, CompanyName from SuppliersMain where CompanyName like '%" & cmbFind.Text & "%'"
+        strSQL = "select ID, CompanyName from SuppliersMain where CompanyName like '%" & Replace(cmbFind.Text, "'", "''") & "%'"
         btnEdit.Enabled = False
-        FillListBox()
+        FillListBox(strSQL)
     End Sub
     Private Sub ValidateSecurity()
         'Database Security
