@@ -37,24 +37,29 @@ Public Class frmSuppliersMainFromProducts
             ValidateSecurity()
         End If
     End Sub
-    Public Sub FillListBox()
+    Public Sub FillListBox(Optional ByVal strFindSQL As String = "")
         strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod.Name 'Grab current procedure name
 
         PauseTime(1)
         ListBox1.Items.Clear()
+        ' Clearing may raise no SelectedIndexChanged, so the old selection is dropped here.
+        booGridClicked = False
+        btnEdit.Enabled = False
         Try
             strSQL = "select ID, CompanyName from SuppliersMain where AppID LIKE @AppID order by CompanyName"
+            ' Find hands in its own select, which replaces the full list.
+            If strFindSQL <> "" Then strSQL = strFindSQL
 
             Dim cmd As SqlCeCommand
             ' A new connection is opened on each call. The local cn, cmd and dr hide the fields of
             ' the same names.
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
+            Using cn As New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             cmd = New SqlCeCommand(strSQL, cn)
             ' The wildcards go into the parameter value, so any AppID containing the current
             ' application ID matches.
             cmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader
+            Using dr As SqlCeDataReader = cmd.ExecuteReader
 
             Do While dr.Read
                 ' Each item holds the supplier ID as its value and the company name as its text,
@@ -63,7 +68,9 @@ Public Class frmSuppliersMainFromProducts
             Loop
 
             dr.Close()
+            End Using
             cn.Close()
+            End Using
 
         Catch ex As Exception
             ' On failure the error is only logged, and the list keeps whatever rows were added
@@ -89,6 +96,9 @@ Public Class frmSuppliersMainFromProducts
             End If
 
         Catch ex As Exception
+            intSupplierID = 0
+            booGridClicked = False
+            btnEdit.Enabled = False
         End Try
     End Sub
 
@@ -172,17 +182,19 @@ Public Class frmSuppliersMainFromProducts
             ' The search list covers every supplier, with no AppID filter.
             strSQL = "select ID, CompanyName from SuppliersMain order by CompanyName"
             Dim cmd As SqlCeCommand
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
+            Using cn As New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             cmd = New SqlCeCommand(strSQL, cn)
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader
+            Using dr As SqlCeDataReader = cmd.ExecuteReader
 
             Do While dr.Read
                 cmbFind.Items.Add(New VDPair(dr("ID"), CStr(dr("CompanyName"))))
             Loop
 
             dr.Close()
+            End Using
             cn.Close()
+            End Using
 
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -190,9 +202,9 @@ Public Class frmSuppliersMainFromProducts
     End Sub
 
     Private Sub btnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
-        strSQL = "select ID, CompanyName from SuppliersMain where CompanyName like '%" & cmbFind.Text & "%'"
+        strSQL = "select ID, CompanyName from SuppliersMain where CompanyName like '%" & Replace(cmbFind.Text, "'", "''") & "%'"
         btnEdit.Enabled = False
-        FillListBox()
+        FillListBox(strSQL)
     End Sub
 
     Private Sub btnClose_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
