@@ -25,15 +25,19 @@ Public Class frmTanningBedsMain
             ValidateSecurity()
         End If
     End Sub
-    Public Sub FillListBox()
+    Public Sub FillListBox(Optional ByVal strFindSQL As String = "")
         strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod.Name
         PauseTime(1)
         ListBox1.Items.Clear()
+        ' Clearing may raise no SelectedIndexChanged, so the old selection is dropped here.
+        booGridClicked = False
         Try
             Dim cn As New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             strSQL = "select ID, BedName from TanningBeds" _
                     & strPublicAppInitials & " order by BedName"
+            ' Find hands in its own select, which replaces the full list.
+            If strFindSQL <> "" Then strSQL = strFindSQL
             Dim cmd As SqlCeCommand
             cmd = New SqlCeCommand(strSQL, cn)
             Dim dr As SqlCeDataReader
@@ -59,6 +63,8 @@ Public Class frmTanningBedsMain
                 booGridClicked = True
             End If
         Catch ex As Exception
+            intBedID = 0
+            booGridClicked = False
         End Try
     End Sub
     Private Sub ToolStripButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -88,6 +94,8 @@ Public Class frmTanningBedsMain
             FillListBox()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If cn IsNot Nothing Then cn.Dispose()
         End Try
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
@@ -121,6 +129,8 @@ Public Class frmTanningBedsMain
                 FillListBox()
             Catch ex As Exception
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+            Finally
+                If cn IsNot Nothing Then cn.Dispose()
             End Try
         End If
     End Sub
@@ -152,9 +162,9 @@ Public Class frmTanningBedsMain
         strSQL = "select ID, BedName from TanningBeds" _
                     & strPublicAppInitials _
                     & " where BedName like '%" _
-                    & cmbFind.Text _
+                    & Replace(cmbFind.Text, "'", "''") _
                     & "%'"
-        FillListBox()
+        FillListBox(strSQL)
     End Sub
     Private Sub ValidateSecurity()
         SecurityModifyCheck("TanBeds")
