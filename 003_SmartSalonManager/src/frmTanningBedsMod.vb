@@ -38,14 +38,14 @@ Public Class frmTanningBedsMod
     End Sub
 
     Private Sub ReadData()
+        Dim cn As SqlServerCe.SqlCeConnection = Nothing
+        Dim dr As SqlServerCe.SqlCeDataReader = Nothing
         Try
 
             Dim strSQL As String
             strSQL = "SELECT * from TanningBeds" & strPublicAppInitials & " where ID=" & intBedID
 
-            Dim cn As SqlServerCe.SqlCeConnection
             Dim cmd As SqlServerCe.SqlCeCommand
-            Dim dr As SqlServerCe.SqlCeDataReader
             Dim strErrorMsg As String
 
             cn = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
@@ -66,6 +66,9 @@ Public Class frmTanningBedsMod
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 
@@ -81,10 +84,9 @@ Public Class frmTanningBedsMod
     End Sub
 
     Private Sub WriteData()
+        Dim cn As New SqlServerCe.SqlCeConnection
+        Dim cmd As New SqlServerCe.SqlCeCommand
         Try
-
-            Dim cn As New SqlServerCe.SqlCeConnection
-            Dim cmd As New SqlServerCe.SqlCeCommand
 
 
             ' Open connect and write record.
@@ -107,6 +109,11 @@ Public Class frmTanningBedsMod
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+            booPassValidations = False
+            MsgBox("Bed was not saved: " & ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            cmd.Dispose()
+            cn.Dispose()
         End Try
         ' Outside the Try, so it runs even when the update failed, and its own exceptions reach
         ' the caller.
@@ -122,10 +129,12 @@ Public Class frmTanningBedsMod
         Validations()
         If booPassValidations = True Then
             WriteData()
-            ClearFields()
-            frmTanningBedsMain.FillListBox()
+            If booPassValidations = True Then
+                ClearFields()
+                frmTanningBedsMain.FillListBox()
+                Me.Close()
+            End If
         End If
-        Me.Close()
     End Sub
 
 
