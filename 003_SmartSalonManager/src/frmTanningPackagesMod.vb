@@ -103,8 +103,8 @@ Public Class frmTanningPackagesMod
     Private Sub ReadData()
         Dim strSQL As String
         Dim cmdCommand As SqlCeCommand
-        Dim cnnConnection As SqlCeConnection
-        Dim rdrDataReader As SqlCeDataReader
+        Dim cnnConnection As SqlCeConnection = Nothing
+        Dim rdrDataReader As SqlCeDataReader = Nothing
 
         Try
             strSQL = "SELECT *" & " from TanningPackages" & strPublicAppInitials & " where ID=" & intPackageID
@@ -164,6 +164,8 @@ Public Class frmTanningPackagesMod
             rdrDataReader.Close()
             cnnConnection.Close()
         Catch excError As Exception
+            If rdrDataReader IsNot Nothing Then rdrDataReader.Close()
+            If cnnConnection IsNot Nothing Then cnnConnection.Close()
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & excError.Message & " ")
         End Try
@@ -219,10 +221,13 @@ Public Class frmTanningPackagesMod
 
                 If Not rdrDataReader.Read() Then
                     booPassValidations = False
+                    rdrDataReader.Close()
+                    cnnConnection.Close()
                     MsgBox("Invalid Category.  Please choose from the list of categories.", MsgBoxStyle.Information)
                     Exit Sub
                 End If
 
+                intCategoryID = rdrDataReader("ID")
                 rdrDataReader.Close()
                 cnnConnection.Close()
             Catch excError As Exception
@@ -265,8 +270,8 @@ Public Class frmTanningPackagesMod
             strSQL = strSQL & "NormalPrice" & "=" & Val(txtNormalPrice.Text) & ", "
             strSQL = strSQL & "SalePrice" & "=" & Val(txtSalePrice.Text) & ", "
             strSQL = strSQL & "Cost" & "=" & Val(txtCost.Text) & ", "
-            strSQL = strSQL & "SaleStartDate" & "='" & dtSaleStartDate.Value & "', "
-            strSQL = strSQL & "SaleEndDate" & "='" & dtSaleEndDate.Value & "', "
+            strSQL = strSQL & "SaleStartDate" & "=@SaleStartDate, "
+            strSQL = strSQL & "SaleEndDate" & "=@SaleEndDate, "
             ' CheckState converts to 0 for unchecked and 1 for checked. The boxes are not
             ' three-state, so 2 does not occur.
             strSQL = strSQL & "Tax1" & "=" & CInt(chkTax1.CheckState) & ", "
@@ -281,10 +286,15 @@ Public Class frmTanningPackagesMod
             cmdCommand1.Parameters.AddWithValue("@PackageName", txtPackageName.Text)
             cmdCommand1.Parameters.AddWithValue("@ItemCode", txtItemCode.Text)
             cmdCommand1.Parameters.AddWithValue("@Notes", txtNotes.Text)
+            cmdCommand1.Parameters.AddWithValue("@SaleStartDate", dtSaleStartDate.Value)
+            cmdCommand1.Parameters.AddWithValue("@SaleEndDate", dtSaleEndDate.Value)
             cmdCommand1.ExecuteNonQuery()
+            cnnConnection.Close()
         Catch excError As Exception
+            booPassValidations = False
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & excError.Message & " ")
+            MsgBox("Unable to save the tanning package.", MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -316,6 +326,7 @@ Public Class frmTanningPackagesMod
         Call Validations()
         If booPassValidations = True Then
             Call WriteData()
+            If booPassValidations = False Then Exit Sub
             Call ClearFields()
 
             frmTanningPackagesMain.FillListBox()
