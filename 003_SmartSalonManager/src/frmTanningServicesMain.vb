@@ -47,17 +47,21 @@ Public Class frmTanningServicesMain
     ''' The list is cleared before the query runs. On any error the list stays empty or partly
     ''' filled, and the error is only logged.
     ''' </summary>
-    Public Sub FillListBox()
+    Public Sub FillListBox(Optional ByVal strFindSQL As String = "")
         ' populate listbox with database records
 
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod().Name
         PauseTime(1)
         ListBox1.Items.Clear()
+        ' Clearing may raise no SelectedIndexChanged, so the old selection is dropped here.
+        booGridClicked = False
 
         Try
             Dim cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             strSQL = "select ID, ItemName from ItemsMainSalon where ItemType='Tanning Services' order by ItemName"
+            ' Find hands in its own select, which replaces the full list.
+            If strFindSQL <> "" Then strSQL = strFindSQL
             Dim cmd As New SqlCeCommand(strSQL, cn)
 
             Dim dr As SqlCeDataReader = cmd.ExecuteReader()
@@ -89,7 +93,9 @@ Public Class frmTanningServicesMain
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Try
             ' SelectedItem is Nothing when the selection clears, and the exception is swallowed,
-            ' so intItemID keeps its previous value. Only a positive ID marks a selection as made.
+            ' so intItemID is reset first. Only a positive ID marks a selection as made.
+            booGridClicked = False
+            intItemID = 0
             intItemID = CInt(CType(ListBox1.SelectedItem, VDPair).Value)
             strItemName = ListBox1.Text
             If intItemID > 0 Then
@@ -138,6 +144,8 @@ Public Class frmTanningServicesMain
             FillListBox()
         Catch ex As Exception
             LogError(Me.Name.ToString + ": " + strPublicProcedureName + ": " + ex.Message + " ")
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub
@@ -187,6 +195,8 @@ Public Class frmTanningServicesMain
                 FillListBox()
             Catch ex As Exception
                 LogError(Me.Name.ToString + ": " + strPublicProcedureName + ": " + ex.Message + " ")
+            Finally
+                If cn IsNot Nothing Then cn.Close()
             End Try
 
         End If
@@ -227,7 +237,7 @@ Public Class frmTanningServicesMain
 
     Private Sub btnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
         strSQL = "select ID, ItemName from ItemsMainSalon where ItemName like '%" & cmbFind.Text.Replace("'", "''") & "%' and ItemType='Tanning Services'"
-        FillListBox()
+        FillListBox(strSQL)
     End Sub
 
     Private Sub btnServiceCategories_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnServiceCategories.Click
