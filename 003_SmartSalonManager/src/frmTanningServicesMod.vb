@@ -115,7 +115,7 @@ Public Class frmTanningServicesMod
             Dim dr As SqlCeDataReader = cmd.ExecuteReader
 
             ' Fields are assigned in order. If one conversion throws, for example on a null
-            ' ItemName or Notes, the later fields keep their ClearFields values and the error is
+            ' ItemName, the later fields keep their ClearFields values and the error is
             ' only logged.
             If dr.Read() Then
                 txtItemCode.Text = dr("ItemCode")
@@ -132,7 +132,7 @@ Public Class frmTanningServicesMod
 
                 chkTax1.Checked = dr("Tax1")
                 chkTax2.Checked = dr("Tax2")
-                txtNotes.Text = dr("Notes")
+                txtNotes.Text = "" & dr("Notes")
                 strColor = dr("Appointments" & strPublicAppInitials & "Color")
                 PictureBox1.BackColor = Color.FromArgb(GetCategoryColor(dr("CategoryID")))
                 ' Val("" & x) turns a null Duration into 0, which Validations later rejects.
@@ -165,8 +165,8 @@ Public Class frmTanningServicesMod
 
 
             strSQL = strSQL & "ItemCode=@ItemCode, "
-            ' intCategoryID is set only by cmbCategory_SelectedIndexChanged_1. It stays 0 until a
-            ' list item is selected.
+            ' intCategoryID is set by cmbCategory_SelectedIndexChanged_1 and by Validations from
+            ' the shown category name.
             strSQL = strSQL & "CategoryID=" & intCategoryID & ", "
             strSQL = strSQL & "ItemName=@ItemName, "
 
@@ -178,10 +178,9 @@ Public Class frmTanningServicesMod
             strSQL = strSQL & "Cost=" & Val(txtCost.Text) & ", "
 
 
-            ' The dates are concatenated using the current culture's date text, which the database
-            ' must be able to parse.
-            strSQL = strSQL & "SaleStartDate='" & dtSaleStartDate.Value & "', "
-            strSQL = strSQL & "SaleEndDate='" & dtSaleEndDate.Value & "', "
+            ' The dates are passed as parameters.
+            strSQL = strSQL & "SaleStartDate=@SaleStartDate, "
+            strSQL = strSQL & "SaleEndDate=@SaleEndDate, "
             ' CheckState converts to 0 for unchecked and 1 for checked.
             strSQL = strSQL & "Tax1=" & chkTax1.CheckState & ", "
             strSQL = strSQL & "Tax2=" & chkTax2.CheckState & ", "
@@ -202,6 +201,8 @@ Public Class frmTanningServicesMod
             cmd.Parameters.AddWithValue("@ItemCode", txtItemCode.Text)
             cmd.Parameters.AddWithValue("@ItemName", txtItemName.Text)
             cmd.Parameters.AddWithValue("@Notes", txtNotes.Text)
+            cmd.Parameters.AddWithValue("@SaleStartDate", dtSaleStartDate.Value)
+            cmd.Parameters.AddWithValue("@SaleEndDate", dtSaleEndDate.Value)
             cmd.ExecuteNonQuery()
 
             MsgBox("Service Updated.", MsgBoxStyle.Information)
@@ -210,7 +211,11 @@ Public Class frmTanningServicesMod
 
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+            booPassValidations = False
+            MsgBox("Service could not be saved.", MsgBoxStyle.Exclamation)
 
+        Finally
+            If cn IsNot Nothing Then cn.Dispose()
         End Try
 
     End Sub
@@ -221,10 +226,11 @@ Public Class frmTanningServicesMod
 
     Private Sub btnSaveAndClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveAndClose.Click
         Validations()
-        ' WriteData catches and logs its own errors, so the fields are cleared and the form closes
-        ' even if the update failed.
+        ' WriteData catches and logs its own errors and clears booPassValidations on failure, so
+        ' the form stays open if the update failed.
         If booPassValidations = True Then
             WriteData()
+            If booPassValidations = False Then Exit Sub
             ClearFields()
             frmTanningServicesMain.FillListBox()
             Me.Close()
@@ -291,7 +297,7 @@ Public Class frmTanningServicesMod
             MsgBox("Invalid Item Code.", MsgBoxStyle.Information)
 
             Exit Sub
-        ElseIf DateAdd(DateInterval.Day, -1, Me.dtSaleStartDate.Value) > Me.dtSaleEndDate.Value Then
+        ElseIf Me.dtSaleStartDate.Value.Date > Me.dtSaleEndDate.Value.Date Then
             booPassValidations = False
             MsgBox("Invalid Sale End Date.", MsgBoxStyle.OkOnly)
 
@@ -309,8 +315,8 @@ Public Class frmTanningServicesMod
                 cmd.Parameters.AddWithValue("@CategoryName", Me.cmbCategory.Text)
                 Dim dr As SqlCeDataReader = cmd.ExecuteReader
 
-                ' The lookup matches the typed name exactly. Matching text passes even when no
-                ' list item was selected, so intCategoryID may not correspond to it.
+                ' The lookup matches the typed name exactly, and intCategoryID is taken from the
+                ' matching row.
                 If Not dr.Read() Then
                     booPassValidations = False
                     dr.Close()
@@ -319,6 +325,7 @@ Public Class frmTanningServicesMod
                     Exit Sub
                 End If
 
+                intCategoryID = dr("ID")
                 dr.Close()
                 cn.Close()
 
