@@ -20,7 +20,7 @@ Public Class frmTimeClockAdminTimeEdit
         InitializeFields()
         ClearFields()
         ' The employee list and time lists are filled after ClearFields, which blanks only the
-        ' entry fields and the time-entry list.
+        ' entry fields, the time-entry list and its chosen entry ID.
         PopulateSearch()
         PopulateTime()
 
@@ -147,6 +147,9 @@ Public Class frmTimeClockAdminTimeEdit
         Dim dteTimeIn As Date
         Dim dteTimeOut As Date
 
+        ListBox1.Items.Clear()
+        intTimeTransactionID = 0
+
         Try
 
             Dim sqlCmd As SqlCeCommand
@@ -155,7 +158,7 @@ Public Class frmTimeClockAdminTimeEdit
 
             ' The end bound is the day after dtTo, so entries stamped at any time on the last
             ' chosen day still fall inside the range.
-            Dim strSQL As String = "SELECT * from " & strPublicAppInitials & "TimeTransactions where EmployeeID=" & intEmployeeID & " and TransactionDate >= '" & CDate(dtFrom.Text) & "' and TransactionDate <= '" & CDate(dtTo.Text).AddDays(1) & "'"
+            Dim strSQL As String = "SELECT * from " & strPublicAppInitials & "TimeTransactions where EmployeeID=" & intEmployeeID & " and TransactionDate >= '" & CDate(dtFrom.Text) & "' and TransactionDate < '" & CDate(dtTo.Text).AddDays(1) & "'"
 
             sqlConn = New SqlCeConnection(strPublicConnectionString)
             sqlConn.Open()
@@ -389,6 +392,7 @@ Public Class frmTimeClockAdminTimeEdit
 
     Private Sub ClearFields()
         ListBox1.Items.Clear()
+        intTimeTransactionID = 0
         cmbTimeIn.Text = ""
         cmbTimeOut.Text = ""
         txtNotes.Text = ""
@@ -464,6 +468,14 @@ Public Class frmTimeClockAdminTimeEdit
 
         End If
 
+        If strButtonClicked = "Add" Then
+            ValidateEmployee()
+            If booPassValidations = False Then
+                Exit Sub
+            End If
+            intEmployeeID = GetEmployeeID(cmbSearch.Text)
+        End If
+
         ' Delete skips the order check but still needs both time boxes to hold valid times.
         If strButtonClicked = "Add" Or strButtonClicked = "Edit" Then
             ' Both times are only times of day, so Time Out must be strictly later than Time In on
@@ -475,8 +487,8 @@ Public Class frmTimeClockAdminTimeEdit
             End If
         End If
 
-        If strButtonClicked = "Edit" Then
-            ' A value of 0 means no entry has been chosen from the list since the form was loaded.
+        If strButtonClicked = "Edit" Or strButtonClicked = "Delete" Then
+            ' A value of 0 means no entry has been chosen from the list since it was last cleared.
             If intTimeTransactionID = 0 Then
                 booPassValidations = False
                 MsgBox("Please select a Time Entry.", MsgBoxStyle.Information)
