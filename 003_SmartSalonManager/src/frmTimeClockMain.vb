@@ -88,28 +88,35 @@ Public Class frmTimeClockMain
             ClockOut(intTimeTransactionID)
         Catch ex As Exception
             MsgBox(strPublicProcedureName & ": " & ex.Message & " ")
+            DisableButtons()
+            Exit Sub
         End Try
 
         ' TimeIn and TimeOut are re-read only after ClockOut runs, so the stored TimeOut is the
-        ' one used. A failure in ClockOut is only reported, and the steps below still run.
+        ' one used. A failure in ClockOut, or a TimeOut it did not write, is reported and ends the
+        ' clock-out here.
         PauseTime(1)
 
         Try
             Dim strDateTimeIn As String
             strDateTimeIn = "SELECT TimeIn, TimeOut from " & strPublicAppInitials & "TimeTransactions" & " where ID=" & intTimeTransactionID
-            Dim MyConnection As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
+            Using MyConnection As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
             MyConnection.Open()
             Dim MyCommand As SqlCeCommand = New SqlCeCommand(strDateTimeIn, MyConnection)
-            Dim MyReader As SqlCeDataReader = MyCommand.ExecuteReader()
+            Using MyReader As SqlCeDataReader = MyCommand.ExecuteReader()
             If MyReader.Read Then
                 TimeIn = CType(MyReader("TimeIn"), DateTime)
                 TimeOut = CType(MyReader("TimeOut"), DateTime)
             End If
             MyReader.Close()
+            End Using
             MyConnection.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(strPublicProcedureName & ": " & ex.Message & " ")
+            DisableButtons()
+            Exit Sub
         End Try
 
         ' DateDiff counts minute boundaries crossed, not whole elapsed minutes. For example,
@@ -254,7 +261,10 @@ Public Class frmTimeClockMain
                 frmTimeClockLoginEmployee.ShowDialog()
                 ' The flag is read after the login dialog closes. False stops here, before the
                 ' status lookup.
-                If (booPassEmployeeLogin = False) Then Exit Sub
+                If (booPassEmployeeLogin = False) Then
+                    DisableButtons()
+                    Exit Sub
+                End If
             End If
             If (booPublicAllowViewPrintHours = True) Then btnViewPrintHours.Visible = True
             InOutButtonRoutine()
@@ -378,7 +388,9 @@ Public Class frmTimeClockMain
             Try
                 ' Image.FromFile keeps the file open while the image is in use. A missing or
                 ' unreadable file hides the picture instead of raising an error.
+                Dim oldImage As Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(strImageName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 PictureBox1.Visible = True
             Catch
                 PictureBox1.Visible = False
