@@ -21,7 +21,10 @@ Public Class frmToolsCustomerID
 
     Private Sub PopulateCustomerInfo()
 
-        Me.Text = Me.Text & " " & cmbCustomerName.Text
+        Static strBaseTitle As String = Me.Text
+        Me.Text = strBaseTitle & " " & cmbCustomerName.Text
+        ' This fills the image name and the visit-date fields before the picture loads.
+        Call GetCustomerFirstLastVisitImageInfo(intCustomerID)
         Call PopulatePicture()
         strPackageInfo = ""
         Try
@@ -40,8 +43,6 @@ Public Class frmToolsCustomerID
             ' This read only checks that the client has at least one package. GetTanPackagesInfo
             ' runs the query again and walks every row.
             If dbReader.Read() Then
-                ' This fills the visit-date fields before they are added to strPackageInfo below.
-                Call GetCustomerFirstLastVisitImageInfo(intCustomerID)
                 strPackageInfo = strPackageInfo & "First Visit:" & strCustomerFirstVisit & vbCrLf
                 strPackageInfo = strPackageInfo & "Last Visit: " & strCustomerLastVisit & vbCrLf
                 strPackageInfo = strPackageInfo & GetTanPackagesInfo(intCustomerID)
@@ -117,9 +118,11 @@ Public Class frmToolsCustomerID
                 ' Concatenating with "" turns a DBNull FirstVisit into an empty string instead of
                 ' throwing.
                 strCustomerFirstVisit = "" & dbReader.Item("FirstVisit")
-                ' A null LastVisit leaves strCustomerLastVisit holding its earlier value.
+                ' A null LastVisit clears strCustomerLastVisit.
                 If IsDBNull(dbReader.Item("LastVisit")) = False Then
                     strCustomerLastVisit = dbReader.Item("LastVisit")
+                Else
+                    strCustomerLastVisit = ""
                 End If
                 strImageName = "" & dbReader.Item("ImageNameMain")
             End If
@@ -193,6 +196,8 @@ Public Class frmToolsCustomerID
                 If dbReader.Read() = False Then
                     ValidateLookup = False
                     MsgBox("Client Name '" & cmbCustomerName.Text & "' not found.")
+                    dbReader.Close()
+                    dbConnection.Close()
                     Exit Function
                 End If
                 dbReader.Close()
@@ -220,6 +225,8 @@ Public Class frmToolsCustomerID
                 If dbReader.Read() = False Then
                     ValidateLookup = False
                     MsgBox("Client ID '" & txtCustomerIDNumber.Text & "' not found.")
+                    dbReader.Close()
+                    dbConnection.Close()
                     Exit Function
                 End If
                 dbReader.Close()
@@ -237,12 +244,18 @@ Public Class frmToolsCustomerID
         ' Load Picture File
         Try
             ' Image.FromFile keeps the file locked while the image is in use.
+            Dim imgOld As Image = picMain.Image
             picMain.Image = Image.FromFile(strImageName)
-            ' The layout changes only after a successful load. On failure, the designer's Stretch
-            ' layout and the stock photo stay.
+            If imgOld IsNot Nothing Then imgOld.Dispose()
+            ' The layout changes only after a successful load. On failure, the Stretch layout
+            ' and the stock photo are restored.
             picMain.BackgroundImageLayout = ImageLayout.None
         Catch
-            'Nothing to do if picture is not found. Just leave default stock photo....
+            'If picture is not found, clear the previous photo and show the default stock photo....
+            Dim imgPrevious As Image = picMain.Image
+            picMain.Image = Nothing
+            If imgPrevious IsNot Nothing Then imgPrevious.Dispose()
+            picMain.BackgroundImageLayout = ImageLayout.Stretch
         End Try
 
     End Sub
@@ -279,8 +292,11 @@ Public Class frmToolsCustomerID
                 dbReader = dbCmd.ExecuteReader()
 
                 If dbReader.Read() Then
-                    ' PopulateCustomerInfo reads intCustomerID from the combo selection, not the
-                    ' ID column of this reader.
+                    ' A typed name that no list item matches takes intCustomerID from the ID column
+                    ' of this reader; a selected item keeps its own ID.
+                    If txtCustomerIDNumber.Text.Trim = "" AndAlso (cmbCustomerName.SelectedIndex = -1 OrElse cmbCustomerName.SelectedItem.ToString <> cmbCustomerName.Text) Then
+                        intCustomerID = dbReader.Item("ID")
+                    End If
                     Call PopulateCustomerInfo()
                 End If
                 dbReader.Close()
@@ -327,7 +343,7 @@ Public Class frmToolsCustomerID
 
     Private Sub cmbCustomerName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbCustomerName.SelectedIndexChanged
         Try
-            ' SelectedIndexChanged is the only place intCustomerID is set, and every later query
+            ' SelectedIndexChanged and a name lookup set intCustomerID, and every later query
             ' uses it. If SelectedItem is Nothing, .Value throws and the empty Catch leaves the
             ' previous ID in place.
             intCustomerID = CType(cmbCustomerName.SelectedItem, VDPair).Value
