@@ -103,7 +103,7 @@ Public Class frmToolsEmployeeMessaging
         If txtMessage.Text.Trim = "" Then
             ValidateMessage = False
             MsgBox("Invalid Message.")
-        ElseIf strSelectedCellPhoneNumber = "" Then
+        ElseIf cmbEmployee.SelectedIndex = -1 OrElse cmbEmployee.SelectedItem.ToString <> cmbEmployee.Text OrElse strSelectedCellPhoneNumber = "" Then
             ValidateMessage = False
             MsgBox("Invalid Employee or Employee has invalid cell phone number.")
         End If
