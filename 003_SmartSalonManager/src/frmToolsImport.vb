@@ -58,7 +58,7 @@ Public Class frmToolsImport
     End Function
 
     Private Sub ReadFile()
-        Dim ioFile As System.IO.StreamReader
+        Dim ioFile As System.IO.StreamReader = Nothing
         Dim sLine As String
 
         Try
@@ -75,9 +75,10 @@ Public Class frmToolsImport
                     SplitData(sLine)
                 End If
             End While
-            ioFile.Close()
         Catch ex As Exception
             MsgBox("There was an error accessing the import file." & vbNewLine & "Make sure the file is not open in another application.")
+        Finally
+            If ioFile IsNot Nothing Then ioFile.Close()
         End Try
     End Sub
 
@@ -85,6 +86,7 @@ Public Class frmToolsImport
         Me.btnImport.Cursor = Cursors.WaitCursor
         If txtImportFile.Text.Trim = "" Then
             MsgBox("Invalid import file.")
+            Me.btnImport.Cursor = Cursors.Default
             Exit Sub
         End If
         ' The count is reset before each run. Each Import* call adds one, so the label shows only
@@ -337,10 +339,10 @@ Public Class frmToolsImport
         strSQL = strSQL & "ItemName='" & Replace(ItemName, "'", "''") & "', "
         ' The single price from the file is written to Price, NormalPrice, SalePrice and Cost
         ' alike.
-        strSQL = strSQL & "Price=" & Price & ", "
-        strSQL = strSQL & "NormalPrice=" & Price & ", "
-        strSQL = strSQL & "SalePrice=" & Price & ", "
-        strSQL = strSQL & "Cost=" & Price & ", "
+        strSQL = strSQL & "Price=" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "NormalPrice=" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "SalePrice=" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "Cost=" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
         ' Unlike the other imports, these two columns get the full current date and time rather
         ' than the short date.
         strSQL = strSQL & "SaleStartDate='" & Now() & "', "
@@ -369,10 +371,10 @@ Public Class frmToolsImport
         ' quantity start at 0 whatever the quantity is.
         strSQL = strSQL & "Quantity=" & Quantity & ", "
         strSQL = strSQL & "SupplierID=0, "
-        strSQL = strSQL & "Price=" & Price & ", "
-        strSQL = strSQL & "NormalPrice=" & Price & ", "
-        strSQL = strSQL & "SalePrice=" & Price & ", "
-        strSQL = strSQL & "Cost=" & Price & ", "
+        strSQL = strSQL & "Price=" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "NormalPrice=" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "SalePrice=" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "Cost=" & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
         strSQL = strSQL & "SaleStartDate='" & Now().ToShortDateString & "', "
         strSQL = strSQL & "SaleEndDate='" & Now().ToShortDateString & "', "
         strSQL = strSQL & "Tax1=0, "
