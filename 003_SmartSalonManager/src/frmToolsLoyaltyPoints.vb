@@ -53,10 +53,10 @@ Public Class frmToolsLoyaltyPoints
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
 
         ' Errors are only logged, and the boxes keep whatever was already filled in.
+        Dim cnnSQL As System.Data.SqlServerCe.SqlCeConnection = Nothing
+        Dim drSQL As System.Data.SqlServerCe.SqlCeDataReader = Nothing
         Try
             Dim cmdSQL As System.Data.SqlServerCe.SqlCeCommand
-            Dim cnnSQL As System.Data.SqlServerCe.SqlCeConnection
-            Dim drSQL As System.Data.SqlServerCe.SqlCeDataReader
             Dim strQuery As String
 
             strQuery = "SELECT ID, AwardPoint, RedemptionPoint from Settings" & strPublicAppInitials
@@ -86,6 +86,9 @@ Public Class frmToolsLoyaltyPoints
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & _
                         ex.Message & " ")
+        Finally
+            If drSQL IsNot Nothing Then drSQL.Close()
+            If cnnSQL IsNot Nothing Then cnnSQL.Close()
         End Try
     End Sub
 
