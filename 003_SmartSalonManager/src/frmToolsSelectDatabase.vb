@@ -148,11 +148,10 @@ Public Class frmToolsSelectDatabase
 
         End If
 
-        ' This holds the tested string even if the test below fails.
-        strPublicConnectionString = strConnectionString
+        ' The shared string takes the tested string only if the test below succeeds.
         Me.btnConnectToDB.Cursor = Cursors.Default
 
-        If ValidDBConnection(strPublicConnectionString) = False Then
+        If ValidDBConnection(strConnectionString) = False Then
 
             booPassValidations = False
             MsgBox("Unable to connect to this application's database at the above location.")
@@ -160,6 +159,7 @@ Public Class frmToolsSelectDatabase
         Else
 
             booPassValidations = True
+            strPublicConnectionString = strConnectionString
             MsgBox("Successfully connected to the application database.")
 
         End If
@@ -181,10 +181,12 @@ Public Class frmToolsSelectDatabase
             strTemp = "1. Click Find to locate the database on your network." & vbNewLine
             strTemp += "2. Choose a database from the list of databases located on your network." & vbNewLine
             strTemp += "3. Click Connect to Database to permanently connect to the selected database."
+            lblInstructions.Text = strTemp
 
         Else
 
             Me.grpFindDatabase.Enabled = False
+            lblInstructions.Text = strInstructions
 
         End If
 
