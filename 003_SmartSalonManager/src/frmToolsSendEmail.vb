@@ -36,8 +36,8 @@ Public Class frmToolsSendEmail
         Dim pwd As String = GetStringSetting("SettingsMain", "EmailPassword")
         Dim smtpHost As String = GetStringSetting("SettingsMain", "SMTPHost")
 
-        Dim message As New MailMessage
-        Dim emailClient As New SmtpClient(smtpHost)
+        Try
+        Using message As New MailMessage, emailClient As New SmtpClient(smtpHost)
         Dim basicAuthenticationInfo As New System.Net.NetworkCredential(emailAddress, pwd)
         ' Must come before Credentials is set, because changing UseDefaultCredentials replaces the
         ' Credentials value.
@@ -53,8 +53,13 @@ Public Class frmToolsSendEmail
         emailClient.Host = smtpHost
 
         emailClient.Send(message)
+        End Using
 
         MsgBox("Message sent.", MsgBoxStyle.Information, "")
+        Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
+            LogError((Me.Name.ToString & ":" & strPublicProcedureName & ": " & ex.Message & " "))
+        End Try
 
     End Sub
 
@@ -74,12 +79,12 @@ Public Class frmToolsSendEmail
 
             ' The table name carries the app initials prefix; RefID goes in as a parameter.
             Dim query As String = "select * from " & strPublicAppInitials & "AppointmentsMain where RefID=@RefID"
-            Dim cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
+            Using cn As SqlCeConnection = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             Dim cmd As SqlCeCommand = New SqlCeCommand(query, cn)
             ' A Nothing RefID is sent as an empty string rather than a null parameter.
             cmd.Parameters.AddWithValue("@RefID", If(RefID, String.Empty))
-            Dim dr As SqlCeDataReader = cmd.ExecuteReader
+            Using dr As SqlCeDataReader = cmd.ExecuteReader
 
             ' Only the first matching row is read; with no match the fields keep whatever they
             ' held before, Nothing on a first open.
@@ -98,7 +103,9 @@ Public Class frmToolsSendEmail
             End If
 
             dr.Close()
+            End Using
             cn.Close()
+            End Using
 
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
