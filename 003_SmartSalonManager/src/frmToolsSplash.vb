@@ -307,6 +307,8 @@ Public Class frmToolsSplash
             Dim dr As SqlCeDataReader
             dr = cmd.ExecuteReader
             If dr.Read Then
+                dr.Close()
+                cn.Close()
                 Exit Sub
             End If
             dr.Close()
