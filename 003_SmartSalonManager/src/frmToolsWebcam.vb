@@ -177,6 +177,13 @@ Public Class frmToolsWebcam
 
     End Sub
 
+    Private Sub frmToolsWebcam_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+
+        ' Close, Escape and the title bar all end here, so a running preview is stopped first.
+        If btnStopPreview.Enabled Then btnStopPreview_Click(sender, e)
+
+    End Sub
+
     ''' <summary>
     ''' Grabs the current frame through the clipboard, which replaces whatever the user had copied.
     ''' If no bitmap is on the clipboard, or the save dialog is cancelled, the form still closes and
