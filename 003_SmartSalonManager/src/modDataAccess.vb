@@ -12,9 +12,12 @@ Module modDataAccess
 
             sqlCon = New SqlCeConnection(strPublicConnectionString)
             sqlCon.Open()
-            sqlCmd = New SqlCeCommand(SQL, sqlCon)
-            sqlCmd.ExecuteNonQuery()
-            sqlCon.Close()
+            Try
+                sqlCmd = New SqlCeCommand(SQL, sqlCon)
+                sqlCmd.ExecuteNonQuery()
+            Finally
+                sqlCon.Close()
+            End Try
         Catch ex As Exception
             LogError(ProcedureName & ": " & ex.Message & " ")
         End Try
@@ -29,9 +32,12 @@ Module modDataAccess
 
             sqlCon = New SqlCeConnection(strPublicConnectionString)
             sqlCon.Open()
-            sqlCmd = New SqlCeCommand(SQL, sqlCon)
-            sqlCmd.ExecuteNonQuery()
-            sqlCon.Close()
+            Try
+                sqlCmd = New SqlCeCommand(SQL, sqlCon)
+                sqlCmd.ExecuteNonQuery()
+            Finally
+                sqlCon.Close()
+            End Try
         Catch ex As Exception
 
         End Try
