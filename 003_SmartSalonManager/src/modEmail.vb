@@ -14,8 +14,8 @@ Module modEmail
         ' values from the last successful read remain.
         GetSMTP()
         Try
-            Dim objMail As New MailMessage()
-            Dim Client As New Net.Mail.SmtpClient(strSMTPHost)
+            Using objMail As New MailMessage()
+            Using Client As New Net.Mail.SmtpClient(strSMTPHost)
             Dim cred As New System.Net.NetworkCredential(strEmailUserName, strEmailPassword)
             Client.UseDefaultCredentials = False
             Client.Credentials = cred
@@ -29,6 +29,8 @@ Module modEmail
 
             Client.Host = strSMTPHost
             Client.Send(objMail)
+            End Using
+            End Using
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError("modEmail:" & strPublicProcedureName & ": " & ex.Message & " ")
@@ -40,11 +42,11 @@ Module modEmail
             Dim sSQL As String
             sSQL = "select ID, SMTPHost, EmailAddress, EmailUserName, EmailPassword from SettingsMain"
 
-            Dim objConnection As New SqlCeConnection(strPublicConnectionString)
+            Using objConnection As New SqlCeConnection(strPublicConnectionString)
             objConnection.Open()
 
             Dim objCommand As New SqlCeCommand(sSQL, objConnection)
-            Dim objDataReader As SqlCeDataReader = objCommand.ExecuteReader()
+            Using objDataReader As SqlCeDataReader = objCommand.ExecuteReader()
 
             ' Only the first row of SettingsMain is read. A null column makes its assignment
             ' throw, which is logged, and the fields after it keep their previous values.
@@ -57,6 +59,8 @@ Module modEmail
 
             objDataReader.Close()
             objConnection.Close()
+            End Using
+            End Using
 
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
