@@ -15,10 +15,11 @@ Module modMSCashDrawer
     Public Sub OpenTheMSDrawer()
         Dim ReturnCode As Integer
         GetHandle()
-        If DrawerHandle = 0 Then Exit Sub
+        If DrawerHandle <= 0 Then Exit Sub
         ReturnCode = OpenDrawer(DrawerHandle)
         If ReturnCode = 0 Then
             ReleaseDrawerHandle(DrawerHandle)
+            DrawerHandle = 0
         End If
 
     End Sub
