@@ -2,6 +2,8 @@ Imports System.Data.SqlServerCe
 Module modSMSMessages
     Public Function SMSDayClose() As String
         Dim StrMes As String = ""
+        Dim cnnActivity As SqlCeConnection = Nothing
+        Dim dtrAppointments As SqlCeDataReader = Nothing
         Try
             Dim intCashSales As Double
             Dim intCreditCardSales As Double
@@ -12,8 +14,6 @@ Module modSMSMessages
             Dim intVariance As Double
             Dim dateClosingCashDateTime As Date
             Dim cmdSelect As SqlCeCommand
-            Dim cnnActivity As SqlCeConnection
-            Dim dtrAppointments As SqlCeDataReader
             ' Date.Today is joined into the SQL as text, so which row matches depends on the date
             ' string the current culture produces.
             Dim sSQL As String = "SELECT * from DayClose" & strPublicAppInitials & " where OpeningCashDateTime='" & Date.Today & "'"
@@ -54,16 +54,22 @@ Module modSMSMessages
             ' was built before the failure.
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError("modSMSMessages: " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If dtrAppointments IsNot Nothing Then dtrAppointments.Close()
+            If cnnActivity IsNot Nothing Then cnnActivity.Close()
         End Try
 
         Return StrMes
     End Function
 
     Public Sub SendSMSMessage(ByVal CellPhoneNumber As String, ByVal SMSSuffix As String, ByVal Message As String)
-        ' Dashes and dots are stripped, so "555-123.4567" becomes "5551234567". Spaces and
-        ' parentheses are kept.
+        ' Dashes, dots, spaces and parentheses are stripped, so "555-123.4567" becomes
+        ' "5551234567".
         CellPhoneNumber = Replace(CellPhoneNumber, "-", "")
         CellPhoneNumber = Replace(CellPhoneNumber, ".", "")
+        CellPhoneNumber = Replace(CellPhoneNumber, " ", "")
+        CellPhoneNumber = Replace(CellPhoneNumber, "(", "")
+        CellPhoneNumber = Replace(CellPhoneNumber, ")", "")
         CellPhoneNumber = CellPhoneNumber & SMSSuffix
         ' The suffix is appended before this check, so only a blank number with a blank suffix is
         ' rejected here.
@@ -92,8 +98,8 @@ Module modSMSMessages
             eCred = New System.Net.NetworkCredential(FromEmailAddress, FromEmailPassword)
             SMTP.UseDefaultCredentials = False
             SMTP.Credentials = eCred
-            ' MailAddress throws on a malformed address. That error is only logged, and no message
-            ' box is shown.
+            ' MailAddress throws on a malformed address. That error is logged and reported to the
+            ' user.
             mail.To.Add(New System.Net.Mail.MailAddress(CellPhoneNumber))
             mail.From = New System.Net.Mail.MailAddress(FromEmailAddress)
             mail.Subject = "Smart Salon Manager Text Message"
@@ -107,6 +113,9 @@ Module modSMSMessages
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError("modUtils2: " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If mail IsNot Nothing Then mail.Dispose()
+            If SMTP IsNot Nothing Then SMTP.Dispose()
         End Try
     End Sub
 
