@@ -63,8 +63,8 @@ Module modTimeClock
         If intMinutes > 1259 And intMinutes <= 1319 Then Return 21
         If intMinutes > 1319 And intMinutes <= 1379 Then Return 22
         If intMinutes > 1379 And intMinutes <= 1439 Then Return 23
-        If intMinutes > 1439 And intMinutes <= 1559 Then Return 24
-        Return intMinutes
+        If intMinutes > 1439 And intMinutes <= 1499 Then Return 24
+        Return intMinutes \ 60
     End Function
     Public Function GetMinutes(ByVal intMinutes As Integer)
         If intMinutes <= 59 Then
@@ -118,7 +118,7 @@ Module modTimeClock
         ElseIf intMinutes > 1439 And intMinutes <= 1499 Then
             GetMinutes = 1500 - intMinutes
         Else
-            GetMinutes = intMinutes
+            GetMinutes = 60 - intMinutes Mod 60
         End If
         GetMinutes = 60 - GetMinutes
         If GetMinutes = 60 Then
@@ -393,7 +393,7 @@ Module modTimeClock
             Dim strSQL As String
             strSQL = "select SUM(Hours) as SumHours, SUM(Minutes) as SumMinutes from " & strPublicAppInitials & "TimeTransactions " & _
                 "where TransactionDate BETWEEN '" & TranslateDates.MakeUSDate(StartDate.ToShortDateString) & "' AND '" & _
-                TranslateDates.MakeUSDate(EndDate.AddDays(1).ToShortDateString) & _
+                TranslateDates.MakeUSDate(EndDate.ToShortDateString) & _
                 "' AND  EmployeeID=" & EmployeeID
             Dim dr As SqlCeDataReader
             Dim cmd As SqlCeCommand
@@ -411,8 +411,7 @@ Module modTimeClock
                 ' The weekly check uses the same intPublicDailyWeeklyOvertimeHours threshold as
                 ' the daily checks.
                 If intMinutes / 60 > intPublicDailyWeeklyOvertimeHours Then
-                    GetWeeklyOvertimeMinutesForDetailRpts = (intMinutes / 60) - intPublicDailyWeeklyOvertimeHours
-                    GetWeeklyOvertimeMinutesForDetailRpts = GetWeeklyOvertimeMinutesForDetailRpts * 60
+                    GetWeeklyOvertimeMinutesForDetailRpts = intMinutes - (intPublicDailyWeeklyOvertimeHours * 60)
                 Else
                     GetWeeklyOvertimeMinutesForDetailRpts = 0
                 End If
@@ -579,6 +578,7 @@ Module modTimeClock
             Dim cmd As New SqlCeCommand(strSQL, Conn)
             cmd.Parameters.AddWithValue("@Employee", If(Employee, ""))
             cmd.ExecuteNonQuery()
+            Conn.Close()
 
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
@@ -602,6 +602,7 @@ Module modTimeClock
 
             cmd = New SqlCeCommand(strSQL, Conn)
             cmd.ExecuteNonQuery()
+            Conn.Close()
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(strPublicProcedureName & ": " & ex.Message & " ")
