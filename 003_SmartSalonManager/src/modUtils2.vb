@@ -52,9 +52,9 @@ Module modUtils2
         End If
     End Function
     Public Sub ResizeImage(ByVal SourceImageName As String, ByVal TargetImageName As String, ByVal Width As Integer, ByVal Height As Integer)
-        Dim objBitmap As Bitmap
-        Dim objGraphics As Graphics
-        Dim objTargetBitmap As Bitmap
+        Dim objBitmap As Bitmap = Nothing
+        Dim objGraphics As Graphics = Nothing
+        Dim objTargetBitmap As Bitmap = Nothing
         Try
             objBitmap = New Bitmap(SourceImageName)
             objTargetBitmap = New Bitmap(Width, Height)
@@ -69,7 +69,11 @@ Module modUtils2
             objBitmap.Dispose()
             objTargetBitmap.Dispose()
         Catch ex As System.Exception
-
+            LogError("modUtils2: " & System.Reflection.MethodBase.GetCurrentMethod.Name & ": " & ex.Message & " ")
+        Finally
+            If objGraphics IsNot Nothing Then objGraphics.Dispose()
+            If objBitmap IsNot Nothing Then objBitmap.Dispose()
+            If objTargetBitmap IsNot Nothing Then objTargetBitmap.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -104,13 +108,13 @@ Module modUtils2
         'booPublicSecurityAllowView must be declared public to this sub
         'We assume that View Access has been denied unless the logic determines otherwise 
         booPublicSecurityAllowView = False
+        Dim conSecurityViewCheck As SqlServerCe.SqlCeConnection = Nothing
+        Dim datreadSecurityViewCheck As SqlServerCe.SqlCeDataReader = Nothing
         Try
             Dim strSQL As String
             ' Each app has its own settings table, named with the app initials as a suffix.
             strSQL = "Select * from SecuritySettings" & strPublicAppInitials & " where LoginID=@LoginID"
-            Dim conSecurityViewCheck As SqlServerCe.SqlCeConnection
             Dim comSecurityViewCheck As SqlServerCe.SqlCeCommand
-            Dim datreadSecurityViewCheck As SqlServerCe.SqlCeDataReader
             conSecurityViewCheck = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             conSecurityViewCheck.Open()
             comSecurityViewCheck = New SqlServerCe.SqlCeCommand(strSQL, conSecurityViewCheck)
@@ -129,6 +133,9 @@ Module modUtils2
             conSecurityViewCheck.Close()
         Catch ex As Exception
             LogError("modUtils2: " & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If datreadSecurityViewCheck IsNot Nothing Then datreadSecurityViewCheck.Close()
+            If conSecurityViewCheck IsNot Nothing Then conSecurityViewCheck.Close()
         End Try
     End Sub
     Public Sub SecurityModifyCheck(ByVal SecurityModifyCheckModuleName As String)
@@ -140,12 +147,12 @@ Module modUtils2
             booPublicSecurityAllowModify = True
             Exit Sub
         End If
+        Dim conSecurityModifyCheck As SqlServerCe.SqlCeConnection = Nothing
+        Dim datreadSecurityModifyCheck As SqlServerCe.SqlCeDataReader = Nothing
         Try
             Dim strSQL As String
             strSQL = "Select * from SecuritySettings" & strPublicAppInitials & " where LoginID=@LoginID"
-            Dim conSecurityModifyCheck As SqlServerCe.SqlCeConnection
             Dim comSecurityModifyCheck As SqlServerCe.SqlCeCommand
-            Dim datreadSecurityModifyCheck As SqlServerCe.SqlCeDataReader
             conSecurityModifyCheck = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             conSecurityModifyCheck.Open()
             comSecurityModifyCheck = New SqlServerCe.SqlCeCommand(strSQL, conSecurityModifyCheck)
@@ -161,6 +168,9 @@ Module modUtils2
             conSecurityModifyCheck.Close()
         Catch ex As Exception
             LogError("modUtils:" & strPublicProcedureName & ": " & ex.Message & " ")
+        Finally
+            If datreadSecurityModifyCheck IsNot Nothing Then datreadSecurityModifyCheck.Close()
+            If conSecurityModifyCheck IsNot Nothing Then conSecurityModifyCheck.Close()
         End Try
     End Sub
     Public Function IsAClient(ByVal ClientName As String) As Boolean
@@ -226,6 +236,7 @@ Module modUtils2
                 System.IO.File.Copy(strSourceFile, strTargetFile)
             End If
         Catch ex As Exception
+            LogError("modUtils2: " & System.Reflection.MethodBase.GetCurrentMethod.Name & ": " & ex.Message & " ")
             Exit Sub
         End Try
     End Sub
@@ -258,8 +269,8 @@ Module modUtils2
         strSQL = strSQL & "@BankApprovalCode,"
         strSQL = strSQL & "@ReferenceID"
         strSQL = strSQL & ")"
+        Dim conWritePaymoverResponses As SqlServerCe.SqlCeConnection = Nothing
         Try
-            Dim conWritePaymoverResponses As SqlServerCe.SqlCeConnection
             Dim comWritePaymoverResponses As SqlServerCe.SqlCeCommand
             conWritePaymoverResponses = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             conWritePaymoverResponses.Open()
@@ -279,6 +290,8 @@ Module modUtils2
             conWritePaymoverResponses.Close()
         Catch ex As Exception
             LogError("modUtilsAppts:" & System.Reflection.MethodBase.GetCurrentMethod.Name & ": " & ex.Message & " ")
+        Finally
+            If conWritePaymoverResponses IsNot Nothing Then conWritePaymoverResponses.Close()
         End Try
     End Function
 End Module
