@@ -20,13 +20,14 @@ Public Class frmSettingsSecurity
 
 #Region "Data Handling"
     Private Sub ReadData()
+        btnSaveAndClose.Enabled = True
         Try
             strSQL = "SELECT * from Settings" & strPublicAppInitials
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
+            Using cn As New SqlCeConnection(strPublicConnectionString)
 
             cn.Open()
             Dim sq As New SqlCeCommand(strSQL, cn)
-            Dim myReader As SqlCeDataReader = sq.ExecuteReader
+            Using myReader As SqlCeDataReader = sq.ExecuteReader
 
             If myReader.Read Then
                 If Dcrypt(myReader("ValidateLogin")) = "validateloginyes" Then
@@ -38,9 +39,10 @@ Public Class frmSettingsSecurity
                 strReadValidateLogin = "" & myReader("ValidateLogin")
             End If
 
-            myReader.Close()
-            cn.Close()
+            End Using
+            End Using
         Catch ex As Exception
+            btnSaveAndClose.Enabled = False
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -102,7 +104,7 @@ Public Class frmSettingsSecurity
 
     Private Sub WriteData()
 
-        Dim strPasswordLastUpdated As Date
+        Dim strPasswordLastUpdated As Date = DateTime.Now
         Dim strAdminPassword As String
         Dim strchkUseSecurity As String
 
@@ -126,7 +128,7 @@ Public Class frmSettingsSecurity
         strSQL = "Update Settings" & strPublicAppInitials & " SET "
         strSQL = strSQL & "ValidateLogin='" & Replace(strchkUseSecurity, "'", "''") & "',"
         strSQL = strSQL & "AdminPassword='" & Replace(Ncrypt(txtAdminPassword.Text), "'", "''") & "',"
-        strSQL = strSQL & "AdminPasswordLastUpdated='" & strPasswordLastUpdated & "'"
+        strSQL = strSQL & "AdminPasswordLastUpdated='" & strPasswordLastUpdated.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
 
     End Sub
