@@ -41,6 +41,7 @@ Public Class frmEmployeesDepartmentsMain
         strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name()
         Call PauseTime(1)
         ListBox1.Items.Clear()
+        booGridClicked = False
         Try
             ' In search mode the caller must already have put a query using @Find into strSQL,
             ' since only that parameter is supplied.

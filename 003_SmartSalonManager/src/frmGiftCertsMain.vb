@@ -47,6 +47,7 @@ Public Class frmGiftCertsMain
         Dim dr As SqlCeDataReader
 
         ListBox1.Items.Clear()
+        booGridClicked = False
 
         Try
 

@@ -414,10 +414,9 @@ Public Class frmItemsProductsMod
             MsgBox("Invalid Price.")
         End If
 
-        ' The end date fails only when it is more than one day before the start. With a start on
-        ' the 10th, an end on the 9th passes and an end on the 8th fails. Both values keep their
-        ' time of day, so equal dates always pass.
-        If (DateAdd(Microsoft.VisualBasic.DateInterval.Day, -1, dtSaleStartDate.Value) > dtSaleEndDate.Value) Then
+        ' The end date fails when it is before the start date; times of day are ignored, so equal
+        ' dates always pass.
+        If (dtSaleStartDate.Value.Date > dtSaleEndDate.Value.Date) Then
             booPassValidations = False
             MsgBox("Invalid Sale End Date.")
         End If

@@ -323,10 +323,8 @@ Public Class frmItemsServicePackagesMod
             booPassValidations = False
             MsgBox("Invalid Price.")
         End If
-        ' The end date passes when it is no more than one day before the start, times included.
-        ' For example, start 14:00 on day 10 less a day is 14:00 on day 9, so an end of 15:00 on
-        ' day 9 passes.
-        If DateAdd(DateInterval.Day, -1, dtSaleStartDate.Value) > dtSaleEndDate.Value Then
+        ' The end date passes when it is on or after the start date; times of day are ignored.
+        If dtSaleStartDate.Value.Date > dtSaleEndDate.Value.Date Then
             booPassValidations = False
             MsgBox("Invalid Sale End Date.")
         End If

@@ -205,10 +205,9 @@ Public Class frmItemsServicesMod
         Dim cmd As SqlCeCommand
         Dim dr As SqlCeDataReader
         booPassValidations = True
-        ' The sale end date may be up to one day before the start date. With a start on the 10th,
-        ' an end on the 9th passes and an end on the 8th fails. Both pickers start at today's date
+        ' The sale end date may not be before the start date. Both pickers start at today's date
         ' with no time part.
-        If DateAdd(DateInterval.Day, -1, dtSaleStartDate.Value) > dtSaleEndDate.Value Then
+        If dtSaleStartDate.Value.Date > dtSaleEndDate.Value.Date Then
             booPassValidations = False
             MsgBox("Invalid Sale End Date.")
         Else

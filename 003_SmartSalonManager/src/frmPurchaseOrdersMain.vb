@@ -35,6 +35,7 @@ Public Class frmPurchaseOrdersMain
         ' The list is cleared before querying, so a failed query leaves it empty or partly filled.
         ' The error is only logged.
         ListBox1.Items.Clear()
+        booGridClicked = False
         Try
             Dim conn As New SqlCeConnection(Smart_Salon_Manager.strPublicConnectionString)
 

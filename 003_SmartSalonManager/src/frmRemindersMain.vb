@@ -39,6 +39,7 @@ Public Class frmRemindersMain
 
         PauseTime(1)
         Me.ListBox1.Items.Clear()
+        booGridClicked = False
 
         Try
 

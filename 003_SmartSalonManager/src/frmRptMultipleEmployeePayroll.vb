@@ -1366,7 +1366,7 @@ Public Class frmRptMultipleEmployeePayroll
 
             strSQL = "select * from " & _
                     strPublicAppInitials & "TimeTransactions where TransactionDate >= " & _
-                    "'" & TranslateDates.MakeUSDate(dtFrom.Text) & "' and TransactionDate <= " & _
+                    "'" & TranslateDates.MakeUSDate(dtFrom.Text) & "' and TransactionDate < " & _
                     "'" & TranslateDates.MakeUSDate(CDate(dtTo.Text).AddDays(1).ToShortDateString) & "'" & _
                     " and EmployeeID=" & intEmployeeID
 

@@ -55,6 +55,7 @@ Public Class frmServiceCategoriesMain
         ' The list is cleared before the query runs, so a failed query leaves it empty rather than
         ' stale.
         ListBox1.Items.Clear()
+        booGridClicked = False
         ' Any database error is logged and swallowed; the form stays open with whatever items were
         ' added before the failure.
         Try

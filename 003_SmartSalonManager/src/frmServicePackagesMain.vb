@@ -50,6 +50,7 @@ Public Class frmServicePackagesMain
         'example: FillListBox()
 
         ListBox1.Items.Clear()
+        booGridClicked = False
 
         'Open connection.
         Try
