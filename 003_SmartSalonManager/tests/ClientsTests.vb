@@ -92,6 +92,21 @@ Public Class ClientsTests
         lookup.cmbCustomerName.SelectedIndex = 0
         lookup.btnLookupCustomer.PerformClick()
         Assert.Contains("Zoe Adams has no Live Tanning Packages.", Messages)
+        ' Zoe gets a photo, a last visit and a package; Bea, added while the lookup is open, a package only.
+        Dim photo As String = IO.Path.Combine(Environment.GetEnvironmentVariable("SQLCE_DRIVE_C"), "zoe.jpg")
+        Using b As New Drawing.Bitmap(40, 30)
+            b.Save(photo, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        RunSQL("update CustomersMain set LastVisit='3/4/2011', ImageNameMain='" & photo & "'", "test")
+        RunSQL("insert into CustomersMain (FirstName, LastName, FullName, AppID) values ('Bea', 'Cole', 'Bea Cole', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into LiveTanningPackagesSs (CustomerID, PackageID, PackageType) select ID, 0, '' from CustomersMain", "test")
+        lookup.btnLookupCustomer.PerformClick()
+        Assert.NotNull(lookup.picMain.Image)
+        lookup.cmbCustomerName.Text = "Bea Cole"
+        lookup.btnLookupCustomer.PerformClick()
+        Assert.Equal("Client Identification Bea Cole", lookup.Text)
+        Assert.Contains("Last Visit: " & vbCrLf, lookup.txtServiceDescription.Text)
+        Assert.Null(lookup.picMain.Image)
     End Sub
 
 End Class

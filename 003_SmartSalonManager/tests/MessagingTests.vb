@@ -75,6 +75,8 @@ Public Class MessagingTests
                                               f.txtMgr1CellPhoneNumber.Text = "555-222-3333"
                                               f.cmbMgr1CellPhoneCarrier.Text = "Verizon Wireless"
                                               f.btnSendTestMessage.PerformClick()
+                                              f.txtMgr1CellPhoneNumber.Text = "(555) 222-3333"
+                                              f.btnSendTestMessage.PerformClick()
                                               f.btnSaveAndClose.PerformClick()
                                           End Sub)
         Answer(Of frmToolsEmployeeMessaging)(Sub(f)
@@ -86,18 +88,21 @@ Public Class MessagingTests
                                                  f.btnSendMessage.PerformClick()
                                                  f.cmbEmployee.SelectedIndex = 0
                                                  f.btnSendMessage.PerformClick()
+                                                 f.cmbEmployee.Text = "Ola Dal"
+                                                 f.btnSendMessage.PerformClick()
                                                  f.Close()
                                              End Sub)
         main.EmployeeMessagingToolStripMenuItem.PerformClick()
         Assert.Equal({"Siri Berg", "Jon Lie"}, listed)
-        Assert.Equal({"Invalid Cell Phone Number.", "Send Test Message to 555-222-3333?" & vbCrLf, "Text Message sent.", "Invalid Message.", "Send Test Message to Jon Lie?" & vbCrLf, "Text Message sent.", "Send Test Message to Siri Berg?" & vbCrLf, "Text Message sent."}, Messages)
+        Assert.Equal({"Invalid Cell Phone Number.", "Send Test Message to 555-222-3333?" & vbCrLf, "Text Message sent.", "Send Test Message to (555) 222-3333?" & vbCrLf, "Text Message sent.", "Invalid Message.", "Send Test Message to Jon Lie?" & vbCrLf, "Text Message sent.", "Send Test Message to Siri Berg?" & vbCrLf, "Text Message sent.", "Invalid Employee or Employee has invalid cell phone number."}, Messages)
         Dim mail As List(Of String) = ReceivedMail()
-        Assert.Equal(3, mail.Count)
+        Assert.Equal(4, mail.Count)
         Assert.Contains("To: 5552223333@vtext.com", mail(0))
         Assert.Contains("This is a test Message from Smart Salon Manager.", mail(0))
-        Assert.Contains("To: 5553014411@vtext.com", mail(1))
-        Assert.Contains("Staff meeting at 8.", mail(1))
-        Assert.Contains("To: 5553014400@vtext.com", mail(2))
+        Assert.Contains("To: 5552223333@vtext.com", mail(1))
+        Assert.Contains("To: 5553014411@vtext.com", mail(2))
+        Assert.Contains("Staff meeting at 8.", mail(2))
+        Assert.Contains("To: 5553014400@vtext.com", mail(3))
     End Sub
 
 End Class

@@ -85,6 +85,9 @@ Public Class RecordsTests
                                           Add(list.btnAdd, fill, Function(f) f.btnSaveAndClose, "Bed B")
                                           Add(list.btnAdd, fill, Function(f) f.btnSaveAndClose, "Bed A")
                                           Assert.Equal({"Bed A", "Bed B"}, Names(list.ListBox1))
+                                          list.cmbFind.Text = "A"
+                                          list.btnFind.PerformClick()
+                                          Assert.Equal({"Bed A"}, Names(list.ListBox1))
                                           Delete(list.ListBox1, list.btnDelete, 0)
                                           Assert.Equal({"Bed B"}, Names(list.ListBox1))
                                           list.Close()
@@ -103,6 +106,9 @@ Public Class RecordsTests
                                               Add(list.btnAdd, fill, Function(f) f.btnSaveAndClose, "Tan 20")
                                               Add(list.btnAdd, fill, Function(f) f.btnSaveAndClose, "Tan 10")
                                               Assert.Equal({"Tan 10", "Tan 20"}, Names(list.ListBox1))
+                                              list.cmbFind.Text = "20"
+                                              list.btnFind.PerformClick()
+                                              Assert.Equal({"Tan 20"}, Names(list.ListBox1))
                                               list.Close()
                                           End Sub)
         main.ToolStripButtonTanServices.PerformClick()

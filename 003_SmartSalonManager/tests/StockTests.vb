@@ -39,6 +39,15 @@ Public Class StockTests
         list.btnDelete.PerformClick()
         Assert.Equal({"Zeta Supply"}, Names(list.ListBox1))
         Assert.Equal(1, CInt(New DBGetSet().GetRecordCount("select ID from SuppliersMain")))
+
+        ' Find lists the matches only, and the selection its refill cleared deletes nothing.
+        AddSupplier(list, "O'Brien Salon")
+        list.ListBox1.SelectedIndex = 1
+        list.cmbFind.Text = "O'B"
+        list.btnFind.PerformClick()
+        Assert.Equal({"O'Brien Salon"}, Names(list.ListBox1))
+        list.btnDelete.PerformClick()
+        Assert.Equal(2, CInt(New DBGetSet().GetRecordCount("select ID from SuppliersMain")))
     End Sub
 
     <Fact>

@@ -21,8 +21,14 @@ Public Class ToolsTests
         Dim db As New DBGetSet()
         Import(main, "Customers", "clients.csv")
         Import(main, "Employees", "employees.csv")
-        Import(main, "Services", "services.csv")
-        Import(main, "Products", "products.csv")
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE") ' prices with a decimal comma
+        Try
+            Import(main, "Services", "services.csv")
+            Import(main, "Products", "products.csv")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         Assert.Equal(2, CInt(db.GetRecordCount("select ID from CustomersMain where FullName in ('Ingrid Dahl', 'Ola Nilsen') and City <> ''")))
         Assert.Equal(0, CInt(db.GetRecordCount("select ID from CustomersMain where FirstName like 'bad%'")))
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from EmployeesMain where FullName='Kari Holm' and City='Molde'")))
@@ -77,6 +83,29 @@ Public Class ToolsTests
         Dim db As New DBGetSet()
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from " & strPublicAppInitials & "TimeTransactions where Hours=2 and Minutes=30 and TimeOut is not null")))
         Assert.Contains("Employee Clocked Out.", Messages)
+        ' A clock-out forgotten overnight: 25 h 30 counts in full.
+        RunSQL("Insert into " & strPublicAppInitials & "TimeTransactions (TransactionDate, EmployeeID, TimeIn) Values ('" & Date.Today.ToShortDateString & "', " & GetEmployeeID("Lise Moe") & ", '" & Date.Now.AddMinutes(-1530) & "')", "test")
+        clock.Close()
+        clock = openClock()
+        Answer(pin)
+        clock.ListBox1.SelectedItem = "Lise Moe"
+        clock.btnClockOut.PerformClick()
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from " & strPublicAppInitials & "TimeTransactions where Hours=25 and Minutes=30")))
+        ' Add/Edit Employee Time: an entry picked for editing is not deleted when Delete is pressed without picking one.
+        Answer(Of frmTimeClockAdminTimeEdit)(Sub(f)
+                                                 f.radEditTimeEntries.Checked = True
+                                                 f.cmbSearch.SelectedIndex = f.cmbSearch.FindStringExact("Lise Moe")
+                                                 f.btnGetInfo.PerformClick()
+                                                 f.ListBox1.SelectedIndex = 0
+                                                 f.radDeleteTimeEntries.Checked = True
+                                                 f.cmbTimeIn.Text = "9:00 AM"
+                                                 f.cmbTimeOut.Text = "5:00 PM"
+                                                 f.btnSave.PerformClick()
+                                                 f.Close()
+                                             End Sub)
+        main.AddEditEmployeeTimeToolStripMenuItem.PerformClick()
+        Assert.Equal(2, CInt(db.GetRecordCount("select ID from " & strPublicAppInitials & "TimeTransactions where TimeOut is not null")))
+        Assert.Contains("Please select a Time Entry.", Messages)
     End Sub
 
 End Class
