@@ -110,7 +110,6 @@ Public Class frmTanningBedsMod
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             booPassValidations = False
-            MsgBox("Bed was not saved: " & ex.Message, MsgBoxStyle.Exclamation)
         Finally
             cmd.Dispose()
             cn.Dispose()

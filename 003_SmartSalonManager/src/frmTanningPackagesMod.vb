@@ -294,7 +294,6 @@ Public Class frmTanningPackagesMod
             booPassValidations = False
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & excError.Message & " ")
-            MsgBox("Unable to save the tanning package.", MsgBoxStyle.Exclamation)
         End Try
     End Sub
 

@@ -212,7 +212,6 @@ Public Class frmTanningServicesMod
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             booPassValidations = False
-            MsgBox("Service could not be saved.", MsgBoxStyle.Exclamation)
 
         Finally
             If cn IsNot Nothing Then cn.Dispose()

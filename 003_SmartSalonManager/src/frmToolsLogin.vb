@@ -95,7 +95,6 @@ Public Class frmToolsLogin
                 cn.Close()
             Catch ex As Exception
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
-                MsgBox("There was an error processing your login." & vbCrLf & "Please try again.", MsgBoxStyle.Information)
             Finally
                 If dr IsNot Nothing Then dr.Close()
                 If cn IsNot Nothing Then cn.Close()
