@@ -247,7 +247,7 @@ namespace BravaVik {
 		/// </summary>
 		public bool Purchase(string Amount, string Account, string Expiration, string TrackData, string ZIP, string Address, string CV, string Clerk, string Receipt, string Register, string MerchantID, string MarketType, ref string XCTranID, ref string ApprovalCode, ref string AVSResult, ref string CVVResult, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -291,7 +291,7 @@ namespace BravaVik {
 			Contents.Close();
 			// Reached only after the writer is flushed and closed, so the string holds the
 			// complete document. StringWriter.ToString still works after Close.
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				// With no resolver, DTDs or entities that the response refers to are not fetched
@@ -299,7 +299,7 @@ namespace BravaVik {
 				Doc.XmlResolver = null;
 				// Throws XmlException if the server reply is not well-formed XML. The exception
 				// reaches the caller and no result dialog is shown.
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				// Results are read from the first child of the response root, expected to be the
 				// TRANSACTION element. If anything else comes first, every lookup returns "".
@@ -332,7 +332,7 @@ namespace BravaVik {
 		/// </summary>
 		public bool Return(string Amount, string Account, string Expiration, string TrackData, string Clerk, string Receipt, string Register, string MerchantID, string MarketType, ref string XCTranID, ref string ApprovalCode, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -370,11 +370,11 @@ namespace BravaVik {
 			TransactionFile.Close();
 			Contents.Close();
 
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -392,7 +392,7 @@ namespace BravaVik {
 
 		public bool Void(string Amount, string Account, string Expiration, string TrackData, string Clerk, string ReceiptToVoid, string Register, string MerchantID, string MarketType, ref string XCTranID, ref string ApprovalCode, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -432,11 +432,11 @@ namespace BravaVik {
 			TransactionFile.Close();
 			Contents.Close();
 
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -457,7 +457,7 @@ namespace BravaVik {
 		/// </summary>
 		public bool PreAuthorization(string Amount, string Account, string Expiration, string TrackData, string ZIP, string Address, string CV, string Clerk, string Receipt, string Register, string MerchantID, string MarketType, ref string XCTranID, ref string ApprovalCode, ref string AVSResult, ref string CVVResult, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -497,11 +497,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -521,7 +521,7 @@ namespace BravaVik {
 
 		public bool Force(string Amount, string Account, string Expiration, string TrackData, string ApprovalCode, string ZIP, string Address, string Clerk, string Receipt, string Register, string MerchantID, string MarketType, ref string XCTranID, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -564,11 +564,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -587,7 +587,7 @@ namespace BravaVik {
 
 		private bool Settlement(string BatchTotal, string CreditPurchaseAmount, string CreditPurchaseTotal, string CreditReturnAmount, string CreditReturnTotal, string DebitPurchaseAmount, string DebitPurchaseTotal, string DebitReturnAmount, string DebitReturnTotal, string Clerk, string Register, string MerchantID, string MarketType, ref string XCTranID, ref string Report, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -623,11 +623,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -646,7 +646,7 @@ namespace BravaVik {
 
 		public bool DebitPurchase(string PurchaseAmount, string CashBackAmount, string TotalAmount, string TrackData, string PIN, string KeyBlock, string Clerk, string Receipt, string Register, string MerchantID, string MarketType, ref string XCTranID, ref string ApprovalCode, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -683,11 +683,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -706,7 +706,7 @@ namespace BravaVik {
 
 		public bool DebitReturn(string Amount, string TrackData, string PIN, string KeyBlock, string Clerk, string Receipt, string Register, string MerchantID, string MarketType, ref string XCTranID, ref string ApprovalCode, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -740,11 +740,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -762,7 +762,7 @@ namespace BravaVik {
 
 		public bool GiftBalanceInquiry(string Account, string CVCode, string Clerk, string Receipt, string Register, ref string XCTranID, ref string Balance, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -790,11 +790,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -814,7 +814,7 @@ namespace BravaVik {
 
 		public bool GiftIssue(string Amount, string Account, string CVCode, string Clerk, string Receipt, string Register, ref string XCTranID, ref string Balance, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -842,11 +842,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -864,7 +864,7 @@ namespace BravaVik {
 
 		public bool GiftRedeem(string Amount, string Account, string CVCode, string Clerk, string Receipt, string Register, ref string XCTranID, ref string Balance, ref string AdditionalFundsRequired, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -892,11 +892,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -916,7 +916,7 @@ namespace BravaVik {
 
 		public bool GiftReturn(string Amount, string Account, string CVCode, string Clerk, string Receipt, string Register, ref string XCTranID, ref string Balance, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -944,11 +944,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -966,7 +966,7 @@ namespace BravaVik {
 
 		public bool GiftVoid(string Amount, string Account, string CVCode, string Clerk, string ReceiptToVoid, string Register, ref string XCTranID, ref string Balance, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -996,11 +996,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -1018,7 +1018,7 @@ namespace BravaVik {
 
 		public bool Report(string ReportType, string ReportStartDate, string ReportEndDate, string Clerk, string ReportGroupBy, string MerchantID, ref string Report, ref string ResultMsg) {
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -1047,11 +1047,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage) == true) {
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage) == true) {
 
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -1077,7 +1077,7 @@ namespace BravaVik {
 			ref string ResultMsg)
 		{
 			
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -1102,11 +1102,11 @@ namespace BravaVik {
 			TransactionFile.Close();
 			Contents.Close();
 			// TranResult stays false unless the server replies with RESULT_SUCCESS "T".
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage))
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage))
 			{
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				// Read before the success flag, so XCAccountID is overwritten even on a decline.
@@ -1130,7 +1130,7 @@ namespace BravaVik {
 			ref string ResultMsg)
 		{
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -1156,11 +1156,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage))
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage))
 			{
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
@@ -1181,7 +1181,7 @@ namespace BravaVik {
 			ref string ResultMsg)
 		{
 
-			string ReqData = "";
+			string RespData = "";
 			string ErrorMessage = "";
 			bool TranResult = false;
 			StringWriter Contents = new StringWriter();
@@ -1204,11 +1204,11 @@ namespace BravaVik {
 			TransactionFile.Flush();
 			TransactionFile.Close();
 			Contents.Close();
-			if (ProcessTransaction(Contents.ToString(), ref ReqData, ref ErrorMessage))
+			if (ProcessTransaction(Contents.ToString(), ref RespData, ref ErrorMessage))
 			{
 				XmlDocument Doc = new XmlDocument();
 				Doc.XmlResolver = null;
-				Doc.LoadXml(ReqData);
+				Doc.LoadXml(RespData);
 
 				XmlNode RootNode = Doc.DocumentElement.FirstChild;
 				TranResult = GetElementText(RootNode, "RESULT_SUCCESS") == "T" ? true : false;
