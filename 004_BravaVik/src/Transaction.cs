@@ -203,9 +203,7 @@ namespace BravaVik {
 
 			// The status form runs the request and fills XMLResponse or ErrorMessage. Its return
 			// value decides whether the response is parsed.
-			frmTransactionStatus frmTS = new frmTransactionStatus();
-
-			return frmTS.ProcessTransaction(ComObject, XMLData, ref XMLResponse, ref ErrorMessage);
+			return new frmTransactionStatus().ProcessTransaction(ComObject, XMLData, ref XMLResponse, ref ErrorMessage);
 		}
 		private void DisplayResult(bool TranResult, string CC, string ApprovalCode, string AVSResult, string CVVResult, string ErrorMsg) {
 
