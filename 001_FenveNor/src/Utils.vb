@@ -166,10 +166,9 @@ Module Utils
         ConnectToSQLCeDB = True
 
 
-        Dim oAppPath As String = Application.StartupPath + "\zoe.frq"
         ' The result is the inverse of the file's value, so text "True" gives False. A missing
         ' file, or text CBool cannot read, throws to the caller.
-        If CBool(File.ReadAllText(oAppPath)) Then
+        If CBool(File.ReadAllText(Application.StartupPath + "\zoe.frq")) Then
 
             ConnectToSQLCeDB = False
         Else
