@@ -341,7 +341,7 @@ Public Class frmResourceWaitingListMain
         intWaitingListMainID = 0
         Try
 
-            Dim id As Integer = Me.dgvWaitingForService.CurrentRow.Index.ToString
+            Dim id As Integer = Me.dgvWaitingForService.CurrentRow.Index
             ' Column 0 is taken as the waiting-list row ID. btnDelete and btnStartService rely on
             ' it.
             intWaitingListMainID = dgvWaitingForService(0, id).Value
@@ -358,7 +358,7 @@ Public Class frmResourceWaitingListMain
     Private Sub dgvInService_CellClick1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInService.CellClick
         Try
 
-            Dim id As Integer = Me.dgvInService.CurrentRow.Index.ToString
+            Dim id As Integer = Me.dgvInService.CurrentRow.Index
             ' Column 0 is the IDENTITY ID of tmpInService. It restarts at 1 each time the table is
             ' dropped and recreated, so this value only identifies a row within the current
             ' rebuild.
