@@ -866,8 +866,7 @@ Public Class frmResourceApptsEdit
         Try
 
             ' Split string based on spaces.
-            Dim s1 As String = NameToParse
-            words = s1.Split(" ".ToCharArray)
+            words = NameToParse.Split(" ".ToCharArray)
 
             strFirstName = words(0)
             strLastName = words(1)

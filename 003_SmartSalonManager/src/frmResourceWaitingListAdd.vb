@@ -248,12 +248,11 @@ Public Class frmResourceWaitingListAdd
 
     Private Sub ParseName()
 
-        Dim strCustomerName As String = cmbCustomerName.Text
         Dim names() As String
 
         ' The split is on single spaces. "Ann Marie Lee" gives first "Ann" and last "Marie"; later
         ' words are dropped. "Ann  Lee" (two spaces) gives an empty last name.
-        names = strCustomerName.Split(" ".ToCharArray)
+        names = cmbCustomerName.Text.Split(" ".ToCharArray)
         strFirstName = names(0)
         If names.Length > 1 Then
             strLastName = names(1)

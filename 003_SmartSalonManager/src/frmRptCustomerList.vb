@@ -42,10 +42,7 @@ Public Class frmRptCustomerList
 
         ReportViewer1.Clear()
 
-        Dim CurrentImage As String = ""
-
-        CurrentImage = modPublicVars.strPublicLogo1
-        If (modUtils2.ValidateImage(CurrentImage) = False) Then
+        If (modUtils2.ValidateImage(modPublicVars.strPublicLogo1) = False) Then
             CreateBlankImage1()
         End If
 

@@ -10,7 +10,6 @@ Public Class frmRptCustomerNoShows
 
     Private Sub UpdateData()
         Dim BusinessName As String = GetStringSetting("SettingsMain", "BusinessName")
-        Dim strSQL As String
         ' Only rows with CustomerInService and Deleted both 0 count as no-shows. Picking 10 March
         ' through 12 March queries 10 March through 12 March, with BETWEEN including both ends.
         Dim strSQLSource As String = "select StartDate, StartTime, CustomerName, Service1Name from " & strPublicAppInitials & "AppointmentsMain " & _
@@ -23,9 +22,7 @@ Public Class frmRptCustomerNoShows
             '   Make connection
             conn = New SqlCeConnection(strPublicConnectionString)
             conn.Open()
-            'Set Sql select statement
-            strSQL = strSQLSource
-            cmdGetRecords = New SqlCeCommand(strSQL, conn)
+            cmdGetRecords = New SqlCeCommand(strSQLSource, conn)
             rdr = cmdGetRecords.ExecuteReader
             Do While rdr.Read
                 ' A NULL in any of these four columns makes CDate or CStr throw. The catch then

@@ -850,7 +850,6 @@ Public Class frmRptMultipleEmployeePayroll
     Private Function GetTotalMinutesWorked(ByVal EmployeeID As Integer, ByVal TransactionDate As DateTime) As Integer
         Dim intHoursWorked As Integer = 0
         Dim intMinutesWorked As Integer = 0
-        Dim intTotalMinutesWorked As Integer = 0
         Try
             Dim strSQL As String
             Dim cmd As SqlCeCommand
@@ -880,8 +879,7 @@ Public Class frmRptMultipleEmployeePayroll
             LogError(strPublicProcedureName & ": " & ex.Message & " ")
         End Try
         ' This runs after the Try, so after an error the sums read so far are still returned.
-        intTotalMinutesWorked = (intHoursWorked * 60) + intMinutesWorked
-        Return intTotalMinutesWorked
+        Return (intHoursWorked * 60) + intMinutesWorked
     End Function
 
     Private Sub SummarizeAndWriteToFinalDisplayTable()
