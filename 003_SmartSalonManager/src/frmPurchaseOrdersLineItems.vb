@@ -384,7 +384,7 @@ Public Class frmPurchaseOrdersLineItems
 
             ' Unit cost comes from the cost box as typed. dblCost from the last lookup goes to
             ' the Cost column separately.
-            Dim dblLaborPrice As Double = Val(txtCost.Text)
+            Dim dblSinglePrice As Double = Val(txtCost.Text)
 
             ' Total up line items on this work order...
             GetLineItemRecordCount(strSQL)
@@ -416,9 +416,9 @@ Public Class frmPurchaseOrdersLineItems
                 drow("PurchaseOrderID") = frmPurchaseOrdersMain.intPurchaseOrderID
                 drow("ItemCode") = (txtItemCode.Text)
                 drow("ItemName") = (cmbItemName.Text)      ' Description of part
-                drow("SinglePrice") = (dblLaborPrice)
+                drow("SinglePrice") = (dblSinglePrice)
                 ' Line total is unit cost times quantity: cost 12.50 and quantity 3 give 37.50.
-                drow("TotalPrice") = (dblLaborPrice * Val(txtQty.Text))
+                drow("TotalPrice") = (dblSinglePrice * Val(txtQty.Text))
                 drow("PartCondition") = (0)
                 ' Set by the last item lookup: True when no product matched.
                 drow("NoninventoriedPart") = booNonInventoriedPart    ' True the part is non-inventoried

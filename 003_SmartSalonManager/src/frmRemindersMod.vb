@@ -114,13 +114,13 @@ Public Class frmRemindersMod
     End Sub
     Private Sub WriteData()
         Dim intRepeat As Integer = 0
-        Dim intCustomerEmployeeID As Integer = 0
+        Dim intCustomerReminder As Integer = 0
         ' This local hides the strReminderType field. The stored values are "Popup" and "Text
         ' Message", the same strings ReadData compares against.
         Dim strReminderType As String
         If radReminderForClient.Checked Then
             ' 1 marks a client reminder and 0 an employee reminder.
-            intCustomerEmployeeID = 1
+            intCustomerReminder = 1
         End If
 
         If radReminderTypePopup.Checked Then
@@ -137,7 +137,7 @@ Public Class frmRemindersMod
         strSQL = strSQL & "StartTime='" & cmbStartTime.Text.Replace("'", "''") & "', "
         strSQL = strSQL & "CustomerEmployeeID=" & intClientEmployeeID & ", "
         strSQL = strSQL & "ReminderNotes='" & txtNotes.Text.Replace("'", "''") & "', "
-        strSQL = strSQL & "CustomerReminder=" & intCustomerEmployeeID & " "
+        strSQL = strSQL & "CustomerReminder=" & intCustomerReminder & " "
         strSQL = strSQL & "where ID=" & intReminderID
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod.Name)
         ' A new reminder gets one undismissed RemindersItems row linked by RemindersMainID.

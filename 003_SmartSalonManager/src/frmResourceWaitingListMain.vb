@@ -341,10 +341,10 @@ Public Class frmResourceWaitingListMain
         intWaitingListMainID = 0
         Try
 
-            Dim id As Integer = Me.dgvWaitingForService.CurrentRow.Index
+            Dim intRowIndex As Integer = Me.dgvWaitingForService.CurrentRow.Index
             ' Column 0 is taken as the waiting-list row ID. btnDelete and btnStartService rely on
             ' it.
-            intWaitingListMainID = dgvWaitingForService(0, id).Value
+            intWaitingListMainID = dgvWaitingForService(0, intRowIndex).Value
 
         Catch ex As Exception
             intWaitingListMainID = 0
@@ -358,11 +358,11 @@ Public Class frmResourceWaitingListMain
     Private Sub dgvInService_CellClick1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInService.CellClick
         Try
 
-            Dim id As Integer = Me.dgvInService.CurrentRow.Index
+            Dim intRowIndex As Integer = Me.dgvInService.CurrentRow.Index
             ' Column 0 is the IDENTITY ID of tmpInService. It restarts at 1 each time the table is
             ' dropped and recreated, so this value only identifies a row within the current
             ' rebuild.
-            intInServiceID = dgvInService(0, id).Value
+            intInServiceID = dgvInService(0, intRowIndex).Value
 
         Catch ex As Exception
             intInServiceID = 0

@@ -14,14 +14,14 @@ Public Class frmRptCustomerList
     ''' </summary>
     Private Sub CreateBlankImage1()
         Dim tmpImage As Bitmap = New Bitmap(230, 180)
-        Dim tmpImage1 As Graphics = Graphics.FromImage(tmpImage)
+        Dim tmpGraphics As Graphics = Graphics.FromImage(tmpImage)
         Dim drawBrushF As SolidBrush = New SolidBrush(Color.Red)
         Dim drawBrushG As SolidBrush = New SolidBrush(Color.Blue)
         Dim drawBrushH As SolidBrush = New SolidBrush(Color.Green)
         Dim drawBackground As SolidBrush = New SolidBrush(Color.White)
         Dim tmpPen As New Pen(Color.Black, 2)
         ' Fill the background.
-        tmpImage1.FillRectangle(drawBackground, 0, 0, 230, 180)
+        tmpGraphics.FillRectangle(drawBackground, 0, 0, 230, 180)
         ' The report reads this fixed path back through the Logo1 column, so it must match the
         ' path used in UpdateData.
         tmpImage.Save("c:\CalvaTor\tmpLogo1.bmp")
@@ -30,7 +30,7 @@ Public Class frmRptCustomerList
         drawBrushH.Dispose()
         drawBrushG.Dispose()
         drawBrushF.Dispose()
-        tmpImage1.Dispose()
+        tmpGraphics.Dispose()
         tmpImage.Dispose()
 
         ' This tells UpdateData to store the blank image's path instead of strPublicLogo1; it must

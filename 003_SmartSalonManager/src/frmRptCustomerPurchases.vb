@@ -27,7 +27,7 @@ Public Class frmRptCustomerPurchases
         Dim objBitmap As Bitmap
         objBitmap = New Bitmap(230, 180)
         objGraphics = Graphics.FromImage(objBitmap)
-        Dim Blackbrush As Drawing.SolidBrush = New Drawing.SolidBrush(Color.Red)
+        Dim Redbrush As Drawing.SolidBrush = New Drawing.SolidBrush(Color.Red)
         objBrush1 = New Drawing.SolidBrush(Color.Blue)
         objBrush2 = New Drawing.SolidBrush(Color.Green)
         Dim Whitebrush As Drawing.SolidBrush = New Drawing.SolidBrush(Color.White)

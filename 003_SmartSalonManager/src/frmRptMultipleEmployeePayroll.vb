@@ -246,7 +246,7 @@ Public Class frmRptMultipleEmployeePayroll
         End Try
     End Sub
     Private Function GetDailyOvertimeMinutes(ByVal EmployeeID As Integer) As Integer
-        Dim dblOvertimeMinutes As Integer
+        Dim intMinutes As Integer
         Dim dblTotalOvertimeMinutes As Double
         Dim dtmStartDate As DateTime = dtFrom.Value
         Dim dtmEndDate As DateTime = dtTo.Value
@@ -268,10 +268,10 @@ Public Class frmRptMultipleEmployeePayroll
             dr = cmd.ExecuteReader
 
             Do While dr.Read = True
-                dblOvertimeMinutes = GetDailyOvertimeMinutes2(dr.Item("WorkDate"), dr.Item("EmployeeID"))
+                intMinutes = GetDailyOvertimeMinutes2(dr.Item("WorkDate"), dr.Item("EmployeeID"))
                 'Test to see if overtime minutes exceeds settings for overtime
-                If dblOvertimeMinutes > (intPublicDailyWeeklyOvertimeHours * 60) Then
-                    dblTotalOvertimeMinutes += dblOvertimeMinutes - (intPublicDailyWeeklyOvertimeHours * 60)
+                If intMinutes > (intPublicDailyWeeklyOvertimeHours * 60) Then
+                    dblTotalOvertimeMinutes += intMinutes - (intPublicDailyWeeklyOvertimeHours * 60)
                 End If
 
             Loop
