@@ -686,7 +686,7 @@ Public Class frmPurchaseOrdersLineItems
         Try
             ' Window style 2 opens the calculator minimized with focus. If calc.exe cannot be
             ' started the message is shown instead.
-            Shell("calc.exe", 2)
+            Shell("calc.exe", AppWinStyle.MinimizedFocus)
         Catch Exception As Exception
             MsgBox("Windows Calculator not found.")
             Exit Sub

@@ -486,7 +486,7 @@ Public Class frmResourceApptsEdit
         End If
 
         If frmResourceApptsMain.intCustomerIDAdd = 0 Then
-            strMsg = "Client " & cmbCustomerName.Text & " not found.  Add?" & Chr(13) & Chr(10)
+            strMsg = "Client " & cmbCustomerName.Text & " not found.  Add?" & vbCrLf
             Dim response As DialogResult
             response = MessageBox.Show(strMsg, "", MessageBoxButtons.YesNo)
             If response = DialogResult.Yes Then
