@@ -21,7 +21,7 @@ Partial Public Class frmApptsMain
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
     End Sub
     Private Sub WriteOrdersItemRecord(ByVal OrderID As Integer, ByVal ItemCode As String, ByVal ItemName As String, ByVal ItemType As String, _
-                                      ByVal dblglePrice As Double, _
+                                      ByVal SinglePrice As Double, _
                                       ByVal TotalPrice As Double, ByVal Tax1 As Double, ByVal tax2 As Double, ByVal Qty As Integer, _
                                       ByVal Cost As Double, ByVal ApptID As Integer, ByVal OrderClosed As Integer)
 
@@ -68,7 +68,7 @@ Partial Public Class frmApptsMain
     End Sub
 
     Private Sub Schedule1_AfterAppointmentAdd(ByVal sender As System.Object, ByVal e As Gravitybox.Objects.EventArgs.AfterBaseObjectEventArgs)
-        If booWritedblgleAppt Then
+        If booWriteSingleAppt Then
 
         End If
 
@@ -164,7 +164,7 @@ Partial Public Class frmApptsMain
 
 
     Private Sub Schedule1_AfterAppointmentAdd_1(ByVal sender As System.Object, ByVal e As Gravitybox.Objects.EventArgs.AfterBaseObjectEventArgs) Handles Schedule1.AfterAppointmentAdd
-        If booWritedblgleAppt Then
+        If booWriteSingleAppt Then
 
         End If
 
@@ -454,7 +454,7 @@ Partial Public Class frmApptsMain
 
         strRefID = e.BaseObject.Key.ToString
 
-        Dim intCellColor, intCustomerArrived, intDeletedincludereminder, intEmailReminder As Integer
+        Dim intCellColor, intCustomerArrived, intDeleted, intEmailReminder As Integer
         Dim intNoShow, intCheckedOut, intCustomerInService As Integer
         Dim intService1ID, intService2ID, intService3ID As Integer
         Dim intService4ID, intService5ID, intTicketed, intWaitingListID As Integer
@@ -488,9 +488,9 @@ Partial Public Class frmApptsMain
                     intCustomerArrived = 0
                 End If
                 If rs("Deleted") = True Then
-                    intDeletedincludereminder = 1
+                    intDeleted = 1
                 Else
-                    intDeletedincludereminder = 0
+                    intDeleted = 0
                 End If
                 If rs("SentReminderEmail") = True Then
                     intEmailReminder = 1
@@ -563,7 +563,7 @@ Partial Public Class frmApptsMain
         ' right slot.
         InsertApptRecord(True, dtStartDate, dtStartTime, intCustomerID, strCustomerName, _
                         strRoomMoveTo, intEmployeeID, strPhone, intCellColor, intLength, _
-                        intCustomerArrived, strApptType, intDeletedincludereminder, intEmailReminder, _
+                        intCustomerArrived, strApptType, intDeleted, intEmailReminder, _
                         strRefID, intServiceCategory1ID, dtStartDate, intService1ID, strService1Name, intService2ID, strService2Name, _
                         intService3ID, strService3Name, intService4ID, strService4Name, _
                         intService5ID, strService5Name, intTicketed, intNoShow, intCheckedOut, _

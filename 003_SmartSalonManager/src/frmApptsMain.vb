@@ -43,7 +43,7 @@ Partial Public Class frmApptsMain
     Public booLoadAddForm As Boolean
     Public booFromSchedTimeEdit As Boolean
     Public booFromLoadSchedule As Boolean
-    Public booWritedblgleAppt As Boolean
+    Public booWriteSingleAppt As Boolean
     Private booCalendarClicked As Boolean
     Public strService1NameAdd As String
     Public strService2NameAdd As String
