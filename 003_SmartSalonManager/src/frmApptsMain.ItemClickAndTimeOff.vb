@@ -11,31 +11,31 @@ Partial Public Class frmApptsMain
         ' query fails.
         GetCustomerPhone = ""
         Try
-            Dim strPhone As String
-            Dim objAppIDCmd As SqlCeCommand
-            Dim dbAppIDCon As SqlCeConnection
-            Dim dbAppIDReader As SqlCeDataReader
+            Dim strSQL As String
+            Dim objCmd As SqlCeCommand
+            Dim dbCon As SqlCeConnection
+            Dim dbReader As SqlCeDataReader
 
             ' CustomerID is an Integer, so only digits can be concatenated into the query.
-            strPhone = "select ContactPhone, HomePhone, WorkPhone from CustomersMain where ID=" & CustomerID
-            dbAppIDCon = New SqlCeConnection(strPublicConnectionString)
-            dbAppIDCon.Open()
-            objAppIDCmd = New SqlCeCommand(strPhone, dbAppIDCon)
-            dbAppIDReader = objAppIDCmd.ExecuteReader
-            If dbAppIDReader.Read Then
+            strSQL = "select ContactPhone, HomePhone, WorkPhone from CustomersMain where ID=" & CustomerID
+            dbCon = New SqlCeConnection(strPublicConnectionString)
+            dbCon.Open()
+            objCmd = New SqlCeCommand(strSQL, dbCon)
+            dbReader = objCmd.ExecuteReader
+            If dbReader.Read Then
                 ' Prepending "" turns a DBNull column into an empty string, so a null phone falls
                 ' through to the next one. The order of preference is ContactPhone, then
                 ' HomePhone, then WorkPhone.
-                If "" & dbAppIDReader.Item("ContactPhone") <> "" Then
-                    GetCustomerPhone = "" & dbAppIDReader.Item("ContactPhone")
-                ElseIf "" & dbAppIDReader.Item("HomePhone") <> "" Then
-                    GetCustomerPhone = "" & dbAppIDReader.Item("HomePhone")
-                ElseIf "" & dbAppIDReader.Item("WorkPhone") <> "" Then
-                    GetCustomerPhone = "" & dbAppIDReader.Item("WorkPhone")
+                If "" & dbReader.Item("ContactPhone") <> "" Then
+                    GetCustomerPhone = "" & dbReader.Item("ContactPhone")
+                ElseIf "" & dbReader.Item("HomePhone") <> "" Then
+                    GetCustomerPhone = "" & dbReader.Item("HomePhone")
+                ElseIf "" & dbReader.Item("WorkPhone") <> "" Then
+                    GetCustomerPhone = "" & dbReader.Item("WorkPhone")
                 End If
             End If
-            dbAppIDReader.Close()
-            dbAppIDCon.Close()
+            dbReader.Close()
+            dbCon.Close()
         Catch ex As Exception
             ' The method name is stored in strPublicProcedureName before logging, so the shared
             ' value names this function.
@@ -48,14 +48,14 @@ Partial Public Class frmApptsMain
             Dim objAppIDCmd As SqlCeCommand
             Dim dbAppIDCon As SqlCeConnection
             Dim dbAppIDReader As SqlCeDataReader
-            Dim strAppID As String
+            Dim strSQL As String
 
-            strAppID = "select ImageNameMain from CustomersMain where ID=" & intCustomerIDClicked _
+            strSQL = "select ImageNameMain from CustomersMain where ID=" & intCustomerIDClicked _
                     & " and AppID LIKE @AppID"
 
             dbAppIDCon = New SqlCeConnection(strPublicConnectionString)
             dbAppIDCon.Open()
-            objAppIDCmd = New SqlCeCommand(strAppID, dbAppIDCon)
+            objAppIDCmd = New SqlCeCommand(strSQL, dbAppIDCon)
             objAppIDCmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             dbAppIDReader = objAppIDCmd.ExecuteReader
             If dbAppIDReader.Read Then
