@@ -7,7 +7,7 @@ Partial Public Class frmSalesTicketsLineItems
     Inherits System.Windows.Forms.Form
 
     Dim strSQL As String
-    Dim strSelectedItemID As String
+    Dim strSelectedItemCode As String
     Private drow As DataRow
 
     ''' <summary>
@@ -288,7 +288,7 @@ Partial Public Class frmSalesTicketsLineItems
         ' hand writes 12. CDbl throws on empty or non-numeric txtQty, and nothing here catches it.
         strSQL = strSQL & "Quantity=Quantity+" & (CDbl(txtQty.Text) + intProductQty) & " "
         ' Quotes in the selected item code are doubled so the value stays inside the SQL literal.
-        strSQL = strSQL & "where ItemType='Products' and ItemCode='" & Replace(strSelectedItemID, "'", "''") & "'"
+        strSQL = strSQL & "where ItemType='Products' and ItemCode='" & Replace(strSelectedItemCode, "'", "''") & "'"
         RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod().Name)
     End Sub
 End Class

@@ -54,7 +54,7 @@ Partial Public Class frmSalesTicketsLineItems
         InitializeComponent()
     End Sub
 
-    Private Sub frmOrdersLineItems_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmSalesTicketsLineItems_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' The ticket totals are recalculated on every close, however the window was closed.
         frmSalesTicketsMod.SumEverything()
@@ -65,7 +65,7 @@ Partial Public Class frmSalesTicketsLineItems
 
     End Sub
 
-    Private Sub frmOrdersLineItems_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSalesTicketsLineItems_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         CancelButton = btnClose 'Pressing the ESC key executes this button.
         booInitialLoad = True   'We are just getting this form loaded.  This variable just keeps a procedure from getting called at the wrong time.
@@ -394,7 +394,7 @@ Partial Public Class frmSalesTicketsLineItems
         If e.RowIndex < 0 Then Exit Sub
         Dim row As DataGridViewRow = DataGridView1.Rows(e.RowIndex)
         intCurrentRowDBID = Val("" & row.Cells(0).Value)
-        strSelectedItemID = "" & row.Cells(3).Value
+        strSelectedItemCode = "" & row.Cells(3).Value
         txtQty.Text = CStr(Val("" & row.Cells(10).Value))
     End Sub
 
