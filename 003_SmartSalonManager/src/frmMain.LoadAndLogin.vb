@@ -133,11 +133,11 @@ Partial Public Class frmMain
 
     Private Sub ValidateLogin()
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
-        Dim strstuff As Object
+        Dim strValidateLogin As Object
         ' Only the decrypted value "validateloginyes" turns on the login dialog. Any other value,
         ' including a missing setting, keeps the session as melraVio with no menu restriction.
-        strstuff = Dcrypt(GetStringSetting("Settings" & strPublicAppInitials, "ValidateLogin"))
-        If strstuff = "validateloginyes" Then
+        strValidateLogin = Dcrypt(GetStringSetting("Settings" & strPublicAppInitials, "ValidateLogin"))
+        If strValidateLogin = "validateloginyes" Then
             strPublicLoginID = "melraVio"
             booPublicValidateLogin = True
             frmToolsLogin.ShowDialog()
