@@ -198,11 +198,11 @@ Partial Public Class frmApptsMain
     Private Sub SetupView()
         ' Any other strViewType leaves the current ViewMode unchanged.
         If strViewType = "DayView" Then
-            Schedule1.ViewMode = CType(8, Gravitybox.Controls.Schedule.ViewModeConstants)
+            Schedule1.ViewMode = Gravitybox.Controls.Schedule.ViewModeConstants.Day
         ElseIf strViewType = "WeekView" Then
-            Schedule1.ViewMode = CType(17, Gravitybox.Controls.Schedule.ViewModeConstants)
+            Schedule1.ViewMode = Gravitybox.Controls.Schedule.ViewModeConstants.Week
         ElseIf strViewType = "MonthView" Then
-            Schedule1.ViewMode = CType(18, Gravitybox.Controls.Schedule.ViewModeConstants)
+            Schedule1.ViewMode = Gravitybox.Controls.Schedule.ViewModeConstants.Month
         End If
     End Sub
 
