@@ -25,7 +25,7 @@ Partial Public Class frmMain
         Dim strMsg As String
         Dim rtnVal As DialogResult
 
-        strMsg = "Reindex Appointments?" & ChrW(13) & ChrW(10) & "(Do this only under the direction of Technical Support)"
+        strMsg = "Reindex Appointments?" & vbCrLf & "(Do this only under the direction of Technical Support)"
         rtnVal = MessageBox.Show(strMsg, "", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
         If rtnVal.Equals(System.Windows.Forms.DialogResult.Yes) Then
 
@@ -59,7 +59,7 @@ Partial Public Class frmMain
                 ' failure, including one part-way through the rows.
                 strPublicProcedureName = MethodBase.GetCurrentMethod.Name()
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
-                MsgBox("Reindexing did not complete." & ChrW(13) & ChrW(10) & ex.Message)
+                MsgBox("Reindexing did not complete." & vbCrLf & ex.Message)
                 Exit Sub
             Finally
                 If sqlRd IsNot Nothing Then sqlRd.Close()
@@ -78,7 +78,7 @@ Partial Public Class frmMain
         ' When reminders are turned off in Settings, shows the message and never opens the
         ' reminders dialog.
         If booPublicEnableReminders = False Then
-            MsgBox("Reminders is disabled." & ChrW(13) & ChrW(10) & "Enable them in Settings.")
+            MsgBox("Reminders is disabled." & vbCrLf & "Enable them in Settings.")
             Exit Sub
         End If
 
@@ -118,7 +118,7 @@ Partial Public Class frmMain
                     Dim strMsg As String
                     Dim rtnVal As DialogResult
 
-                    strMsg = "No Resources found." & ChrW(13) & ChrW(10) & "Create Resource?"
+                    strMsg = "No Resources found." & vbCrLf & "Create Resource?"
                     rtnVal = MessageBox.Show(strMsg, "", MessageBoxButtons.YesNo)
                     If rtnVal.Equals(System.Windows.Forms.DialogResult.Yes) Then
                         frmResourceApptsQuickAdd.ShowDialog()
