@@ -425,7 +425,7 @@ Partial Public Class frmSalesTicketsLineItems
 
     Private Sub btnCalculator_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCalculator.Click
         Try
-            Shell("calc.exe", 2)
+            Shell("calc.exe", AppWinStyle.MinimizedFocus)
         Catch ex As Exception
             MsgBox("Windows Calculator not found.")
         End Try
