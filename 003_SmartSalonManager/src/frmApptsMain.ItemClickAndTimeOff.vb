@@ -482,7 +482,7 @@ Partial Public Class frmApptsMain
                 If Not IsDBNull(dbReader.Item("Color")) Then
                     intCellColor = dbReader.Item("Color")
                 Else
-                    intCellColor = CInt(0)
+                    intCellColor = 0
                 End If
             End If
             dbReader.Close()

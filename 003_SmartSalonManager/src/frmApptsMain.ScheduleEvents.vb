@@ -129,7 +129,7 @@ Partial Public Class frmApptsMain
             intApptIndex = Schedule1.AppointmentCollection.IndexOf(ap)
             strRoom = e.Appointment.Room.ToString
             dtStartTime = e.Appointment.StartTime.ToString
-            intLength = e.Appointment.Length.ToString
+            intLength = e.Appointment.Length
             strRefID = e.Appointment.Key.ToString
             PopulateServiceBox()
         End If
@@ -228,7 +228,7 @@ Partial Public Class frmApptsMain
 
             strRoom = Schedule1.AppointmentCollection.Item(intApptIndex).Room.ToString
             dtStartTime = Schedule1.AppointmentCollection.Item(intApptIndex).StartTime.ToString
-            intLength = Schedule1.AppointmentCollection.Item(intApptIndex).Length.ToString
+            intLength = Schedule1.AppointmentCollection.Item(intApptIndex).Length
 
             strButtonClicked = "Add"
             frmApptsEdit.ShowDialog()
@@ -418,7 +418,7 @@ Partial Public Class frmApptsMain
         If strViewType <> "DayView" Then Exit Sub
         strRefID = e.Appointment.Key.ToString
         dtStartTime = e.StartTime.ToString
-        intLength = e.Length.ToString
+        intLength = e.Length
     End Sub
 
     Private Sub Schedule1_AfterAppointmentResize_1(ByVal sender As System.Object, ByVal e As Gravitybox.Objects.EventArgs.BeforeBaseObjectEventArgs) Handles Schedule1.AfterAppointmentResize
