@@ -254,7 +254,6 @@ Partial Public Class frmApptsMain
         Dim MyRoom As Gravitybox.Objects.Room
         Dim r As Integer = 0
         Dim t As Integer
-        Dim AreaIndex As Integer
 
         Try
             strSQL = "select ID, FullName, " & strDayName & "StartTime as StartTime, " _
@@ -274,8 +273,7 @@ Partial Public Class frmApptsMain
                 t = CInt(DateDiff(DateInterval.Minute, dbReader.Item("StartTime"), dbReader.Item("EndTime")))
                 r = Val(dbReader.Item("NotebookSortOrder" & strPublicAppInitials)) - 1
                 MyRoom = Schedule1.RoomCollection(r)
-                AreaIndex = intColoredAreaCollection
-                Schedule1.ColoredAreaCollection.Add(AreaIndex, Color.White, dbReader.Item("StartTime"), t, MyRoom)
+                Schedule1.ColoredAreaCollection.Add(intColoredAreaCollection, Color.White, dbReader.Item("StartTime"), t, MyRoom)
                 intColoredAreaCollection = intColoredAreaCollection + 1
             Loop
             dbReader.Close()
@@ -297,7 +295,6 @@ Partial Public Class frmApptsMain
         Dim MyRoom As Gravitybox.Objects.Room
         Dim r As Integer = 0
         Dim t As Integer
-        Dim AreaIndex As Integer
 
         Try
             strSQL = "select ID, FullName, " & strDayName & "StartTime as StartTime, " _
@@ -318,10 +315,9 @@ Partial Public Class frmApptsMain
                 t = CInt(DateDiff(DateInterval.Minute, Schedule1.StartTime, dbReader.Item("StartTime")))
                 r = Val(dbReader.Item("NotebookSortOrder" & strPublicAppInitials)) - 1
                 MyRoom = Schedule1.RoomCollection(r)
-                AreaIndex = intColoredAreaCollection
                 ' Skipped when the employee starts at the grid's first slot, where t would be 0.
                 If Schedule1.StartTime <> dbReader.Item(strDayName & "StartTime") Then
-                    Schedule1.ColoredAreaCollection.Add(AreaIndex, Color.LightGray, Schedule1.StartTime, t, MyRoom)
+                    Schedule1.ColoredAreaCollection.Add(intColoredAreaCollection, Color.LightGray, Schedule1.StartTime, t, MyRoom)
                     intColoredAreaCollection = intColoredAreaCollection + 1
                 End If
             Loop
@@ -333,9 +329,7 @@ Partial Public Class frmApptsMain
         End Try
 
         Try
-            Dim MyEndTime As Date
-            MyEndTime = Schedule1.StartTime
-            Dim dtEndTime As Date = MyEndTime.AddHours(Schedule1.DayLength)
+            Dim dtEndTime As Date = Schedule1.StartTime.AddHours(Schedule1.DayLength)
             strSQL = "select ID, FullName, " & strDayName & "StartTime as StartTime, " _
                     & strDayName & "EndTime as EndTime, " & strDayName & "Work, NotebookSortOrder" _
                     & strPublicAppInitials _
@@ -350,9 +344,8 @@ Partial Public Class frmApptsMain
                 r = Val(dbReader.Item("NotebookSortOrder" & strPublicAppInitials)) - 1
                 MyRoom = Schedule1.RoomCollection(r)
                 t = CInt(DateDiff(DateInterval.Minute, dtEndTime, DateAdd("h", 15, dbReader.Item("StartTime"))))
-                AreaIndex = intColoredAreaCollection
 
-                Schedule1.ColoredAreaCollection.Add(AreaIndex, Color.LightGray, dbReader.Item("EndTime"), t, MyRoom)
+                Schedule1.ColoredAreaCollection.Add(intColoredAreaCollection, Color.LightGray, dbReader.Item("EndTime"), t, MyRoom)
                 intColoredAreaCollection = intColoredAreaCollection + 1
             Loop
             dbReader.Close()
@@ -373,12 +366,10 @@ Partial Public Class frmApptsMain
         Dim objCmd As SqlCeCommand
         Dim dbCon As SqlCeConnection
         Dim dbReader As SqlCeDataReader
-        Dim MyEndTime As Date
         Dim dtEndTime As Date
 
         Try
-            MyEndTime = Schedule1.StartTime
-            dtEndTime = MyEndTime.AddHours(Schedule1.DayLength)
+            dtEndTime = Schedule1.StartTime.AddHours(Schedule1.DayLength)
             strSQL = "select ID, " & strDayName & "StartTime from EmployeesMain where " _
                     & strDayName & "Work=1 and FullName=@FullName" _
                     & " AND AppID LIKE @AppID"
