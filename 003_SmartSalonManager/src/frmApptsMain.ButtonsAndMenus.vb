@@ -434,7 +434,6 @@ Partial Public Class frmApptsMain
     End Sub
 
     Private Sub MenuStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MenuStrip1.ItemClicked
-        Dim i As Integer
     End Sub
 
     Private Sub chkAutoFit_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

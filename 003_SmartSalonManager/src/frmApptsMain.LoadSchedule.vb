@@ -116,7 +116,6 @@ Partial Public Class frmApptsMain
             Try
                 Dim strSql As String = "select * from " + strPublicAppInitials + _
                 "AppointmentsMain where StartDate = @StartDate and Deleted =0"
-                Dim c As New DBGetSet
 
                 Using myConnection As New SqlCeConnection(strPublicConnectionString)
                 myConnection.Open()
@@ -144,9 +143,6 @@ Partial Public Class frmApptsMain
                         ParseTime(objAppointmentReader("StartTime")), _
                         CInt(objAppointmentReader("Length")), _
                                               intApptIndex)
-
-                    Dim strTmp As String
-                    strTmp = objAppointmentReader("Service1Name") & vbCrLf
 
                     app.Subject = "" & objAppointmentReader("ServiceDescription")
 
@@ -208,9 +204,6 @@ Partial Public Class frmApptsMain
                         ParseTime(objAppointmentReader("StartTime")), _
                         CInt(objAppointmentReader("Length")), _
                             intApptIndex)
-
-                    Dim strTmp As String
-                    strTmp = objAppointmentReader("Service1Name") & vbCrLf
 
                     app.Subject = "" & objAppointmentReader("ServiceDescription")
 

@@ -9,7 +9,6 @@ Partial Public Class frmApptsMain
 
         Try 'Get employees   
             Dim SQLString As String = "select * from EmployeesMain where AppID LIKE '%" & strPublicAppID & "%' and IncludeInApptNotebook" & strPublicAppInitials & "=1 order by LastName"
-            Dim DBGetSet As New DBGetSet()
 
             Dim myconnection5 As New SqlCeConnection(strPublicConnectionString)
             myconnection5.Open()
