@@ -39,7 +39,7 @@ Public Class frmRptProductSales
             cmdToExecute = New SqlCeCommand(strSQL, cnnToDatabase)
             ' BETWEEN includes both ends, and the picker value keeps its time of day. Picking the
             ' 10th at 14:00 gives a start bound of the 9th at 14:00.
-            cmdToExecute.Parameters.AddWithValue("@StartDate", CDate(dtStartDate.Value).AddDays(-1))
+            cmdToExecute.Parameters.AddWithValue("@StartDate", dtStartDate.Value.AddDays(-1))
             cmdToExecute.Parameters.AddWithValue("@EndDate", dtEndDate.Value)
             adoReader = cmdToExecute.ExecuteReader
 

@@ -1121,8 +1121,8 @@ Public Class frmSalesTicketsCheckOut
             Do While dr.Read
                 Dim strItemCode As String = "" & dr("ItemCode")
                 Dim strItemName As String = "" & dr("ItemName")
-                If strItemCode.Length > 4 Then strItemCode = CStr("" & dr("ItemCode")).Substring(0, 4)
-                If strItemName.Length > 16 Then strItemName = CStr("" & dr("ItemName")).Substring(0, 16)
+                If strItemCode.Length > 4 Then strItemCode = ("" & dr("ItemCode")).Substring(0, 4)
+                If strItemName.Length > 16 Then strItemName = ("" & dr("ItemName")).Substring(0, 16)
                 strReceipt = strReceipt & strItemCode & vbTab & strItemName & vbTab & FormatReceiptNumbers(dr("TotalPrice")) & vbCrLf
             Loop
             dr.Close()

@@ -287,7 +287,7 @@ Public Class frmSalesTicketsMain
         Try
             ' With an empty grid CurrentRow is Nothing and the catch resets the ID to 0, which
             ' makes Edit, Delete and double-click do nothing.
-            intCurrentRowIndex = CInt(DataGridView1.CurrentRow.Index.ToString)
+            intCurrentRowIndex = DataGridView1.CurrentRow.Index
             intCurrentRowDBID = CInt(DataGridView1.Item(0, intCurrentRowIndex).Value)
             intSalesTicketsMainID = intCurrentRowDBID
         Catch ex As Exception
