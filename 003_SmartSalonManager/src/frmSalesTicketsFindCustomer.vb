@@ -118,10 +118,9 @@ Public Class frmSalesTicketsFindCustomer
     Private Sub ParseName()
         Try
             'Splitting the strName and setting properties in class
-            Dim catNameparts As String = cmbFind.Text
             ' Split is on the first space: "Ann Lee" gives Ann and Lee; "Ann Marie Lee" gives
             ' Ann and Marie Lee; a single word gives an empty last name.
-            Dim CatNames() As String = catNameparts.Split(" ".ToCharArray, 2)
+            Dim CatNames() As String = cmbFind.Text.Split(" ".ToCharArray, 2)
 
             strFirstname = CatNames(0)
             strLastName = If(CatNames.Length > 1, Trim(CatNames(1)), "")

@@ -94,8 +94,7 @@ Public Class frmSalesTicketsMain
 
         Catch ex As Exception
             ' Log lines take the form form name, procedure name, message.
-            Dim strErrorLog As String = Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " "
-            LogError(strErrorLog)
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
 
     End Sub
@@ -137,8 +136,7 @@ Public Class frmSalesTicketsMain
             PauseTime(0)
 
         Catch ex As Exception
-            Dim strErrorLog As String = Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " "
-            LogError(strErrorLog)
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
 
     End Sub
@@ -333,8 +331,7 @@ Public Class frmSalesTicketsMain
             cn.Close()
 
         Catch ex As Exception
-            Dim strErrorLog As String = Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " "
-            LogError(strErrorLog)
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
 
     End Sub
@@ -480,8 +477,7 @@ Public Class frmSalesTicketsMain
             cn.Close()
 
         Catch ex As Exception
-            Dim strErrorLog As String = Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " "
-            LogError(strErrorLog)
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
 
         Return intOrderID
@@ -512,8 +508,7 @@ Public Class frmSalesTicketsMain
             cn.Close()
 
         Catch ex As Exception
-            Dim strErrorLog As String = Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " "
-            LogError(strErrorLog)
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
 
         Return intSalesID
@@ -564,8 +559,7 @@ Public Class frmSalesTicketsMain
             dr.Close()
             cn.Close()
         Catch ex As Exception
-            Dim strErrorLog As String = Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " "
-            LogError(strErrorLog)
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         Finally
             If dr IsNot Nothing Then dr.Close()
             If cn IsNot Nothing Then cn.Close()

@@ -1004,9 +1004,7 @@ Public Class frmSalesTicketsReturnCheckOut
     End Sub
 
     Private Function MakeNegative(ByVal Number As Double) As Object
-        Dim dblReturn As Object = 0
-        dblReturn = Number - (Number * 2)
-        Return dblReturn
+        Return Number - (Number * 2)
     End Function
 
     Private Sub radCreditCard_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radCreditCard.CheckedChanged

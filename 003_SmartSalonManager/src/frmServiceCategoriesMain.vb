@@ -196,8 +196,7 @@ Public Class frmServiceCategoriesMain
         Dim resp1 As DialogResult
         ' The prompt shows the list's current text, which is the name stored alongside
         ' intCategoryID.
-        Dim winresp1 As String = "Delete Client " & ListBox1.Text & "?" & vbCrLf
-        resp1 = MessageBox.Show(winresp1, "", MessageBoxButtons.YesNo)
+        resp1 = MessageBox.Show("Delete Client " & ListBox1.Text & "?" & vbCrLf, "", MessageBoxButtons.YesNo)
 
         If resp1.Equals(DialogResult.Yes) Then
             ' intCategoryID is an Integer, so the concatenated text is only digits and a sign.

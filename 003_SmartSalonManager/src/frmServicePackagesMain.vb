@@ -149,8 +149,7 @@ Public Class frmServicePackagesMain
         End If
         strButtonClicked = "Delete"
 
-        Dim strMsg As String = "Delete Package " & ListBox1.Text & "?" & vbNewLine
-        Dim result As DialogResult = MessageBox.Show(strMsg, "", _
+        Dim result As DialogResult = MessageBox.Show("Delete Package " & ListBox1.Text & "?" & vbNewLine, "", _
                           MessageBoxButtons.YesNo)
 
         If result.Equals(System.Windows.Forms.DialogResult.Yes) Then
