@@ -92,7 +92,7 @@ Public Class frmRptReturn
         Dim bmp As New Bitmap(230, 180)
         Dim gr As Graphics = Graphics.FromImage(bmp)
         Dim vermillionBrush As New SolidBrush(Color.Red)
-        Dim yellowBrush As New SolidBrush(Color.Blue)
+        Dim blueBrush As New SolidBrush(Color.Blue)
         Dim greenBrush As New SolidBrush(Color.Green)
         Dim whiteBrush As New SolidBrush(Color.White)
         Dim pen As New Pen(Color.Black, 2)
@@ -104,7 +104,7 @@ Public Class frmRptReturn
         pen.Dispose()
         whiteBrush.Dispose()
         greenBrush.Dispose()
-        yellowBrush.Dispose()
+        blueBrush.Dispose()
         vermillionBrush.Dispose()
         gr.Dispose()
         bmp.Dispose()
@@ -115,7 +115,7 @@ Public Class frmRptReturn
         Dim bmp As New Bitmap(230, 180)
         Dim gr As Graphics = Graphics.FromImage(bmp)
         Dim vermillionBrush As New SolidBrush(Color.Red)
-        Dim yellowBrush As New SolidBrush(Color.Blue)
+        Dim blueBrush As New SolidBrush(Color.Blue)
         Dim greenBrush As New SolidBrush(Color.Green)
         Dim whiteBrush As New SolidBrush(Color.White)
         Dim pen As New Pen(Color.Black, 2)
@@ -127,7 +127,7 @@ Public Class frmRptReturn
         pen.Dispose()
         whiteBrush.Dispose()
         greenBrush.Dispose()
-        yellowBrush.Dispose()
+        blueBrush.Dispose()
         vermillionBrush.Dispose()
         gr.Dispose()
         bmp.Dispose()
@@ -157,7 +157,7 @@ Public Class frmRptReturn
         Dim bmp As New Bitmap(200, 200)
         Dim gr As Graphics = Graphics.FromImage(bmp)
         Dim vermillionBrush As New SolidBrush(Color.Red)
-        Dim yellowBrush As New SolidBrush(Color.Blue)
+        Dim blueBrush As New SolidBrush(Color.Blue)
         Dim greenBrush As New SolidBrush(Color.Green)
         Dim whiteBrush As New SolidBrush(Color.White)
         Dim pen As New Pen(Color.Black, 2)
@@ -218,7 +218,7 @@ Public Class frmRptReturn
         Dim strLicense As String = ""
 
         Dim strJobSymptoms As String = ""
-        Dim strTaxName As String
+        Dim strReturnFooter As String
 
         'GET INFORMATION FROM SETTINGS MAIN   
         Try
@@ -268,11 +268,11 @@ Public Class frmRptReturn
         End If
 
         If IsDBNull(GetStringSetting("Settings" & strPublicAppInitials, "ReturnFooter")) Then
-            strTaxName = ""
+            strReturnFooter = ""
         Else
-            ' strTaxName holds the ReturnFooter setting and is passed as the Footer argument, not
+            ' strReturnFooter holds the ReturnFooter setting and is passed as the Footer argument, not
             ' as a tax name.
-            strTaxName = GetStringSetting("Settings" & strPublicAppInitials, "ReturnFooter")
+            strReturnFooter = GetStringSetting("Settings" & strPublicAppInitials, "ReturnFooter")
         End If
 
         Dim intTempOrderNumber As Integer
@@ -308,7 +308,7 @@ Public Class frmRptReturn
         End Try
 
         'Get Customer Info
-        Dim dblAmount, dblTax1Amount, dblTaxes, dblTotal As Double
+        Dim dblAmount, dblTax1Amount, dblTax2Amount, dblTotal As Double
 
         Try
             Dim strSQL As String
@@ -328,8 +328,8 @@ Public Class frmRptReturn
                 strCustomerName = modUtils.FormatForOrderReport(dr.Item("CustomerName"))
                 dblAmount = Val("" & dr.Item("ItemsAmount"))
                 dblTax1Amount = Val("" & dr.Item("Tax1Amount"))
-                ' dblTaxes holds Tax2Amount and is written to the TTLTax2 column.
-                dblTaxes = Val("" & dr.Item("Tax2Amount"))
+                ' dblTax2Amount holds Tax2Amount and is written to the TTLTax2 column.
+                dblTax2Amount = Val("" & dr.Item("Tax2Amount"))
                 dblTotal = Val("" & dr.Item("TotalAmount"))
             End If
             dr.Close()
@@ -363,8 +363,8 @@ Public Class frmRptReturn
                                     strCoCityStateZip, strCoPhone, strCoEmail, strCoWebsite, strCustomerName,
                                     strCustomerStreet, strCustomerCityStateZip, strCustomerEmail, strYear, strVIN, strLicense,
                                     "", strTaxName1, strTaxName2, 0, Val("" & dr.Item("TotalPrice")),
-                                    0, 0, 0, dblTax1Amount, dblTaxes, dblTotal,
-                                    strJobSymptoms, strPaid, strTaxName, "" & dr.Item("ItemCode"), "" & dr.Item("ItemName"), Val("" & dr.Item("TotalPrice")), Val("" & dr.Item("SinglePrice")), Val("" & dr.Item("Qty")), strLogo2, strLogo3)
+                                    0, 0, 0, dblTax1Amount, dblTax2Amount, dblTotal,
+                                    strJobSymptoms, strPaid, strReturnFooter, "" & dr.Item("ItemCode"), "" & dr.Item("ItemName"), Val("" & dr.Item("TotalPrice")), Val("" & dr.Item("SinglePrice")), Val("" & dr.Item("Qty")), strLogo2, strLogo3)
             End While
             dr.Close()
             cn.Close()

@@ -208,18 +208,18 @@ Public Class frmRptTotalSales
     End Sub
 
     Private Sub GetLastCalendarMonth()
-        Dim intLastMonthNumInQuarter As Integer
+        Dim intLastMonth As Integer
         Dim intYear As Integer
         ' In January the month becomes 0, so it wraps to 12 of the previous year.
-        intLastMonthNumInQuarter = DatePart("m", Now) - 1
+        intLastMonth = DatePart("m", Now) - 1
         intYear = DatePart(DateInterval.Year, Now)
-        If intLastMonthNumInQuarter < 1 Then
-            intLastMonthNumInQuarter = 12
+        If intLastMonth < 1 Then
+            intLastMonth = 12
             intYear = intYear - 1
         End If
 
         ' The date is built from its parts, so it does not depend on the culture.
-        dtStartDate.Value = New Date(intYear, intLastMonthNumInQuarter, 1)
+        dtStartDate.Value = New Date(intYear, intLastMonth, 1)
         ' Adding one month and then subtracting one day gives the last day of the month. For
         ' example, 2/1 becomes 3/1 and then 2/28, or 2/29 in a leap year.
         dtEndDate.Value = dtStartDate.Value.AddMonths(1)

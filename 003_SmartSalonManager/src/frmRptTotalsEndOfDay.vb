@@ -162,8 +162,8 @@ Public Class frmRptTotalsEndOfDay
     ''' the query throws. SUM over no matching rows yields NULL, which comes back as DBNull, not 0.
     ''' </summary>
     Private Function GetData(ByVal FieldName As String) As Object
-        Dim dtype As Object
-        dtype = 0
+        Dim objTotal As Object
+        objTotal = 0
         Try
             Dim strSQL As String
             strSQL = "select SUM(" & FieldName & ") as TotalAmount from SalesMain where DateOfSale between '" _
@@ -177,7 +177,7 @@ Public Class frmRptTotalsEndOfDay
             Dim gCommand As New SqlServerCe.SqlCeCommand(strSQL, gConnection)
             Dim gReader As SqlServerCe.SqlCeDataReader = gCommand.ExecuteReader()
             If gReader.Read Then
-                dtype = gReader("TotalAmount")
+                objTotal = gReader("TotalAmount")
             End If
             gReader.Close()
             gConnection.Close()
@@ -185,15 +185,15 @@ Public Class frmRptTotalsEndOfDay
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
-        Return dtype
+        Return objTotal
     End Function
 
     ''' <summary>
     ''' Same as GetData, but limited to sales where the chosen employee is in EmployeeID1.
     ''' </summary>
     Private Function GetDataEmp1(ByVal FieldName As String) As Object
-        Dim dtype As Object
-        dtype = 0
+        Dim objTotal As Object
+        objTotal = 0
         Try
             Dim strSQL As String
             strSQL = "select SUM(" & FieldName & ") as TotalAmount from SalesMain where DateOfSale between '" _
@@ -207,7 +207,7 @@ Public Class frmRptTotalsEndOfDay
             Dim gCommand As New SqlServerCe.SqlCeCommand(strSQL, gConnection)
             Dim gReader As SqlServerCe.SqlCeDataReader = gCommand.ExecuteReader()
             If gReader.Read Then
-                dtype = gReader("TotalAmount")
+                objTotal = gReader("TotalAmount")
             End If
             gReader.Close()
             gConnection.Close()
@@ -215,14 +215,14 @@ Public Class frmRptTotalsEndOfDay
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
-        Return dtype
+        Return objTotal
     End Function
     ''' <summary>
     ''' Same as GetData, but limited to sales where the chosen employee is in EmployeeID2.
     ''' </summary>
     Private Function GetDataEmp2(ByVal FieldName As String) As Object
-        Dim dtype As Object
-        dtype = 0
+        Dim objTotal As Object
+        objTotal = 0
         Try
             Dim strSQL As String
             strSQL = "select SUM(" & FieldName & ") as TotalAmount from SalesMain where DateOfSale between '" _
@@ -236,7 +236,7 @@ Public Class frmRptTotalsEndOfDay
             Dim gCommand As New SqlServerCe.SqlCeCommand(strSQL, gConnection)
             Dim gReader As SqlServerCe.SqlCeDataReader = gCommand.ExecuteReader()
             If gReader.Read Then
-                dtype = gReader("TotalAmount")
+                objTotal = gReader("TotalAmount")
             End If
             gReader.Close()
             gConnection.Close()
@@ -244,12 +244,12 @@ Public Class frmRptTotalsEndOfDay
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
-        Return dtype
+        Return objTotal
     End Function
 
     Private Function GetDataSingleEmployee(ByVal FieldName As String) As Object
-        Dim dtype As Object
-        dtype = 0
+        Dim objTotal As Object
+        objTotal = 0
         Try
             Dim strSQL As String
             strSQL = "select SUM(" & FieldName & ") as TotalAmount from rptTotalsEndOfDayTmpSingleEmployee where TransactionDate between '" _
@@ -263,7 +263,7 @@ Public Class frmRptTotalsEndOfDay
             Dim gCommand As New SqlServerCe.SqlCeCommand(strSQL, gConnection)
             Dim gReader As SqlServerCe.SqlCeDataReader = gCommand.ExecuteReader()
             If gReader.Read Then
-                dtype = gReader("TotalAmount")
+                objTotal = gReader("TotalAmount")
             End If
             gReader.Close()
             gConnection.Close()
@@ -271,7 +271,7 @@ Public Class frmRptTotalsEndOfDay
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
-        Return dtype
+        Return objTotal
     End Function
     ''' <summary>
     ''' EmployeeID 0 means no employee filter, which is what the all-employees path passes. Errors
