@@ -167,11 +167,11 @@ Public Class frmSalesTicketsMod
 
     Private Sub PopulateCustomerInfo()
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
-        Dim PostalAppendCode As String
-        Dim CityStateZIPAppendCode As String
+        Dim strCitySeparator As String
+        Dim strCustomerInfo As String
         Try
-            CityStateZIPAppendCode = ""
-            PostalAppendCode = ""
+            strCustomerInfo = ""
+            strCitySeparator = ""
             strSQL = "select ID, FullName, Street, City, State, PostalCode, ContactPhone, LoyaltyPoints from CustomersMain where ID=" & frmSalesTicketsMain.intCustomerID
             Dim cn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             cn.Open()
@@ -183,15 +183,15 @@ Public Class frmSalesTicketsMod
                 ' when city, state and postal code are all present, for example "Springfield, IL
                 ' 62701".
                 If "" & dr("City") <> "" And "" & dr("State") <> "" And "" & dr("PostalCode") <> "" Then 'If there's a City, a State, and a PostalCode, put a comma between City and State
-                    PostalAppendCode = ", "
+                    strCitySeparator = ", "
                 End If
-                CityStateZIPAppendCode = "" & dr("FullName") & vbNewLine
-                CityStateZIPAppendCode += "" & dr("Street") & vbNewLine
-                CityStateZIPAppendCode += "" & dr("City") & PostalAppendCode & "" & dr("State") & " " & "" & dr("PostalCode") & vbNewLine
-                CityStateZIPAppendCode += "" & dr("ContactPhone") & vbNewLine
+                strCustomerInfo = "" & dr("FullName") & vbNewLine
+                strCustomerInfo += "" & dr("Street") & vbNewLine
+                strCustomerInfo += "" & dr("City") & strCitySeparator & "" & dr("State") & " " & "" & dr("PostalCode") & vbNewLine
+                strCustomerInfo += "" & dr("ContactPhone") & vbNewLine
                 If booPublicEnableLoyaltyPoints = True Then
                     ' The points line has no trailing newline.
-                    CityStateZIPAppendCode = CityStateZIPAppendCode & "Loyalty Points " & GetNumberOfLoyaltyPointsForThisCustomer(dr("ID"))
+                    strCustomerInfo = strCustomerInfo & "Loyalty Points " & GetNumberOfLoyaltyPointsForThisCustomer(dr("ID"))
                     frmSalesTicketsMain.intCustomerID = dr("ID")
                     txtLoyaltyPoints.Text = GetNumberOfLoyaltyPointsForThisCustomer(frmSalesTicketsMain.intCustomerID)
                 End If
@@ -199,7 +199,7 @@ Public Class frmSalesTicketsMod
             End If
             dr.Close()
             cn.Close()
-            txtCustomerInfo.Text = CityStateZIPAppendCode
+            txtCustomerInfo.Text = strCustomerInfo
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -328,14 +328,14 @@ Public Class frmSalesTicketsMod
         txtTax2.Text = FormatNumber2(dblTotalTax2)
     End Sub
 
-    Private Sub SumTax(ByVal ItemName As String)
+    Private Sub SumTax(ByVal ItemType As String)
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
         Try
             strSQL = "select SUM(Tax1) as SumTax1 from SalesTicketsItemsSalon where ItemType=@ItemType and SalesTicketsMainID = " & frmSalesTicketsMain.intSalesTicketsMainID
             Dim cn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             cn.Open()
             Dim cmd As New SqlServerCe.SqlCeCommand(strSQL, cn)
-            cmd.Parameters.AddWithValue("@ItemType", ItemName)
+            cmd.Parameters.AddWithValue("@ItemType", ItemType)
             Dim dr As SqlServerCe.SqlCeDataReader
             dr = cmd.ExecuteReader
             If dr.Read Then
@@ -354,7 +354,7 @@ Public Class frmSalesTicketsMod
             Dim cn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             cn.Open()
             Dim cmd As New SqlServerCe.SqlCeCommand(strSQL, cn)
-            cmd.Parameters.AddWithValue("@ItemType", ItemName)
+            cmd.Parameters.AddWithValue("@ItemType", ItemType)
             Dim dr As SqlServerCe.SqlCeDataReader
             dr = cmd.ExecuteReader
             If dr.Read Then

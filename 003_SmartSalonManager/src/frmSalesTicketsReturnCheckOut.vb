@@ -350,8 +350,8 @@ Public Class frmSalesTicketsReturnCheckOut
             dr = cmd.ExecuteReader
             '...now read the table
             If dr.Read Then
-                Dim dblTotalCost As Double = Val("" & dr("ItemsAmount"))
-                Dim dblTotalOrderAmountWithTax As Double = dblTotalCost + dr("Tax1Amount") + dr("Tax2Amount")
+                Dim dblItemsAmount As Double = Val("" & dr("ItemsAmount"))
+                Dim dblTotalOrderAmountWithTax As Double = dblItemsAmount + dr("Tax1Amount") + dr("Tax2Amount")
                 Dim dblGrossProfit As Double = dblTotalOrderAmountWithTax - (dr("Tax1Amount") + dr("Tax2Amount"))
                 Dim dblNetProfit As Double = dblGrossProfit
                 Dim dblEmployee1Commission As Double = 0
@@ -865,12 +865,12 @@ Public Class frmSalesTicketsReturnCheckOut
     End Sub
 #Region "Receipt Printer"
     Private Sub PrintReceipt()
-        Dim dblSalesSubTotal, dblSalesTax1Total, dblSalesTax2Total As Double
+        Dim dblSalesSubTotal, dblSalesTotal, dblSalesTax2Total As Double
         '...here we write all receipt codes to a variable and send it to the printer that the 
         '...receipt printer that the user picks in the primary users settings as the receipt printer
         '...Total information
         dblSalesSubTotal = Val(txtTenderAmount.Text) - dblTotalTax1 - dblTotalTax2
-        dblSalesTax1Total = Val(txtTenderAmount.Text)
+        dblSalesTotal = Val(txtTenderAmount.Text)
         Dim dblSalesTax1TotalTax1 As Double = Val(dblTotalTax1)
         Dim dblSalesTax1TotalTax2 As Double = Val(dblTotalTax2)
         '...the following sub routine lets us print to the receipt printer
@@ -915,7 +915,7 @@ Public Class frmSalesTicketsReturnCheckOut
         End If
         strTextToPrint = strTextToPrint & "------------------------------------------------" & vbCrLf
         '...here we produce the total line
-        strTextToPrint = strTextToPrint & "" & FormatReceiptNumbers(dblSalesTax1Total) & vbCrLf
+        strTextToPrint = strTextToPrint & "" & FormatReceiptNumbers(dblSalesTotal) & vbCrLf
         '...here we send the string to turn feed the paper and cut it.
         strTextToPrint = strTextToPrint & Chr(&H1B) & Chr(&H69) & Chr(0) & Chr(0)
         strTextToPrint = strTextToPrint & "------------------------------------------------" & vbCrLf & vbCrLf

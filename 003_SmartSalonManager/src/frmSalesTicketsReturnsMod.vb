@@ -61,8 +61,8 @@ Public Class frmSalesTicketsReturnsMod
 
     Private Sub PopulateCustomerInfo()
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
-        Dim strBrokenString, strBrokenString2 As String
-        strBrokenString = "" : strBrokenString2 = ""
+        Dim strCustomerInfo, strCitySeparator As String
+        strCustomerInfo = "" : strCitySeparator = ""
         Try
             strSQL = "select ID, FullName, Street, City, State, PostalCode, ContactPhone from CustomersMain where ID=" & frmSalesTicketsMain.intReturnCustomerID
             Dim cnnDB As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
@@ -74,20 +74,20 @@ Public Class frmSalesTicketsReturnsMod
                 ' example, "Springfield", "IL", "62704" gives "Springfield, IL 62704"; with no
                 ' state it gives "Springfield 62704".
                 If "" & drDB("City") <> "" And "" & drDB("State") <> "" And "" & drDB("PostalCode") <> "" Then
-                    strBrokenString2 = ", "
+                    strCitySeparator = ", "
                 End If
                 ' Prefixing "" turns a DBNull column into an empty string instead of failing the
                 ' concatenation.
-                strBrokenString = "" & drDB("FullName") & vbCrLf
-                strBrokenString = strBrokenString & "" & drDB("Street") & vbCrLf
-                strBrokenString = strBrokenString & "" & drDB("City") & strBrokenString2 & "" & drDB("State") & " " & "" & drDB("PostalCode") & vbCrLf
-                strBrokenString = strBrokenString & "" & drDB("ContactPhone") & vbCrLf
+                strCustomerInfo = "" & drDB("FullName") & vbCrLf
+                strCustomerInfo = strCustomerInfo & "" & drDB("Street") & vbCrLf
+                strCustomerInfo = strCustomerInfo & "" & drDB("City") & strCitySeparator & "" & drDB("State") & " " & "" & drDB("PostalCode") & vbCrLf
+                strCustomerInfo = strCustomerInfo & "" & drDB("ContactPhone") & vbCrLf
             End If
             drDB.Close()
             cnnDB.Close()
             ' When no customer row is found, the box is set to empty. On an exception it keeps its
             ' previous text.
-            txtCustomerInfo.Text = strBrokenString
+            txtCustomerInfo.Text = strCustomerInfo
         Catch ex As Exception
             LogError(Me.Name.ToString + ": " + strPublicProcedureName + ": " + ex.Message.ToString + " ")
         End Try
@@ -160,7 +160,7 @@ Public Class frmSalesTicketsReturnsMod
         txtTax2.Text = FormatNumber2(dblTotalTax2)
     End Sub
 
-    Private Sub SumTax(ByVal ItemName As String)
+    Private Sub SumTax(ByVal ItemType As String)
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
         Try
             strSQL = "select SUM(Tax1) as SumTax1 from ReturnsItems" & strPublicAppInitials & _
