@@ -191,7 +191,7 @@ Public Class frmSettingsMain
         Dim intDatePrintDMY As Integer
         Dim strWorkdayStart As String = "8:00 AM"
         Dim strWorkdayEnd As String = "6:00 PM"
-        Dim dtWorkdayLength As Date
+        Dim dtWorkdayStart As Date
 
         If chkPrePopulateCustomerLists.Checked = True Then intPrePopulateCustomerLists = 1
         If chkProcessCreditCards.Checked = True Then intProcessCreditCards = 1
@@ -201,11 +201,11 @@ Public Class frmSettingsMain
 
         If cmbWorkdayStartTime.Text.Trim <> "" Then
             strWorkdayStart = cmbWorkdayStartTime.Text
-            dtWorkdayLength = CDate(cmbWorkdayStartTime.Text)
+            dtWorkdayStart = CDate(cmbWorkdayStartTime.Text)
             ' Example: a start of 9:00 AM with a length of 8 gives an end of 5:00 PM. The end time
             ' is written in the current culture's time format. CDate throws on start text that is
             ' not a time, and WriteData has no Try, so the exception reaches the Save click.
-            strWorkdayEnd = dtWorkdayLength.AddHours(Val(cmbWorkdayLength.Text))
+            strWorkdayEnd = dtWorkdayStart.AddHours(Val(cmbWorkdayLength.Text))
         End If
 
         ' There is no WHERE clause, so every row of SettingsMain is updated. ReadData likewise
