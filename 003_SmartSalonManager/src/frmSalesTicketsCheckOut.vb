@@ -355,7 +355,7 @@ Public Class frmSalesTicketsCheckOut
         txtDispChangeDue.Text = FormatNumber2(CDbl(txtDispChangeDue.Text) - Val(txtDispRedemption.Text))
         If Val(txtDispChangeDue.Text) < 0 Then txtDispChangeDue.Text = FormatNumber2(0)
     End Sub
-    Private Sub frmOrdersPayInvoice_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmSalesTicketsCheckOut_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
     End Sub
     Private Sub frmSalesTicketsCheckOut_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

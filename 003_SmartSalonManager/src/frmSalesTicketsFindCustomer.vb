@@ -219,11 +219,11 @@ Public Class frmSalesTicketsFindCustomer
         frmCustomersMod.ShowDialog()
     End Sub
 
-    Private Sub frmOrdersFindCustomer_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmSalesTicketsFindCustomer_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Call ClearFields()
     End Sub
 
-    Private Sub frmOrdersFindCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmSalesTicketsFindCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         strPopulateCustmerSQL = "select ID, FullName from CustomersMain where AppID LIKE '%" & strPublicAppID & "%'"
 
         ' Esc triggers btnCancel, whose DialogResult is Cancel.

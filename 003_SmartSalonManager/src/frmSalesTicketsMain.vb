@@ -25,7 +25,7 @@ Public Class frmSalesTicketsMain
     Dim cb As SqlCeCommandBuilder
 
 
-    Private Sub frmOrdersMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSalesTicketsMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '*** Set Form Layout
         DataGridView1.ClearSelection()

@@ -19,7 +19,7 @@ Public Class frmSalesTicketsMod
     Public dblDepositAmount As Double
 
 
-    Private Sub frmOrdersMod_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmSalesTicketsMod_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Totals are written before ClearFields runs and before the main form tidies up. The grid
         ' is then refilled with open tickets only, so a closed ticket drops out of view.
         WriteTotals()
@@ -28,7 +28,7 @@ Public Class frmSalesTicketsMod
         frmSalesTicketsMain.FillDataGrid("select ID, OrderNumber, CreationDateTime, CustomerName from SalesTicketsMainSalon where AppID LIKE '%" & strPublicAppID & "%' and Closed=0 order by OrderNumber")
     End Sub
 
-    Private Sub frmOrdersMod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSalesTicketsMod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblOrderStatus.Text = ""
         ClearFields()
         PopulateTechnicians()

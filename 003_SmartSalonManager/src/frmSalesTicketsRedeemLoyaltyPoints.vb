@@ -13,7 +13,7 @@ Public Class frmSalesTicketsRedeemLoyaltyPoints
     Dim dblRedemptionAmount As Double
     Dim strSQL As String
 
-    Private Sub frmOrdersRedeemLoyaltyPoints_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSalesTicketsRedeemLoyaltyPoints_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CancelButton = btnClose
         ClearFields()
         ' Val gives 0 for empty or non-numeric text, so a customer with no points shows 0.

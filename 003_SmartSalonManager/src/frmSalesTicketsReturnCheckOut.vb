@@ -279,7 +279,7 @@ Public Class frmSalesTicketsReturnCheckOut
         Return ("" & Value).Replace("'", "''")
     End Function
 
-    Private Sub frmSalesTicketsCheckOut_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmSalesTicketsReturnCheckOut_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         '---this is where you change anythign that disable when the form is first loaded.
         frmSalesTicketsReturnsMod.ClosedOrderEnableDisable(False)
     End Sub
