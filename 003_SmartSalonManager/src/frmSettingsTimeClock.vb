@@ -85,7 +85,7 @@ Public Class frmSettingsTimeClock
         radRound15Minutes.Checked = True
     End Sub
 
-    Private Sub frmSettingsMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmSettingsTimeClock_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' This runs on both Save and Close, so the public values are reloaded either way.
         frmMain.LoadPublicVars()
     End Sub
@@ -182,7 +182,7 @@ Public Class frmSettingsTimeClock
         Me.Close()
     End Sub
 
-    Private Sub txtPayPeriodOvertimeHours_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDailyWeeklyOvertimeHours.LostFocus
+    Private Sub txtDailyWeeklyOvertimeHours_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDailyWeeklyOvertimeHours.LostFocus
         ' This normalizes the box to its numeric value, e.g. "10 hrs" becomes "10" and "" becomes
         ' "0".
         txtDailyWeeklyOvertimeHours.Text = Val(txtDailyWeeklyOvertimeHours.Text)
