@@ -1,7 +1,7 @@
 Imports System.Data.SqlServerCe
 Public Class frmSuppliersMain
     Public intSupplierID As Integer
-    Public strTechnicianName As String
+    Public strSupplierName As String
     Public strButtonClicked, strSQL As String
     Dim booGridClicked As Boolean
     Dim cn As SqlCeConnection
@@ -92,7 +92,7 @@ Public Class frmSuppliersMain
             ' With no selection, SelectedItem is Nothing and reading Value throws; the Catch
             ' clears booGridClicked and disables Edit.
             intSupplierID = CInt(DirectCast((ListBox1.SelectedItem), VDPair).Value)
-            strTechnicianName = ListBox1.Text
+            strSupplierName = ListBox1.Text
 
             ' An ID of zero or less selects nothing for Edit or Delete.
             If intSupplierID > 0 Then

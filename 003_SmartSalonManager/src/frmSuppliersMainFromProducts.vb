@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 
 Public Class frmSuppliersMainFromProducts
     Public intSupplierID As Integer
-    Public strTechnicianName As String
+    Public strSupplierName As String
     Public strButtonClicked As String
     Public strSQL As String
 
@@ -87,7 +87,7 @@ Public Class frmSuppliersMainFromProducts
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Try
             intSupplierID = CType(ListBox1.SelectedItem, VDPair).Value
-            strTechnicianName = ListBox1.Text
+            strSupplierName = ListBox1.Text
             ' Only a positive ID counts as a selection. Delete and Edit depend on the flag and
             ' button state set here.
             If intSupplierID > 0 Then

@@ -190,11 +190,11 @@ Public Class frmTanApptsEdit
         ' Only the "Add" mode writes a record, so any other mode closes without saving.
         If frmTanApptsMain.strButtonClicked = "Add" Then
 
-            Dim strPkply As String = ""
+            Dim strServiceType As String = ""
             If radService.Checked = True Then
-                strPkply = "Service"
+                strServiceType = "Service"
             Else
-                strPkply = "Package"
+                strServiceType = "Package"
             End If
 
             ' This overwrites the duration GetDuration stored when the item was picked.
@@ -207,7 +207,7 @@ Public Class frmTanApptsEdit
                                 frmTanApptsMain.intEmployeeID, GetCustomerContactPhone(frmTanApptsMain.intCustomerIDAdd),
                                 GetCategoryColor(frmTanApptsMain.intServiceCategory1ID),
                                 frmTanApptsMain.intDurationAdd, 0, "Normal", 0, 0, frmTanApptsMain.strRefID, frmTanApptsMain.intServiceCategory1ID,
-                                Date.Now, frmTanApptsMain.intService1IDAdd, frmTanApptsMain.strService1NameAdd, 0, 0, 0, 0, 0, strPkply)
+                                Date.Now, frmTanApptsMain.intService1IDAdd, frmTanApptsMain.strService1NameAdd, 0, 0, 0, 0, 0, strServiceType)
             PauseTime(1)
         End If
 
@@ -377,8 +377,8 @@ Public Class frmTanApptsEdit
 
         ' InStr returns 0 when there is no space, and such a name cannot be split into first and
         ' last.
-        Dim lngLen As Integer = InStr(cmbCustomer.Text, " ")
-        If lngLen = 0 Then
+        Dim intSpacePosition As Integer = InStr(cmbCustomer.Text, " ")
+        If intSpacePosition = 0 Then
             cmbCustomer.Text = ""
             Exit Sub
         End If

@@ -91,9 +91,9 @@ Public Class frmToolsEmployeeMessaging
             If response = System.Windows.Forms.DialogResult.Yes Then
                 ' The settings section name is built from the app initials, so each app keeps its
                 ' own carrier; GetSMSSuffix turns the carrier into its gateway.
-                Dim suffix As String = GetStringSetting("Settings" & strPublicAppInitials, "SMSCarrier1")
+                Dim strCarrier As String = GetStringSetting("Settings" & strPublicAppInitials, "SMSCarrier1")
                 ' The text box caps the message at 120 characters.
-                SendSMSMessage(strSelectedCellPhoneNumber, GetSMSSuffix(suffix), txtMessage.Text)
+                SendSMSMessage(strSelectedCellPhoneNumber, GetSMSSuffix(strCarrier), txtMessage.Text)
             End If
         End If
     End Sub

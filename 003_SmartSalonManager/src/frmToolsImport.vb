@@ -106,10 +106,10 @@ Public Class frmToolsImport
     ''' comma shifts every later column. Column numbers start at 1.
     ''' </summary>
     Private Sub SplitData(ByVal StringToSplit As String)
-        Dim li As Integer = 1
+        Dim intColumn As Integer = 1
         For Each itemData As String In StringToSplit.Split(","c)
-            PopulateVars(li, (itemData.Trim))
-            li = li + 1
+            PopulateVars(intColumn, (itemData.Trim))
+            intColumn = intColumn + 1
         Next
     End Sub
 

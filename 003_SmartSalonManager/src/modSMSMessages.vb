@@ -3,7 +3,7 @@ Module modSMSMessages
     Public Function SMSDayClose() As String
         Dim StrMes As String = ""
         Dim cnnActivity As SqlCeConnection = Nothing
-        Dim dtrAppointments As SqlCeDataReader = Nothing
+        Dim dtrDayClose As SqlCeDataReader = Nothing
         Try
             Dim intCashSales As Double
             Dim intCreditCardSales As Double
@@ -23,30 +23,30 @@ Module modSMSMessages
                 cnnActivity.Open()
 
                 cmdSelect = New SqlCeCommand(sSQL, cnnActivity)
-                dtrAppointments = cmdSelect.ExecuteReader
+                dtrDayClose = cmdSelect.ExecuteReader
                 ' Only the first matching row is used. If none matches, the function returns an
                 ' empty string.
-                If dtrAppointments.Read Then
+                If dtrDayClose.Read Then
                     ' Prefixing "" turns DBNull into "", and Val("") gives 0. Val also stops at
                     ' the first non-numeric character.
-                    intCashSales = Val("" & dtrAppointments("CashSales"))
-                    intCreditCardSales = Val("" & dtrAppointments("CreditCardSales"))
-                    intCheckSales = Val("" & dtrAppointments("CheckSales"))
-                    intProductSales = Val("" & dtrAppointments("ProductSales"))
-                    intServiceSales = Val("" & dtrAppointments("ServiceSales"))
-                    intServicePackageSales = Val("" & dtrAppointments("ServicePackageSales"))
-                    intVariance = Val("" & dtrAppointments("Variance"))
+                    intCashSales = Val("" & dtrDayClose("CashSales"))
+                    intCreditCardSales = Val("" & dtrDayClose("CreditCardSales"))
+                    intCheckSales = Val("" & dtrDayClose("CheckSales"))
+                    intProductSales = Val("" & dtrDayClose("ProductSales"))
+                    intServiceSales = Val("" & dtrDayClose("ServiceSales"))
+                    intServicePackageSales = Val("" & dtrDayClose("ServicePackageSales"))
+                    intVariance = Val("" & dtrDayClose("Variance"))
                     ' CDate throws on a null closing time. The exception is caught below, and the
                     ' summary stays empty because it is built afterwards.
-                    dateClosingCashDateTime = CDate(dtrAppointments("ClosingCashDateTime"))
+                    dateClosingCashDateTime = CDate(dtrDayClose("ClosingCashDateTime"))
                     ' With 2 decimal places, 1234.5 is shown as "1,234.50" under regional
                     ' grouping. Commas then appear both inside amounts and between fields.
                     StrMes = "Cash:" & FormatNumber(intCashSales, intPublicRoundingDecimalPlaces) & ",CC:" & FormatNumber(intCreditCardSales, intPublicRoundingDecimalPlaces) & ",Chk:" & FormatNumber(intCheckSales, intPublicRoundingDecimalPlaces) & ",Prod:" & FormatNumber(intProductSales, intPublicRoundingDecimalPlaces) & ",Svc:" & FormatNumber(intServiceSales, intPublicRoundingDecimalPlaces) & ",Pkg:" & FormatNumber(intServicePackageSales, intPublicRoundingDecimalPlaces) & ",Var:" & FormatNumber(intVariance, intPublicRoundingDecimalPlaces)
                     ' The raw closing time is appended in its default text form, not the value
                     ' parsed by CDate.
-                    StrMes += "," & dtrAppointments("ClosingCashDateTime")
+                    StrMes += "," & dtrDayClose("ClosingCashDateTime")
                 End If
-                dtrAppointments.Close()
+                dtrDayClose.Close()
                 cnnActivity.Close()
 
         Catch ex As Exception
@@ -55,7 +55,7 @@ Module modSMSMessages
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError("modSMSMessages: " & strPublicProcedureName & ": " & ex.Message & " ")
         Finally
-            If dtrAppointments IsNot Nothing Then dtrAppointments.Close()
+            If dtrDayClose IsNot Nothing Then dtrDayClose.Close()
             If cnnActivity IsNot Nothing Then cnnActivity.Close()
         End Try
 

@@ -275,7 +275,7 @@ Module modTimeClock
             While dr.Read
 
                 ' The helper opens its own connection for each date while this reader stays open.
-                intMinutes = GetDailyOvertimeMinutes2(dr.Item("WorkDate"), EmployeeID)
+                intMinutes = GetDailyTotalMinutes(dr.Item("WorkDate"), EmployeeID)
 
                 'If total minutes for day > Daily Overtime Hours (in minutes), 
                 '    then deduct intPublicDailyWeeklyOvertimeHours from dailymintues
@@ -300,7 +300,7 @@ Module modTimeClock
     ''' <summary>
     ''' Returns 0 when the date has no row or the query fails. Only the first matching row is read.
     ''' </summary>
-    Private Function GetDailyOvertimeMinutes2(ByVal Workdate As Date, ByVal EmployeeID As Integer)
+    Private Function GetDailyTotalMinutes(ByVal Workdate As Date, ByVal EmployeeID As Integer)
         Dim Minutes As Object = 0
         Try
 

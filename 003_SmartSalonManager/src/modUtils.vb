@@ -1416,7 +1416,7 @@ Module modUtils
     Function CreateUniqueID()
         ' The counter is shared program-wide and only grows.
         intPublicUniqueIDCounter = intPublicUniqueIDCounter + 1
-        Dim StrRandom As Integer
+        Dim intRandom As Integer
         ' Date.Now is turned into text in the current culture's format. Only slashes, colons and
         ' spaces are stripped below, so any other separator that culture uses stays in the ID.
         Dim strUniqueID As Object = strPublicLoginID & Date.Now
@@ -1427,10 +1427,10 @@ Module modUtils
         Randomize()
         ' Rnd returns a value from 0 up to but not including 1, so this draw is a whole number
         ' from 1 to 100.
-        StrRandom = Int((100 * Rnd()) + 1)
+        intRandom = Int((100 * Rnd()) + 1)
         ' + binds tighter than &, so the random draw and the counter are added as numbers before
         ' the sum is appended. A draw of 42 with a counter of 3 ends the ID in "45", not "423".
-        strUniqueID = strUniqueID & StrRandom + intPublicUniqueIDCounter
+        strUniqueID = strUniqueID & intRandom + intPublicUniqueIDCounter
         Return strUniqueID
     End Function
     ''' <summary>
