@@ -366,8 +366,7 @@ Public Class frmTanApptsEdit
     ''' </summary>
     Private Sub ParseName(ByVal NameToParse As String)
         Dim strFullNameArr() As String
-        Dim s1 As String = NameToParse
-        strFullNameArr = s1.Split(" ".ToCharArray)
+        strFullNameArr = NameToParse.Split(" ".ToCharArray)
         strFirstName = strFullNameArr(0)
         strLastName = strFullNameArr(1)
     End Sub

@@ -112,8 +112,7 @@ Public Class frmTanningBedsMain
             Exit Sub
         End If
         strButtonClicked = "Delete"
-        Dim strSave As String = "Delete Client " & ListBox1.Text & "?" & vbNewLine
-        Dim result As DialogResult = MessageBox.Show(strSave, "", MessageBoxButtons.YesNo)
+        Dim result As DialogResult = MessageBox.Show("Delete Client " & ListBox1.Text & "?" & vbNewLine, "", MessageBoxButtons.YesNo)
         If result.Equals(DialogResult.Yes) Then
             Try
                 cn = New SqlCeConnection(strPublicConnectionString)

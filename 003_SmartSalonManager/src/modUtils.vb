@@ -486,23 +486,21 @@ Module modUtils
         Return TmpSupplierName
     End Function
     Function CopyFile(ByVal FileToCopy As String, ByVal NewCopy As String)
-        Dim STmp As Object = ""
         ' An existing copy is never overwritten, and the function always returns "". Errors from
         ' File.Copy, such as a missing source, reach the caller.
         If System.IO.File.Exists(NewCopy) = False Then
             System.IO.File.Copy(FileToCopy, NewCopy)
         End If
-        Return STmp
+        Return ""
     End Function
     Function PauseTime(ByVal Seconds As Long)
         'Pauses for the requested length of time
         Dim intWaitTime As Integer
-        Dim Temp As Object = 0
         ' Seconds above 2,147,483 overflow the Integer millisecond count. A negative value makes
         ' Thread.Sleep throw, so only 0 and up are usable.
         intWaitTime = Seconds * 1000
         System.Threading.Thread.Sleep(intWaitTime)
-        Return Temp
+        Return 0
     End Function
     Function GetTax1(ByVal Price As Double)
         Dim TmpTax As Object
@@ -1068,22 +1066,18 @@ Module modUtils
         End If
     End Sub
     Sub DisplayURL(ByVal URL As String)
-        Dim strWebAddress As String
-        strWebAddress = URL
         Try
             ' Process.Start opens the address with its registered handler. Any failure shows a
             ' message instead of throwing.
-            Process.Start(strWebAddress)
+            Process.Start(URL)
         Catch
             MsgBox("Cannot find website requested.", MsgBoxStyle.Information)
         End Try
     End Sub
     Sub RunExternalProgram(ByVal FileName As String)
-        Dim strFileName As String
-        strFileName = FileName
         Try
             ' Any failure to start the file shows a message instead of throwing.
-            Process.Start(strFileName)
+            Process.Start(FileName)
         Catch
             MsgBox("Cannot find file requested.", MsgBoxStyle.Information)
         End Try
@@ -1750,15 +1744,12 @@ Module modUtils
         End If
     End Sub
     Function GetDollarAmountOfLoyaltyPoints(ByVal NumberOfPoints As Integer) As Double
-        Dim intNumberOfDollarsFromPoints As Double = 0
         Dim intDivisor As Integer = 0
         'Get the redemption point for the salon
         intDivisor = GetNumberSetting("Settings" & strPublicAppInitials, "RedemptionPoint")
         ' / divides as floating point and the cents are kept. With a RedemptionPoint of 100, 250
         ' points gives 2.5.
-        intNumberOfDollarsFromPoints = FormatNumber2(NumberOfPoints / intDivisor)
-
-        Return intNumberOfDollarsFromPoints
+        Return FormatNumber2(NumberOfPoints / intDivisor)
     End Function
     Function GetNumberOfLoyaltyPointsForThisCustomer(ByVal CustomerID As Integer) As Integer
         Dim TmpNumberOfPoints As Integer = 0

@@ -87,11 +87,9 @@ Module modUtils2
         End If
     End Function
     Public Function ParseSuffix(ByVal DataToParse As String, ByVal CharactersToParse As Integer) As String
-        Dim strSuffix As String = ""
         ' If the text is shorter than the count, the whole text is returned. For example,
         ' ("ABC123", 3) gives "123". A negative count throws.
-        strSuffix = Microsoft.VisualBasic.Right(DataToParse, CharactersToParse)
-        Return strSuffix
+        Return Microsoft.VisualBasic.Right(DataToParse, CharactersToParse)
     End Function
     Public Sub LiteVersionMessage()
         Dim strPrompt As String = "This feature is unavailable in the free Lite version of Smart Salon Manager" & vbCrLf
