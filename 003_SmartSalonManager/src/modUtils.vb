@@ -172,14 +172,14 @@ Module modUtils
         End Try
         Return TmpCategoryID
     End Function
-    Function GetCategoryIDFromTanPkgID(ByVal ServiceID As Integer)
+    Function GetCategoryIDFromTanPkgID(ByVal TanPkgID As Integer)
         Dim TmpCategoryID As Object = 0
         Try
             Dim objcon As SqlServerCe.SqlCeConnection
             Dim objDR As SqlServerCe.SqlCeDataReader
             Dim objCMD As SqlServerCe.SqlCeCommand
             Dim strSQL As String
-            strSQL = "Select ID, CategoryID from TanningPackages" & strPublicAppInitials & " where ID=" & ServiceID
+            strSQL = "Select ID, CategoryID from TanningPackages" & strPublicAppInitials & " where ID=" & TanPkgID
             objcon = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             objcon.Open()
             objCMD = New SqlServerCe.SqlCeCommand(strSQL, objcon)
@@ -639,9 +639,9 @@ Module modUtils
         End Try
         Return TmpServiceID
     End Function
-    Function GetTanPkgID(ByVal ServiceName As String) As Integer
+    Function GetTanPkgID(ByVal PackageName As String) As Integer
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
-        Dim TmpServiceID As Integer = 0
+        Dim TmpPackageID As Integer = 0
         Try
             Dim objcon As SqlServerCe.SqlCeConnection
             Dim objDR As SqlServerCe.SqlCeDataReader
@@ -649,20 +649,20 @@ Module modUtils
             Dim strSQL As String
             ' Matches PackageName exactly in this app's package table. With duplicates, the first
             ' row the reader returns wins.
-            strSQL = "Select ID, PackageName from TanningPackages" & strPublicAppInitials & " where PackageName='" & Replace("" & ServiceName, "'", "''") & "'"
+            strSQL = "Select ID, PackageName from TanningPackages" & strPublicAppInitials & " where PackageName='" & Replace("" & PackageName, "'", "''") & "'"
             objcon = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             objcon.Open()
             objCMD = New SqlServerCe.SqlCeCommand(strSQL, objcon)
             objDR = objCMD.ExecuteReader
             If objDR.Read Then
-                TmpServiceID = objDR.Item("ID")
+                TmpPackageID = objDR.Item("ID")
             End If
             objDR.Close()
             objcon.Close()
         Catch ex As Exception
             LogError("modUtils: " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
-        Return TmpServiceID
+        Return TmpPackageID
     End Function
     Function GetServiceName(ByVal ID As Integer)
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
