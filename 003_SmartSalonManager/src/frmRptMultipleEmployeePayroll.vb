@@ -268,7 +268,7 @@ Public Class frmRptMultipleEmployeePayroll
             dr = cmd.ExecuteReader
 
             Do While dr.Read = True
-                intMinutes = GetDailyOvertimeMinutes2(dr.Item("WorkDate"), dr.Item("EmployeeID"))
+                intMinutes = GetDailyTotalMinutes(dr.Item("WorkDate"), dr.Item("EmployeeID"))
                 'Test to see if overtime minutes exceeds settings for overtime
                 If intMinutes > (intPublicDailyWeeklyOvertimeHours * 60) Then
                     dblTotalOvertimeMinutes += intMinutes - (intPublicDailyWeeklyOvertimeHours * 60)
@@ -287,7 +287,7 @@ Public Class frmRptMultipleEmployeePayroll
     ''' Returns the TotalMinutes of the first row for that date and employee. When there is no row,
     ''' or on error, it returns 0. It returns Object, so callers convert it themselves.
     ''' </summary>
-    Private Function GetDailyOvertimeMinutes2(ByVal Workdate As DateTime, ByVal EmployeeID As Integer) As Object
+    Private Function GetDailyTotalMinutes(ByVal Workdate As DateTime, ByVal EmployeeID As Integer) As Object
         'Get the total Minutes for the day for that employee and return them to the calling routine
         Dim dblMinutes As Object = 0
         Try
