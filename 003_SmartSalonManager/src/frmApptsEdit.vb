@@ -275,8 +275,8 @@ Public Class frmApptsEdit
         'removes the services that are service exclusions for this employee from the various combos
         'why? if they don't do a service, why should it be accessed from the employee appt combos
         Try
-            Dim subLastService As String
-            subLastService = ""
+            Dim strExcludedService As String
+            strExcludedService = ""
 
             Dim sSQL As String
 
@@ -292,13 +292,13 @@ Public Class frmApptsEdit
             ' Each excluded service name is removed from all five combos. A name not in a combo
             ' leaves that combo unchanged.
             While dr.Read
-                subLastService = modUtils.GetServiceName(dr.Item("ServiceID"))
+                strExcludedService = modUtils.GetServiceName(dr.Item("ServiceID"))
 
-                cmbService1.Items.Remove(subLastService)
-                cmbService2.Items.Remove(subLastService)
-                cmbService3.Items.Remove(subLastService)
-                cmbService4.Items.Remove(subLastService)
-                cmbService5.Items.Remove(subLastService)
+                cmbService1.Items.Remove(strExcludedService)
+                cmbService2.Items.Remove(strExcludedService)
+                cmbService3.Items.Remove(strExcludedService)
+                cmbService4.Items.Remove(strExcludedService)
+                cmbService5.Items.Remove(strExcludedService)
 
             End While
 

@@ -301,14 +301,14 @@ Public Class frmApptsRecurring
     REM We must figure out what week number it is.
     Private Sub FigureOutWhichWeek()
         Dim datSelectedDate As Date
-        Dim iWeekOfYr As Integer
+        Dim intDayOfMonth As Integer
         datSelectedDate = frmApptsMain.dtStartTime
-        iWeekOfYr = datSelectedDate.Day
+        intDayOfMonth = datSelectedDate.Day
         intWeekNumber = 1
         'Count the whole weeks of the month that come before the selected day
         If datSelectedDate.Day > 7 Then
-            Do While iWeekOfYr > 7
-                iWeekOfYr = iWeekOfYr - 7
+            Do While intDayOfMonth > 7
+                intDayOfMonth = intDayOfMonth - 7
                 intWeekNumber = intWeekNumber + 1
             Loop
         End If
@@ -611,7 +611,7 @@ Public Class frmApptsRecurring
     Private Sub GetWeekNumber()
         Dim intTheADJUSTMENTNEEDED As Integer
         Dim datTodaysDate As Date
-        Dim intWeekNumber As Integer
+        Dim intWeekOfYear As Integer
         Dim strTheJANUARY1st As String
         Dim datTheJANUARY1st As Date
         Dim intTheDATENUMBER As Integer
@@ -646,10 +646,10 @@ Public Class frmApptsRecurring
         REM: at the beginning of the year.
         If intTheDATENUMBER Mod 7 = 0 Then
             REM: Need to store the week number
-            intWeekNumber = intTheDATENUMBER / 7
+            intWeekOfYear = intTheDATENUMBER / 7
         Else
             REM: Need to store the week number
-            intWeekNumber = ((intTheDATENUMBER \ 7) + 1)
+            intWeekOfYear = ((intTheDATENUMBER \ 7) + 1)
         End If
     End Sub
 

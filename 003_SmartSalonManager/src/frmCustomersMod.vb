@@ -195,7 +195,7 @@ Public Class frmCustomersMod
                 txtLoyaltyPoints.Text = GetNumberOfLoyaltyPointsForThisCustomer(intCustomerID)
                 txtProductDiscount.Text = "" & dtrDBDataReader.Item("ProductDiscount")
                 txtServiceDiscount.Text = "" & dtrDBDataReader.Item("ServiceDiscount")
-                GetContactPhone("" & dtrDBDataReader.Item("ContactPhone"),
+                SelectContactPhoneRadio("" & dtrDBDataReader.Item("ContactPhone"),
                                 "" & dtrDBDataReader.Item("HomePhone"),
             "" & dtrDBDataReader.Item("WorkPhone"),
             "" & dtrDBDataReader.Item("CellPhone"))
@@ -564,7 +564,7 @@ Public Class frmCustomersMod
     ''' a blank contact phone with a blank home phone selects Home. If nothing matches, no contact
     ''' radio is checked.
     ''' </summary>
-    Private Sub GetContactPhone(ByVal ContactPhone As Object, ByVal HomePhone As Object, ByVal WorkPhone As Object, ByVal CellPhone As Object)
+    Private Sub SelectContactPhoneRadio(ByVal ContactPhone As Object, ByVal HomePhone As Object, ByVal WorkPhone As Object, ByVal CellPhone As Object)
         If ContactPhone = HomePhone Then
             radContactHomePhone.Checked = True
         ElseIf ContactPhone = WorkPhone Then

@@ -38,16 +38,16 @@ Public Class frmCustomersPurchasesDetail
                 .CommandText = strSQL
 
             End With
-            Dim customerAdapter As New SqlCeDataAdapter(strSQLCmd)
-            Dim clientsDataSet As New DataSet()
+            Dim itemsAdapter As New SqlCeDataAdapter(strSQLCmd)
+            Dim itemsDataSet As New DataSet()
             Try
                 connection.Open()
-                customerAdapter.Fill(clientsDataSet)
+                itemsAdapter.Fill(itemsDataSet)
                 connection.Close()
             Finally
                 connection.Dispose()
             End Try
-            DataGridView1.DataSource = clientsDataSet.Tables(0)
+            DataGridView1.DataSource = itemsDataSet.Tables(0)
             SetupGrid()
             PauseTime(0)
         Catch ex As Exception

@@ -33,31 +33,31 @@ Public Class frmCustomersTanPackagesInfo
         '*********************************************************************
         strPackageInfo = ""
         Try
-            Dim conCustomersMain As SqlCeConnection
-            Dim cmdCustomersMain As SqlCeCommand
-            Dim drCustomersMain As SqlCeDataReader
+            Dim conTanPackages As SqlCeConnection
+            Dim cmdTanPackages As SqlCeCommand
+            Dim drTanPackages As SqlCeDataReader
 
-            conCustomersMain = New SqlCeConnection(strPublicConnectionString)
-            conCustomersMain.Open()
+            conTanPackages = New SqlCeConnection(strPublicConnectionString)
+            conTanPackages.Open()
 
             ' The table name is built from strPublicAppInitials; the customer is passed as a
             ' parameter.
             strSQL = "select * from LiveTanningPackages" & strPublicAppInitials & " where CustomerID=@CustomerID"
-            cmdCustomersMain = New SqlCeCommand(strSQL, conCustomersMain)
-            cmdCustomersMain.Parameters.AddWithValue("@CustomerID", frmCustomersMod.intCustomerID)
-            drCustomersMain = cmdCustomersMain.ExecuteReader()
+            cmdTanPackages = New SqlCeCommand(strSQL, conTanPackages)
+            cmdTanPackages.Parameters.AddWithValue("@CustomerID", frmCustomersMod.intCustomerID)
+            drTanPackages = cmdTanPackages.ExecuteReader()
 
             ' This first read only tests that at least one package row exists; the listed text
             ' comes from GetTanPackagesInfo on its own connection, so both queries must keep the
             ' same table and filter.
-            If drCustomersMain.Read() Then
+            If drTanPackages.Read() Then
                 strPackageInfo = strPackageInfo & GetTanPackagesInfo(frmCustomersMod.intCustomerID)
             Else
                 ' The name shown comes from the frmCustomersMod text boxes, not from the database.
                 MsgBox(frmCustomersMod.txtFirstName.Text & " " & frmCustomersMod.txtLastName.Text & " has no Live Tanning Packages.")
             End If
-            drCustomersMain.Close()
-            conCustomersMain.Close()
+            drTanPackages.Close()
+            conTanPackages.Close()
 
         Catch excp As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
@@ -78,39 +78,39 @@ Public Class frmCustomersTanPackagesInfo
         '*      modUtilsAppts.GetPackageName()                               *
         '*********************************************************************
         Dim strReturnValue As String = ""
-        Dim conRewardsPoints As SqlCeConnection = Nothing
-        Dim drRewardsPoints As SqlCeDataReader = Nothing
+        Dim conTanPackages As SqlCeConnection = Nothing
+        Dim drTanPackages As SqlCeDataReader = Nothing
         Try
-            Dim cmdRewardsPoints As SqlCeCommand
+            Dim cmdTanPackages As SqlCeCommand
 
             strSQL = "select * from LiveTanningPackages" & strPublicAppInitials & " where CustomerID=@CustomerID"
-            conRewardsPoints = New SqlCeConnection(strPublicConnectionString)
-            conRewardsPoints.Open()
-            cmdRewardsPoints = New SqlCeCommand(strSQL, conRewardsPoints)
-            cmdRewardsPoints.Parameters.AddWithValue("@CustomerID", CustomerID)
-            drRewardsPoints = cmdRewardsPoints.ExecuteReader()
+            conTanPackages = New SqlCeConnection(strPublicConnectionString)
+            conTanPackages.Open()
+            cmdTanPackages = New SqlCeCommand(strSQL, conTanPackages)
+            cmdTanPackages.Parameters.AddWithValue("@CustomerID", CustomerID)
+            drTanPackages = cmdTanPackages.ExecuteReader()
 
-            Do While drRewardsPoints.Read()
+            Do While drTanPackages.Read()
                 strReturnValue += vbCrLf & "Package Name:" & vbCrLf
-                strReturnValue += GetPackageName(drRewardsPoints("PackageID")) & vbCrLf & vbCrLf
+                strReturnValue += GetPackageName(drTanPackages("PackageID")) & vbCrLf & vbCrLf
                 ' A row whose PackageType is neither of these two strings shows only its package
                 ' name.
-                If drRewardsPoints("PackageType") = "Number Of Tans" Then
-                    strReturnValue += "Max # of Tans: " & drRewardsPoints("MaxNumberOfTans") & vbCrLf
-                    strReturnValue += "Number Of Tans Used: " & drRewardsPoints("NumberOfTansUsed")
-                ElseIf drRewardsPoints("PackageType") = "Number Of Months" Then
-                    strReturnValue += "Date Began: " & drRewardsPoints("DateStarted") & vbCrLf
-                    strReturnValue += "Date Expires: " & drRewardsPoints("DateExpires")
+                If drTanPackages("PackageType") = "Number Of Tans" Then
+                    strReturnValue += "Max # of Tans: " & drTanPackages("MaxNumberOfTans") & vbCrLf
+                    strReturnValue += "Number Of Tans Used: " & drTanPackages("NumberOfTansUsed")
+                ElseIf drTanPackages("PackageType") = "Number Of Months" Then
+                    strReturnValue += "Date Began: " & drTanPackages("DateStarted") & vbCrLf
+                    strReturnValue += "Date Expires: " & drTanPackages("DateExpires")
                 End If
             Loop
-            drRewardsPoints.Close()
-            conRewardsPoints.Close()
+            drTanPackages.Close()
+            conTanPackages.Close()
 
         Catch excp As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & excp.Message & " ")
-            If drRewardsPoints IsNot Nothing Then drRewardsPoints.Close()
-            If conRewardsPoints IsNot Nothing Then conRewardsPoints.Close()
+            If drTanPackages IsNot Nothing Then drTanPackages.Close()
+            If conTanPackages IsNot Nothing Then conTanPackages.Close()
         End Try
         Return strReturnValue
     End Function

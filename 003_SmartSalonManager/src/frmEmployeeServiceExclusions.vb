@@ -127,10 +127,10 @@ Public Class frmEmployeeServiceExclusions
     End Sub
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Try
-            Dim List As VDPair
+            Dim SelectedPair As VDPair
 
-            List = ListBox1.SelectedItem
-            intServiceExclusionID = List.Value
+            SelectedPair = ListBox1.SelectedItem
+            intServiceExclusionID = SelectedPair.Value
             If intServiceExclusionID > 0 Then
             Else
                 'dont reset because of error

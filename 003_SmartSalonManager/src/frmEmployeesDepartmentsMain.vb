@@ -1,7 +1,7 @@
 Imports System.Data.SqlServerCe
 Public Class frmEmployeesDepartmentsMain
     Public intDepartmentID As Integer
-    Public strTechnicianName As String
+    Public strDepartmentName As String
     Public strButtonClicked As String
     Public strSQL As String
     ''' <summary>
@@ -84,7 +84,7 @@ Public Class frmEmployeesDepartmentsMain
                 Exit Sub
             End If
             intDepartmentID = CType(ListBox1.SelectedItem, VDPair).Value
-            strTechnicianName = ListBox1.Text
+            strDepartmentName = ListBox1.Text
 
             If intDepartmentID > 0 Then
                 booGridClicked = True

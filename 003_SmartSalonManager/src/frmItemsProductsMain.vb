@@ -175,12 +175,12 @@ Public Class frmItemsProductsMain
 
         strButtonClicked = "Delete"
 
-        Dim X As DialogResult
+        Dim result As DialogResult
         Dim stringdeletemsg As String
         stringdeletemsg = "Delete Item " & Me.ListBox1.Text & "?" & vbCrLf
 
-        X = MessageBox.Show(stringdeletemsg, "", MessageBoxButtons.YesNo)
-        If X.Equals(DialogResult.Yes) Then
+        result = MessageBox.Show(stringdeletemsg, "", MessageBoxButtons.YesNo)
+        If result.Equals(DialogResult.Yes) Then
             DeleteItem()
         End If
 
