@@ -362,7 +362,7 @@ Public Class frmApptsWaitingListMain
     Private Sub dgvWaitingForService_CellClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvWaitingForService.CellClick
         intWaitingListMainID = 0
         Try
-            Dim RowSelected As Integer = dgvWaitingForService.CurrentRow.Index.ToString
+            Dim RowSelected As Integer = dgvWaitingForService.CurrentRow.Index
             ' Column 0 is taken to be WaitingListMain.ID, the key the delete uses.
             intWaitingListMainID = dgvWaitingForService.Item(0, RowSelected).Value
 
@@ -377,7 +377,7 @@ Public Class frmApptsWaitingListMain
 
     Private Sub dgvInService_CellClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInService.CellClick
         Try
-            Dim RowSelected As Integer = dgvInService.CurrentRow.Index.ToString
+            Dim RowSelected As Integer = dgvInService.CurrentRow.Index
             ' Column 0 here is the temp table's identity ID, which the Remove button looks up.
             intInServiceID = dgvInService.Item(0, RowSelected).Value
 

@@ -70,7 +70,7 @@ Public Class frmCustomersPurchases
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
         Try
-            intCurrentRowIndex = DataGridView1.CurrentRow.Index.ToString
+            intCurrentRowIndex = DataGridView1.CurrentRow.Index
             intCurrentRowDBID = DataGridView1.Item(0, intCurrentRowIndex).Value
             intSalesID = intCurrentRowDBID
         Catch ex As Exception

@@ -82,7 +82,7 @@ Public Class frmCustomersPurchasesDetail
     End Sub
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
-            intCurrentRowIndex = DataGridView1.CurrentRow.Index.ToString
+            intCurrentRowIndex = DataGridView1.CurrentRow.Index
             intCurrentRowDBID = DataGridView1(0, intCurrentRowIndex).Value
         Catch ex As Exception
             ' 0 stands for "no row ID read", for example when no current row exists.

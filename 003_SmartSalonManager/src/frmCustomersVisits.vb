@@ -58,7 +58,7 @@ Public Class frmCustomersVisits
     End Sub
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
-            intCurrentRowIndex = DataGridView1.CurrentRow.Index.ToString
+            intCurrentRowIndex = DataGridView1.CurrentRow.Index
             intCurrentRowDBID = DataGridView1.Rows(intCurrentRowIndex).Cells(0).Value
             Call GetDetail(intCurrentRowDBID)
         Catch ex As Exception

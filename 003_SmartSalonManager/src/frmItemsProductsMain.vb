@@ -123,7 +123,7 @@ Public Class frmItemsProductsMain
             ' Clearing or refilling the list raises this event with no selected item, so the cast
             ' fails and the catch swallows it; intItemID then keeps its previous value.
             intItemID = CType(Me.ListBox1.SelectedItem, VDPair).Value
-            strItemName = CType(Me.ListBox1.Text, String)
+            strItemName = Me.ListBox1.Text
 
             ' Edit is only switched on here for a positive ID, and this handler never switches it
             ' off.
