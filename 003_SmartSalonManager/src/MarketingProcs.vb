@@ -77,13 +77,11 @@ Public Class MarketingProcs
         Dim dr As SqlCeDataReader = Nothing
         Dim cn As SqlCeConnection = Nothing
         Try
-            Dim strSQL As String
             Dim cmd As SqlCeCommand
 
-            strSQL = SQL
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
-            cmd = New SqlCeCommand(strSQL, cn)
+            cmd = New SqlCeCommand(SQL, cn)
             dr = cmd.ExecuteReader
             While dr.Read
                 ' Concatenating with "" turns DBNull into an empty string. The query must return

@@ -884,8 +884,7 @@ Public Class frmApptsEdit
 
         Try
             Dim Names As String()
-            Dim Name As String = NameToParse
-            Names = Name.Split(Chr(32))
+            Names = NameToParse.Split(Chr(32))
             strFirstName = Names(0)
             strLastName = Names(1)
         Catch ex As Exception

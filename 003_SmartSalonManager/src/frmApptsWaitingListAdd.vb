@@ -243,10 +243,9 @@ Public Class frmApptsWaitingListAdd
     End Sub
 
     Private Sub ParseName()
-        Dim strContact As String = cmbCustomerName.Text
         ' Splits on single spaces: "Ann Marie Lee" gives first "Ann" and last "Marie", and later
         ' words are dropped.
-        Dim split() As String = strContact.Split(" ".ToCharArray())
+        Dim split() As String = cmbCustomerName.Text.Split(" ".ToCharArray())
         strFirstName = split(0)
         If split.Length > 1 Then
             strLastName = split(1)

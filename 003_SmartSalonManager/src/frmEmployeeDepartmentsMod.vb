@@ -64,8 +64,7 @@ Public Class frmEmployeeDepartmentsMod
             cn.Close()
             End Using
         Catch ex As Exception
-            Dim strErrorCatch As String = String.Concat(Me.Name.ToString, ": ", strPublicProcedureName, ": ", ex.Message, " ")
-            LogError(strErrorCatch)
+            LogError(String.Concat(Me.Name.ToString, ": ", strPublicProcedureName, ": ", ex.Message, " "))
         End Try
 
     End Sub

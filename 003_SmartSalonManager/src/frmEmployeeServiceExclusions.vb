@@ -27,8 +27,6 @@ Public Class frmEmployeeServiceExclusions
         Me.Close()
     End Sub
     Public Sub FillListBox()
-        Dim List As VDPair
-
         ' Each login gets its own copy of the temp table, so users on one database don't share
         ' rows. Dropping it first lets CreateTable run again on every refill.
         PublicDropTable("tmpEmployeeServiceExclusions" & strPublicLoginID)
@@ -59,8 +57,7 @@ Public Class frmEmployeeServiceExclusions
             Do While dbReader.Read
                 ' Each item's value is the temp-table ID, not the ServiceID. The delete maps it
                 ' back through GetTempTableServiceID.
-                List = New VDPair(dbReader("ID"), CStr(dbReader("ServiceName")))
-                Me.ListBox1.Items.Add(List)
+                Me.ListBox1.Items.Add(New VDPair(dbReader("ID"), CStr(dbReader("ServiceName"))))
             Loop
             dbReader.Close()
             End Using
