@@ -37,7 +37,7 @@ Public Class frmCustomersSwipeDrivLic
 
     Private Sub txtswipedata_Change()
         ' The CR/LF pair puts the instruction on its own line.
-        lblMessage.Text = "Data received." & Chr(13) & Chr(10) & "Please click the Close button."
+        lblMessage.Text = "Data received." & vbCrLf & "Please click the Close button."
     End Sub
 
     Private Sub ParseData()

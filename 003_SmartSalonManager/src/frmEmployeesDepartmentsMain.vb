@@ -141,7 +141,7 @@ Public Class frmEmployeesDepartmentsMain
             Dim result As DialogResult
             strButtonClicked = "Delete"
             Dim strMessage As String
-            strMessage = "Delete Item " & ListBox1.Text & "?" & Chr(13) & Chr(10)
+            strMessage = "Delete Item " & ListBox1.Text & "?" & vbCrLf
             result = MessageBox.Show(strMessage, "", MessageBoxButtons.YesNo)
             If result = Windows.Forms.DialogResult.Yes Then
                 ' intDepartmentID is an Integer, so only a number can reach this statement.
