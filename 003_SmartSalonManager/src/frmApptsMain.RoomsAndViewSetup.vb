@@ -219,19 +219,19 @@ Partial Public Class frmApptsMain
     Private Function GetDayName(ByVal OnlineDate As Date)
 
         GetDayName = ""
-        If Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 1 Then
+        If Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbSunday Then
             GetDayName = "Sunday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 2 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbMonday Then
             GetDayName = "Monday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 3 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbTuesday Then
             GetDayName = "Tuesday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 4 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbWednesday Then
             GetDayName = "Wednesday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 5 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbThursday Then
             GetDayName = "Thursday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 6 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbFriday Then
             GetDayName = "Friday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 7 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbSaturday Then
             GetDayName = "Saturday"
         End If
     End Function
@@ -240,19 +240,19 @@ Partial Public Class frmApptsMain
     ''' </summary>
     Public Function DayName(ByVal DateToTranslate As Date)
         DayName = ""
-        If Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 1 Then
+        If Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbSunday Then
             DayName = "Sunday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 2 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbMonday Then
             DayName = "Monday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 3 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbTuesday Then
             DayName = "Tuesday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 4 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbWednesday Then
             DayName = "Wednesday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 5 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbThursday Then
             DayName = "Thursday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 6 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbFriday Then
             DayName = "Friday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 7 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbSaturday Then
             DayName = "Saturday"
         End If
     End Function

@@ -95,19 +95,19 @@ Public Class frmApptsRecurring
         cmbDayEveryWeek.Items.Add("Saturday")
         ' Weekday uses Sunday as the first day by default, so 1 is Sunday and 7 is Saturday, the
         ' same numbering TranslateWeekDayName uses.
-        If Weekday(frmApptsMain.dtStartTime) = 1 Then
+        If Weekday(frmApptsMain.dtStartTime) = vbSunday Then
             cmbDayEveryWeek.Text = "Sunday"
-        ElseIf Weekday(frmApptsMain.dtStartTime) = 2 Then
+        ElseIf Weekday(frmApptsMain.dtStartTime) = vbMonday Then
             cmbDayEveryWeek.Text = "Monday"
-        ElseIf Weekday(frmApptsMain.dtStartTime) = 3 Then
+        ElseIf Weekday(frmApptsMain.dtStartTime) = vbTuesday Then
             cmbDayEveryWeek.Text = "Tuesday"
-        ElseIf Weekday(frmApptsMain.dtStartTime) = 4 Then
+        ElseIf Weekday(frmApptsMain.dtStartTime) = vbWednesday Then
             cmbDayEveryWeek.Text = "Wednesday"
-        ElseIf Weekday(frmApptsMain.dtStartTime) = 5 Then
+        ElseIf Weekday(frmApptsMain.dtStartTime) = vbThursday Then
             cmbDayEveryWeek.Text = "Thursday"
-        ElseIf Weekday(frmApptsMain.dtStartTime) = 6 Then
+        ElseIf Weekday(frmApptsMain.dtStartTime) = vbFriday Then
             cmbDayEveryWeek.Text = "Friday"
-        ElseIf Weekday(frmApptsMain.dtStartTime) = 7 Then
+        ElseIf Weekday(frmApptsMain.dtStartTime) = vbSaturday Then
             cmbDayEveryWeek.Text = "Saturday"
         End If
 
@@ -676,17 +676,17 @@ Public Class frmApptsRecurring
     Private Sub GetToBeginningOfTheWeek()
         ' This backs up to the Sunday of the same week by subtracting (Weekday - 1) days. Thursday
         ' (5) moves back 4 days, and a Sunday (1) is left as it is.
-        If Weekday(datDateToWorkWith) = 7 Then
+        If Weekday(datDateToWorkWith) = vbSaturday Then
             datDateToWorkWith = DateAdd("d", -6, datDateToWorkWith)
-        ElseIf Weekday(datDateToWorkWith) = 6 Then
+        ElseIf Weekday(datDateToWorkWith) = vbFriday Then
             datDateToWorkWith = DateAdd("d", -5, datDateToWorkWith)
-        ElseIf Weekday(datDateToWorkWith) = 5 Then
+        ElseIf Weekday(datDateToWorkWith) = vbThursday Then
             datDateToWorkWith = DateAdd("d", -4, datDateToWorkWith)
-        ElseIf Weekday(datDateToWorkWith) = 4 Then
+        ElseIf Weekday(datDateToWorkWith) = vbWednesday Then
             datDateToWorkWith = DateAdd("d", -3, datDateToWorkWith)
-        ElseIf Weekday(datDateToWorkWith) = 3 Then
+        ElseIf Weekday(datDateToWorkWith) = vbTuesday Then
             datDateToWorkWith = DateAdd("d", -2, datDateToWorkWith)
-        ElseIf Weekday(datDateToWorkWith) = 2 Then
+        ElseIf Weekday(datDateToWorkWith) = vbMonday Then
             datDateToWorkWith = DateAdd("d", -1, datDateToWorkWith)
         End If
     End Sub

@@ -1312,19 +1312,19 @@ Module modUtils
     Private Function GetDayName(ByVal OnlineDate As Date)
         Dim TmpDayName As Object = ""
         ' Weekday with Sunday as the first day returns 1 for Sunday through 7 for Saturday.
-        If Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 1 Then
+        If Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbSunday Then
             TmpDayName = "Sunday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 2 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbMonday Then
             TmpDayName = "Monday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 3 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbTuesday Then
             TmpDayName = "Tuesday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 4 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbWednesday Then
             TmpDayName = "Wednesday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 5 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbThursday Then
             TmpDayName = "Thursday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 6 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbFriday Then
             TmpDayName = "Friday"
-        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = 7 Then
+        ElseIf Weekday(OnlineDate, FirstDayOfWeek.Sunday) = vbSaturday Then
             TmpDayName = "Saturday"
         End If
         Return TmpDayName
@@ -1390,19 +1390,19 @@ Module modUtils
     Function DayName(ByVal DateToTranslate As Date)
         Dim TmpDayName As Object = ""
         ' Same mapping as GetDayName, for public callers.
-        If Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 1 Then
+        If Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbSunday Then
             TmpDayName = "Sunday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 2 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbMonday Then
             TmpDayName = "Monday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 3 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbTuesday Then
             TmpDayName = "Tuesday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 4 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbWednesday Then
             TmpDayName = "Wednesday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 5 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbThursday Then
             TmpDayName = "Thursday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 6 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbFriday Then
             TmpDayName = "Friday"
-        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = 7 Then
+        ElseIf Weekday(DateToTranslate, FirstDayOfWeek.Sunday) = vbSaturday Then
             TmpDayName = "Saturday"
         End If
         Return TmpDayName
