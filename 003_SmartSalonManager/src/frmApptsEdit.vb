@@ -61,7 +61,7 @@ Public Class frmApptsEdit
     ''' Clears the inputs so a later showing of this instance starts empty, then refreshes the main
     ''' grid so a saved or changed appointment shows at once.
     ''' </summary>
-    Private Sub frmApptsEdit2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmApptsEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ClearFields()
         frmApptsMain.RefreshGrid()
     End Sub
@@ -70,7 +70,7 @@ Public Class frmApptsEdit
     ''' Resets the shared customer ID and duration before anything else, because the combo handlers
     ''' and validation read these frmApptsMain fields rather than local state.
     ''' </summary>
-    Private Sub frmApptsEdit2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmApptsEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         frmApptsMain.intCustomerIDAdd = 0
         intApptDuration = 0
 

@@ -826,7 +826,7 @@ Public Class frmApptsRecurring
         End If
     End Sub
 
-    Private Sub cmbTotalDuration_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbDuration.SelectedIndexChanged
+    Private Sub cmbDuration_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbDuration.SelectedIndexChanged
         ' A typed value that is not one of the 15-minute steps leaves the previous label text in
         ' place.
         If Val(cmbDuration.Text) = 15 Then

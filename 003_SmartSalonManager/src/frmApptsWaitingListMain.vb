@@ -12,7 +12,7 @@ Public Class frmApptsWaitingListMain
 
     Dim strSQL As String
 
-    Private Sub frmApptsWaitingList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmApptsWaitingListMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PopulateGrids()
     End Sub
     Private Sub PopulateGrids()

@@ -597,7 +597,7 @@ Public Class frmCustomersMod
         Me.Close()
     End Sub
 
-    Private Sub btnFindPictureMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindPicture.Click
+    Private Sub btnFindPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindPicture.Click
         frmToolsPictureAddEdit.ShowDialog()
     End Sub
 

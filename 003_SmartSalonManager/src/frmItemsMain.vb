@@ -298,7 +298,7 @@ Public Class frmItemsMain
         End Try
     End Sub
 
-    Private Sub btnCategoryColors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnServiceCategories.Click
+    Private Sub btnServiceCategories_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnServiceCategories.Click
         frmServiceCategoriesMain.ShowDialog()
     End Sub
 

@@ -351,7 +351,7 @@ Public Class frmItemsProductsMain
         PopulateCombos()
     End Sub
 
-    Private Sub radProductCode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radItemCode.CheckedChanged
+    Private Sub radItemCode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radItemCode.CheckedChanged
         SetupSQL()
         FillListBox()
         PopulateCombos()

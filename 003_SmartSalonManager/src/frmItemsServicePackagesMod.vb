@@ -37,7 +37,7 @@ Public Class frmItemsServicePackagesMod
         btnClose.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
-    Private Sub frmItemsServicePackages_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmItemsServicePackagesMod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Fields are reset first so a new package starts at zero prices, today's dates and no
         ' taxes; ReadData then overwrites them for an edit.
         Call ClearFields()

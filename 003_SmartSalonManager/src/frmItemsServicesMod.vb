@@ -15,12 +15,12 @@ Public Class frmItemsServicesMod
     ''' This runs on every close, including Esc and after a save. It resets frmItemsMain's query to
     ''' the services list before refilling.
     ''' </summary>
-    Private Sub frmServicesMod_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmItemsServicesMod_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         frmItemsMain.strSQL = "select ID, ItemName from ItemsMainSalon where ItemType='Services' order by ItemName"
         frmItemsMain.FillListBox()
     End Sub
     Dim booPassValidations As Boolean
-    Private Sub frmServicesMod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmItemsServicesMod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClearFields()
         ' Esc closes through btnClose without saving.
         Me.CancelButton = btnClose

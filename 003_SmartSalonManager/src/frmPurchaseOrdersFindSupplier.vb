@@ -157,7 +157,7 @@ Public Class frmPurchaseOrdersFindSupplier
         frmCustomersMod.ShowDialog()
     End Sub
 
-    Private Sub frmOrdersFindCustomer_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmPurchaseOrdersFindSupplier_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ClearFields()
     End Sub
 

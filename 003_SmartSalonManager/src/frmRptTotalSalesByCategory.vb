@@ -7,7 +7,7 @@ Public Class frmRptTotalSalesByCategory
 
     Dim TranslateDates As New TranslateDates
 
-    Private Sub frmTotalSalesByCategory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRptTotalSalesByCategory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CancelButton = btnClose
         ReportViewer1.Clear()
         ClearFields()
