@@ -270,8 +270,7 @@ Public Class frmRptReturn
         If IsDBNull(GetStringSetting("Settings" & strPublicAppInitials, "ReturnFooter")) Then
             strReturnFooter = ""
         Else
-            ' strReturnFooter holds the ReturnFooter setting and is passed as the Footer argument, not
-            ' as a tax name.
+            ' strReturnFooter holds the ReturnFooter setting and is passed as the Footer argument.
             strReturnFooter = GetStringSetting("Settings" & strPublicAppInitials, "ReturnFooter")
         End If
 
