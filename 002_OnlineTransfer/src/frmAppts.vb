@@ -256,6 +256,7 @@ Public Class frmAppts
         Dim cmd As SqlClient.SqlCommand
         Dim cnt As SqlClient.SqlConnection
         Dim dr As SqlClient.SqlDataReader
+        Dim strDownloadedIDs As String = "0"
         Try
             strSQL = "Select * from SsAppointmentRequests where SYSAFENCustomerID=" & intPublicSYSAFENCustomerID & " and Downloaded=0"
             cnt = New SqlClient.SqlConnection(strPublicOnlineConnectionString)
@@ -264,6 +265,7 @@ Public Class frmAppts
             dr = cmd.ExecuteReader
             Do While dr.Read
                 AddOnLineSchedRecords(dr("Email"), dr("CustomerName"), dr("ContactPhone"), dr("EmployeeID"), dr("RequestedDate"), dr("RequestedTime"), dr("ServiceID1"), dr("ServiceID2"), dr("ServiceID3"), dr("ServiceID4"), dr("ServiceID5"))
+                strDownloadedIDs &= "," & dr("ID")
             Loop
             dr.Close()
             cnt.Close()
@@ -273,8 +275,8 @@ Public Class frmAppts
         End Try
 
         'Removes the downloaded records
-        strSQL = "DELETE FROM SsAppointmentRequests where SYSAFENCustomerID=" & intPublicSYSAFENCustomerID
-        RunSQL(strSQL, Me.Name.ToString & ":" & strPublicProcedureName)
+        strSQL = "DELETE FROM SsAppointmentRequests where SYSAFENCustomerID=" & intPublicSYSAFENCustomerID & " and ID in (" & strDownloadedIDs & ")"
+        RunOnlineSQL(strSQL, Me.Name.ToString & ":" & strPublicProcedureName)
         strXFRRecordType = "Sched"     'Online scheduling   
     End Sub
     Private Sub UploadSchedRecords()

@@ -231,6 +231,7 @@ Module modAppts
         DownloadOnlineSched()
     End Sub
     Private Sub DownloadOnlineSched()
+        Dim strDownloadedIDs As String = "0"
         Try
             strSQL = "Select * from SalonAppointmentRequests where SYSAFENCustomerID=" & intPublicSYSAFENCustomerID
             Dim cmd As SqlCommand
@@ -241,6 +242,7 @@ Module modAppts
             Do While reader.Read
                 AddOnLineSchedRecords(reader.Item("Email"), reader.Item("CustomerName"), reader.Item("ContactPhone"), reader.Item("EmployeeID"), reader.Item("RequestedDate"), _
                 reader.Item("RequestedTime"), reader.Item("ServiceID1"), reader.Item("ServiceID2"), reader.Item("ServiceID3"), reader.Item("ServiceID4"), reader.Item("ServiceID5"))
+                strDownloadedIDs &= "," & reader.Item("ID")
             Loop
             reader.Close()
             cnn.Close()
@@ -248,7 +250,7 @@ Module modAppts
             strPublicProcedureName = MethodInfo.GetCurrentMethod.Name
             LogError("modAppts:" & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
-        strSQL = "DELETE FROM SalonAppointmentRequests where SYSAFENCustomerID=" & intPublicSYSAFENCustomerID
+        strSQL = "DELETE FROM SalonAppointmentRequests where SYSAFENCustomerID=" & intPublicSYSAFENCustomerID & " and ID in (" & strDownloadedIDs & ")"
         RunOnlineSQL(strSQL, "modAppts:" & strPublicProcedureName)
         strXFRRecordType = "Sched"
     End Sub

@@ -86,6 +86,21 @@ Public Class OnlineTransferTests
     End Sub
 
     <Fact>
+    Public Sub Download_ARequestThatCannotComeDown_StaysOnlineWithThoseAfterIt()
+        Using f As New TransferFixture
+            f.SeedSalon(disableMultiBooking:=False)
+            For Each request As String In {"'eve@mail.test', 'Eve', '555-1000'", "'gus@mail.test', 'Gus', NULL", "'fay@mail.test', 'Fay', '555-2000'"}
+                f.OnlineSql("INSERT INTO SalonAppointmentRequests (SYSAFENCustomerID, Email, CustomerName, ContactPhone, EmployeeID, RequestedDate, RequestedTime, ServiceID1, ServiceID2, ServiceID3, ServiceID4, ServiceID5) VALUES (" & C & ", " & request & ", 1, " & TransferFixture.Day(3) & ", " & TransferFixture.Day(3, "11:00") & ", 1, 0, 0, 0, 0)")
+            Next
+
+            Assert.Contains(Done, f.RunTransfer("ss", "5"))
+
+            Assert.Equal({"Eve"}, f.LocalRows("select * from SsAppointmentsDownloaded", "CustomerName").Select(Function(r) r(0)))
+            Assert.Equal({"Gus", "Fay"}, f.OnlineRows("select * from SalonAppointmentRequests order by ID", "CustomerName").Select(Function(r) r(0)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ReportsTransfer_CopiesUnuploadedSalesAndNext31DaysAppointments()
         Using f As New TransferFixture
             f.SeedSalon(onlineReports:=True)
