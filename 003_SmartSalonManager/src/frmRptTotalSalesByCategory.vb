@@ -104,10 +104,10 @@ Public Class frmRptTotalSalesByCategory
                             ' Each SalesItems row adds one report row when its item is in the chosen
                             ' category, and none otherwise.
                             If SubReader2.Read Then
-                                ' Amount paid is the whole sale's TotalAmountWithTax, not the
-                                ' item's price. Prefixing "" turns a null column into an empty
-                                ' string, and Val then gives 0.
-                                WriteReportInfo("" & MainReader.Item("DateOfSale"), "" & SubReader2.Item("ItemName"), "" & SubReader2.Item("ItemCode"), Val("" & MainReader.Item("TotalAmountWithTax")), GetStringSetting("SettingsMain", "BusinessName"), "")
+                                ' Amount paid is this item's TotalPrice on the sale, not the
+                                ' whole sale's total. Prefixing "" turns a null column into an
+                                ' empty string, and Val then gives 0.
+                                WriteReportInfo("" & MainReader.Item("DateOfSale"), "" & SubReader2.Item("ItemName"), "" & SubReader2.Item("ItemCode"), Val("" & SubReader.Item("TotalPrice")), GetStringSetting("SettingsMain", "BusinessName"), "")
                             End If
 
                             SubReader2.Close()

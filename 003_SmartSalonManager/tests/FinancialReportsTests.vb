@@ -113,9 +113,9 @@ Public Class FinancialReportsTests
                                                                                                                            Range(f)
                                                                                                                            f.btnGenerate.PerformClick()
                                                                                                                        End Sub)
-        ' One row for each sale holding an item of the category, with the sale's amount paid.
+        ' One row for each sold item of the category, with that item's price, not the whole sale's.
         Assert.Equal({"Product Able", "Product Able"}, ReportsTests.Column(byCategory, "ItemName"))
-        Assert.Equal({101.5, 202.5}, Numbers(byCategory, "AmtPaid"))
+        Assert.Equal({20.0, 20.0}, Numbers(byCategory, "AmtPaid"))
         Assert.Empty(Messages)
     End Sub
 
