@@ -83,7 +83,7 @@ Public Class frmRptTotalSales
                     & "APPID LIKE @AppID and " _
                     & "DateOfSale BETWEEN '" _
                     & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) _
-                    & "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.AddDays(1).ToShortDateString) & "'"
+                    & "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & "'"
 
         Try
 

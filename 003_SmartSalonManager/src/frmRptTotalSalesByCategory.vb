@@ -59,10 +59,9 @@ Public Class frmRptTotalSalesByCategory
         Dim Logo1 As String
 
         Dim strSql As String
-        ' The end date is pushed forward one day because DateOfSale holds a time of day, so sales
-        ' made during the chosen end date still fall inside BETWEEN. For example, an end date of 5
-        ' March gives an upper bound of 6 March.
-        strSql = "select * from SalesMain where APPID LIKE '%" & strPublicAppID.Replace("'", "''") & "%' and DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.AddDays(1).ToShortDateString) & "'"
+        ' DateOfSale holds the day of the sale alone, so BETWEEN takes in both the start and the
+        ' end date.
+        strSql = "select * from SalesMain where APPID LIKE '%" & strPublicAppID.Replace("'", "''") & "%' and DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & "'"
 
         Try
             Dim MainConnection As New SqlCeConnection(strPublicConnectionString)

@@ -106,12 +106,10 @@ Public Class frmRptTotalSalesByEmployee
             intEmployeeID = CInt(DirectCast(cmbEmployee.SelectedItem, VDPair).Value)
         End If
 
-        ' The end date is moved one day later so that sales with a time on the last chosen day
-        ' fall inside BETWEEN. For example, picking the 1st to the 3rd queries the 1st through the
-        ' 4th. Because BETWEEN includes both ends, a sale stamped exactly at midnight on the 4th
-        ' is included too. A Nothing AppID becomes an empty string, and LIKE '%%' then matches
+        ' DateOfSale holds the day of the sale alone, so BETWEEN takes in both the start and the
+        ' end date. A Nothing AppID becomes an empty string, and LIKE '%%' then matches
         ' every sale. Only the sales whose first employee is the chosen one are listed.
-        strSQLSM = "select * from SalesMain where APPID LIKE '%' + @AppID + '%' and EmployeeID1=@EmployeeID and DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.AddDays(1).ToShortDateString) & "'"
+        strSQLSM = "select * from SalesMain where APPID LIKE '%' + @AppID + '%' and EmployeeID1=@EmployeeID and DateOfSale BETWEEN '" & TranslateDates.MakeUSDate(dtStartDate.Value.ToShortDateString) & "' AND '" & TranslateDates.MakeUSDate(dtEndDate.Value.ToShortDateString) & "'"
 
         Try
             tmpConnSM = New SqlCeConnection(strPublicConnectionString)

@@ -53,7 +53,7 @@ Public Class frmRptTotalTax
             Dim cmd As New SqlCeCommand(strSQL, New SqlCeConnection(strPublicConnectionString))
             cmd.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             cmd.Parameters.AddWithValue("@StartDate", dtStartDate.Value.Date)
-            cmd.Parameters.AddWithValue("@EndDate", dtEndDate.Value.Date.AddDays(1))
+            cmd.Parameters.AddWithValue("@EndDate", dtEndDate.Value.Date)
             Dim dtSales As New DataTable
             Dim da As New SqlCeDataAdapter(cmd)
             da.Fill(dtSales)

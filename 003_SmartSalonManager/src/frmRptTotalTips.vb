@@ -58,7 +58,7 @@ Public Class frmRptTotalTips
             ' The tips are read in full before any report row is written.
             Dim cmd As New SqlCeCommand(strSQL, New SqlCeConnection(strPublicConnectionString))
             cmd.Parameters.AddWithValue("@StartDate", dtStartDate.Value.Date)
-            cmd.Parameters.AddWithValue("@EndDate", dtEndDate.Value.Date.AddDays(1))
+            cmd.Parameters.AddWithValue("@EndDate", dtEndDate.Value.Date)
             Dim dtTips As New DataTable
             Dim da As New SqlCeDataAdapter(cmd)
             da.Fill(dtTips)

@@ -1,12 +1,12 @@
 ''' <summary>
 ''' The Financial reports menu, on the data of ReportsTests plus three sales (10 and 12 Nov 2026 inside the
-''' range, 20 Nov outside), each with a service and a product, and a tip each.
+''' range, 13 Nov, the day after it, outside), each with a service and a product, and a tip each.
 ''' </summary>
 Public Class FinancialReportsTests
 
     Private Shared Function StartWithSales() As frmMain
         Dim main As frmMain = ReportsTests.StartWithData()
-        Dim days() As String = {"11/10/2026", "11/12/2026", "11/20/2026"}
+        Dim days() As String = {"11/10/2026", "11/12/2026", "11/13/2026"}
         For i As Integer = 0 To 2
             ' Sale i: client i+1 served by Emp Able, with Emp Baker as second employee on the first sale.
             RunSQL("insert into SalesMain (DateOfSale, CustomerID, EmployeeID1, EmployeeID2, PaymentType, TotalTax1, TotalTax2, TotalAmount, TotalAmountWithTax, GrossProfit, NetProfit, AppID, Employee1Commission, Employee2Commission) values ('" & days(i) & "', " & (i + 1) & ", 1, " & If(i = 0, 2, 0) & ", 'Cash', " & (i + 1) & ", 0.5, " & (100 * (i + 1)) & ", " & (100 * (i + 1) + i + 1.5) & ", 60, 50, '5', " & (10 * (i + 1)) & ", " & If(i = 0, 4, 0) & ")", "test")
@@ -100,7 +100,7 @@ Public Class FinancialReportsTests
                                                                                                                                                f.btnGenerate.PerformClick()
                                                                                                                                            End Sub)
         Assert.Equal({"Bob Baker"}, ReportsTests.Column(tickets, "Customer"))
-        ' Every sale holds Product Able; the one of 20 Nov is outside the range.
+        ' Every sale holds Product Able; the one of 13 Nov is outside the range.
         Dim withProduct = ReportsTests.ReportRows(Of frmRptSalesTicketsContaining)(main.SalesTicketsContainingASpecificProductToolStripMenuItem, Sub(f)
                                                                                                                                                   f.ComboBox1.SelectedIndex = 0
                                                                                                                                                   Range(f)
