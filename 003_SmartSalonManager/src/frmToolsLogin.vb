@@ -74,11 +74,11 @@ Public Class frmToolsLogin
                 cmd.Parameters.AddWithValue("@LoginID", Trim(txtLoginID.Text))
                 dr = cmd.ExecuteReader()
                 If dr.Read Then
-                    If dr("TechPassword") <> txtPassword.Text Then
+                    If LCase(dr("TechPassword")) <> txtPassword.Text Then
                         MsgBox("Invalid Password.", MsgBoxStyle.Information)
                         booPassValidation = False
                         Exit Sub
-                    ElseIf dr("TechPassword") = txtPassword.Text Then
+                    ElseIf LCase(dr("TechPassword")) = txtPassword.Text Then
                         booPassValidation = True
                         strFirstName = dr("FirstName")
                     Else

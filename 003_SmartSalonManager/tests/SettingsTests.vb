@@ -65,7 +65,8 @@ Public Class SettingsTests
     <Fact>
     Public Sub LoginValidationLetsKnownLoginInAndRefusesWrongPassword()
         Dim main As frmMain = FirstStart()
-        RunSQL("Insert into EmployeesMain (FirstName, LastName, LoginID, TechPassword, AppID) Values ('Ada', 'Berg', 'ada', 'secret', '" & strPublicAppID & "')", "test")
+        ' Saved as typed in the employee form; the login box lowercases what is typed when it is left.
+        RunSQL("Insert into EmployeesMain (FirstName, LastName, LoginID, TechPassword, AppID) Values ('Ada', 'Berg', 'ada', 'Secret', '" & strPublicAppID & "')", "test")
         SecurityOnWithViewRight(main, 1)
         Answer(Of frmToolsLogin)(Sub(f)
                                      f.txtLoginID.Text = "ada"
