@@ -594,7 +594,7 @@ Public Class frmApptsEdit
             Dim dr As SqlCeDataReader = cmd.ExecuteReader
 
             If dr.Read Then
-                If Val("" & dr.Item("EnableCustomerApptMsg")) = True Then
+                If "" & dr.Item("EnableCustomerApptMsg") = "True" Then
                     If Not IsDBNull(dr.Item("CustomerApptMessage")) Then
                         If Trim("" & dr.Item("CustomerApptMessage")) <> "" Then
                             'its ok to show the message

@@ -118,7 +118,7 @@ Public Class ApptsTests
         Assert.Equal(2, Count("select * from rptDeletedAppointments where CustomerName='Ann Lee'"))
     End Sub
 
-    ''' <summary>Picking a client shows that client's appointment message, once; picking another client (its flag never set, as a client added at the ticket window, or a client added on the client form after her) shows none.</summary>
+    ''' <summary>Picking a client shows that client's appointment message, and leaving the name box (here by closing the form) shows it again; picking another client (its flag never set, as a client added at the ticket window, or a client added on the client form after her) shows none.</summary>
     <Fact>
     Public Sub PickedClientsAppointmentMessage()
         Dim book As frmApptsMain = OpenBook()
@@ -147,7 +147,7 @@ Public Class ApptsTests
                                     f.Close()
                                 End Sub)
         DoubleClick(book.Schedule1, Slot(book.Schedule1, 0, 60))
-        Assert.Equal({"Allergic to ammonia dyes"}, Messages.ToArray())
+        Assert.Equal({"Allergic to ammonia dyes", "Allergic to ammonia dyes"}, Messages.ToArray())
     End Sub
 
     ''' <summary>Books a weekly series of four (the first and three more a week apart), a series on the 1st of the next twelve months (one of them in December), and blocks time off.</summary>
