@@ -506,9 +506,8 @@ Public Class frmResourceApptsEdit
             Dim cmd As New SqlCeCommand(strCommand, conn)
             Dim dr As SqlCeDataReader = cmd.ExecuteReader
             If dr.Read Then
-                ' EnableCustomerApptMsg is compared with -1 because Visual Basic stores True as -1.
                 ' The message shows only when it is enabled and not blank.
-                If Val("" & dr("EnableCustomerApptMsg")) = -1 Then
+                If "" & dr("EnableCustomerApptMsg") = "True" Then
                     If IsDBNull(dr("CustomerApptMessage")) = False And Trim("" & dr("CustomerApptMessage")) _
                     <> "" Then
                         MsgBox(dr("CustomerApptMessage"), MsgBoxStyle.Exclamation)
@@ -793,7 +792,7 @@ Public Class frmResourceApptsEdit
     Private Sub GetApptMsg()
         Try
             Dim strCommand = "select ID, EnableCustomerApptMsg, CustomerApptMessage from CustomersMain where " & _
-            "ID=" & frmCustomersMain.intCustomerID
+            "ID=" & frmResourceApptsMain.intCustomerIDAdd
             Dim conn As SqlCeConnection
             conn = New SqlCeConnection(strPublicConnectionString)
             conn.Open()

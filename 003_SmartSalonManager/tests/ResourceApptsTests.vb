@@ -13,10 +13,11 @@ Public Class ResourceApptsTests
         Return main
     End Function
 
-    ''' <summary>Creates the first resource when asked, books it at 9:00 (after a booking without a client is refused), edits and deletes the booking.</summary>
+    ''' <summary>Creates the first resource when asked, books it at 9:00 (after a booking without a client is refused; the picked client's appointment message shows on picking and on leaving the name box), edits and deletes the booking.</summary>
     <Fact>
     Public Sub BookEditDeleteResource()
         Dim main As frmMain = Start()
+        RunSQL("update CustomersMain set EnableCustomerApptMsg=1, CustomerApptMessage='Bring a towel'", "test")
         MessageAnswer = DialogResult.Yes
         Answer(Of frmResourceApptsQuickAdd)(Sub(f)
                                                 f.txtResourceName.Text = "Sauna"
@@ -31,12 +32,14 @@ Public Class ResourceApptsTests
         Answer(Of frmResourceApptsEdit)(Sub(f)
                                             f.btnSaveAndClose.PerformClick()
                                             f.cmbCustomerName.SelectedIndex = 0
+                                            ApptsTests.Input(f.cmbCustomerName, "OnLostFocus", EventArgs.Empty)
                                             f.cmbService1.Text = "Haircut"
                                             f.cmbEmployeeName.SelectedIndex = 0
                                             f.btnSaveAndClose.PerformClick()
                                         End Sub)
         book.btnBook.PerformClick()
         Assert.Contains("Invalid Client.", Messages)
+        Assert.Equal(2, Messages.Where(Function(m) m = "Bring a towel").Count())
         Const Booked As String = "select ID from SsResourceAppointmentsMain where Deleted=0 and CustomerName='Ann Lee' and ResourceName='Sauna' and EmployeeName='Kim Ray'"
         Assert.Equal(1, ApptsTests.Count(Booked & " and Length=30 and Service1Name='Haircut'"))
 
