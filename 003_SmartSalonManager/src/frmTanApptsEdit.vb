@@ -413,7 +413,7 @@ Public Class frmTanApptsEdit
             Dim dr As SqlCeDataReader = objcommand.ExecuteReader
 
             If dr.Read Then
-                If Val("" & dr("EnableCustomerApptMsg")) = True Then
+                If "" & dr("EnableCustomerApptMsg") = "True" Then
 
                     ' And evaluates both sides, but concatenating "" with DBNull yields an empty
                     ' string, so the Trim side does not fail on null.

@@ -129,11 +129,12 @@ Public Class ResourceApptsTests
         Assert.Equal(1, ApptsTests.Count(Waiting & "CustomerName='Ann Lee'"))
     End Sub
 
-    ''' <summary>Books a bed with a tanning service (after a booking without a client is refused), then with the client's package, and deletes one.</summary>
+    ''' <summary>Books a bed with a tanning service (after a booking without a client is refused; the client's appointment message shows on picking, on leaving the name box and on picking the service), then with the client's package, and deletes one.</summary>
     <Fact>
     Public Sub TanningBookings()
         Dim main As frmMain = Start()
         RunSQL("insert into TanningBedsSs (BedName, NotebookSortOrder) values ('Bed 1', 1)", "test")
+        RunSQL("update CustomersMain set EnableCustomerApptMsg=1, CustomerApptMessage='Bring a towel'", "test")
         RunSQL("insert into ItemsMainSalon (ItemCode, ItemName, ItemType, Price, Duration, AppID) values ('TAN', 'Quick Tan', 'Tanning Services', 10, 20, '" & strPublicAppID & "')", "test")
         RunSQL("insert into TanningPackagesSs (PackageName, Duration, CategoryID) values ('Ten Tans', 15, 0)", "test")
         RunSQL("insert into LiveTanningPackagesSs (CustomerID, PackageID, PackageType, NumberOfTansUsed, MaxNumberOfTans, DateExpires, NumberOfMonths) " & _
@@ -145,12 +146,14 @@ Public Class ResourceApptsTests
         Answer(Of frmTanApptsEdit)(Sub(f)
                                        f.btnSaveAndClose.PerformClick()
                                        f.cmbCustomer.SelectedIndex = 0
+                                       ApptsTests.Input(f.cmbCustomer, "OnLostFocus", EventArgs.Empty)
                                        f.radService.Checked = True
                                        f.cmbService.SelectedIndex = 0
                                        f.btnSaveAndClose.PerformClick()
                                    End Sub)
         book.btnBook.PerformClick()
         Assert.Contains("Invalid Client.", Messages)
+        Assert.Equal(3, Messages.Where(Function(m) m = "Bring a towel").Count())
         Assert.Equal(1, ApptsTests.Count("select ID from SsTanAppointmentsMain where BedName='Bed 1' and CustomerName='Ann Lee' and TanServiceName='Quick Tan' and Length=20 and ServiceType='Service' and Deleted=0"))
         book.cmbTime.Text = "11:00 AM"
         Answer(Of frmTanApptsEdit)(Sub(f)
