@@ -302,6 +302,7 @@ Public Class frmItemsServicePackagesContents
         Validations()
         If booPassValidations = True Then
             WriteData()
+            booItemAdded = True
             PopulateGrid()
         End If
     End Sub
