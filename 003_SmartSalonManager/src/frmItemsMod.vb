@@ -153,8 +153,8 @@ Public Class frmItemsMod
                 ' The column name is built from strPublicAppInitials; for initials "XY" it reads
                 ' AppointmentsXYColor.
                 strColor = "" & reader("Appointments" & strPublicAppInitials & "Color")
-                ' Val gives 0 for empty or non-numeric text, so only a stored 1 checks the box.
-                If Val("" & reader("DisplayOnline")) = 1 Then
+                ' WriteData stores the box in EnableOnline; a NULL leaves it unchecked.
+                If Not IsDBNull(reader("EnableOnline")) AndAlso CBool(reader("EnableOnline")) Then
                     chkEnableOnline.Checked = True
                 Else
                     chkEnableOnline.Checked = False
