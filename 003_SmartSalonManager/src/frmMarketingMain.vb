@@ -553,7 +553,7 @@ Public Class frmMarketingMain
     End Sub
 
     Private Sub radGroupSMS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radGroupSMS.CheckedChanged
-        If radGroupEmail.Checked = True Then
+        If radGroupSMS.Checked = True Then
             strPrintType = "sms"
             btnPrint.Text = "Send Text Message"
             chkSelectAll.Checked = False

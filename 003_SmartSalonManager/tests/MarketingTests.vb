@@ -19,7 +19,7 @@ Public Class MarketingTests
         main.SettingsToolStripMenuItem.PerformClick()
     End Sub
 
-    ''' <summary>Clients with no postal code: picking the city from its list must not pick the blank postal code; Group Email keeps the state list and leaves out the client with no e-mail.</summary>
+    ''' <summary>Clients with no postal code: picking the city from its list must not pick the blank postal code; Group Email keeps the state list and leaves out the client with no e-mail; Text Message then takes over.</summary>
     <Fact>
     Public Sub GroupEmailReachesEachClientOfTheCity()
         Dim main As frmMain = SettingsTests.FirstStart()
@@ -28,6 +28,7 @@ Public Class MarketingTests
             RunSQL("Insert into CustomersMain (FullName, City, Email, State, AppID) Values ('" & client(0) & "', '" & client(1) & "', '" & client(2) & "', '" & client(3) & "', '" & strPublicAppID & "')", "test")
         Next
         Dim selected As String = Nothing
+        Dim sms As String = Nothing
         Dim states As Integer
         Answer(Of frmMarketingEmail)(Sub(f)
                                          f.txtSubject.Text = "Spring offer"
@@ -41,10 +42,13 @@ Public Class MarketingTests
                                         f.cmbCity.SelectedItem = "Bergen"
                                         selected = f.lblCustomersSelected.Text
                                         f.btnPrint.PerformClick()
+                                        f.radGroupSMS.Checked = True
+                                        sms = f.btnPrint.Text
                                         f.Close()
                                     End Sub)
         main.ToolStripButtonMarketing.PerformClick()
         Assert.Equal("3 Customer(s) selected.", selected)
+        Assert.Equal("Send Text Message", sms)
         Assert.Equal(2, states)
         Assert.Contains("Email Message must not be blank.", Messages)
         Assert.Contains("2 Message(s) sent.", Messages)
