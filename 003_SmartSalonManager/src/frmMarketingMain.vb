@@ -316,7 +316,7 @@ Public Class frmMarketingMain
         If strPrintType = "email" Then
             SQL = "select ID, FullName, LastName, Email from CustomersMain where Email <> '' and AppID LIKE @AppID order by LastName"
         Else
-            SQL = "select ID, FullName, LastName from CustomersMain and AppID LIKE @AppID order by LastName"
+            SQL = "select ID, FullName, LastName from CustomersMain where AppID LIKE @AppID order by LastName"
         End If
         Try
             Dim SQLConn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)

@@ -19,7 +19,7 @@ Public Class MarketingTests
         main.SettingsToolStripMenuItem.PerformClick()
     End Sub
 
-    ''' <summary>Clients with no postal code: picking the city from its list must not pick the blank postal code; Group Email keeps the state list and leaves out the client with no e-mail; Text Message then takes over.</summary>
+    ''' <summary>Clients with no postal code: picking the city from its list must not pick the blank postal code; Group Email keeps the state list and leaves out the client with no e-mail; Text Message then lists every client.</summary>
     <Fact>
     Public Sub GroupEmailReachesEachClientOfTheCity()
         Dim main As frmMain = SettingsTests.FirstStart()
@@ -43,12 +43,12 @@ Public Class MarketingTests
                                         selected = f.lblCustomersSelected.Text
                                         f.btnPrint.PerformClick()
                                         f.radGroupSMS.Checked = True
-                                        sms = f.btnPrint.Text
+                                        sms = f.btnPrint.Text & " " & f.cmbSelect1Customer.Items.Count
                                         f.Close()
                                     End Sub)
         main.ToolStripButtonMarketing.PerformClick()
         Assert.Equal("3 Customer(s) selected.", selected)
-        Assert.Equal("Send Text Message", sms)
+        Assert.Equal("Send Text Message 4", sms)
         Assert.Equal(2, states)
         Assert.Contains("Email Message must not be blank.", Messages)
         Assert.Contains("2 Message(s) sent.", Messages)
