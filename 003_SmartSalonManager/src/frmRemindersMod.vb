@@ -13,7 +13,7 @@ Public Class frmRemindersMod
     ''' strSQL on the main form is set first because FillListBox presumably reads it.
     ''' </summary>
     Private Sub frmRemindersMod_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        frmRemindersMain.strSQL = "select ID, ReminderName from Reminders" & strPublicAppInitials & " order by ReminderName"
+        frmRemindersMain.strSQL = "select ID, ReminderName from " & strPublicAppInitials & "RemindersMain order by ReminderName"
         frmRemindersMain.FillListBox()
     End Sub
 
