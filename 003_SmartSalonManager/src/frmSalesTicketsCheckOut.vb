@@ -541,7 +541,7 @@ Public Class frmSalesTicketsCheckOut
             Dim cmd As New SqlCeCommand(strSQL, cn)
             Dim dr As SqlCeDataReader = cmd.ExecuteReader
             Do While dr.Read
-                WriteSalesItems2(intSalesID, dr("ItemType"), dr("ItemCode"), dr("ItemName"), Val("" & dr("Qty")), Val("" & dr("Cost")), Val("" & dr("SinglePrice")), dblLaborHours, Val("" & dr("TotalPrice")), Val("" & dr("Tax1")), Val("" & dr("Tax2")), 0)
+                WriteSalesItems2(intSalesID, dr("ItemType"), dr("ItemCode"), dr("ItemName"), Val("" & dr("Qty")), Val("" & dr("Cost")), Val("" & dr("SinglePrice")), Val("" & dr("Qty")) * Val("" & dr("Cost")), Val("" & dr("TotalPrice")), Val("" & dr("Tax1")), Val("" & dr("Tax2")), 0)
             Loop
             dr.Close()
             cn.Close()

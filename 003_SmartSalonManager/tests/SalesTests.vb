@@ -92,6 +92,7 @@ Public Class SalesTests
         Assert.Equal(8, Number("select Quantity as V from ItemsMainSalon where ItemCode='P1'"))
         Assert.Equal("True", Text("select Closed as V from SalesTicketsMainSalon where CustomerName='Ann Lee'"))
         Assert.Equal(50, Number("select CashAmount as V from SalesMain"))
+        Assert.Equal(10, Number("select TotalCost as V from SalesItems")) ' 2 x the 5.00 cost
         Assert.Equal(5, Number("select Amount as V from TipsMain" & strPublicAppInitials))
     End Sub
 
