@@ -616,6 +616,7 @@ Public Class frmSalesTicketsMod
         End If
         If lblOrderStatus.Text = "Closed Sales Ticket" Then
             MsgBox("Ticket is closed.")
+            Exit Sub
         End If
 
         ' A ticket that has never been saved (null CreationDateTime) is saved before checkout

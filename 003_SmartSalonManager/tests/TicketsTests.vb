@@ -276,18 +276,29 @@ Public Class TicketsTests
                           End Sub)
         Assert.Equal("True", Closed("Ann Lee"))
         Assert.Contains("Ticket is closed.", Messages)
-        Messages.Clear() ' found by its number from the Open list, then Edit and Save
+        Messages.Clear() ' found by its number from the Open list, then Edit, Save and Check Out by a login with the Sales modify right
+        RunSQL("insert into SecuritySettings" & strPublicAppInitials & " (LoginID, SalesModify) values ('ada', 1)", "test")
         Dim list As frmSalesTicketsMain = SalesList()
+        strPublicLoginID = "ada" ' as the login window sets them
+        booPublicValidateLogin = True
         list.txtFindOrderID.Text = SalesTests.Text("select OrderNumber as V from SalesTicketsMainSalon")
         list.btnFind.PerformClick()
         ClickRow(list.DataGridView1, "Ann Lee")
+        Dim paidAgain As Boolean = False
+        Answer(Of frmSalesTicketsCheckOut)(Sub(c)
+                                               paidAgain = True
+                                               c.Close()
+                                           End Sub)
         Answer(Of frmSalesTicketsMod)(Sub(m)
                                           m.btnSave.PerformClick()
+                                          m.btnTicketCheckOut.PerformClick()
                                           m.Close()
                                       End Sub)
         list.btnEdit.PerformClick()
+        booPublicValidateLogin = False
         Assert.Equal("True", Closed("Ann Lee"))
-        Assert.Contains("Ticket is closed.", Messages)
+        Assert.Equal({"Ticket is closed.", "Ticket is closed."}, Messages)
+        Assert.False(paidAgain)
     End Sub
     ''' <summary>Ann's ticket with two employees, then Bob's with no employee, both saved unpaid (Bob's tip refused); Ann's checked out from the list with a tip.</summary>
     <Fact>
