@@ -293,9 +293,9 @@ Public Class frmSettingsMain
         End If
 
         If chkColorDayOff2.Checked = True Then
-            strSQL = strSQL & "ColorDayOff=0,"
-        Else
             strSQL = strSQL & "ColorDayOff=1,"
+        Else
+            strSQL = strSQL & "ColorDayOff=0,"
         End If
 
         If chkColorTimeOff.Checked = True Then
