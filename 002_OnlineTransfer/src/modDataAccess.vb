@@ -18,9 +18,9 @@ Module modDataAccess
     End Sub
     ''' <summary>
     ''' Same as RunSQL, but against the online SQL Server database through
-    ''' strPublicOnlineConnectionString.
+    ''' strPublicOnlineConnectionString. Returns True when the statement ran.
     ''' </summary>
-    Public Sub RunOnlineSQL(ByVal SQL As String, ByVal ProcedureName As String)
+    Public Function RunOnlineSQL(ByVal SQL As String, ByVal ProcedureName As String) As Boolean
         Dim cn As New SqlClient.SqlConnection
         Try
             Dim cm As New SqlClient.SqlCommand
@@ -29,10 +29,12 @@ Module modDataAccess
             cm = New SqlClient.SqlCommand(SQL, cn)
             cm.ExecuteNonQuery()
             cn.Close()
+            Return True
         Catch ex As Exception
             LogError(ProcedureName & ": " & ex.Message & " ")
+            Return False
         Finally
             cn.Dispose()
         End Try
-    End Sub
+    End Function
 End Module

@@ -112,7 +112,12 @@ Module modOnlineReportsRoutines
                 ' missing numbers become 0 and missing text becomes empty, instead of throwing.
                 ' Val("12.5") is 12.5. DateOfSale gets no such guard, so a null sale date ends the
                 ' loop.
-                Call AddToOnLineSalesMain(dr("DateOfSale"), GetCustomerName(Val("" & dr("CustomerID"))), Val("" & dr("OrderID")), GetEmployeeName(Val("" & dr("EmployeeID1"))), GetEmployeeName(Val("" & dr("EmployeeID2"))), GetVehicleName(Val("" & dr("VehicleID"))), Val("" & dr("TotalLaborHours")), Val("" & dr("TotalCost")), "" & dr("PaymentType"), Val("" & dr("TotalTax1")), Val("" & dr("TotalTax2")), Val("" & dr("TotalAmount")), Val("" & dr("TotalamountWithTax")), "" & dr("CreditCardType"), Val("" & dr("CreditCardAmount")), Val("" & dr("CashAmount")), Val("" & dr("CheckAmount")), Val("" & dr("GrossProfit")), Val("" & dr("NetProfit")), "" & dr("OrderType"), Val("" & dr("Employee1Commission")), Val("" & dr("Employee2Commission")))
+                If AddToOnLineSalesMain(dr("DateOfSale"), GetCustomerName(Val("" & dr("CustomerID"))), Val("" & dr("OrderID")), GetEmployeeName(Val("" & dr("EmployeeID1"))), GetEmployeeName(Val("" & dr("EmployeeID2"))), GetVehicleName(Val("" & dr("VehicleID"))), Val("" & dr("TotalLaborHours")), Val("" & dr("TotalCost")), "" & dr("PaymentType"), Val("" & dr("TotalTax1")), Val("" & dr("TotalTax2")), Val("" & dr("TotalAmount")), Val("" & dr("TotalamountWithTax")), "" & dr("CreditCardType"), Val("" & dr("CreditCardAmount")), Val("" & dr("CashAmount")), Val("" & dr("CheckAmount")), Val("" & dr("GrossProfit")), Val("" & dr("NetProfit")), "" & dr("OrderType"), Val("" & dr("Employee1Commission")), Val("" & dr("Employee2Commission"))) Then
+                    ' The sale copied online is marked as uploaded, so the next run does not copy it again.
+                    Dim cmUploaded As New SqlCeCommand("Update SalesMain set Uploaded=1 where ID=@ID", cn)
+                    cmUploaded.Parameters.AddWithValue("@ID", dr("ID"))
+                    cmUploaded.ExecuteNonQuery()
+                End If
             End While
             dr.Close()
             cn.Close()
@@ -121,7 +126,7 @@ Module modOnlineReportsRoutines
             LogError("modOnlineReportsRoutines: " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
     End Sub
-    Private Sub AddToOnLineSalesMain(ByVal DateOfSale As Date, ByVal CustomerName As String, ByVal OrderID As Integer, ByVal EmployeeName1 As String, ByVal EmployeeName2 As String, ByVal VehicleName As String, ByVal TotalLaborHours As Double, ByVal TotalCost As Double, ByVal PaymentType As String, ByVal TotalTax1 As Double, ByVal TotalTax2 As Double, ByVal TotalAmount As Double, ByVal TotalAmountWithTax As Double, ByVal CreditCardType As String, ByVal CreditCardAmount As Double, ByVal CashAmount As Double, ByVal CheckAmount As Double, ByVal GrossProfit As Double, ByVal netProfit As Double, ByVal OrderType As String, ByVal Employee1Commission As Double, ByVal Employee2Commission As Double)
+    Private Function AddToOnLineSalesMain(ByVal DateOfSale As Date, ByVal CustomerName As String, ByVal OrderID As Integer, ByVal EmployeeName1 As String, ByVal EmployeeName2 As String, ByVal VehicleName As String, ByVal TotalLaborHours As Double, ByVal TotalCost As Double, ByVal PaymentType As String, ByVal TotalTax1 As Double, ByVal TotalTax2 As Double, ByVal TotalAmount As Double, ByVal TotalAmountWithTax As Double, ByVal CreditCardType As String, ByVal CreditCardAmount As Double, ByVal CashAmount As Double, ByVal CheckAmount As Double, ByVal GrossProfit As Double, ByVal netProfit As Double, ByVal OrderType As String, ByVal Employee1Commission As Double, ByVal Employee2Commission As Double)
         'Insert into SalesMain
         Dim strSQL As String
         ' The column list and the values list must stay in the same order. There are 23 of each:
@@ -175,6 +180,6 @@ Module modOnlineReportsRoutines
         strSQL += "" & Employee1Commission & ","
         strSQL += "" & Employee2Commission & ""
         strSQL += ")"
-        Call RunOnlineSQL(strSQL, "modUtils:" & strPublicProcedureName)
-    End Sub
+        Return RunOnlineSQL(strSQL, "modUtils:" & strPublicProcedureName)
+    End Function
 End Module

@@ -125,6 +125,22 @@ Public Class OnlineTransferTests
     End Sub
 
     <Fact>
+    Public Sub ReportsTransfer_CopiesASaleOnceItsInsertSucceeds_AndNotAgain()
+        Using f As New TransferFixture
+            f.SeedSalon(onlineReports:=True)
+            TransferFixture.LocalSql("INSERT INTO SalesMain (DateOfSale, OrderID, TotalAmount, Uploaded) VALUES (" & TransferFixture.Day(0) & ", 11, 40, 0)")
+            f.OnlineSql("ALTER TABLE SalesMain RENAME TO SalesMainAway")
+            Assert.Contains(Done, f.RunTransfer("ss", "5"))
+            f.OnlineSql("ALTER TABLE SalesMainAway RENAME TO SalesMain")
+
+            Assert.Equal({Done}, f.RunTransfer("ss", "5"))
+            Assert.Equal({Done}, f.RunTransfer("ss", "5"))
+
+            Assert.Equal({"11"}, f.OnlineRows("select * from SalesMain", "OrderID").Select(Function(r) r(0)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WrongArguments_NoneOrOtherInitials_ExitWithoutTouchingEitherDatabase()
         For Each args In New String()() {New String() {}, New String() {"sa", "5"}}
             Using f As New TransferFixture
