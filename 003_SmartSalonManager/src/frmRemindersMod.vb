@@ -132,14 +132,18 @@ Public Class frmRemindersMod
         strSQL = strSQL & "ReminderType='" & strReminderType & "',"
         ' Single quotes are doubled because the text is placed inside a SQL string literal.
         strSQL = strSQL & "ReminderName='" & txtReminderName.Text.Replace("'", "''") & "', "
-        ' The date goes in as its default string form, so its text depends on the current culture.
-        strSQL = strSQL & "StartDate='" & dtStartDate.Value & "', "
+        strSQL = strSQL & "StartDate=@StartDate, "
         strSQL = strSQL & "StartTime='" & cmbStartTime.Text.Replace("'", "''") & "', "
         strSQL = strSQL & "CustomerEmployeeID=" & intClientEmployeeID & ", "
         strSQL = strSQL & "ReminderNotes='" & txtNotes.Text.Replace("'", "''") & "', "
         strSQL = strSQL & "CustomerReminder=" & intCustomerReminder & " "
         strSQL = strSQL & "where ID=" & intReminderID
-        RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod.Name)
+        ' The date goes in as a parameter, so the current culture cannot change it.
+        Dim cn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
+        cn.Open()
+        Dim cmd As New SqlServerCe.SqlCeCommand(strSQL, cn)
+        cmd.Parameters.AddWithValue("@StartDate", dtStartDate.Value)
+        cmd.ExecuteNonQuery()
         ' A new reminder gets one undismissed RemindersItems row linked by RemindersMainID.
         If frmRemindersMain.strButtonClicked = "Add" Then
             strSQL = "Insert INTO " & strPublicAppInitials & "RemindersItems ("
@@ -149,23 +153,22 @@ Public Class frmRemindersMod
             strSQL &= "Dismissed"
             strSQL &= ")VALUES("
             strSQL = strSQL & intReminderID & ","
-            strSQL = strSQL & "'" & dtStartDate.Value & "',"
+            strSQL = strSQL & "@StartDate,"
             strSQL = strSQL & "'" & cmbStartTime.Text.Replace("'", "''") & "',"
             strSQL = strSQL & "0"
             strSQL = strSQL & ")"
-            RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodBase.GetCurrentMethod.Name)
+            cmd.CommandText = strSQL
+            cmd.ExecuteNonQuery()
         Else
             ' An edited reminder's items fall due at its new date and time.
             strSQL = "Update " & strPublicAppInitials & "RemindersItems SET "
-            strSQL = strSQL & "StartDate='" & dtStartDate.Value & "'"
-            Dim cn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
-            cn.Open()
-            Dim cmd As New SqlServerCe.SqlCeCommand(strSQL & ", StartTime=@StartTime where RemindersMainID=@ID", cn)
+            strSQL = strSQL & "StartDate=@StartDate"
+            cmd.CommandText = strSQL & ", StartTime=@StartTime where RemindersMainID=@ID"
             cmd.Parameters.AddWithValue("@StartTime", cmbStartTime.Text)
             cmd.Parameters.AddWithValue("@ID", intReminderID)
             cmd.ExecuteNonQuery()
-            cn.Close()
         End If
+        cn.Close()
 
     End Sub
     Private Sub ClearFields()

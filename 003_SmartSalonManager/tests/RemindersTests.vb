@@ -74,6 +74,35 @@ Public Class RemindersTests
         Assert.Equal(1, CInt(db.GetRecordCount("select ID from " & strPublicAppInitials & "RemindersItems where StartDate='" & Today.AddDays(7) & "' and StartTime='9:00 AM' and Dismissed=0")))
     End Sub
 
+    <Fact>
+    Public Sub ReminderKeepsItsDateUnderADayFirstCulture()
+        Dim main As frmMain = SettingsTests.FirstStart()
+        Answer(Of frmSettingsMain)(Sub(f)
+                                       f.chkEnableReminders.Checked = True
+                                       f.btnSaveAndClose.PerformClick()
+                                   End Sub)
+        main.SettingsToolStripMenuItem.PerformClick()
+        main = SettingsTests.Restart()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        Try
+            Answer(Of frmRemindersMain)(Sub(f)
+                                            Answer(Of frmRemindersMod)(Sub(m)
+                                                                           m.dtStartDate.Value = New Date(2031, 3, 5)
+                                                                           AddReminder(m, True, "Order foils", "Call the supplier.")
+                                                                       End Sub)
+                                            f.btnAdd.PerformClick()
+                                            f.Close()
+                                        End Sub)
+            main.ToolStripButtonReminders.PerformClick()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Dim db As New DBGetSet()
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from " & strPublicAppInitials & "RemindersMain where StartDate='3/5/2031'")))
+        Assert.Equal(1, CInt(db.GetRecordCount("select ID from " & strPublicAppInitials & "RemindersItems where StartDate='3/5/2031'")))
+    End Sub
+
     ''' <summary>Fills and saves the reminder form; an employee's reminder unless the client radio is already checked.</summary>
     Private Shared Sub AddReminder(ByVal f As frmRemindersMod, ByVal popup As Boolean, ByVal name As String, ByVal notes As String, Optional ByVal who As String = "Siri Berg")
         If Not f.radReminderForClient.Checked Then f.radReminderForEmployee.Checked = True
