@@ -730,11 +730,11 @@ Public Class frmSalesTicketsMod
         End If
         Call SecurityModifyCheck("Sales")
         ' These settings override whatever ClosedOrderEnableDisable and DisableEnableForAddEdit
-        ' set earlier in load.
+        ' set earlier in load, except that Check Out and line items stay off for a closed ticket.
         If booPublicSecurityAllowModify = True Then
             btnSave.Enabled = True
-            btnTicketCheckOut.Enabled = True
-            btnLineItems.Enabled = True
+            btnTicketCheckOut.Enabled = lblOrderStatus.Text <> "Closed Sales Ticket"
+            btnLineItems.Enabled = lblOrderStatus.Text <> "Closed Sales Ticket"
         Else
             btnSave.Enabled = False
             btnTicketCheckOut.Enabled = False

@@ -284,12 +284,13 @@ Public Class TicketsTests
         list.txtFindOrderID.Text = SalesTests.Text("select OrderNumber as V from SalesTicketsMainSalon")
         list.btnFind.PerformClick()
         ClickRow(list.DataGridView1, "Ann Lee")
-        Dim paidAgain As Boolean = False
+        Dim paidAgain As Boolean = False, unlocked As String = ""
         Answer(Of frmSalesTicketsCheckOut)(Sub(c)
                                                paidAgain = True
                                                c.Close()
                                            End Sub)
         Answer(Of frmSalesTicketsMod)(Sub(m)
+                                          unlocked = m.btnTicketCheckOut.Enabled & " " & m.btnLineItems.Enabled
                                           m.btnSave.PerformClick()
                                           m.btnTicketCheckOut.PerformClick()
                                           m.Close()
@@ -297,7 +298,8 @@ Public Class TicketsTests
         list.btnEdit.PerformClick()
         booPublicValidateLogin = False
         Assert.Equal("True", Closed("Ann Lee"))
-        Assert.Equal({"Ticket is closed.", "Ticket is closed."}, Messages)
+        Assert.Equal("False False", unlocked)
+        Assert.Equal({"Ticket is closed."}, Messages)
         Assert.False(paidAgain)
     End Sub
     ''' <summary>Ann's ticket with two employees, then Bob's with no employee, both saved unpaid (Bob's tip refused); Ann's checked out from the list with a tip.</summary>
