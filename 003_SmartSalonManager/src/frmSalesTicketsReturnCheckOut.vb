@@ -130,6 +130,8 @@ Public Class frmSalesTicketsReturnCheckOut
         End If
         '...write the data and process the payment
         WriteSalesAndInvoiceData()
+        '...if the sales records could not be written the return stays open
+        If booPassValidations = False Then Exit Sub
         '...close the order
         CloseOrder()
         '... Write the last visit to the database
@@ -379,6 +381,7 @@ Public Class frmSalesTicketsReturnCheckOut
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            booPassValidations = False
             '...set the Public procedure Name
             strPublicProcedureName = Reflection.MethodInfo.GetCurrentMethod.Name
             '...log the error
@@ -501,6 +504,8 @@ Public Class frmSalesTicketsReturnCheckOut
         Dim cmd As SqlCeCommand
         '...dimension the variables
         Dim TotalCPI As Double
+        '...the receipt lists the items written here
+        strReceiptItemInfo = ""
         Try
             '...dimension vars
             Dim dr As SqlCeDataReader
@@ -522,6 +527,7 @@ Public Class frmSalesTicketsReturnCheckOut
                              MakeNegative(Val("" & dr("TotalPrice"))), _
                              MakeNegative(Val("" & dr("Tax1"))), _
                              MakeNegative(Val("" & dr("Tax2"))), 0)
+                strReceiptItemInfo = strReceiptItemInfo & FormatReceiptItem("" & dr("ItemCode"), 4) & vbTab & FormatReceiptItem("" & dr("ItemName"), 16) & vbTab & FormatReceiptNumbers(Val("" & dr("TotalPrice"))) & vbCrLf
             End While
             '...close the tables
             dr.Close()

@@ -149,6 +149,7 @@ Public Class ReturnsTests
             Assert.Equal(0.0, ReturnSale("CashAmount"))
             Dim devices As String = IO.Path.Combine(Environment.GetEnvironmentVariable("SQLCE_DRIVE_C"), "Devices")
             Dim printed As String = IO.File.ReadAllText(IO.Path.Combine(devices, "receipt-printer.txt"))
+            Assert.Contains("P1" & vbTab & "Shampoo" & vbTab & "         20.00", printed)
             Assert.Matches("Subtotal\s+20\.00", printed)
             Assert.Matches("Tax\s+1\.00", printed)
             Assert.DoesNotContain("22.00", printed)
@@ -159,6 +160,25 @@ Public Class ReturnsTests
             If Not server.HasExited Then server.Kill()
             server.WaitForExit()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReturnWhoseSalesRecordCannotBeWrittenStaysOpenWithoutAReceipt()
+        Salon()
+        Dim receipt As Boolean = False
+        Answer(Of frmRptReturn)(Sub(r)
+                                    receipt = True
+                                    r.Close()
+                                End Sub)
+        NewReturn(Sub(li) ReturnShampoo(li, "1"),
+                  Sub(m) OpenCheckOut(m, Sub(c)
+                                             RunSQL("update ReturnsMain" & strPublicAppInitials & " set Tax2Amount=NULL", "test")
+                                             PayCash(c)
+                                         End Sub))
+        Assert.Contains(Messages, Function(t) t.StartsWith("frmSalesTicketsReturnCheckOut: WriteSalesAndInvoiceData: "))
+        Assert.Equal("False", SalesTests.Text("select Closed as V from ReturnsMain" & strPublicAppInitials & " where CustomerName='Ann Lee'"))
+        Assert.False(receipt)
+        Assert.Equal(0.0, SalesTests.Number("select count(*) as V from SalesMain where OrderType='Return'"))
     End Sub
 
     <Fact>
