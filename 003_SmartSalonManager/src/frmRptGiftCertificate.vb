@@ -175,9 +175,9 @@ Public Class frmRptGiftCertificate
             strSQL = strSQL & "@CustomerName,"
             strSQL = strSQL & "@CustomerStreet,"
             strSQL = strSQL & "@CustomerCityStatePostalCode,"
-            ' The certificate number and amount go into the SQL text, not into parameters.
+            ' The certificate number goes into the SQL text, not into a parameter.
             strSQL = strSQL & "" & intGiftCertNumber & ","
-            strSQL = strSQL & "" & dblAmount & ","
+            strSQL = strSQL & "@Amount,"
             ' The expiry date is written as a quoted string that the database has to parse as a
             ' datetime.
             strSQL = strSQL & "'" & TranslateDates.MakeUSDate(datExpires.ToShortDateString) & "'"
@@ -191,6 +191,7 @@ Public Class frmRptGiftCertificate
             cmd2.Parameters.AddWithValue("@CustomerName", "" & strCustomerName)
             cmd2.Parameters.AddWithValue("@CustomerStreet", "" & strCustomerStreet)
             cmd2.Parameters.AddWithValue("@CustomerCityStatePostalCode", "" & strCustomerCityStateZip)
+            cmd2.Parameters.AddWithValue("@Amount", dblAmount)
             cmd2.ExecuteNonQuery()
         Catch ex As Exception
             modPublicVars.strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name

@@ -50,6 +50,25 @@ Public Class MoreReportsTests
         Assert.Equal(Date.Today.AddMonths(12), CDate(SalesTests.Text("select ExpireDate as V from LiveGiftCerts")))
     End Sub
 
+    <Fact>
+    Public Sub GiftCertificateWithCentsPrintsUnderADecimalCommaCulture()
+        SalesTests.SalonWithProduct()
+        RunSQL("insert into GiftCertsMain (ItemCode, GiftCertName, ExpirationAmount, ExpirationType, Price, AppID) values ('GC25', 'Gift 25.50', 1, 'Year', 25.5, '" & strPublicAppID & "')", "test")
+        Dim printed As DataTable = Nothing
+        Answer(Of frmRptGiftCertificate)(Sub(f)
+                                             printed = ReportsTests.ViewerRows(f)
+                                             f.Close()
+                                         End Sub)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            SellGiftCertificates("1")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal({25.5}, printed.Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r("Amount"))))
+    End Sub
+
     ''' <summary>A ticket saved and paid today (with its time of day): a product, a service and a service package; a second ticket saved and left unpaid; the day opened and closed.</summary>
     <Fact>
     Public Sub DayCloseAddsUpTodaysItemSales()
