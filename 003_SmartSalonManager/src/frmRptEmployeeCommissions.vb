@@ -47,7 +47,7 @@ Public Class frmRptEmployeeCommissions
             ' Each sale becomes one report row. Only the date, customer and commission carry data;
             ' quantity, prices and rate are written as zero.
             Do While rdsSales.Read = True
-                WriteReportInfo(CDate(rdsSales("DateOfSale")), CStr(GetCustomerName(rdsSales("CustomerID"))), "", "", CStr(0), 0, 0, 0, Val("" & rdsSales("Employee1Commission")), "", BusinessName, "")
+                WriteReportInfo(CDate(rdsSales("DateOfSale")), CStr(GetCustomerName(rdsSales("CustomerID"))), "", "", CStr(0), 0, 0, 0, Val(Convert.ToString(rdsSales("Employee1Commission"), System.Globalization.CultureInfo.InvariantCulture)), "", BusinessName, "")
             Loop
             rdsSales.Close()
             cn1.Close()
@@ -70,7 +70,7 @@ Public Class frmRptEmployeeCommissions
             Dim rdsSales As SqlCeDataReader = cmdSales.ExecuteReader
 
             Do While rdsSales.Read = True
-                WriteReportInfo(CDate(rdsSales("DateOfSale")), CStr(GetCustomerName(rdsSales("CustomerID"))), "", "", CStr(0), 0, 0, 0, Val("" & rdsSales("Employee2Commission")), "", BusinessName, "")
+                WriteReportInfo(CDate(rdsSales("DateOfSale")), CStr(GetCustomerName(rdsSales("CustomerID"))), "", "", CStr(0), 0, 0, 0, Val(Convert.ToString(rdsSales("Employee2Commission"), System.Globalization.CultureInfo.InvariantCulture)), "", BusinessName, "")
             Loop
             rdsSales.Close()
             cn1.Close()
@@ -114,7 +114,7 @@ Public Class frmRptEmployeeCommissions
         strSQL2 = strSQL2 & "" & SalePrice & ","
         strSQL2 = strSQL2 & "" & totalsale & ","
         strSQL2 = strSQL2 & "" & CommissionRate & ","
-        strSQL2 = strSQL2 & "" & CommissionAmt & ","
+        strSQL2 = strSQL2 & "" & CommissionAmt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
         strSQL2 = strSQL2 & "'" & Replace(BusinessName, "'", "''") & "',"
         strSQL2 = strSQL2 & "'" & Replace(Logo1, "'", "''") & "'"
         strSQL2 = strSQL2 & ")"

@@ -165,6 +165,25 @@ Public Class FinancialReportsTests
         Assert.Empty(Messages)
     End Sub
 
+    <Fact>
+    Public Sub CommissionWithCentsUnderADecimalCommaCulture()
+        Dim main As frmMain = StartWithSales()
+        RunSQL("update SalesMain set Employee1Commission = 12.5 where ID = 1", "test")
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-ZA")
+        Try
+            Dim rows = ReportsTests.ReportRows(Of frmRptEmployeeCommissions)(main.CommissionsToolStripMenuItem, Sub(f)
+                                                                                                                    f.ComboBox1.SelectedIndex = 0
+                                                                                                                    Range(f)
+                                                                                                                    f.btnGenerate.PerformClick()
+                                                                                                                End Sub)
+            Assert.Equal({12.5, 20.0}, Numbers(rows, "CommissionAmt"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Empty(Messages)
+    End Sub
+
     ''' <summary>Two cash sales and a tip today (as checkout writes them: the date alone), and one sale and tip three days ago.</summary>
     Private Shared Sub TodaysSales()
         For Each d As Object() In {New Object() {0, 60.0, 5.0}, New Object() {0, 90.0, 7.0}, New Object() {-3, 500.0, 50.0}}
