@@ -16,7 +16,7 @@ Public Class frmCustomersVisits
         radPreviousVisits.Checked = True
         ' FillDataGrid runs whatever strSQL holds, and GetDetail overwrites it, so the list query
         ' is always set immediately before each FillDataGrid call.
-        strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate < '" & TranslateDates.MakeUSDateLongDate(Date.Now) & "' and Deleted =0 order by StartDate DESC"
+        strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate < @Now and Deleted =0 order by StartDate DESC"
         Call FillDataGrid()
     End Sub
     ''' <summary>
@@ -31,6 +31,7 @@ Public Class frmCustomersVisits
             Dim myCommand As SqlServerCe.SqlCeCommand = myConnection.CreateCommand
             myCommand.CommandType = CommandType.Text
             myCommand.CommandText = strSQL
+            myCommand.Parameters.AddWithValue("@Now", Date.Now)
             Dim da As New SqlServerCe.SqlCeDataAdapter(myCommand)
             Dim ds As New DataSet
             myConnection.Open()
@@ -116,7 +117,7 @@ Public Class frmCustomersVisits
         ' CheckedChanged fires on both the button being cleared and the one being checked, so only
         ' the newly checked button reloads the grid.
         If radPreviousVisits.Checked Then
-            strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate < '" & TranslateDates.MakeUSDateLongDate(Date.Now) & "' and Deleted =0 order by StartDate DESC"
+            strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate < @Now and Deleted =0 order by StartDate DESC"
             Call FillDataGrid()
         End If
     End Sub
@@ -124,7 +125,7 @@ Public Class frmCustomersVisits
     Private Sub radFutureVisits_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radFutureVisits.CheckedChanged
         txtDetail.Text = ""
         If radFutureVisits.Checked Then
-            strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate > '" & Date.Now & "' and Deleted =0 order by StartDate DESC"
+            strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate > @Now and Deleted =0 order by StartDate DESC"
             Call FillDataGrid()
         End If
     End Sub
@@ -132,7 +133,7 @@ Public Class frmCustomersVisits
     Private Sub radNoShows_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radNoShows.CheckedChanged
         txtDetail.Text = ""
         If radNoShows.Checked Then
-            strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate < '" & Date.Now & "' and NoShow=1 order by StartDate DESC"
+            strSQL = "select ID, StartDate, StartTime, Service1Name from " & strPublicAppInitials & "AppointmentsMain where CustomerID=" & frmCustomersMod.intCustomerID & " and StartDate < @Now and NoShow=1 order by StartDate DESC"
             Call FillDataGrid()
         End If
     End Sub

@@ -73,6 +73,17 @@ Public Class ClientRecordsTests
         Assert.Contains("Blow dry", detail)
     End Sub
 
+    <Fact>
+    Public Sub VisitsUnderAGermanDateFormat()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            VisitsPastFutureAndNoShows()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>Two tickets checked out for Ann Lee: a shampoo and a cut, then two tan packages.</summary>
     Private Shared Sub TwoSales()
         RunSQL("insert into ItemsMainSalon (ItemType, ItemCode, ItemName, Price, Tax1, Tax2, Cost, AppID) values ('Services', 'S1', 'Cut', 30, 0, 0, 0, '" & strPublicAppID & "')", "test")
