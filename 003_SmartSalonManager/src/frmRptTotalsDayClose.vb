@@ -211,7 +211,7 @@ Public Class frmRptTotalsDayClose
             sqlString += "TotalSales2 money,"
             sqlString += "CompanyName nvarchar(50),"
             sqlString += "BusinessName nvarchar(50),"
-            sqlString += "Logo1 memo"
+            sqlString += "Logo1 ntext"
 
             sqlString += ")"
 
