@@ -27,9 +27,9 @@ Public Class frmRptProductsReorder
             Using SqlDataReader1 As SqlCeDataReader = SqlCommand1.ExecuteReader()
 
             While SqlDataReader1.Read()
-                ' Columns are passed without the "" prefix, so a null value fails conversion and
-                ' the catch logs it. Rows already written stay in the report.
-                WriteReportInfo(SqlDataReader1("ItemCode"), SqlDataReader1("ItemName"), SqlDataReader1("Brand"), SqlDataReader1("Quantity"), GetSupplierName(SqlDataReader1("SupplierID")), SqlDataReader1("ReorderQty"), GetStringSetting("SettingsMain", "BusinessName"), "")
+                ' The "" prefix turns a null column into an empty string, or 0 through Val, so a
+                ' product with no brand or supplier is listed too. Quantity is never null here.
+                WriteReportInfo("" & SqlDataReader1("ItemCode"), "" & SqlDataReader1("ItemName"), "" & SqlDataReader1("Brand"), SqlDataReader1("Quantity"), GetSupplierName(Val("" & SqlDataReader1("SupplierID"))), Val("" & SqlDataReader1("ReorderQty")), GetStringSetting("SettingsMain", "BusinessName"), "")
             End While
             SqlDataReader1.Close()
             End Using

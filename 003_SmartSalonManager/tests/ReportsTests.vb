@@ -132,7 +132,8 @@ Public Class ReportsTests
     Public Sub ItemAndSupplierLists()
         Dim main As frmMain = StartWithData()
         Assert.Equal({"Product Able", "Product Baker", "Product Cole"}, Column(ReportRows(Of frmRptProductsList)(main.ProductListToolStripMenuItem, Nothing), "ItemName"))
-        ' Reorder lists the products whose quantity (0, 5, 10) is below the stock level of 6.
+        ' Reorder lists the products whose quantity (0, 5, 10) is below the stock level of 6, one with no brand, supplier or reorder quantity too.
+        RunSQL("update ItemsMainSalon set Brand = NULL, SupplierID = NULL, ReorderQty = NULL where ItemCode = 'P0'", "test")
         Assert.Equal({"Product Able", "Product Baker"}, Column(ReportRows(Of frmRptProductsReorder)(main.ProductReorderToolStripMenuItem, Nothing), "ItemName"))
         Assert.Equal({"Service Able", "Service Baker", "Service Cole"}, Column(ReportRows(Of frmRptServicesList)(main.ServicesListToolStripMenuItem, Nothing), "ItemName"))
         Assert.Equal({"Supplier Able", "Supplier Baker", "Supplier Cole"}, Column(ReportRows(Of frmRptSuppliersList)(main.SupplierListToolStripMenuItem, Nothing), "CompanyName"))
