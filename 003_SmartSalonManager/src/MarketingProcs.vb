@@ -117,10 +117,9 @@ Public Class MarketingProcs
             dr = cmd.ExecuteReader
             While dr.Read
                 ' The month range is inclusive and does not wrap past December. For example, 3 to
-                ' 5 matches March, April and May, but 11 to 2 matches nothing. A NULL Birthday
-                ' makes CDate throw, which ends the loop, and rows already written stay in the
-                ' table.
-                If CDate(dr("Birthday")).Month >= BirthdayStartMonth And CDate(dr("Birthday")).Month <= BirthdayEndMonth Then
+                ' 5 matches March, April and May, but 11 to 2 matches nothing. A customer with no
+                ' Birthday is passed over.
+                If Not IsDBNull(dr("Birthday")) AndAlso CDate(dr("Birthday")).Month >= BirthdayStartMonth AndAlso CDate(dr("Birthday")).Month <= BirthdayEndMonth Then
                     WriteReportInfo("" & dr("FullName"), "" & dr("Street"), "" & dr("City"), "" & dr("State"), "" & dr("PostalCode"))
                 End If
             End While

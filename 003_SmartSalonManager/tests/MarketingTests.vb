@@ -64,6 +64,8 @@ Public Class MarketingTests
         For Each client As String() In {New String() {"Ingrid Dahl", "Vestland", "5003", "03/15/1990"}, New String() {"Ola Nilsen", "Vestland", "5004", "11/02/1985"}, New String() {"Kari Holm", "Møre", "6413", "04/30/1979"}}
             RunSQL("Insert into CustomersMain (FullName, Street, City, State, PostalCode, Birthday, AppID) Values ('" & client(0) & "', 'Strandgaten 1', 'Town', '" & client(1) & "', '" & client(2) & "', '" & client(3) & "', '" & strPublicAppID & "')", "test")
         Next
+        ' A client with no birthday, first in City order.
+        RunSQL("Insert into CustomersMain (FullName, City, State, AppID) Values ('Per Berg', 'Alta', 'Finnmark', '" & strPublicAppID & "')", "test")
         Dim byState, byPostalCode, byBirthday As DataTable
         Answer(Of frmRptMarketingLabels)(Sub(f)
                                              byState = ReportsTests.ViewerRows(f)
