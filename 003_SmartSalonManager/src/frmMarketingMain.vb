@@ -340,10 +340,17 @@ Public Class frmMarketingMain
     End Sub
 
     ''' <summary>
-    ''' Validations run before any dialog opens. The month-order check applies only to mailing
-    ''' labels with Birthdays ticked.
+    ''' Validations run before any dialog opens. Unless Birthdays is ticked, the criterion last
+    ''' touched is checked again first, so text no customer has stops here. The month-order check
+    ''' applies only to mailing labels with Birthdays ticked.
     ''' </summary>
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        If chkBirthdays.Checked = False Then
+            ValidateSelection()
+            If booPassValidateSelection = False Then
+                Exit Sub
+            End If
+        End If
         Validations()
         If booPassValidations = False Then
             Exit Sub

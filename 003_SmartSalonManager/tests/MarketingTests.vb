@@ -66,7 +66,7 @@ Public Class MarketingTests
         Next
         ' A client with no birthday, first in City order.
         RunSQL("Insert into CustomersMain (FullName, City, State, AppID) Values ('Per Berg', 'Alta', 'Finnmark', '" & strPublicAppID & "')", "test")
-        Dim byState, byPostalCode, byBirthday As DataTable
+        Dim byState, byPostalCode, byBirthday, byCity As DataTable
         Answer(Of frmRptMarketingLabels)(Sub(f)
                                              byState = ReportsTests.ViewerRows(f)
                                              f.Close()
@@ -91,13 +91,23 @@ Public Class MarketingTests
                                         f.cmbStartMonth.SelectedIndex = 2
                                         f.cmbEndMonth.SelectedIndex = 3
                                         f.btnPrint.PerformClick()
+                                        ' A typed city no client has: Go must not print the postal code chosen before.
+                                        f.chkBirthdays.Checked = False
+                                        Answer(Of frmRptMarketingLabels)(Sub(r)
+                                                                             byCity = ReportsTests.ViewerRows(r)
+                                                                             r.Close()
+                                                                         End Sub)
+                                        f.cmbCity.Text = "Osloo"
+                                        ApptsTests.Input(f.cmbCity, "OnLostFocus", EventArgs.Empty)
+                                        f.btnPrint.PerformClick()
                                         f.Close()
                                     End Sub)
         main.ToolStripButtonMarketing.PerformClick()
         Assert.Equal({"Ingrid Dahl", "Ola Nilsen"}, ReportsTests.Column(byState, "FullName"))
         Assert.Equal({"Strandgaten 1|Town|Vestland|5003"}, byState.Rows.Cast(Of DataRow)().Take(1).Select(Function(r) r("Street") & "|" & r("City") & "|" & r("State") & "|" & r("PostalCode")))
         Assert.Equal({"Kari Holm"}, ReportsTests.Column(byPostalCode, "FullName"))
-        Assert.Equal({"Invalid Months."}, Messages)
+        Assert.Null(byCity)
+        Assert.Equal({"Invalid Months.", "Invalid City.", "Invalid City."}, Messages)
         Assert.Equal({"Ingrid Dahl", "Kari Holm"}, ReportsTests.Column(byBirthday, "FullName").OrderBy(Function(n) n))
     End Sub
 
