@@ -124,8 +124,8 @@ Public Class frmItemsServicePackagesContents
     End Sub
 
     ''' <summary>
-    ''' Assumes Validations has just passed. intServiceID holds the ID from the last selection in
-    ''' cmbService or ListBox1.
+    ''' Assumes Validations has just passed. intServiceID holds the ID it found for the name in
+    ''' cmbService.
     ''' </summary>
     Private Sub WriteData()
         strSQL = "Insert into ServicePackagesContents ("
@@ -161,6 +161,7 @@ Public Class frmItemsServicePackagesContents
                 booPassValidations = False
                 Exit Sub
             End If
+            intServiceID = mydatareader.Item("ID")
             mydatareader.Close()
             objconn.Close()
         Catch ex As Exception
@@ -168,7 +169,7 @@ Public Class frmItemsServicePackagesContents
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
         Try
-            ' The duplicate check uses intServiceID, not the typed name, and looks only in this
+            ' The duplicate check uses the ID just found for the name, and looks only in this
             ' package.
             strSQL = "select ID, ServiceID from ServicePackagesContents where ServicePackageID = @ServicePackageID and ServiceID = " & intServiceID
             Dim objconn As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
@@ -286,8 +287,8 @@ Public Class frmItemsServicePackagesContents
 
     Private Sub cmbService_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbService.SelectedIndexChanged
         ' intServiceID is shared with ListBox1_SelectedIndexChanged. Whichever control changed
-        ' selection last decides the ID that Add and Delete use. Only a positive ID sets
-        ' booGridClicked.
+        ' selection last decides the ID that Delete uses; Add takes the ID of the name in the box
+        ' from Validations. Only a positive ID sets booGridClicked.
         intServiceID = CType(cmbService.SelectedItem, VDPair).Value
         If intServiceID > 0 Then
             booGridClicked = True

@@ -119,6 +119,8 @@ Public Class ItemsTests
         Answer(Of frmItemsServicePackagesContents)(Sub(f)
                                                        For Each service As String In {"Cut", "Color", "Cut"}
                                                            f.cmbService.SelectedIndex = f.cmbService.FindStringExact(service)
+                                                           ' A line of the contents is clicked between choosing the service and Add.
+                                                           If f.ListBox1.Items.Count > 0 Then f.ListBox1.SelectedIndex = 0
                                                            f.btnAdd.PerformClick()
                                                        Next
                                                        shown = Names(f.ListBox1)
