@@ -210,7 +210,7 @@ Public Class frmRptTotalSalesByEmployee
             strSQL += "GrossProfit money,"
             strSQL += "NetProfit money,"
             strSQL += "BusinessName nvarchar(50),"
-            strSQL += "Logo1 memo"
+            strSQL += "Logo1 ntext"
             strSQL += ")"
 
             'create report table
