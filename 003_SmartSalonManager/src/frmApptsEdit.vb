@@ -199,6 +199,9 @@ Public Class frmApptsEdit
     ''' </summary>
     Private Sub btnSaveAndClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveAndClose.Click
 
+        ' A length typed into the box raises no selection change, so the shared duration is taken
+        ' from the box text here.
+        frmApptsMain.intDurationAdd = Val(cmbDuration.Text)
         If PassValidations() = False Then
             Exit Sub
         End If
@@ -431,8 +434,8 @@ Public Class frmApptsEdit
 
 
         ' Formatting with "s" and parsing back drops fractional seconds from the start date. The
-        ' length saved here comes from frmApptsMain.intDurationAdd, while edit mode uses the
-        ' duration box text.
+        ' length saved here comes from frmApptsMain.intDurationAdd, which the save button sets
+        ' from the duration box text, as edit mode uses.
         modUtilsAppts.InsertApptRecord(False, CDate(frmApptsMain.dtStartDate.ToString("s")), _
             frmApptsMain.dtStartTime, frmApptsMain.intCustomerIDAdd, cmbCustomerName.Text, frmApptsMain.strRoom, _
             frmApptsMain.intEmployeeID, GetCustomerContactPhone(frmApptsMain.intCustomerIDAdd), GetCategoryColor(frmApptsMain.intServiceCategory1ID), frmApptsMain.intDurationAdd, 0, "Normal", 0, _

@@ -118,6 +118,20 @@ Public Class ApptsTests
         Assert.Equal(2, Count("select * from rptDeletedAppointments where CustomerName='Ann Lee'"))
     End Sub
 
+    ''' <summary>A length typed into the duration box, not picked from its list, is the length booked.</summary>
+    <Fact>
+    Public Sub TypedLengthIsBooked()
+        Dim book As frmApptsMain = OpenBook()
+        Answer(Of frmApptsEdit)(Sub(f)
+                                    f.cmbCustomerName.SelectedIndex = 0
+                                    f.cmbService1.Text = "Haircut"
+                                    f.cmbDuration.Text = "50"
+                                    f.btnSaveAndClose.PerformClick()
+                                End Sub)
+        DoubleClick(book.Schedule1, Slot(book.Schedule1, 0, 60))
+        Assert.Equal(1, Count("select ID from SsAppointmentsMain where CustomerName='Ann Lee' and Service1Name='Haircut' and Length=50"))
+    End Sub
+
     ''' <summary>Picking a client shows that client's appointment message, and leaving the name box (here by closing the form) shows it again; picking another client (its flag never set, as a client added at the ticket window, or a client added on the client form after her) shows none.</summary>
     <Fact>
     Public Sub PickedClientsAppointmentMessage()
