@@ -121,9 +121,8 @@ Public Class frmOnlineApptsMod
         strSQL = strSQL + "CustomerName='" & Replace(Me.cmbCustomerName.Text, "'", "''") & "', "
         strSQL = strSQL + "ContactPhone='" & Replace(Me.txtPhone.Text, "'", "''") & "', "
         strSQL = strSQL + "EmployeeID=" & intEmployeeID & ", "
-        ' The date goes in as DateTimePicker.Value turned into text, so its format follows the
-        ' current culture.
-        strSQL = strSQL + "StartDate='" & Me.dtStartDate.Value & "', "
+        ' The date goes in as year-month-day text, the same under every culture.
+        strSQL = strSQL + "StartDate='" & Me.dtStartDate.Value.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', "
         strSQL = strSQL + "StartTime='" & Replace(Me.cmbStartTime.Text, "'", "''") & "', "
         strSQL = strSQL + "Service1ID='" & intService1ID & "', "
         strSQL = strSQL + "Service2ID='" & intService2ID & "', "

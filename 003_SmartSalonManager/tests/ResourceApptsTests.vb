@@ -184,4 +184,26 @@ Public Class ResourceApptsTests
         Assert.Equal(0, online.lvAppts.Items.Count)
     End Sub
 
+    ''' <summary>An online request edited and saved under a day-first culture keeps its date, 5 March not 3 May.</summary>
+    <Fact>
+    Public Sub OnlineRequestEditedUnderDayFirstCulture()
+        Dim main As frmMain = Start()
+        Dim day As New Date(Date.Today.Year + 1, 3, 5)
+        RunSQL("insert into SsAppointmentsDownloaded (CustomerName, StartDate, StartTime, EmployeeID, Service1ID, Service2ID, Service3ID, Service4ID, Service5ID, ContactPhone, Booked) " & _
+               "select 'Ann Lee', '3/5/" & day.Year & "', '2:00 PM', e.ID, i.ID, 0, 0, 0, 0, '555-0101', 0 from EmployeesMain e, ItemsMainSalon i", "test")
+        main.ToolStripButtonOnline.PerformClick()
+        Application.DoEvents()
+        Dim online As frmOnlineApptsMain = OpenForm(Of frmOnlineApptsMain)()
+        online.lvAppts.Items(0).Selected = True
+        Answer(Of frmOnlineApptsMod)(Sub(f) f.btnSaveAndClose.PerformClick())
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+            online.btnEdit.PerformClick()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal(day, CDate(ApptsTests.Value("select StartDate from SsAppointmentsDownloaded", "StartDate")))
+    End Sub
+
 End Class
