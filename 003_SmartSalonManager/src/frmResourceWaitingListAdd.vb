@@ -149,8 +149,8 @@ Public Class frmResourceWaitingListAdd
         strSQL = strSQL & "AppID"
         strSQL = strSQL & ") Values ( "
 
-        ' Date.Now is turned into text using the current culture's date format.
-        strSQL = strSQL & "'" & Date.Now & "',"
+        ' Date.Now goes in as year-month-day text, the same under every culture.
+        strSQL = strSQL & "'" & Date.Now.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "',"
         strSQL = strSQL & "" & intCustomerID & ","
         ' Apostrophes are doubled so a name such as D'Arcy keeps the SQL string literal intact.
         strSQL = strSQL & "'" & Replace(cmbCustomerName.Text, "'", "''") & "',"

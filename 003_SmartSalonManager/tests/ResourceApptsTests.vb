@@ -129,6 +129,37 @@ Public Class ResourceApptsTests
         Assert.Equal(1, ApptsTests.Count(Waiting & "CustomerName='Ann Lee'"))
     End Sub
 
+    ''' <summary>A client added to the resource waiting list under a day-first culture is entered on today's date.</summary>
+    <Fact>
+    Public Sub ResourceWaitingListUnderDayFirstCulture()
+        Dim main As frmMain = Start()
+        MessageAnswer = DialogResult.Yes
+        Answer(Of frmResourceApptsQuickAdd)(Sub(f)
+                                                f.txtResourceName.Text = "Sauna"
+                                                f.btnSaveAndClose.PerformClick()
+                                            End Sub)
+        main.ToolStripButton2.PerformClick()
+        Application.DoEvents()
+        Answer(Of frmResourceWaitingListMain)(Sub(list)
+                                                  Answer(Of frmResourceWaitingListAdd)(Sub(f)
+                                                                                           f.cmbCustomerName.SelectedIndex = 0
+                                                                                           f.cmbService.SelectedIndex = 0
+                                                                                           f.cmbRequestedEmployee.SelectedIndex = 0
+                                                                                           f.btnSaveAndClose.PerformClick()
+                                                                                       End Sub)
+                                                  list.btnAdd.PerformClick()
+                                                  list.Close()
+                                              End Sub)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            OpenForm(Of frmResourceApptsMain)().btnWaitingList.PerformClick()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal(1, ApptsTests.Count("select ID from SsResourceWaitingListMain where DateTimeEntered >= '" & Date.Today.ToString("M/d/yyyy", Globalization.CultureInfo.InvariantCulture) & "'"))
+    End Sub
+
     ''' <summary>Books a bed with a tanning service (after a booking without a client is refused; the client's appointment message shows on picking, on leaving the name box and on picking the service), then with the client's package, and deletes one.</summary>
     <Fact>
     Public Sub TanningBookings()
