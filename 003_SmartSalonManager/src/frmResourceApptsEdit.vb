@@ -163,7 +163,10 @@ Public Class frmResourceApptsEdit
 
         ' Order matters. Validations must pass first. GetServiceIDs must run before WriteAppt,
         ' because WriteAppt takes the service IDs, names and category from frmResourceApptsMain. A
-        ' failed service check only clears the recurring flag; the booking is still written.
+        ' failed service check only clears the recurring flag; the booking is still written. A
+        ' length typed into the box raises no selection change, so the shared duration is taken
+        ' from the box text here.
+        frmResourceApptsMain.intDurationAdd = Val(cmbDuration.Text)
         Validations()
         If booPassValidations = False Then
             Exit Sub
@@ -350,7 +353,7 @@ Public Class frmResourceApptsEdit
         frmResourceApptsMain.strRefID = CreateUniqueID()
         If frmResourceApptsMain.strButtonClicked = "Add" Then
             ' The colour and the category passed here come from service 1 alone. The duration is
-            ' intDurationAdd, the last value set by a service box or by cmbDuration.
+            ' intDurationAdd, taken from cmbDuration's text above.
             InsertResourceApptRecord(False, frmResourceApptsMain.dtStartDate.ToString("s"), frmResourceApptsMain.dtStartTime, frmResourceApptsMain.intCustomerIDAdd, cmbCustomerName.Text, frmResourceApptsMain.strRoom, frmResourceApptsMain.intResourceID, GetCustomerContactPhone(frmResourceApptsMain.intCustomerIDAdd), GetCategoryColor(frmResourceApptsMain.intServiceCategory1ID), frmResourceApptsMain.intDurationAdd, 0, "Normal", 0, 0, frmResourceApptsMain.strRefID, frmResourceApptsMain.intServiceCategory1ID, Date.Now, frmResourceApptsMain.intService1IDAdd, frmResourceApptsMain.strService1NameAdd, frmResourceApptsMain.intService2IDAdd, frmResourceApptsMain.strService2NameAdd, frmResourceApptsMain.intService3IDAdd, frmResourceApptsMain.strService3NameAdd, frmResourceApptsMain.intService4IDAdd, frmResourceApptsMain.strService4NameAdd, frmResourceApptsMain.intService5IDAdd, frmResourceApptsMain.strService5NameAdd, 0, 0, 0, 0, 0, strOtherNotes, txtNotes.Text, intEmployeeID, cmbEmployeeName.Text)
             PauseTime(1)
         Else

@@ -13,7 +13,7 @@ Public Class ResourceApptsTests
         Return main
     End Function
 
-    ''' <summary>Creates the first resource when asked, books it at 9:00 (after a booking without a client is refused; the picked client's appointment message shows on picking and on leaving the name box), edits and deletes the booking.</summary>
+    ''' <summary>Creates the first resource when asked, books it at 9:00 for a typed length (after a booking without a client is refused; the picked client's appointment message shows on picking and on leaving the name box), edits and deletes the booking.</summary>
     <Fact>
     Public Sub BookEditDeleteResource()
         Dim main As frmMain = Start()
@@ -34,6 +34,7 @@ Public Class ResourceApptsTests
                                             f.cmbCustomerName.SelectedIndex = 0
                                             ApptsTests.Input(f.cmbCustomerName, "OnLostFocus", EventArgs.Empty)
                                             f.cmbService1.Text = "Haircut"
+                                            f.cmbDuration.Text = "50"
                                             f.cmbEmployeeName.SelectedIndex = 0
                                             f.btnSaveAndClose.PerformClick()
                                         End Sub)
@@ -41,7 +42,7 @@ Public Class ResourceApptsTests
         Assert.Contains("Invalid Client.", Messages)
         Assert.Equal(2, Messages.Where(Function(m) m = "Bring a towel").Count())
         Const Booked As String = "select ID from SsResourceAppointmentsMain where Deleted=0 and CustomerName='Ann Lee' and ResourceName='Sauna' and EmployeeName='Kim Ray'"
-        Assert.Equal(1, ApptsTests.Count(Booked & " and Length=30 and Service1Name='Haircut'"))
+        Assert.Equal(1, ApptsTests.Count(Booked & " and Length=50 and Service1Name='Haircut'"))
 
         Dim sched As Gravitybox.Controls.Schedule = book.Schedule1
         Dim rowHeight As Integer = ApptsTests.Slot(sched, 0, 15).Y - ApptsTests.Slot(sched, 0, 0).Y
