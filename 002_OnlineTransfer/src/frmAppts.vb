@@ -161,7 +161,7 @@ Public Class frmAppts
             cmd = New SqlServerCe.SqlCeCommand(strSQL, cnt)
             dr = cmd.ExecuteReader
             Do While dr.Read
-                AddOfflineEmployeeSchedule(dr("SundayWork"), dr("sundayStartTime"), dr("SundayEndTime"), dr("MondayWork"), dr("MondayStartTime"), dr("MondayEndTime"), dr("TuesdayWork"), dr("TuesdayStartTime"), dr("TuesdayEndTime"), dr("WednesdayWork"), dr("WednesdayStartTime"), dr("WednesdayEndTime"), dr("ThursdayWork"), dr("ThursdayStartTime"), dr("ThursdayEndTime"), dr("FridayWork"), dr("FridayStartTime"), dr("FridayEndTime"), dr("SaturdayWork"), dr("SaturdayStartTime"), dr("SaturdayEndTime"))
+                AddOfflineEmployeeSchedule(dr("ID"), dr("SundayWork"), dr("sundayStartTime"), dr("SundayEndTime"), dr("MondayWork"), dr("MondayStartTime"), dr("MondayEndTime"), dr("TuesdayWork"), dr("TuesdayStartTime"), dr("TuesdayEndTime"), dr("WednesdayWork"), dr("WednesdayStartTime"), dr("WednesdayEndTime"), dr("ThursdayWork"), dr("ThursdayStartTime"), dr("ThursdayEndTime"), dr("FridayWork"), dr("FridayStartTime"), dr("FridayEndTime"), dr("SaturdayWork"), dr("SaturdayStartTime"), dr("SaturdayEndTime"))
             Loop
             dr.Close()
             cnt.Close()
@@ -444,7 +444,7 @@ Public Class frmAppts
 
         RunSQL(strSQL, Me.Name.ToString & ":" & strPublicProcedureName)
     End Sub
-    Private Sub AddOfflineEmployeeSchedule(ByVal SundayWork As Integer, ByVal SundayStartTime As String, ByVal SundayEndTime As String, ByVal MondayWork As Boolean, ByVal MondayStartTime As String, ByVal MondayEndTime As String, ByVal TuesdayWork As Boolean, ByVal TuesdayStartTime As String, ByVal TuesdayEndTime As String, ByVal WednesdayWork As Boolean, ByVal WednesdayStartTime As String, ByVal WednesdayEndTime As String, ByVal ThursdayWork As Boolean, ByVal ThursdayStartTime As String, ByVal ThursdayEndTime As String, ByVal FridayWork As Boolean, ByVal FridayStartTime As String, ByVal FridayEndTime As String, ByVal SaturdayWork As Boolean, ByVal SaturdayStartTime As String, ByVal SaturdayEndTime As String)
+    Private Sub AddOfflineEmployeeSchedule(ByVal EmployeeID As Integer, ByVal SundayWork As Integer, ByVal SundayStartTime As String, ByVal SundayEndTime As String, ByVal MondayWork As Boolean, ByVal MondayStartTime As String, ByVal MondayEndTime As String, ByVal TuesdayWork As Boolean, ByVal TuesdayStartTime As String, ByVal TuesdayEndTime As String, ByVal WednesdayWork As Boolean, ByVal WednesdayStartTime As String, ByVal WednesdayEndTime As String, ByVal ThursdayWork As Boolean, ByVal ThursdayStartTime As String, ByVal ThursdayEndTime As String, ByVal FridayWork As Boolean, ByVal FridayStartTime As String, ByVal FridayEndTime As String, ByVal SaturdayWork As Boolean, ByVal SaturdayStartTime As String, ByVal SaturdayEndTime As String)
 
         strSQL = "Insert into SalonEmployeeSchedules ("
         strSQL = strSQL & "SYSAFENCustomerID, "
@@ -471,26 +471,28 @@ Public Class frmAppts
         strSQL = strSQL & "SaturdayStartTime, "
         strSQL = strSQL & "SaturdayEndTime "
         strSQL = strSQL & ")VALUES ("
-        strSQL = strSQL & "" & SundayWork & "',"       'This comes from the settings
-        strSQL = strSQL & "" & SundayStartTime & ","                 'This comes from employee records
+        strSQL = strSQL & "" & intPublicSYSAFENCustomerID & ","       'This comes from the settings
+        strSQL = strSQL & "" & EmployeeID & ","                 'This comes from employee records
+        strSQL = strSQL & "'" & SundayWork & "',"
+        strSQL = strSQL & "'" & SundayStartTime & "',"
         strSQL = strSQL & "'" & SundayEndTime & "',"
-        strSQL = strSQL & "" & MondayWork & "',"       'This comes from the settings
-        strSQL = strSQL & "" & MondayStartTime & ","                 'This comes from employee records
+        strSQL = strSQL & "'" & MondayWork & "',"
+        strSQL = strSQL & "'" & MondayStartTime & "',"
         strSQL = strSQL & "'" & MondayEndTime & "',"
-        strSQL = strSQL & "" & TuesdayWork & "',"       'This comes from the settings
-        strSQL = strSQL & "" & TuesdayStartTime & ","                 'This comes from employee records
+        strSQL = strSQL & "'" & TuesdayWork & "',"
+        strSQL = strSQL & "'" & TuesdayStartTime & "',"
         strSQL = strSQL & "'" & TuesdayEndTime & "',"
-        strSQL = strSQL & "" & WednesdayWork & "',"       'This comes from the settings
-        strSQL = strSQL & "" & WednesdayStartTime & ","                 'This comes from employee records
+        strSQL = strSQL & "'" & WednesdayWork & "',"
+        strSQL = strSQL & "'" & WednesdayStartTime & "',"
         strSQL = strSQL & "'" & WednesdayEndTime & "',"
-        strSQL = strSQL & "" & ThursdayWork & "',"       'This comes from the settings
-        strSQL = strSQL & "" & ThursdayStartTime & ","                 'This comes from employee records
+        strSQL = strSQL & "'" & ThursdayWork & "',"
+        strSQL = strSQL & "'" & ThursdayStartTime & "',"
         strSQL = strSQL & "'" & ThursdayEndTime & "',"
-        strSQL = strSQL & "" & FridayWork & "',"       'This comes from the settings
-        strSQL = strSQL & "" & FridayStartTime & ","                 'This comes from employee records
+        strSQL = strSQL & "'" & FridayWork & "',"
+        strSQL = strSQL & "'" & FridayStartTime & "',"
         strSQL = strSQL & "'" & FridayEndTime & "',"
-        strSQL = strSQL & "" & SaturdayWork & "',"       'This comes from the settings
-        strSQL = strSQL & "" & SaturdayStartTime & ","                 'This comes from employee records
+        strSQL = strSQL & "'" & SaturdayWork & "',"
+        strSQL = strSQL & "'" & SaturdayStartTime & "',"
         strSQL = strSQL & "'" & SaturdayEndTime & "'"
         strSQL = strSQL & ")"
         RunSQL(strSQL, Me.Name.ToString & ":" & strPublicProcedureName)

@@ -143,8 +143,8 @@ Module modAppts
             cmd = New SqlCeCommand(strSQL, cnn)
             Dim reader As SqlCeDataReader = cmd.ExecuteReader()
             Do While reader.Read()
-                AddOfflineEmployeeSchedule(reader.Item("SundayWork"), reader.Item("sundayStartTime"), reader.Item("SundayEndTime"), _
-                                           reader.Item("MondayWork"), reader.Item("MonayStartTime"), reader.Item("MondayEndTime"), reader.Item("TuesdayWork"), reader.Item("TuesdayStartTime"), reader.Item("TuesdayEndTime"), _
+                AddOfflineEmployeeSchedule(reader.Item("ID"), reader.Item("SundayWork"), reader.Item("sundayStartTime"), reader.Item("SundayEndTime"), _
+                                           reader.Item("MondayWork"), reader.Item("MondayStartTime"), reader.Item("MondayEndTime"), reader.Item("TuesdayWork"), reader.Item("TuesdayStartTime"), reader.Item("TuesdayEndTime"), _
                                            reader.Item("WednesdayWork"), reader.Item("WednesdayStartTime"), reader.Item("WednesdayEndTime"), reader.Item("ThursdayWork"), reader.Item("ThursdayStartTime"), reader.Item("ThursdayEndTime"), _
                                            reader.Item("FridayWork"), reader.Item("FridayStartTime"), reader.Item("FridayEndTime"), reader.Item("SaturdayWork"), reader.Item("SaturdayStartTime"), reader.Item("SaturdayEndTime"))
             Loop
@@ -394,7 +394,7 @@ Module modAppts
         strSQL &= ")"
         RunSQL(strSQL, "modAppts:" & strPublicProcedureName)
     End Sub
-    Private Sub AddOfflineEmployeeSchedule(ByVal SundayWork As Integer, ByVal SundayStartTime As String, ByVal SundayEndTime As String, ByVal MondayWork As Boolean, ByVal MondayStartTime As String, ByVal MondayEndTime As String, ByVal TuesdayWork As Boolean, ByVal TuesdayStartTime As String, ByVal TuesdayEndTime As String, ByVal WednesdayWork As Boolean, ByVal WednesdayStartTime As String, ByVal WednesdayEndTime As String, ByVal ThursdayWork As Boolean, ByVal ThursdayStartTime As String, ByVal ThursdayEndTime As String, ByVal FridayWork As Boolean, ByVal FridayStartTime As String, ByVal FridayEndTime As String, ByVal SaturdayWork As Boolean, ByVal SaturdayStartTime As String, ByVal SaturdayEndTime As String)
+    Private Sub AddOfflineEmployeeSchedule(ByVal EmployeeID As Integer, ByVal SundayWork As Integer, ByVal SundayStartTime As String, ByVal SundayEndTime As String, ByVal MondayWork As Boolean, ByVal MondayStartTime As String, ByVal MondayEndTime As String, ByVal TuesdayWork As Boolean, ByVal TuesdayStartTime As String, ByVal TuesdayEndTime As String, ByVal WednesdayWork As Boolean, ByVal WednesdayStartTime As String, ByVal WednesdayEndTime As String, ByVal ThursdayWork As Boolean, ByVal ThursdayStartTime As String, ByVal ThursdayEndTime As String, ByVal FridayWork As Boolean, ByVal FridayStartTime As String, ByVal FridayEndTime As String, ByVal SaturdayWork As Boolean, ByVal SaturdayStartTime As String, ByVal SaturdayEndTime As String)
         strSQL = "Insert into SalonEmployeeSchedules ("
         strSQL &= "SYSAFENCustomerID, "
         strSQL &= "EmployeeID, "
@@ -420,26 +420,28 @@ Module modAppts
         strSQL &= "SaturdayStartTime, "
         strSQL &= "SaturdayEndTime "
         strSQL &= ")VALUES ("
-        strSQL &= "" & SundayWork & "',"
-        strSQL &= "" & SundayStartTime & ","
+        strSQL &= "" & intPublicSYSAFENCustomerID & ","
+        strSQL &= "" & EmployeeID & ","
+        strSQL &= "'" & SundayWork & "',"
+        strSQL &= "'" & SundayStartTime & "',"
         strSQL &= "'" & SundayEndTime & "',"
-        strSQL &= "" & MondayWork & "',"
-        strSQL &= "" & MondayStartTime & ","
+        strSQL &= "'" & MondayWork & "',"
+        strSQL &= "'" & MondayStartTime & "',"
         strSQL &= "'" & MondayEndTime & "',"
-        strSQL &= "" & TuesdayWork & "',"
-        strSQL &= "" & TuesdayStartTime & ","
+        strSQL &= "'" & TuesdayWork & "',"
+        strSQL &= "'" & TuesdayStartTime & "',"
         strSQL &= "'" & TuesdayEndTime & "',"
-        strSQL &= "" & WednesdayWork & "',"
-        strSQL &= "" & WednesdayStartTime & ","
+        strSQL &= "'" & WednesdayWork & "',"
+        strSQL &= "'" & WednesdayStartTime & "',"
+        strSQL &= "'" & WednesdayEndTime & "',"
+        strSQL &= "'" & ThursdayWork & "',"
+        strSQL &= "'" & ThursdayStartTime & "',"
         strSQL &= "'" & ThursdayEndTime & "',"
-        strSQL &= "" & ThursdayWork & "',"
-        strSQL &= "" & ThursdayStartTime & ","
-        strSQL &= "'" & ThursdayEndTime & "',"
-        strSQL &= "" & FridayWork & "',"
-        strSQL &= "" & FridayStartTime & ","
+        strSQL &= "'" & FridayWork & "',"
+        strSQL &= "'" & FridayStartTime & "',"
         strSQL &= "'" & FridayEndTime & "',"
-        strSQL &= "" & SaturdayWork & "',"
-        strSQL &= "" & SaturdayStartTime & ","
+        strSQL &= "'" & SaturdayWork & "',"
+        strSQL &= "'" & SaturdayStartTime & "',"
         strSQL &= "'" & SaturdayEndTime & "'"
         strSQL &= ")"
         RunSQL(strSQL, "modAppts:" & strPublicProcedureName)
