@@ -74,8 +74,8 @@ Public Class frmItemsServicePackagesContents
     End Sub
 
     ''' <summary>
-    ''' Each entry pairs ItemID (the ServiceID) with ItemName. Selecting one puts the service ID in
-    ''' intServiceID, which Delete uses.
+    ''' Each entry pairs ItemID (the ServiceID) with ItemName. Delete removes the service of the
+    ''' selected entry.
     ''' </summary>
     Private Sub FillListBox()
         Dim cmd As SqlServerCe.SqlCeCommand
@@ -286,9 +286,9 @@ Public Class frmItemsServicePackagesContents
     End Sub
 
     Private Sub cmbService_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbService.SelectedIndexChanged
-        ' intServiceID is shared with ListBox1_SelectedIndexChanged. Whichever control changed
-        ' selection last decides the ID that Delete uses; Add takes the ID of the name in the box
-        ' from Validations. Only a positive ID sets booGridClicked.
+        ' intServiceID is shared with ListBox1_SelectedIndexChanged. Add takes the ID of the name
+        ' in the box from Validations, and Delete the ID of the line selected in ListBox1. Only a
+        ' positive ID sets booGridClicked.
         intServiceID = CType(cmbService.SelectedItem, VDPair).Value
         If intServiceID > 0 Then
             booGridClicked = True
@@ -363,13 +363,14 @@ Public Class frmItemsServicePackagesContents
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        ' ListBox1.Text shows the selected name in the prompt. It is empty if nothing is selected.
+        ' ListBox1.Text shows the selected name in the prompt. It is empty if nothing is selected,
+        ' and Yes then deletes nothing.
         Dim strMsg As String = "Delete Item " & ListBox1.Text & "?" & vbCrLf
         Dim result As DialogResult = MessageBox.Show(strMsg, "", MessageBoxButtons.YesNo)
-        If result.Equals(DialogResult.Yes) Then
-            ' Removes every row linking this package to intServiceID, so repeated entries of the
-            ' same service all go at once.
-            strSQL = "DELETE from ServicePackagesContents where ServicePackageID=" & frmItemsServicePackagesMod.intItemID & " and ServiceID = " & intServiceID
+        If result.Equals(DialogResult.Yes) And ListBox1.SelectedIndex >= 0 Then
+            ' Removes every row linking this package to the selected service, so repeated entries
+            ' of the same service all go at once.
+            strSQL = "DELETE from ServicePackagesContents where ServicePackageID=" & frmItemsServicePackagesMod.intItemID & " and ServiceID = " & CType(ListBox1.SelectedItem, VDPair).Value
             RunSQL(strSQL, Me.Name.ToString & ":" & System.Reflection.MethodInfo.GetCurrentMethod.Name)
             PauseTime(0)
             ' Rebuilds the list so the removed service disappears.

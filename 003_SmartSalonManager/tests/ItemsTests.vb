@@ -135,4 +135,37 @@ Public Class ItemsTests
         Assert.Equal({"Duplicate Service."}, Messages)
     End Sub
 
+    <Fact>
+    Public Sub PackageDeleteTakesOnlyTheLineSelected()
+        Dim main As frmMain = ClientsTests.Started()
+        RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Cut', 'Services', '" & strPublicAppID & "')", "test")
+        RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Color', 'Services', '" & strPublicAppID & "')", "test")
+        main.ToolStripButtonServicePackages.PerformClick()
+        Dim shown As New List(Of String())
+        MessageAnswer = DialogResult.Yes
+        Answer(Of frmItemsServicePackagesContents)(Sub(f)
+                                                       For Each service As String In {"Cut", "Color"}
+                                                           f.cmbService.SelectedIndex = f.cmbService.FindStringExact(service)
+                                                           f.btnAdd.PerformClick()
+                                                       Next
+                                                       ' Another service is chosen in the box, and nothing is selected in the list.
+                                                       f.cmbService.SelectedIndex = f.cmbService.FindStringExact("Cut")
+                                                       f.btnDelete.PerformClick()
+                                                       shown.Add(Names(f.ListBox1))
+                                                       ' Cut is selected in the list, then Color chosen in the box.
+                                                       f.ListBox1.SelectedIndex = f.ListBox1.FindStringExact("Cut")
+                                                       f.cmbService.SelectedIndex = f.cmbService.FindStringExact("Color")
+                                                       f.btnDelete.PerformClick()
+                                                       shown.Add(Names(f.ListBox1))
+                                                       f.btnClose.PerformClick()
+                                                   End Sub)
+        Answer(Of frmItemsServicePackagesMod)(Sub(f)
+                                                  f.btnAddEditItems.PerformClick()
+                                                  f.btnClose.PerformClick()
+                                              End Sub)
+        OpenForm(Of frmServicePackagesMain)().btnAdd.PerformClick()
+        Assert.Equal({"Color", "Cut"}, shown(0))
+        Assert.Equal({"Color"}, shown(1))
+    End Sub
+
 End Class
