@@ -138,7 +138,8 @@ Public Class frmItemsServicePackagesContents
     End Sub
     ''' <summary>
     ''' booPassValidations ends False on a blank service, a name not found among
-    ''' ItemType='Services', or a duplicate. btnAdd_Click writes nothing then.
+    ''' ItemType='Services', a duplicate, or an error in either check. btnAdd_Click writes nothing
+    ''' then.
     ''' </summary>
     Private Sub Validations()
         booPassValidations = True
@@ -165,6 +166,7 @@ Public Class frmItemsServicePackagesContents
             mydatareader.Close()
             objconn.Close()
         Catch ex As Exception
+            booPassValidations = False
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -185,6 +187,7 @@ Public Class frmItemsServicePackagesContents
             mydatareader.Close()
             objconn.Close()
         Catch ex As Exception
+            booPassValidations = False
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
