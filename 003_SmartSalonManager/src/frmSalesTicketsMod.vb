@@ -258,17 +258,17 @@ Public Class frmSalesTicketsMod
         'Services
         txtServices.Text = Val(SumItems2("Services"))
         ' Plain services are taken as summed, but package, tanning and tan package sums go through
-        ' Math.Round first, which uses banker's rounding. Example: 12.50 + Round(19.50) +
-        ' Round(18.50) = 12.50 + 20 + 18 = 50.50.
-        txtServices.Text = Val(txtServices.Text) + Math.Round(SumItems2("Service Packages"))
-        txtServices.Text = Val(txtServices.Text) + Math.Round(SumItems2("Tanning Services"))
-        txtServices.Text = Val(txtServices.Text) + Math.Round(SumItems2("Tan Packages"))
+        ' Math.Round to the cent first, so a price with cents is kept. Example: 12.50 +
+        ' Round(19.50, 2) + Round(18.50, 2) = 12.50 + 19.50 + 18.50 = 50.50.
+        txtServices.Text = Val(txtServices.Text) + Math.Round(SumItems2("Service Packages"), 2)
+        txtServices.Text = Val(txtServices.Text) + Math.Round(SumItems2("Tanning Services"), 2)
+        txtServices.Text = Val(txtServices.Text) + Math.Round(SumItems2("Tan Packages"), 2)
 
         'Products
         txtProducts.Text = Val(SumItems2("Products"))
         ' Gift certificates count as products, and their sum is rounded the same way as the
         ' service packages above.
-        txtProducts.Text = Val(txtProducts.Text) + Math.Round(SumItems2("Gift Certificates"))
+        txtProducts.Text = Val(txtProducts.Text) + Math.Round(SumItems2("Gift Certificates"), 2)
 
         'Loyalty Redemption
         If booPublicEnableLoyaltyPoints = True Then

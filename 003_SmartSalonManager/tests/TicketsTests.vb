@@ -210,6 +210,24 @@ Public Class TicketsTests
     End Sub
 
     <Fact>
+    Public Sub PackageAndGiftCertificateKeepTheirCentsInTheTicketTotals()
+        Salon()
+        RunSQL("insert into ItemsMainSalon (ItemType, ItemCode, ItemName, Price, Tax1, Tax2, Cost, AppID) values ('Service Packages', 'PK1', 'Spa Day', 19.5, 0, 0, 0, '" & strPublicAppID & "')", "test")
+        RunSQL("update GiftCertsMain set Price=24.75", "test")
+        Dim shown As String = ""
+        Ticket("Ann Lee", Sub(m)
+                              Items(m, Sub(li)
+                                           Add(li, li.radServicePackages)
+                                           Add(li, li.radGiftCertificates)
+                                       End Sub)
+                              shown = m.txtServices.Text & " " & m.txtProducts.Text & " " & m.txtTotal.Text
+                              m.btnSave.PerformClick()
+                          End Sub)
+        Assert.Equal("19.50 24.75 44.25", shown) ' not 20.00 25.00 45.00
+        Assert.Equal("19.5 24.75 44.25", SalesTests.Text("select TotalServices || ' ' || TotalProducts || ' ' || TotalTotal as V from SalesTicketsMainSalon"))
+    End Sub
+
+    <Fact>
     Public Sub LoyaltySettingsPointsEarnedAtCheckoutAndRedeemed()
         Salon()
         RunSQL("update Settings" & strPublicAppInitials & " set EnableLoyaltyPoints=1, AwardPoint=2, RedemptionPoint=5", "test")
