@@ -477,16 +477,16 @@ Public Class frmSalesTicketsReturnCheckOut
         strSQL = strSQL & "EmployeeID2=" & EmployeeID2 & ", "
         strSQL = strSQL & "TotalCost=" & TotalCost & ", "
         strSQL = strSQL & "PaymentType='" & SqlText(PaymentType) & "', "
-        strSQL = strSQL & "TotalTax1=" & TotalTax1 & ", "
-        strSQL = strSQL & "TotalTax2=" & TotalTax2 & ", "
-        strSQL = strSQL & "TotalAmount=" & TotalAmount & ", "
-        strSQL = strSQL & "TotalAmountWithTax=" & TotalAmountWithTax & ", "
+        strSQL = strSQL & "TotalTax1=" & TotalTax1.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "TotalTax2=" & TotalTax2.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "TotalAmount=" & TotalAmount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "TotalAmountWithTax=" & TotalAmountWithTax.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
         strSQL = strSQL & "CreditCardType='" & SqlText(CreditCardType) & "', "
-        strSQL = strSQL & "CreditCardAmount=" & CreditCardAmount & ", "
-        strSQL = strSQL & "CashAmount=" & CashAmount & ", "
-        strSQL = strSQL & "CheckAmount=" & CheckAmount & ", "
-        strSQL = strSQL & "GrossProfit=" & GrossProfit & ", "
-        strSQL = strSQL & "NetProfit=" & NetProfit & ", "
+        strSQL = strSQL & "CreditCardAmount=" & CreditCardAmount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "CashAmount=" & CashAmount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "CheckAmount=" & CheckAmount.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "GrossProfit=" & GrossProfit.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
+        strSQL = strSQL & "NetProfit=" & NetProfit.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", "
         strSQL = strSQL & "OrderType='" & SqlText(OrderType) & "', "
         strSQL = strSQL & "AppID='" & strPublicAppID & "',"
         strSQL = strSQL & "Employee1Commission=" & Employee1Commission & ","
@@ -525,8 +525,8 @@ Public Class frmSalesTicketsReturnCheckOut
                              MakeNegative(Val("" & dr("SinglePrice"))), _
                              MakeNegative(TotalCPI), _
                              MakeNegative(Val("" & dr("TotalPrice"))), _
-                             MakeNegative(Val("" & dr("Tax1"))), _
-                             MakeNegative(Val("" & dr("Tax2"))), 0)
+                             MakeNegative(Val(Convert.ToString(dr("Tax1"), System.Globalization.CultureInfo.InvariantCulture))), _
+                             MakeNegative(Val(Convert.ToString(dr("Tax2"), System.Globalization.CultureInfo.InvariantCulture))), 0)
                 strReceiptItemInfo = strReceiptItemInfo & FormatReceiptItem("" & dr("ItemCode"), 4) & vbTab & FormatReceiptItem("" & dr("ItemName"), 16) & vbTab & FormatReceiptNumbers(Val("" & dr("TotalPrice"))) & vbCrLf
             End While
             '...close the tables
@@ -568,11 +568,11 @@ Public Class frmSalesTicketsReturnCheckOut
         strSQL = strSQL & "'" & SqlText(ItemName) & "',"
         strSQL = strSQL & "" & Qty & ","
         strSQL = strSQL & "" & SingleCost & ","
-        strSQL = strSQL & "" & SinglePrice & ","
+        strSQL = strSQL & "" & SinglePrice.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
         strSQL = strSQL & "" & TotalCost & ","
-        strSQL = strSQL & "" & TotalPrice & ","
-        strSQL = strSQL & "" & Tax1 & ","
-        strSQL = strSQL & "" & Tax2 & ","
+        strSQL = strSQL & "" & TotalPrice.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+        strSQL = strSQL & "" & Tax1.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
+        strSQL = strSQL & "" & Tax2.ToString(System.Globalization.CultureInfo.InvariantCulture) & ","
         strSQL = strSQL & "" & LaborHours & ")"
         '...now run the sql
         RunSQL(strSQL, Me.Name.ToString & ":" & Reflection.MethodInfo.GetCurrentMethod.Name)

@@ -182,6 +182,23 @@ Public Class ReturnsTests
     End Sub
 
     <Fact>
+    Public Sub TaxWithCentsUnderADecimalCommaCulture()
+        Salon()
+        RunSQL("update ItemsMainSalon set Price=15", "test") ' 5% tax: 0.75
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            NewReturn(Sub(li) ReturnShampoo(li, "1"),
+                      Sub(m) ProcessReturn(m, AddressOf PayCash))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Empty(Messages)
+        Assert.Equal(-15.0, SalesTests.Number("select TotalPrice as V from SalesItems"))
+        Assert.Equal(-0.75, SalesTests.Number("select Tax1 as V from SalesItems"))
+    End Sub
+
+    <Fact>
     Public Sub QuantityZeroAndAReturnWithoutItemsAreRefused()
         Salon()
         Dim openForms As Integer = -1
