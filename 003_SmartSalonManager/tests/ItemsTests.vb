@@ -114,23 +114,16 @@ Public Class ItemsTests
         RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Color', 'Services', '" & strPublicAppID & "')", "test")
         ' Cut is in another package already.
         RunSQL("insert into ServicePackagesContents (ServicePackageID, ServiceID) select 99, ID from ItemsMainSalon where ItemName='Cut'", "test")
-        main.ToolStripButtonServicePackages.PerformClick()
         Dim shown As String() = Nothing
-        Answer(Of frmItemsServicePackagesContents)(Sub(f)
-                                                       For Each service As String In {"Cut", "Color", "Cut"}
-                                                           f.cmbService.SelectedIndex = f.cmbService.FindStringExact(service)
-                                                           ' A line of the contents is clicked between choosing the service and Add.
-                                                           If f.ListBox1.Items.Count > 0 Then f.ListBox1.SelectedIndex = 0
-                                                           f.btnAdd.PerformClick()
-                                                       Next
-                                                       shown = Names(f.ListBox1)
-                                                       f.btnClose.PerformClick()
-                                                   End Sub)
-        Answer(Of frmItemsServicePackagesMod)(Sub(f)
-                                                  f.btnAddEditItems.PerformClick()
-                                                  f.btnClose.PerformClick()
-                                              End Sub)
-        OpenForm(Of frmServicePackagesMain)().btnAdd.PerformClick()
+        PackageContents(main, Sub(f)
+                                  For Each service As String In {"Cut", "Color", "Cut"}
+                                      f.cmbService.SelectedIndex = f.cmbService.FindStringExact(service)
+                                      ' A line of the contents is clicked between choosing the service and Add.
+                                      If f.ListBox1.Items.Count > 0 Then f.ListBox1.SelectedIndex = 0
+                                      f.btnAdd.PerformClick()
+                                  Next
+                                  shown = Names(f.ListBox1)
+                              End Sub)
         Assert.Equal({"Color", "Cut"}, shown)
         Assert.Equal({"Duplicate Service."}, Messages)
     End Sub
@@ -140,23 +133,32 @@ Public Class ItemsTests
         Dim main As frmMain = ClientsTests.Started()
         RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Cut', 'Services', '" & strPublicAppID & "')", "test")
         RunSQL("insert into ItemsMainSalon (ItemName, ItemType, AppID) values ('Color', 'Services', '" & strPublicAppID & "')", "test")
-        main.ToolStripButtonServicePackages.PerformClick()
         Dim shown As New List(Of String())
         MessageAnswer = DialogResult.Yes
+        PackageContents(main, Sub(f)
+                                  For Each service As String In {"Cut", "Color"}
+                                      f.cmbService.SelectedIndex = f.cmbService.FindStringExact(service)
+                                      f.btnAdd.PerformClick()
+                                  Next
+                                  ' Another service is chosen in the box, and nothing is selected in the list.
+                                  f.cmbService.SelectedIndex = f.cmbService.FindStringExact("Cut")
+                                  f.btnDelete.PerformClick()
+                                  shown.Add(Names(f.ListBox1))
+                                  ' Cut is selected in the list, then Color chosen in the box.
+                                  f.ListBox1.SelectedIndex = f.ListBox1.FindStringExact("Cut")
+                                  f.cmbService.SelectedIndex = f.cmbService.FindStringExact("Color")
+                                  f.btnDelete.PerformClick()
+                                  shown.Add(Names(f.ListBox1))
+                              End Sub)
+        Assert.Equal({"Color", "Cut"}, shown(0))
+        Assert.Equal({"Color"}, shown(1))
+    End Sub
+
+    ''' <summary>Adds a package from the package list, opens its contents, does body there, closes.</summary>
+    Private Shared Sub PackageContents(ByVal main As frmMain, ByVal body As Action(Of frmItemsServicePackagesContents))
+        main.ToolStripButtonServicePackages.PerformClick()
         Answer(Of frmItemsServicePackagesContents)(Sub(f)
-                                                       For Each service As String In {"Cut", "Color"}
-                                                           f.cmbService.SelectedIndex = f.cmbService.FindStringExact(service)
-                                                           f.btnAdd.PerformClick()
-                                                       Next
-                                                       ' Another service is chosen in the box, and nothing is selected in the list.
-                                                       f.cmbService.SelectedIndex = f.cmbService.FindStringExact("Cut")
-                                                       f.btnDelete.PerformClick()
-                                                       shown.Add(Names(f.ListBox1))
-                                                       ' Cut is selected in the list, then Color chosen in the box.
-                                                       f.ListBox1.SelectedIndex = f.ListBox1.FindStringExact("Cut")
-                                                       f.cmbService.SelectedIndex = f.cmbService.FindStringExact("Color")
-                                                       f.btnDelete.PerformClick()
-                                                       shown.Add(Names(f.ListBox1))
+                                                       body(f)
                                                        f.btnClose.PerformClick()
                                                    End Sub)
         Answer(Of frmItemsServicePackagesMod)(Sub(f)
@@ -164,8 +166,6 @@ Public Class ItemsTests
                                                   f.btnClose.PerformClick()
                                               End Sub)
         OpenForm(Of frmServicePackagesMain)().btnAdd.PerformClick()
-        Assert.Equal({"Color", "Cut"}, shown(0))
-        Assert.Equal({"Color"}, shown(1))
     End Sub
 
 End Class
